@@ -1,0 +1,267 @@
+Option Strict Off
+Option Explicit On
+
+Namespace ElraDor
+Partial Friend NotInheritable Class MbDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public NotInheritable Class SucursalesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of SucursalesRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitClass()
+            Me.columnNumSuc = New Global.System.Data.DataColumn("NumSuc", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumSuc)
+            Me.columnNombreSucursal = New Global.System.Data.DataColumn("NombreSucursal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreSucursal)
+            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstado)
+            Me.columnIDEmpresa = New Global.System.Data.DataColumn("IDEmpresa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDEmpresa)
+            Me.columnCalle = New Global.System.Data.DataColumn("Calle", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCalle)
+            Me.columnNExterior = New Global.System.Data.DataColumn("NExterior", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNExterior)
+            Me.columnNInterior = New Global.System.Data.DataColumn("NInterior", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNInterior)
+            Me.columnColonia = New Global.System.Data.DataColumn("Colonia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnColonia)
+            Me.columnCP = New Global.System.Data.DataColumn("CP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCP)
+            Me.columnCiudad = New Global.System.Data.DataColumn("Ciudad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCiudad)
+            Me.columnMunicipio = New Global.System.Data.DataColumn("Municipio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMunicipio)
+            Me.columnPais = New Global.System.Data.DataColumn("Pais", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPais)
+            Me.columnReferencia = New Global.System.Data.DataColumn("Referencia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReferencia)
+            Me.columnEncargado1 = New Global.System.Data.DataColumn("Encargado1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEncargado1)
+            Me.columnEncargado2 = New Global.System.Data.DataColumn("Encargado2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEncargado2)
+            Me.columnEncargado3 = New Global.System.Data.DataColumn("Encargado3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEncargado3)
+            Me.columnNombreCorto = New Global.System.Data.DataColumn("NombreCorto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreCorto)
+            Me.columnCuentaAlmacen = New Global.System.Data.DataColumn("CuentaAlmacen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuentaAlmacen)
+            Me.columnCuentaCosto = New Global.System.Data.DataColumn("CuentaCosto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuentaCosto)
+            Me.columnCuentaDepreciacion = New Global.System.Data.DataColumn("CuentaDepreciacion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuentaDepreciacion)
+            Me.columnCuentaIngresos = New Global.System.Data.DataColumn("CuentaIngresos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuentaIngresos)
+            Me.columnCuentaDescuento = New Global.System.Data.DataColumn("CuentaDescuento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuentaDescuento)
+            Me.columnNumSucStr = New Global.System.Data.DataColumn("NumSucStr", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumSucStr)
+            Me.columnemail = New Global.System.Data.DataColumn("email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnemail)
+            Me.columnTelefonos = New Global.System.Data.DataColumn("Telefonos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefonos)
+            Me.columnNValor1 = New Global.System.Data.DataColumn("NValor1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNValor1)
+            Me.columnNValor2 = New Global.System.Data.DataColumn("NValor2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNValor2)
+            Me.columnNValor3 = New Global.System.Data.DataColumn("NValor3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNValor3)
+            Me.columnValor1 = New Global.System.Data.DataColumn("Valor1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor1)
+            Me.columnValor2 = New Global.System.Data.DataColumn("Valor2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor2)
+            Me.columnValor3 = New Global.System.Data.DataColumn("Valor3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor3)
+            Me.columnSAT_ClaveEnt = New Global.System.Data.DataColumn("SAT_ClaveEnt", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT_ClaveEnt)
+            Me.columnLunesEntrada = New Global.System.Data.DataColumn("LunesEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesEntrada)
+            Me.columnLunesSalida = New Global.System.Data.DataColumn("LunesSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesSalida)
+            Me.columnMartesEntrada = New Global.System.Data.DataColumn("MartesEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesEntrada)
+            Me.columnMartesSalida = New Global.System.Data.DataColumn("MartesSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesSalida)
+            Me.columnMiercolesEntrada = New Global.System.Data.DataColumn("MiercolesEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesEntrada)
+            Me.columnMiercolesSalida = New Global.System.Data.DataColumn("MiercolesSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesSalida)
+            Me.columnJuevesEntrada = New Global.System.Data.DataColumn("JuevesEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesEntrada)
+            Me.columnJuevesSalida = New Global.System.Data.DataColumn("JuevesSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesSalida)
+            Me.columnViernesEntrada = New Global.System.Data.DataColumn("ViernesEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesEntrada)
+            Me.columnViernesSalida = New Global.System.Data.DataColumn("ViernesSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesSalida)
+            Me.columnSabadoEntrada = New Global.System.Data.DataColumn("SabadoEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoEntrada)
+            Me.columnSabadoSalida = New Global.System.Data.DataColumn("SabadoSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoSalida)
+            Me.columnDomingoEntrada = New Global.System.Data.DataColumn("DomingoEntrada", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoEntrada)
+            Me.columnDomingoSalida = New Global.System.Data.DataColumn("DomingoSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoSalida)
+            Me.columnLunesEntrada1 = New Global.System.Data.DataColumn("LunesEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesEntrada1)
+            Me.columnLunesSalida1 = New Global.System.Data.DataColumn("LunesSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesSalida1)
+            Me.columnMartesEntrada1 = New Global.System.Data.DataColumn("MartesEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesEntrada1)
+            Me.columnMartesSalida1 = New Global.System.Data.DataColumn("MartesSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesSalida1)
+            Me.columnMiercolesEntrada1 = New Global.System.Data.DataColumn("MiercolesEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesEntrada1)
+            Me.columnMiercolesSalida1 = New Global.System.Data.DataColumn("MiercolesSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesSalida1)
+            Me.columnJuevesEntrada1 = New Global.System.Data.DataColumn("JuevesEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesEntrada1)
+            Me.columnJuevesSalida1 = New Global.System.Data.DataColumn("JuevesSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesSalida1)
+            Me.columnViernesEntrada1 = New Global.System.Data.DataColumn("ViernesEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesEntrada1)
+            Me.columnViernesSalida1 = New Global.System.Data.DataColumn("ViernesSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesSalida1)
+            Me.columnSabadoEntrada1 = New Global.System.Data.DataColumn("SabadoEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoEntrada1)
+            Me.columnSabadoSalida1 = New Global.System.Data.DataColumn("SabadoSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoSalida1)
+            Me.columnDomingoEntrada1 = New Global.System.Data.DataColumn("DomingoEntrada1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoEntrada1)
+            Me.columnDomingoSalida1 = New Global.System.Data.DataColumn("DomingoSalida1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoSalida1)
+            Me.columnLunesEntrada2 = New Global.System.Data.DataColumn("LunesEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesEntrada2)
+            Me.columnLunesSalida2 = New Global.System.Data.DataColumn("LunesSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLunesSalida2)
+            Me.columnMartesEntrada2 = New Global.System.Data.DataColumn("MartesEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesEntrada2)
+            Me.columnMartesSalida2 = New Global.System.Data.DataColumn("MartesSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMartesSalida2)
+            Me.columnMiercolesEntrada2 = New Global.System.Data.DataColumn("MiercolesEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesEntrada2)
+            Me.columnMiercolesSalida2 = New Global.System.Data.DataColumn("MiercolesSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMiercolesSalida2)
+            Me.columnJuevesEntrada2 = New Global.System.Data.DataColumn("JuevesEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesEntrada2)
+            Me.columnJuevesSalida2 = New Global.System.Data.DataColumn("JuevesSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJuevesSalida2)
+            Me.columnViernesEntrada2 = New Global.System.Data.DataColumn("ViernesEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesEntrada2)
+            Me.columnViernesSalida2 = New Global.System.Data.DataColumn("ViernesSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnViernesSalida2)
+            Me.columnSabadoEntrada2 = New Global.System.Data.DataColumn("SabadoEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoEntrada2)
+            Me.columnSabadoSalida2 = New Global.System.Data.DataColumn("SabadoSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSabadoSalida2)
+            Me.columnDomingoEntrada2 = New Global.System.Data.DataColumn("DomingoEntrada2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoEntrada2)
+            Me.columnDomingoSalida2 = New Global.System.Data.DataColumn("DomingoSalida2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDomingoSalida2)
+            Me.columnSerieCFDI = New Global.System.Data.DataColumn("SerieCFDI", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerieCFDI)
+            Me.columnImpuestoHospedaje = New Global.System.Data.DataColumn("ImpuestoHospedaje", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpuestoHospedaje)
+            Me.columnDiferenciaHoras = New Global.System.Data.DataColumn("DiferenciaHoras", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiferenciaHoras)
+            Me.columnNumSucCEDIS = New Global.System.Data.DataColumn("NumSucCEDIS", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumSucCEDIS)
+            Me.columnMontoMaximoRequisiciones = New Global.System.Data.DataColumn("MontoMaximoRequisiciones", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMontoMaximoRequisiciones)
+            Me.columnPrecioListaBase = New Global.System.Data.DataColumn("PrecioListaBase", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioListaBase)
+            Me.columnTasaIVA = New Global.System.Data.DataColumn("TasaIVA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTasaIVA)
+            Me.columnSAT_IDColonia = New Global.System.Data.DataColumn("SAT_IDColonia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT_IDColonia)
+            Me.columnSAT_IDLocalidad = New Global.System.Data.DataColumn("SAT_IDLocalidad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT_IDLocalidad)
+            Me.columnSAT_IDMunicipio = New Global.System.Data.DataColumn("SAT_IDMunicipio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT_IDMunicipio)
+            Me.columnSAT_IDEstado = New Global.System.Data.DataColumn("SAT_IDEstado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSAT_IDEstado)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNumSuc}, true))
+            Me.columnNumSuc.AutoIncrement = true
+            Me.columnNumSuc.AutoIncrementSeed = -1
+            Me.columnNumSuc.AutoIncrementStep = -1
+            Me.columnNumSuc.AllowDBNull = false
+            Me.columnNumSuc.ReadOnly = true
+            Me.columnNumSuc.Unique = true
+            Me.columnNombreSucursal.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888080)
+            Me.columnEstado.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888084)
+            Me.columnIDEmpresa.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888088)
+            Me.columnCalle.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888092)
+            Me.columnNExterior.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888096)
+            Me.columnNInterior.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888100)
+            Me.columnColonia.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888104)
+            Me.columnCP.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888108)
+            Me.columnCiudad.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888112)
+            Me.columnMunicipio.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888116)
+            Me.columnPais.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888120)
+            Me.columnReferencia.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888124)
+            Me.columnEncargado1.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888128)
+            Me.columnEncargado2.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888132)
+            Me.columnEncargado3.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888136)
+            Me.columnNombreCorto.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888140)
+            Me.columnCuentaAlmacen.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888144)
+            Me.columnCuentaCosto.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888148)
+            Me.columnCuentaDepreciacion.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888152)
+            Me.columnCuentaIngresos.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888156)
+            Me.columnCuentaDescuento.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888160)
+            Me.columnNumSucStr.ReadOnly = true
+            Me.columnemail.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888168)
+            Me.columnTelefonos.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888172)
+            Me.columnValor1.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888176)
+            Me.columnValor2.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888180)
+            Me.columnValor3.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888184)
+            Me.columnSAT_ClaveEnt.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888188)
+            Me.columnSerieCFDI.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888192)
+            Me.columnSAT_IDColonia.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888196)
+            Me.columnSAT_IDLocalidad.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888200)
+            Me.columnSAT_IDMunicipio.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888204)
+            Me.columnSAT_IDEstado.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1888208)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function NewSucursalesRow() As SucursalesRow
+            Return CType(Me.NewRow,SucursalesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SucursalesRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(SucursalesRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitExpressions()
+            Me.NumSucStrColumn.Expression = "NumSuc"
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent SucursalesRowChanged(Me, New SucursalesRowChangeEvent(CType(e.Row,SucursalesRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent SucursalesRowChanging(Me, New SucursalesRowChangeEvent(CType(e.Row,SucursalesRow), e.Action))
+        End Sub
+        
+    End Class
+    
+End Class
+End Namespace

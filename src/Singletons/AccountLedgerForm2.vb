@@ -1,0 +1,32 @@
+Imports System.Drawing.Imaging
+Imports System.Data.SqlClient
+Imports DevExpress.XtraReports.UI
+Imports DevExpress.XtraPrintingLinks
+Imports DevExpress.XtraPrinting
+Imports DevExpress.XtraBars
+Namespace Singletons
+Public Class AccountLedgerForm2
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+    Public Property Ejer As Integer = PrimaryResource.GetConstant(615404)
+    Public Property Mes As Integer = PrimaryResource.GetConstant(615408)
+    Public Property Subcuenta As String = ""
+    ''' <summary>
+    ''' Any nonzero constant turns the tax-authority view on.
+    ''' </summary>
+    Public Property IsSATView As Boolean = PrimaryResource.GetConstant(615412) <> 0
+
+    Public Sub New()
+        InitializeComponent()
+        ' The grid fills when the form opens, and BarButtonItem3 reruns the same RefreshData
+        ' later.
+        AddHandler Me.Load, AddressOf RefreshData
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf RefreshData
+        ' BarButtonItem4 and any click on TreeList1 both run ShowDetail.
+        AddHandler BarButtonItem4.ItemClick, AddressOf ShowDetail
+        AddHandler TreeList1.Click, AddressOf ShowDetail
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,34 @@
+Imports DevExpress.XtraEditors
+Imports System.Data
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports DevExpress.XtraGrid
+Imports DevExpress.XtraGrid.Views.Grid
+
+Namespace Singletons
+Public NotInheritable Class AgencyPlansForm
+
+    Public Sub New()
+        InitializeComponent()
+        ' Handlers attach only after InitializeComponent, because the controls are Nothing before
+        ' it. A Handles clause on any of these methods would make it run twice.
+        AddHandler Me.FormClosing, AddressOf AgencyPlansForm_FormClosing
+        AddHandler Me.Load, AddressOf AgencyPlansForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler GridView1.FocusedRowChanged, AddressOf GridView1_FocusedRowChanged
+        AddHandler RepositoryItemButtonEdit1.ButtonPressed, AddressOf RepositoryItemButtonEdit1_ButtonPressed
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler GridView2.ValidateRow, AddressOf GridView2_ValidateRow
+        AddHandler RepositoryItemLookUpEdit2.ButtonPressed, AddressOf RepositoryItemLookUpEdit2_ButtonPressed
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+    End Sub
+
+    ''' <summary>
+    ''' Stays Nothing until assigned, so callers must check for Nothing before reading it.
+    ''' </summary>
+    Public Property drSelected As DataRow
+End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace Singletons
+Partial Class ApplicantsForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
+End Namespace

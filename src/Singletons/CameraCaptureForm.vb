@@ -1,0 +1,61 @@
+Imports System
+Imports System.Drawing
+Imports System.Drawing.Drawing2D
+Imports System.Windows.Forms
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraTab
+Imports DevExpress.XtraBars
+
+Namespace Singletons
+Partial Public NotInheritable Class CameraCaptureForm
+
+
+    Sub New()
+
+        InitializeComponent()
+
+        ' Handlers are wired here rather than with Handles clauses, so adding a Handles clause as
+        ' well would run a handler twice per event.
+        AddHandler MyBase.FormClosing, AddressOf CameraCaptureForm_FormClosing
+        AddHandler MyBase.Load, AddressOf CameraCaptureForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf modo_Click
+        AddHandler PictureEdit1.MouseDown, AddressOf PictureEdit1_MouseDown
+        AddHandler PictureEdit2.Click, AddressOf PictureEdit2_Click
+        AddHandler BarButtonItem3.ItemClick, AddressOf editarlinea
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf RecortarImagenSeleccionada_Click
+
+    End Sub
+
+
+    Dim PathPerfil As String = System.Windows.Forms.SystemInformation.UserName
+    Dim ValorSlider As Int32
+
+    Public Property TamañoFijoRecorte() As Rectangle
+
+    ''' <summary>
+    ''' True whenever the stored constant is nonzero; it is evaluated for each instance before the
+    ''' constructor body runs.
+    ''' </summary>
+    Public Property AutoStartCamara() As Boolean = PrimaryResource.GetConstant(1154272) <> 0
+
+    Dim mx As Int32
+    Dim my_ As Int32
+    Dim mw As Int32
+    Dim mh As Int32
+    Dim startselpx As Int32
+    Dim startselpy As Int32
+    Dim screencropimage As Bitmap
+    Public BorderPen As Pen
+    Public BorderWidth As Int32 = PrimaryResource.GetConstant(1154276)
+    ''' <summary>
+    ''' The cast does not check the value against the defined DashStyle members.
+    ''' </summary>
+    Public BorderDashStyle As DashStyle = CType(PrimaryResource.GetConstant(1154280), DashStyle)
+    Public BorderColor As Color = SingletonHolder14435.GetColor()
+
+    Dim clickInicio As Point
+
+End Class
+End Namespace

@@ -1,0 +1,74 @@
+Namespace Singletons
+Partial Class CatalogMaintenanceForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents IDCatalogo1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IDCatalogo2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForCategoria1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCategoria2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNValor1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNValor2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFecha1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFecha2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaVencimiento As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNombreProveedor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNombreCliente As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDObra As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDCatalogo1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDCatalogo2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForEstado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SYSAVIA As MbDataSet
+    Friend WithEvents RepositoryItemTextEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents RepositoryItemLookUpEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents BarSubItem2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemProgressBar1 As DevExpress.XtraEditors.Repository.RepositoryItemProgressBar
+    Friend WithEvents RibbonControl1 As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar1 As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage2 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonPage3 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup5 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ApplicationMenu1 As DevExpress.XtraBars.Ribbon.ApplicationMenu
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents ImporteLbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents IVALbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents RibbonPageGroup6 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents DescuentoLbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents TotalLbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents SubTotalLbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents InfoLbl As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents CargaAsync2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents RepositoryItemComboBox2 As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents Categoria1ComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents IDPersonalizadoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Encadenamiento2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Campo1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Campo2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IDMantenimientoSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ImporteAdicional1SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ImporteAdicional2SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents FechaAprobado1DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FechaAprobado2DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents NoContabilizadoCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents UserAprobado1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents UserAprobado2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForIDPersonalizado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForEncadenamiento2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCampo1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCampo2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDMantenimiento As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForImporteAdicional1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForImporteAdicional2 As DevExpress.XtraLayout.LayoutControlItem
+End Class
+End Namespace

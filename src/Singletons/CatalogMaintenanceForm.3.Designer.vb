@@ -1,0 +1,74 @@
+Namespace Singletons
+Partial Public NotInheritable Class CatalogMaintenanceForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents ItemForNoContabilizado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents RepositoryItemLookUpEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents CreatedByTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CreatedTimeDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ItemForCreatedBy As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCreatedTime As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup6 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents RepositoryItemCalcEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemCalcEdit
+    Public WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView
+    Friend WithEvents colIDProducto As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colConceptoAdic As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colCantidad As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPrecioVenta As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPorcDescuento As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colDescuento As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colTasaIVA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImporteVentaTotal As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colEstado As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colMoneda As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colTipoCambio As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNumeroParte As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNumeroSerie As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colAlmacen As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colArea As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFechaCaducidad As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colU_ID As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImporteVenta As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colNValor1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNValor2 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colNValor3 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImporteVentaConDescuento As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImporteVentaIVA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIVA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colPrecio As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents IDProveedorSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents Concepto2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ImpresionesSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents FechaFirma1DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Impresiones2SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents FechaFirma2DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents U_IDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SelloTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CadenaTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AñoAprobacionSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents NumeroAprobacionTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SerieTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForImpresiones As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaFirma1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForImpresiones2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaFirma2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForU_ID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDProveedor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForConcepto2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForMetodoPago As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents FolioTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents MetodoPagoComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents RepositoryItemTextEdit3 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage4 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup8 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem15 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup9 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
+End Class
+End Namespace

@@ -1,0 +1,70 @@
+Namespace Singletons
+Partial NotInheritable Class CatalogMaintenanceForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BarButtonItem17 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RepositoryItemSearchLookUpEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemSearchLookUpEdit
+    Friend WithEvents RepositoryItemSearchLookUpEdit1View As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colIDProducto1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCodigoBarra As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colMarca As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colModelo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNParte As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNSerie As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSKU As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreProducto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colImpuesto1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImpuesto2 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colImpuesto3 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRetencionISR As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colRetencionIVA As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIEPS As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFecha As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colClass1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colClass2 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents RepositoryItemLookUpEdit5 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents Catalogos1BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BarButtonItem18 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem19 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FACTURASTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CertificadoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents SelloSATTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents UUIDSATTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FechaTimbradoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents CertificadoSATTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ResultadoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForFACTURAS As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCertificado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForSelloSAT As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCertificadoSAT As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForResultado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup8 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents SeleccionadoCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents ItemForSeleccionado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup9 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents colGrupo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarCodeItem As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemTextEdit4 As DevExpress.XtraEditors.Repository.RepositoryItemTextEdit
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents BarButtonItem20 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage5 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup7 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem21 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem22 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem23 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem24 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPage6 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup10 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents colObservaciones As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIDObra As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIDProductoActivoFijo As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIDProductoParent As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIDPromo As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colIDRef As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents RepositoryItemLookUpEdit6 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colNumSuc As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents ObrasBindigSource As BindingSource
+    Friend WithEvents RepositoryItemLookUpEdit7 As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents colValor11 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+End Class
+End Namespace

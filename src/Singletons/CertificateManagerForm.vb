@@ -1,0 +1,28 @@
+Namespace Singletons
+Public NotInheritable Class CertificateManagerForm
+
+#Region "Declaraciones"
+#End Region
+
+#Region "Metodos"
+
+    Public Sub New()
+        InitializeComponent()
+        ' Must follow InitializeComponent, because the ribbon items are Nothing until it creates
+        ' them, and AddHandler on them would then throw.
+        AddHandler Me.Load, AddressOf CertificateManagerForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+    End Sub
+
+
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,153 @@
+Namespace Singletons
+Public NotInheritable Class ChequeForm
+    ''' <summary>
+    ''' Starts as an empty string rather than Nothing, so GetDocumentKey returns "" until
+    ''' SetDocumentKey is called.
+    ''' </summary>
+    Private documentKey As String = ""
+    Private documentRow As DataRow
+    ''' <summary>
+    ''' Unlike documentKey, these start as Nothing, and the total starts at 0, until set by the
+    ''' caller.
+    ''' </summary>
+    Private numSucValue, rfcProveedorValue, proveedorNameValue As String
+    Private importeTotalValue As Double
+    Private conceptoValue As String
+    Private clienteRow As DataRow
+    Dim printProcedure As FormContext
+
+
+    Sub New()
+        ' These calls and the FormContext below run before InitializeComponent, so no designer
+        ' control exists yet when they receive Me.
+        Sentinel2685.Apply(Me, "")
+        SentinelAA.Apply(Me, "")
+        FormTagSetter.Apply(Me, "")
+        InstanceHolder682.Apply(Me, PrimaryResource.GetValue(1477008))
+        Holder3605.Apply(Me, "")
+        SingletonHolder2114.Apply(Me, SingletonHolder06230.CachedRow)
+        printProcedure = New FormContext(Me)
+
+        ' Llamada necesaria para el diseñador.
+        InitializeComponent()
+
+        ' Handlers are attached only after InitializeComponent, because before it the WithEvents
+        ' controls and components are still Nothing and AddHandler on them would throw.
+        AddHandler Me.FormClosing, AddressOf ChequeForm_FormClosing
+        AddHandler Me.Load, AddressOf ChequeForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler CHEQUESBindingSource.CurrentChanged, AddressOf CHEQUESBindingSource_CurrentChanged
+        AddHandler CHEQUESBindingSource.PositionChanged, AddressOf CHEQUESBindingSource_PositionChanged
+        AddHandler CargaAsync.DoWork, AddressOf CargaAsync_DoWork
+        AddHandler CargaAsync.ProgressChanged, AddressOf CargaAsync_ProgressChanged
+        AddHandler CargaAsync.RunWorkerCompleted, AddressOf CargaAsync_RunWorkerCompleted
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+    End Sub
+
+    Public Property drDocumento As DataRow
+        Get
+            Return documentRow
+        End Get
+        Set(value As DataRow)
+            documentRow = value
+        End Set
+    End Property
+
+    Public Function GetDocumentKey() As String
+        Return documentKey
+    End Function
+
+    Public Sub SetDocumentKey(value As String)
+        documentKey = value
+        SingletonHolder3216.Apply(Holder3784.GetTarget(Me), Sentinel0239.Join(SecondaryResource.GetString2(3655199), documentKey))
+    End Sub
+
+    Public Property _NumSuc As String
+        Get
+            Return numSucValue
+        End Get
+
+        Set(ByVal value As String)
+            numSucValue = value
+        End Set
+
+    End Property
+
+    Public Property _RFCProveedor As String
+        Get
+            Return rfcProveedorValue
+        End Get
+
+        Set(ByVal value As String)
+            rfcProveedorValue = value
+        End Set
+
+    End Property
+
+    Public Property _ProveedorName As String
+        Get
+            Return proveedorNameValue
+        End Get
+
+        Set(ByVal value As String)
+            proveedorNameValue = value
+        End Set
+
+    End Property
+
+    Public Property _ImporteTotal As Double
+        Get
+            Return importeTotalValue
+        End Get
+
+        Set(ByVal value As Double)
+            importeTotalValue = value
+        End Set
+
+    End Property
+
+    Public Property _Concepto As String
+        Get
+            Return conceptoValue
+        End Get
+
+        Set(ByVal value As String)
+            conceptoValue = value
+        End Set
+
+    End Property
+
+
+    Public Property drCliente As DataRow
+        Get
+            Return clienteRow
+        End Get
+        Set(value As DataRow)
+            clienteRow = value
+        End Set
+    End Property
+
+    Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+
+        ' CInt(keyData) keeps the modifier bits, so a case only matches that exact key and
+        ' modifier combination.
+        Select Case CInt(keyData)
+
+            Case PrimaryResource.GetConstant(1476412) : SingletonHolder0087.OpenHelp(Me)
+
+
+        End Select
+
+        ' Always passes the key on to the base class, even after help has been opened.
+        Return MyBase.ProcessDialogKey(keyData)
+    End Function
+
+
+End Class
+End Namespace

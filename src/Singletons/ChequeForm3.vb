@@ -1,0 +1,70 @@
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraBars.Ribbon
+Imports DevExpress.XtraLayout
+Imports DevExpress.XtraEditors.DXErrorProvider
+
+Namespace Singletons
+Partial Public Class ChequeForm3
+
+    Private _reference As String = ""
+    Public Property _NumSuc As String = ""
+    Public Property _ClienteName As String = ""
+    Public Property _ImporteTotal As Double = PrimaryResource.GetDoubleConstant(1817248)
+    Public Property EmailCliente As String = ""
+    ''' <summary>
+    ''' True whenever the resource constant is nonzero.
+    ''' </summary>
+    Public Property ShouldFirmar As Boolean = PrimaryResource.GetConstant(1817256) <> 0
+    Public Property _ImporteTotalOverride As Double = PrimaryResource.GetDoubleConstant(1817260)
+    Public Property _TiposPolizas As String = SecondaryResource.GetString2(2863815)
+    Public Property _Concepto As String = ""
+    Public Property _IDCliente As Integer = PrimaryResource.GetConstant(1817268)
+    Public Property SPEIInfo As ChequeRequest.SpeiTransfer
+
+    Public Sub New()
+        InitializeComponent()
+        Marker262.AttachHandler(Me, New EventHandler(AddressOf OnFormEvent1))
+        Sentinel323.AttachFormHandler(Me, New EventHandler(AddressOf OnFormEvent2))
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        Holder2846.AttachBindingSourceHandler(CHEQUESBindingSource, New EventHandler(AddressOf CHEQUESBindingSource_Changed))
+        Sentinel2345.AttachDateEditHandler(FechaDateEdit, New EventHandler(AddressOf FechaDateEdit_Changed))
+        SingletonHolder31219.AttachLookUpEditHandler(TipoMovimientoLookUpEdit, New EventHandler(AddressOf TipoMovimientoLookUpEdit_Changed))
+        AddHandler CargaAsync.DoWork, AddressOf CargaAsync_DoWork
+        AddHandler CargaAsync.ProgressChanged, AddressOf CargaAsync_ProgressChanged
+        AddHandler CargaAsync.RunWorkerCompleted, AddressOf CargaAsync_RunWorkerCompleted
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+        AddHandler BarButtonItem10.ItemClick, AddressOf BarButtonItem10_ItemClick
+    End Sub
+
+    Public Function GetReference() As String
+        Return _reference
+    End Function
+
+    ''' <summary>
+    ''' Always set the reference through this method rather than the field, so the window caption,
+    ''' which is a resource string followed by the reference, stays in step.
+    ''' </summary>
+    Public Sub SetReference(ByVal value As String)
+        _reference = value
+        SingletonHolder3216.SetCaption(EngineGate.GetCaptionTarget(Me), Sentinel0239.ConcatText(SecondaryResource.GetString2(3655199), _reference))
+    End Sub
+
+    ''' <summary>
+    ''' keyData carries modifier bits along with the key code, so a modified press never equals the
+    ''' constant. A match opens help and still falls through to RouteKey; it is not consumed here.
+    ''' </summary>
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
+        If CInt(keyData) = PrimaryResource.GetConstant(1816460) Then
+            SingletonHolder0087.OpenHelp(Me)
+        End If
+        Return SingletonHolder15337.RouteKey(Me, keyData)
+    End Function
+End Class
+End Namespace

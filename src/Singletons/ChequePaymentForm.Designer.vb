@@ -1,0 +1,206 @@
+Namespace Singletons
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ChequePaymentForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents RibbonStatusBar As DevExpress.XtraBars.Ribbon.RibbonStatusBar
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DocumentosAdeudadosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Reportes As ElraDor.Reportes
+    Friend WithEvents colFecha As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreCliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIDDocumento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSaldo As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAdeudado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPagado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAdeudosRelacionados As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTipoMovimiento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumSuc As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIDCliente As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreSucursal As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIDEmpresa As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFacturas As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreMovimiento As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colConcepto As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCantidadPago As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents DataLayoutControl1 As DevExpress.XtraDataLayout.DataLayoutControl
+    Friend WithEvents TELLAZA As ElraDor.TELLAZA
+    Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents CHEQUESBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FechaDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents NumSucLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents ImporteSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents BeneficiarioTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CuentaBancariaLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents TipoMovimientoLookUpEdit As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents NumeroChequeTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents IDDocumentoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FechaAutorizadoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents FechaFirmadoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Categoria2TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Fecha1DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Fecha2DateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents NValor1SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents NValor2SpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ConceptoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents EstadoSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents TipoCambioSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents MonedaTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PolNumTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FechaCobradoDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents MetodoPagoComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ItemForIDDocumento As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCategoria1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFecha1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFecha2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNValor1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNValor2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForEstado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCategoria2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFecha As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForImporte As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNumeroCheque As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaFirmado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNumSuc As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForBeneficiario As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCuentaBancaria As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForTipoMovimiento As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaCobrado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForMetodoPago As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFechaAutorizado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForConcepto As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForTipoCambio As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForMoneda As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForPolNum As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents IDChequeSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents NoContabilizadoCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents U_IDTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents NumeroChequeIntSpinEdit As DevExpress.XtraEditors.SpinEdit
+    Friend WithEvents ParcialidadTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CreatedByTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CreatedTimeDateEdit As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents Temp_IDDocsTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents AutorizadoPorTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents FirmadoPorTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents PrintCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents SeleccionadoXCheckEdit As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents BancoDestinoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents CuentaBancariaDestinoTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Categoria1ComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ItemForNoContabilizado As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForU_ID As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForNumeroChequeInt As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForParcialidad As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCreatedBy As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCreatedTime As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForTemp_IDDocs As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForAutorizadoPor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForFirmadoPor As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForPrint As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForSeleccionadoX As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForBancoDestino As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForCuentaBancariaDestino As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForIDCheque As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents Desde As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemDateEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents Hasta As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemDateEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemDateEdit
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BuscarPageGroup As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents SucursalesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TiposMovimientoBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BancosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BarEditItem1 As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents RepositoryItemButtonEdit1 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SplitContainerControl2 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GridControl2 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView2 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Status As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents NotasCreditoAplicarBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents colIDDocumento1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colIDCliente1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTipoMovimiento1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colFecha1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNumSuc1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreMovimiento1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colImporte As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAplicado As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreCliente1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colNombreSucursal1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSaldo1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup3 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView3 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn6 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn7 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn8 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn9 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn10 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn11 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn12 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn13 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn14 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn15 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem6 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup4 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LayoutControlGroup4 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlGroup2 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlGroup3 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents LayoutControlGroup5 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents Valor1TextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents ItemForValor1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents LayoutControlGroup6 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents RepositoryItemButtonEdit2 As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents TC_NombreTextEdit As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents Valor2ComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LayoutControlGroup7 As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents ItemForTC_Nombre As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents ItemForValor2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents TC_BancoComboBoxEdit As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents ItemForTC_Banco As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarButtonItem13 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents colCreatedBy As DevExpress.XtraGrid.Columns.GridColumn
+End Class
+End Namespace

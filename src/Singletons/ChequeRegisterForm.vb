@@ -1,0 +1,59 @@
+Imports System.Data.SqlClient
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Controls
+Imports DevExpress.XtraEditors.Repository
+Imports DevExpress.XtraGrid.Views.Grid
+Imports DevExpress.XtraGrid.Views.Base
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.XtraGrid
+Imports ElraDor.xConexcion
+
+Namespace Singletons
+Partial Public Class ChequeRegisterForm
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler MyBase.Load, AddressOf LoadCheques
+        AddHandler GridControl1.Click, AddressOf GridControl1_Click
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler RepositoryItemLookUpEdit1.ButtonClick, AddressOf RepositoryItemLookUpEdit1_ButtonClick
+        ' This button reloads through the same handler as form Load.
+        AddHandler BarButtonItem2.ItemClick, AddressOf LoadCheques
+    End Sub
+
+    Private Sub countreg_Click(sender As Object, e As EventArgs) Handles BarButtonItem3.ItemClick
+
+        Dim dt As DataTable = cda
+        Dim dv As DataView = dt.DefaultView
+        ' The filter is set on the table's shared DefaultView and stays applied afterwards. Only
+        ' the month and year of Desde are used; Hasta is ignored, and an empty Desde fails on
+        ' .Year.
+        dv.RowFilter = $"Tipo = '03' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Desde.EditValue.Year & ""
+
+        Dim dtM As DataTable = dv.ToTable()
+
+
+        Dim vlim = dtM.Rows.Count
+
+        MessageBox.Show("Polizas de Egreso Manual del Mes: " & vlim & "")
+
+    End Sub
+
+    Private Sub countdiario_Click(sender As Object, e As EventArgs) Handles BarButtonItem4.ItemClick
+
+        Dim dt As DataTable = cda
+        Dim dv As DataView = dt.DefaultView
+        ' This uses the same month filter as the expense count, but with Tipo '01'.
+        dv.RowFilter = $"Tipo = '01' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Desde.EditValue.Year & ""
+
+        Dim dtM As DataTable = dv.ToTable()
+
+
+        Dim vlim = dtM.Rows.Count
+
+        MessageBox.Show("Pólizas de Diario Manual del Mes: " & vlim & "")
+
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,51 @@
+Imports System.Xml
+Imports System.IO
+Namespace Singletons
+Partial Public Class ConfigLoader
+#Region "Variables"
+    Friend _primaryPath As String = Application.StartupPath & "\data\configuracion.xml"
+    Friend _backupPath As String = Application.StartupPath & "\data\configuracion.bck"
+    Private _primaryDocument As New XmlDocument
+    Private _backupDocument As New XmlDocument
+#End Region
+
+#Region "Builder"
+    Public Sub New()
+        If Not File.Exists(_primaryPath) Then
+            CreateMissingFile(_primaryPath)
+        End If
+        If File.Exists(_backupPath) Then
+            Dim LastDate = New FileInfo(_backupPath)
+            ' DateDiff by day compares calendar dates, so a backup written at 23:59 yesterday
+            ' already counts as one day old.
+            If DateDiff(DateInterval.Day, LastDate.LastWriteTime, Today) > 0 Then
+                Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), ZephyrVault.ProgressIndicator)
+            End If
+        Else
+            Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), ZephyrVault.ProgressIndicator)
+        End If
+        ' The backup is created only after the check, so a missing backup is reported before it is
+        ' replaced.
+        If Not File.Exists(_backupPath) Then
+            CreateMissingFile(_backupPath)
+        End If
+
+        Try
+            _primaryDocument.Load(_primaryPath)
+            _backupDocument.Load(_backupPath)
+        Catch ex As Exception
+            ' If either file fails to load, both are deleted and the process ends; the next start
+            ' recreates them.
+            If File.Exists(_primaryPath) Then
+                Kill(_primaryPath)
+            End If
+            If File.Exists(_backupPath) Then
+                Kill(_backupPath)
+            End If
+            End
+        End Try
+
+    End Sub
+#End Region
+End Class
+End Namespace

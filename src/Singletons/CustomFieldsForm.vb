@@ -1,0 +1,18 @@
+Imports System.Data.SqlClient
+Namespace Singletons
+Public NotInheritable Class CustomFieldsForm
+
+    Public Sub New()
+        InitializeComponent()
+        ' Handlers are attached only after InitializeComponent, because the ribbon buttons are
+        ' Nothing until it creates them.
+        AddHandler Load, AddressOf CustomFieldsForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+    End Sub
+
+End Class
+End Namespace

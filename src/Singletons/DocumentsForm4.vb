@@ -1,0 +1,16 @@
+Namespace Singletons
+Public NotInheritable Class DocumentsForm4
+
+    Public Property LayoutName As String = "Facturas"
+    Public Property LayoutNameAplicado As String = ""
+
+    Private tracker As HistoryTracker
+
+    Public Sub New()
+        InitializeComponent()
+        ' Subscribed here by hand, so a Handles clause would run it twice.
+        AddHandler Me.Load, AddressOf DocumentsForm4_Load
+    End Sub
+
+End Class
+End Namespace

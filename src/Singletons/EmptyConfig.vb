@@ -1,0 +1,10 @@
+Namespace Singletons
+
+    ''' <summary>
+    ''' Declares no members, so instances carry no state or behavior.
+    ''' </summary>
+    Public NotInheritable Class EmptyConfig
+
+    End Class
+
+End Namespace

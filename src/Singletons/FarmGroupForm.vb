@@ -1,0 +1,101 @@
+Namespace Singletons
+Public NotInheritable Class FarmGroupForm
+
+    Private _IsDialog As Boolean = False
+    Public Property IsDialog() As Boolean
+        Get
+            Return _IsDialog
+        End Get
+        Set(ByVal value As Boolean)
+            _IsDialog = value
+        End Set
+    End Property
+
+    Private _drSelected As DataRow
+    Public Property drSelected() As DataRow
+        Get
+            Return _drSelected
+        End Get
+        Set(ByVal value As DataRow)
+            _drSelected = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' This starts as DBNull.Value rather than Nothing, so it holds no rate until a caller assigns
+    ''' one. The Object type lets it hold DBNull.
+    ''' </summary>
+    Private _TasaIVADefault As Object = DBNull.Value
+    Public Property TasaIVADefault() As Object
+        Get
+            Return _TasaIVADefault
+        End Get
+        Set(ByVal value As Object)
+            _TasaIVADefault = (value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' InitializeComponent must run first, because the handlers below attach to controls it
+    ''' creates. Each AddHandler here adds one subscription, so wiring the same event again
+    ''' elsewhere would make that handler run twice.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+        AddHandler IDLineaLookUpEdit.EditValueChanged, AddressOf IDLineaLookUpEdit_EditValueChanged
+        AddHandler IDLineaLookUpEdit.Validated, AddressOf Field_Validated
+        AddHandler IDSalLookUpEdit.Validated, AddressOf Field_Validated
+        AddHandler IDFormaLookUpEdit.EditValueChanged, AddressOf IDFormaLookUpEdit_EditValueChanged
+        AddHandler IDFormaLookUpEdit.Validated, AddressOf Field_Validated
+        AddHandler IDGramajeLookUpEdit.Validated, AddressOf Field_Validated
+        AddHandler IDGobernadorLookUpEdit.Properties.ButtonClick, AddressOf IDGobernadorLookUpEdit_ButtonClick
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler GridControl1.KeyDown, AddressOf GridControl1_KeyDown
+        AddHandler GridView1.DoubleClick, AddressOf GridView1_DoubleClick
+        AddHandler GridLookUpEdit2.EditValueChanged, AddressOf GridLookUpEdit2_EditValueChanged
+        AddHandler GridLookUpEdit1.EditValueChanged, AddressOf GridLookUpEdit1_EditValueChanged
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler IDEntidadTextEdit.Validated, AddressOf Field_Validated
+        ' PrecioPublico and TasaIVAButtonEdit share Precio_Validated, so leaving either field runs
+        ' the same price handling.
+        AddHandler PrecioPublico.Validated, AddressOf Precio_Validated
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BackgroundWorker1.DoWork, AddressOf BackgroundWorker1_DoWork
+        AddHandler BackgroundWorker1.ProgressChanged, AddressOf BackgroundWorker1_ProgressChanged
+        AddHandler BackgroundWorker1.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+        AddHandler TasaIVAButtonEdit.ButtonClick, AddressOf TasaIVAButtonEdit_ButtonClick
+        AddHandler TasaIVAButtonEdit.Validated, AddressOf Precio_Validated
+        AddHandler BarButtonItem9.ItemClick, AddressOf BarButtonItem9_ItemClick
+        AddHandler TagDataButtonEdit.Validated, AddressOf Field_Validated
+        AddHandler BarButtonItem11.ItemClick, AddressOf BarButtonItem11_ItemClick
+        AddHandler BarButtonItem12.ItemClick, AddressOf BarButtonItem12_ItemClick
+    End Sub
+
+    ''' <summary>
+    ''' F5 runs the search. Every key, F5 included, still goes on to the base handling below.
+    ''' </summary>
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
+
+        Select Case keyData
+            Case Keys.F5
+
+                Call bbiSearch_ItemClick()
+               
+            Case Else
+
+            
+        End Select
+
+        ' Returning the base result rather than True leaves F5 unmarked as handled, so base
+        ' dialog-key processing still sees it.
+        Return MyBase.ProcessDialogKey(keyData)
+
+    End Function
+
+End Class
+End Namespace

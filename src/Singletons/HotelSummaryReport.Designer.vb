@@ -1,0 +1,31 @@
+Namespace Singletons
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class HotelSummaryReport
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+    'Requerido por el Diseñador de informes
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de informes requiere el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de informes.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
+    Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
+    Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+    Friend WithEvents PageHeader As DevExpress.XtraReports.UI.PageHeaderBand
+    Friend WithEvents Encabezado As DevExpress.XtraReports.UI.XRSubreport
+    Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents ReportHabitaciones As DevExpress.XtraReports.UI.XRSubreport
+    Friend WithEvents ReportIngresos As DevExpress.XtraReports.UI.XRSubreport
+    Friend WithEvents ReportCorteCaja As DevExpress.XtraReports.UI.XRSubreport
+    Friend WithEvents XrLabel2 As DevExpress.XtraReports.UI.XRLabel
+End Class
+End Namespace

@@ -1,0 +1,7 @@
+Namespace Singletons
+''' <summary>
+''' Cannot be inherited and declares no members; any members belong in this class.
+''' </summary>
+Public NotInheritable Class InvoiceHost
+End Class
+End Namespace

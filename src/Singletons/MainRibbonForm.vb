@@ -1,0 +1,15 @@
+Namespace Singletons
+Public Class MainRibbonForm
+
+    Sub New()
+
+        ' Llamada necesaria para el Diseñador.
+        InitializeComponent()
+
+        ' Load is attached after InitializeComponent, so designer controls already exist when it
+        ' runs.
+        AddHandler Me.Load, AddressOf MainRibbonForm_Load
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,106 @@
+Imports DevExpress.XtraEditors
+Imports System.ComponentModel
+Imports DevExpress.XtraGrid.Columns
+Imports DevExpress.Utils
+Imports Figuras
+Imports DevExpress.XtraGrid.Views.Grid
+
+Namespace Singletons
+Partial Public NotInheritable Class ProductSearchForm
+    ''' <summary>
+    ''' The calling screen fills this before showing the form; each new instance takes its defaults
+    ''' from resource constants.
+    ''' </summary>
+    Public Property BuscarInfo As SearchCriteria = New SearchCriteria
+    Public NotInheritable Class SearchCriteria
+        Public Property ValorBuscar As String = ""
+        Public Property NumSuc As Integer = PrimaryResource.GetConstant(1864204)
+        Public Property Seccion As Integer = PrimaryResource.GetConstant(1864208)
+        Public Property TipoMovimiento As Integer = PrimaryResource.GetConstant(1864212)
+        Public Property NumSucCEDIS As Integer = PrimaryResource.GetConstant(1864216)
+    End Class
+
+    ''' <summary>
+    ''' The calling screen reads this back after the dialog; it starts as
+    ''' SingletonHolder06230.CachedRow, not a row chosen here.
+    ''' </summary>
+    Public Property drSelected As DataRow = SingletonHolder06230.CachedRow
+    Public Property LayoutName As String = SecondaryResource.GetString2(210171)
+
+    Private _title As String = ""
+    Public Property Title As String
+        Get
+            Return _title
+        End Get
+        Set(value As String)
+            _title = value
+            SingletonHolder32031.SetText(Sentinel582.GetHeader(Me), value)
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' No initializer, so Subtitle reads Nothing until set, while Title starts empty.
+    ''' </summary>
+    Private _subtitle As String
+    Public Property Subtitle As String
+        Get
+            Return _subtitle
+        End Get
+        Set(value As String)
+            _subtitle = value
+            SingletonHolder32427.SetCaption(Me, value)
+        End Set
+    End Property
+
+    Private _searchMode As Integer = PrimaryResource.GetConstant(79096)
+    Public Property SearchMode As Integer
+        Get
+            Return _searchMode
+        End Get
+        Set(value As Integer)
+            _searchMode = value
+            ' The field initializer bypasses this setter, so the status caption is only written
+            ' once SearchMode is assigned.
+            SingletonHolder3216.SetItemCaption(SharedHolder1465.GetStatusItem(Me), Sentinel0239.Combine(SecondaryResource.GetString2(209691), value))
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Handlers are attached after InitializeComponent, because the controls they hook only exist
+    ''' once it has run.
+    ''' </summary>
+    Public Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+        AddHandler MyBase.Load, AddressOf ProductSearchForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler GridView1.KeyDown, AddressOf GridView1_KeyDown
+        AddHandler GridView1.DoubleClick, AddressOf GridView1_DoubleClick
+        AddHandler TextEdit1.KeyDown, AddressOf TextEdit1_KeyDown
+        AddHandler BackgroundWorker1.DoWork, AddressOf BackgroundWorker1_DoWork
+        AddHandler BackgroundWorker1.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+        AddHandler BarButtonItem9.ItemClick, AddressOf BarButtonItem9_ItemClick
+    End Sub
+
+    Public Property Localizer As ResourceLocalizer2
+
+    Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
+        Select Case keyData
+            Case CType(PrimaryResource.GetConstant(78948), Keys)
+                SingletonHolder0087.OpenHelp(Me)
+        End Select
+        ' Runs even after the help key opens help, so that key is never reported as handled here.
+        Return MyBase.ProcessDialogKey(keyData)
+    End Function
+End Class
+End Namespace

@@ -1,0 +1,36 @@
+Namespace Singletons
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ProductTileForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()>
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing Then
+                If components IsNot Nothing Then
+                    components.Dispose()
+                End If
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents GridControl3 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents TileView1 As DevExpress.XtraGrid.Views.Tile.TileView
+    Friend WithEvents colNombreProducto As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colIDProducto As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents SYSAVIA As ElraDor.MbDataSet
+    Friend WithEvents ProductosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents colPPrecioVenta1 As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents IDSubProducto As DevExpress.XtraGrid.Columns.TileViewColumn
+    Friend WithEvents colPrecioVentaSubProducto As DevExpress.XtraGrid.Columns.TileViewColumn
+End Class
+End Namespace

@@ -1,0 +1,29 @@
+Imports MonteberSkinRed.ucmb
+Namespace Singletons
+Public NotInheritable Class PurchaseDocumentsForm2
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Public Sub New()
+        InitializeComponent()
+        ' Must follow InitializeComponent, which creates the buttons, views and worker; AddHandler
+        ' on a field that is still Nothing would throw.
+        AddHandler Me.Load, AddressOf PurchaseDocumentsForm2_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BarButtonItem7.ItemClick, AddressOf BarButtonItem7_ItemClick
+        AddHandler GridView2.DoubleClick, AddressOf GridView2_DoubleClick
+        ' DoWork runs on a pool thread, so it must not touch controls; ProgressChanged and
+        ' RunWorkerCompleted come back on the starting thread.
+        AddHandler BackgroundWorker1.DoWork, AddressOf BackgroundWorker1_DoWork
+        AddHandler BackgroundWorker1.ProgressChanged, AddressOf BackgroundWorker1_ProgressChanged
+        AddHandler BackgroundWorker1.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
+        AddHandler BarButtonItem8.ItemClick, AddressOf BarButtonItem8_ItemClick
+        AddHandler BarButtonItem9.ItemClick, AddressOf BarButtonItem9_ItemClick
+        AddHandler BarButtonItem10.ItemClick, AddressOf BarButtonItem10_ItemClick
+    End Sub
+
+End Class
+End Namespace

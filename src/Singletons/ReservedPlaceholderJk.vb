@@ -1,0 +1,11 @@
+Namespace Singletons
+''' <summary>
+''' Carries no state or behaviour; creating one has no effect.
+''' </summary>
+Public NotInheritable Class ReservedPlaceholderJk
+    Public Sub New()
+
+    End Sub
+
+End Class
+End Namespace

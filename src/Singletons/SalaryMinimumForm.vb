@@ -1,0 +1,64 @@
+Namespace Singletons
+Public NotInheritable Class SalaryMinimumForm
+
+    Dim MyMaster As String = "DESK_MASTER"
+    Dim MySelect As System.Data.DataRow
+
+    ''' <summary>
+    ''' The integer 0 converts to False. This field holds the value behind IsBusy.
+    ''' </summary>
+    Dim UpdateData As Boolean = 0
+    Sub New()
+
+        ' This call is required by the designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+        'Asignacion Master DB
+        opcion()
+
+        ' Handlers are attached here by code. A handler that also had a Handles clause would run
+        ' twice.
+        AddHandler Me.Load, AddressOf SalaryMinimumForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler GridView1.DoubleClick, AddressOf GridView1_DoubleClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+        AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
+        AddHandler BackgroundWorker1.DoWork, AddressOf BackgroundWorker1_DoWork
+        AddHandler BackgroundWorker1.RunWorkerCompleted, AddressOf BackgroundWorker1_RunWorkerCompleted
+    End Sub
+
+    ''' <summary>
+    ''' Holds the row the user picked. It stays Nothing until something assigns it.
+    ''' </summary>
+    Public Property CurrentRow() As System.Data.DataRow
+        Get
+            Return Me.MySelect
+        End Get
+        Set(ByVal value As System.Data.DataRow)
+            Me.MySelect = value
+        End Set
+    End Property
+
+    Public Property IsBusy() As System.Boolean
+        Get
+            Return Me.UpdateData
+        End Get
+        Set(ByVal value As System.Boolean)
+            Me.UpdateData = value
+            ' FindForm on a form returns that form, so the wait cursor covers the whole window
+            ' while busy.
+            If value Then
+                Me.FindForm.UseWaitCursor = True
+            Else
+                Me.FindForm.UseWaitCursor = False
+            End If
+        End Set
+    End Property
+
+End Class
+End Namespace

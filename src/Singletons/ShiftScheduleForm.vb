@@ -1,0 +1,29 @@
+Imports DevExpress.Utils
+Imports System.Windows.Forms
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
+
+
+Namespace Singletons
+Public Class ShiftScheduleForm
+
+    Public Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Handlers are attached after InitializeComponent, which creates the bar buttons; any
+        ' earlier would hit Nothing.
+        AddHandler Me.FormClosed, AddressOf ShiftScheduleForm_FormClosed
+        AddHandler Me.Load, AddressOf ShiftScheduleForm_Load
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
+    End Sub
+
+    ''' <summary>
+    ''' Dataset another screen passes in to merge; Nothing until assigned.
+    ''' </summary>
+    Property DsToMerge As DataSet
+
+End Class
+End Namespace

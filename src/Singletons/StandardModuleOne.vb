@@ -1,0 +1,23 @@
+Namespace Singletons
+Public Module StandardModuleOne
+
+    Public Enum ModeFlagsOne
+        ''' <summary>
+        ''' Zero default: an unassigned value reads as Disabled.
+        ''' </summary>
+        Disabled = 0
+        Enabled = 1
+    End Enum
+
+    Public Enum ModeFlagsTwo
+        ''' <summary>
+        ''' Zero default: an unassigned value reads as Unset.
+        ''' </summary>
+        Unset = 0
+        Pending = 1
+        Active = 2
+        Closed = 3
+    End Enum
+
+End Module
+End Namespace

@@ -1,0 +1,54 @@
+Namespace Singletons
+Partial Public NotInheritable Class StockLookupForm
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Public Property CurrentRow As DataRow
+    Public Property _Modulo As AppGlobals.PriorityLevel = CType(PrimaryResource.GetConstant(293008), AppGlobals.PriorityLevel)
+    Public Property Id As Integer = PrimaryResource.GetConstant(293012)
+    Public Property _IDProducto_Selected As String = ""
+    ''' <summary>
+    ''' Any nonzero constant turns preloading on; only zero leaves it off. The same rule applies to
+    ''' _Multiselect.
+    ''' </summary>
+    Public Property _Preload As Boolean = PrimaryResource.GetConstant(293016) <> 0
+    Public Property _NumSuc As Integer = PrimaryResource.GetConstant(293020)
+    Public Property _Multiselect As Boolean = PrimaryResource.GetConstant(293024) <> 0
+    Public Property SelectedRows As DataRow()
+
+    Public Sub New()
+        InitializeComponent()
+        AddHandler Me.FormClosing, AddressOf StockLookupForm_FormClosing
+        AddHandler Me.Load, AddressOf StockLookupForm_Load
+        AddHandler GridControl1.KeyDown, AddressOf GridControl1_KeyDown
+        ' SimpleButton2 and BarButtonItem3 share one handler, so both run the same action. Adding
+        ' a Handles clause for either would make it run twice.
+        AddHandler SimpleButton2.Click, AddressOf BarButtonItem3_ItemClick
+        AddHandler TextEdit1.KeyDown, AddressOf TextEdit1_KeyDown
+        ' SimpleButton1 and BarButtonItem2 both print through Print_Click.
+        AddHandler SimpleButton1.Click, AddressOf Print_Click
+        AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
+        AddHandler BarButtonItem2.ItemClick, AddressOf Print_Click
+        AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
+        AddHandler BarButtonItem4.ItemClick, AddressOf BarButtonItem4_ItemClick
+        AddHandler BarButtonItem5.ItemClick, AddressOf BarButtonItem5_ItemClick
+    End Sub
+
+    Public Sub SetTitle(value As String)
+        InstanceHolder20829.SetCaption(InstanceHolder07118.GetCaptionTarget(Me), value)
+    End Sub
+
+    Public Function GetTitle() As String
+        Return InstanceHolder20334.ToText(Marker334.GetCaption(InstanceHolder07118.GetCaptionTarget(Me)))
+    End Function
+
+    Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+        Select Case keyData
+            ' After help opens, the key still reaches the base class, so its default handling runs
+            ' too.
+            Case CType(PrimaryResource.GetConstant(292624), Keys)
+                SingletonHolder0087.OpenHelp(Me)
+        End Select
+        Return MyBase.ProcessDialogKey(keyData)
+    End Function
+End Class
+End Namespace

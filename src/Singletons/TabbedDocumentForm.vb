@@ -1,0 +1,17 @@
+Imports DevExpress.XtraBars.Docking2010.Views
+
+Namespace Singletons
+Public NotInheritable Class TabbedDocumentForm
+
+    Public Sub New()
+        InitializeComponent()
+        ' Four events share one handler, so it cannot assume one sender or event-args type.
+        AddHandler FormClosing, AddressOf OnDocumentEvent
+        AddHandler Load, AddressOf OnDocumentEvent
+        AddHandler DocumentManager1.ViewChanged, AddressOf OnDocumentEvent
+        AddHandler TabbedView1.DocumentActivated, AddressOf OnDocumentEvent
+        AddHandler TabbedView1.DocumentClosed, AddressOf OnTabbedDocumentChanged
+    End Sub
+
+End Class
+End Namespace
