@@ -75,7 +75,7 @@ Namespace My
     End Class
 End Namespace
 
-Namespace Singletons
+Namespace My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
      Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -12,7 +12,7 @@ Public NotInheritable Class MainMenuForm
     Public Property MantenerAbierto As Boolean = False
 
 
-    Public Property Localizer As TextLocalizer2
+    Public Property Localizer As Localizer
 
     ''' <summary>
     ''' InitializeComponent must run first: it creates the controls, and AddHandler on a control
@@ -82,5 +82,175 @@ Public NotInheritable Class MainMenuForm
         AddHandler TileItem22.ItemClick, AddressOf TileItem22_ItemClick
     End Sub
 
+    Private Sub MainMenuForm_Load(sender As Object, e As EventArgs)
+        CargaDS.RunWorkerAsync()
+    End Sub
+
+    Private Sub MainMenuForm_Shown(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub MainMenuForm_Activated(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub MainMenuForm_FormClosed(sender As Object, e As FormClosedEventArgs)
+    End Sub
+
+    Private Sub MainMenuForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub MainMenuForm_Deactivate(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub UsuarioLbl_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton11_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub CargaDS_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the companies are read into a table of their own, and the bound
+        ' DataSet1 takes them in RunWorkerCompleted.
+        Dim Empresas As New DataTable("Empresas")
+        Using Conexion As New SqlConnection(My.Settings.ValleNexConnectionString)
+            Using Adaptador As New SqlDataAdapter("SELECT * FROM Empresas", Conexion)
+                Adaptador.Fill(Empresas)
+            End Using
+        End Using
+        e.Result = Empresas
+    End Sub
+
+    Private Sub CargaDS_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub CargaDS_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            ServerLbl.Text = e.Error.Message
+            Exit Sub
+        End If
+        DataSet1.Empresas.Merge(CType(e.Result, DataTable), False, MissingSchemaAction.Ignore)
+    End Sub
+
+    Private Sub PanelControl1_Paint(sender As Object, e As PaintEventArgs)
+    End Sub
+
+    Private Sub TileControl1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ContabilidadBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub ComprasBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub VentasBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem9_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem8_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem10_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem11_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem12_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem13_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem14_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem15_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TileItem16_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub RoomSoftItem_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub VersionLbl_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TileItem1_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub GasItem_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TileItem2_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem3_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem17_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub AdminTurnos_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem18_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem19_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem20_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub TileItem21_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TileItem4_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem5_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem6_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub ActivosFijosBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
+
+    Private Sub TileItem22_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+    End Sub
 End Class
 End Namespace

@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView: .
+Namespace DevExpress.XtraGrid.Views.BandedGrid
+    Public Class AdvBandedGridView
+        Inherits BandedGridView
+    End Class
+End Namespace

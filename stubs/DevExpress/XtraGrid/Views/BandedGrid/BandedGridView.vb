@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.BandedGridView: .
+Namespace DevExpress.XtraGrid.Views.BandedGrid
+    Public Class BandedGridView
+        Inherits DevExpress.XtraGrid.Views.Grid.GridView
+    End Class
+End Namespace

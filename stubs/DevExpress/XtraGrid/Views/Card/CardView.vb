@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraGrid.Views.Card.CardView: .
+Namespace DevExpress.XtraGrid.Views.Card
+    Public Class CardView
+        Inherits DevExpress.XtraGrid.Views.Base.ColumnView
+    End Class
+End Namespace

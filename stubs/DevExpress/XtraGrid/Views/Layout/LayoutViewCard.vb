@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraGrid.Views.Layout.LayoutViewCard: .
+Namespace DevExpress.XtraGrid.Views.Layout
+    Public Class LayoutViewCard
+        Inherits Component
+    End Class
+End Namespace

@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraLayout.SimpleLabelItem: .
+Namespace DevExpress.XtraLayout
+    Public Class SimpleLabelItem
+        Inherits BaseLayoutItem
+    End Class
+End Namespace

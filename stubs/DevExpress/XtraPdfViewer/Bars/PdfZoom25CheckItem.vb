@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraPdfViewer.Bars.PdfZoom25CheckItem: a BarCheckItem with no command of its own.
+Namespace DevExpress.XtraPdfViewer.Bars
+    Public Class PdfZoom25CheckItem
+        Inherits DevExpress.XtraBars.BarCheckItem
+    End Class
+End Namespace

@@ -1,0 +1,6 @@
+' Plain stand-in for DevExpress.XtraPdfViewer.Bars.PdfZoom400CheckItem: a BarCheckItem with no command of its own.
+Namespace DevExpress.XtraPdfViewer.Bars
+    Public Class PdfZoom400CheckItem
+        Inherits DevExpress.XtraBars.BarCheckItem
+    End Class
+End Namespace
