@@ -6,8 +6,10 @@ Public Class StartTests
     <Fact>
     Public Sub StartOpensMainMenuForm()
         Dim app As New Global.My.MyApplication()
-        GetType(Global.My.MyApplication).GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Dim form = Assert.IsType(Of Singletons.MainMenuForm)(app.MainForm)
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        GetType(Global.My.MyApplication).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        Dim mainForm = GetType(Global.My.MyApplication).GetProperty("MainForm", flags).GetValue(app)
+        Dim form = Assert.IsType(Of Singletons.MainMenuForm)(mainForm)
         form.Show()
         Application.DoEvents()
         Assert.True(form.Visible)
