@@ -681,13 +681,13 @@ Partial Public Class Auditoria_DS
     Public NotInheritable Class DocumentosDetalleRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private _row As DetalleRowRef
+        Private _row As DocumentosDetalleRow2
         
         Private _action As Global.System.Data.DataRowAction
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New(ByVal row As DetalleRowRef, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As DocumentosDetalleRow2, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me._row = row
             Me._action = action
@@ -695,7 +695,7 @@ Partial Public Class Auditoria_DS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public ReadOnly Property Row() As DetalleRowRef
+        Public ReadOnly Property Row() As DocumentosDetalleRow2
             Get
                 Return Me._row
             End Get

@@ -123,6 +123,96 @@ Partial Public Class Compras_ReportesDS
             Me.columnValor9.MaxLength = 50
             Me.columnValor10.MaxLength = 50
             Me.columnEvaluadoPor.MaxLength = 50
+            Me.columnConsecutivo = New Global.System.Data.DataColumn("Consecutivo", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnConsecutivo)
+            Me.columnPuntuacion = New Global.System.Data.DataColumn("Puntuacion", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuntuacion)
+            Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObservaciones)
+            Me.columnPuntajeMaximo = New Global.System.Data.DataColumn("PuntajeMaximo", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuntajeMaximo)
+            Me.columnIdAnexo = New Global.System.Data.DataColumn("IdAnexo", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdAnexo)
+            Me.columnPuntuacionResultado = New Global.System.Data.DataColumn("PuntuacionResultado", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuntuacionResultado)
+            Me.columnTipoResultado = New Global.System.Data.DataColumn("TipoResultado", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoResultado)
+            Me.columnPuntuacionInicial = New Global.System.Data.DataColumn("PuntuacionInicial", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuntuacionInicial)
+            Me.columnDescripcionResultado = New Global.System.Data.DataColumn("DescripcionResultado", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcionResultado)
+            Me.columnPuntuacionMinima = New Global.System.Data.DataColumn("PuntuacionMinima", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPuntuacionMinima)
+            Me.columnTextoVacio = New Global.System.Data.DataColumn("TextoVacio", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTextoVacio)
+            Me.columnCuantitativa = New Global.System.Data.DataColumn("Cuantitativa", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCuantitativa)
+            Me.columnMaximo = New Global.System.Data.DataColumn("Maximo", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMaximo)
+            Me.columnSegAntiguedad = New Global.System.Data.DataColumn("SegAntiguedad", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSegAntiguedad)
+            Me.columnMinimo = New Global.System.Data.DataColumn("Minimo", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMinimo)
+            Me.columnMinAntiguedad = New Global.System.Data.DataColumn("MinAntiguedad", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMinAntiguedad)
+            Me.columnMalo = New Global.System.Data.DataColumn("Malo", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMalo)
+            Me.columnDeficiente = New Global.System.Data.DataColumn("Deficiente", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeficiente)
+            Me.columnMedioMalo = New Global.System.Data.DataColumn("MedioMalo", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMedioMalo)
+            Me.columnFalloFrecuente = New Global.System.Data.DataColumn("FalloFrecuente", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFalloFrecuente)
+            Me.columnRegular = New Global.System.Data.DataColumn("Regular", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRegular)
+            Me.columnModa = New Global.System.Data.DataColumn("Moda", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnModa)
+            Me.columnBuenoMedio = New Global.System.Data.DataColumn("BuenoMedio", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBuenoMedio)
+            Me.columnEstable = New Global.System.Data.DataColumn("Estable", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstable)
+            Me.columnFechasNuevas = New Global.System.Data.DataColumn("FechasNuevas", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFechasNuevas)
+            Me.columnRevisionResponsiva = New Global.System.Data.DataColumn("RevisionResponsiva", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRevisionResponsiva)
+            Me.columnRevisionRecepcionContablidad = New Global.System.Data.DataColumn("RevisionRecepcionContablidad", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRevisionRecepcionContablidad)
+            Me.columnWebServiceValidarEn = New Global.System.Data.DataColumn("WebServiceValidarEn", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWebServiceValidarEn)
+            Me.columnNotasCancelacionCfdi = New Global.System.Data.DataColumn("NotasCancelacionCfdi", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotasCancelacionCfdi)
+            Me.columnComplementosPagos = New Global.System.Data.DataColumn("ComplementosPagos", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComplementosPagos)
+            Me.columnRECOMENDACIONES_CREDITICIAS = New Global.System.Data.DataColumn("RECOMENDACIONES_CREDITICIAS", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRECOMENDACIONES_CREDITICIAS)
+            Me.columnCONSIDERACIONES = New Global.System.Data.DataColumn("CONSIDERACIONES", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCONSIDERACIONES)
+            Me.columnCONDICION_PAGA = New Global.System.Data.DataColumn("CONDICION_PAGA", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCONDICION_PAGA)
+            Me.columnREPORTE_BURO_CREDITO = New Global.System.Data.DataColumn("REPORTE_BURO_CREDITO", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnREPORTE_BURO_CREDITO)
+            Me.columnFECHA_APERTURA = New Global.System.Data.DataColumn("FECHA_APERTURA", GetType(Global.System.Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFECHA_APERTURA)
+            Me.columnGIRO_EMPRESA = New Global.System.Data.DataColumn("GIRO_EMPRESA", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGIRO_EMPRESA)
+            Me.columnVALOR_AGREGADO = New Global.System.Data.DataColumn("VALOR_AGREGADO", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVALOR_AGREGADO)
+            Me.columnRENTABILIDAD = New Global.System.Data.DataColumn("RENTABILIDAD", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRENTABILIDAD)
+            Me.columnMOLDE_PROPIO = New Global.System.Data.DataColumn("MOLDE_PROPIO", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMOLDE_PROPIO)
+            Me.columnCOMPARATIVO_CALIDAD = New Global.System.Data.DataColumn("COMPARATIVO_CALIDAD", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOMPARATIVO_CALIDAD)
+            Me.columnHISTORIAL_PROVEEDOR = New Global.System.Data.DataColumn("HISTORIAL_PROVEEDOR", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHISTORIAL_PROVEEDOR)
+            Me.columnVOLUMEN_PRODUCTOS = New Global.System.Data.DataColumn("VOLUMEN_PRODUCTOS", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVOLUMEN_PRODUCTOS)
+            Me.columnUBICACION_GEOGRAFICA = New Global.System.Data.DataColumn("UBICACION_GEOGRAFICA", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUBICACION_GEOGRAFICA)
+            Me.columnCOMUNICACION_RESPUESTA = New Global.System.Data.DataColumn("COMUNICACION_RESPUESTA", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCOMUNICACION_RESPUESTA)
+            Me.columnATENCION_URGENCIAS = New Global.System.Data.DataColumn("ATENCION_URGENCIAS", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnATENCION_URGENCIAS)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -147,8 +237,8 @@ Partial Public Class Compras_ReportesDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            If (Not (Me.Clientes_EvaluacionesRowChangedEvent) Is Nothing) Then
-                RaiseEvent Clientes_EvaluacionesRowChanged(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
+            If (Not (Me.RowChangedEvent) Is Nothing) Then
+                RaiseEvent RowChanged(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
             End If
         End Sub
         
@@ -156,8 +246,8 @@ Partial Public Class Compras_ReportesDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            If (Not (Me.Clientes_EvaluacionesRowChangingEvent) Is Nothing) Then
-                RaiseEvent Clientes_EvaluacionesRowChanging(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
+            If (Not (Me.RowChangingEvent) Is Nothing) Then
+                RaiseEvent RowChanging(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
             End If
         End Sub
         
@@ -165,8 +255,8 @@ Partial Public Class Compras_ReportesDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.Clientes_EvaluacionesRowDeletedEvent) Is Nothing) Then
-                RaiseEvent Clientes_EvaluacionesRowDeleted(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
+            If (Not (Me.RowDeletedEvent) Is Nothing) Then
+                RaiseEvent RowDeleted(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
             End If
         End Sub
         
@@ -174,8 +264,8 @@ Partial Public Class Compras_ReportesDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.Clientes_EvaluacionesRowDeletingEvent) Is Nothing) Then
-                RaiseEvent Clientes_EvaluacionesRowDeleting(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
+            If (Not (Me.RowDeletingEvent) Is Nothing) Then
+                RaiseEvent RowDeleting(Me, New Clientes_EvaluacionesRowChangeEvent(CType(e.Row,ClientEvaluationRow), e.Action))
             End If
         End Sub
         

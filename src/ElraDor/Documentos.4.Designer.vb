@@ -298,6 +298,8 @@ Partial Public Class Documentos
             Me.columnIDProductoParent = MyBase.Columns("IDProductoParent")
             Me.columnIDObra = MyBase.Columns("IDObra")
             Me.columnIDProductoActivoFijo = MyBase.Columns("IDProductoActivoFijo")
+            Me.columnPurchaseInt1 = MyBase.Columns("PurchaseInt1")
+            Me.columnPurchaseText1 = MyBase.Columns("PurchaseText1")
         End Sub
         
     End Class

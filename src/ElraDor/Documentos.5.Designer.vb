@@ -184,6 +184,10 @@ Partial Public Class Documentos
             Me.columnIDProductoParent.MaxLength = 50
             Me.columnIDObra.MaxLength = 50
             Me.columnIDProductoActivoFijo.MaxLength = 50
+            Me.columnPurchaseInt1 = New Global.System.Data.DataColumn("PurchaseInt1", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseInt1)
+            Me.columnPurchaseText1 = New Global.System.Data.DataColumn("PurchaseText1", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPurchaseText1)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -13,6 +13,11 @@ Partial Public Class EJECUVITO_DS
         
         Private _movementsTable As MovimientosBancosDataTable
         
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me._movementsTable = CType(Me.Table,MovimientosBancosDataTable)
+        End Sub
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Description() As String

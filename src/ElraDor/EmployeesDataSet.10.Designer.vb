@@ -404,10 +404,10 @@ Partial Friend NotInheritable Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Sequence() As Integer
             Get
-                Return CType(Me(Me._prestacionesTable.rle_id_liquidColumn),Integer)
+                Return CType(Me(Me._prestacionesTable.IDNominaPrestacionesColumn),Integer)
             End Get
             Set
-                Me(Me._prestacionesTable.rle_id_liquidColumn) = value
+                Me(Me._prestacionesTable.IDNominaPrestacionesColumn) = value
             End Set
         End Property
         
@@ -416,14 +416,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Period() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_gen_intcensColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.IDNominaInfoColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_gen_intcens' en la tabla 'RRHH_NominaPrestaciones' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_gen_intcensColumn) = value
+                Me(Me._prestacionesTable.IDNominaInfoColumn) = value
             End Set
         End Property
         
@@ -432,14 +432,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Kind() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_cta_debitsenaColumn),String)
+                    Return CType(Me(Me._prestacionesTable.IDPrestacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_cta_debitsena' en la tabla 'RRHH_NominaPrestaciones' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_cta_debitsenaColumn) = value
+                Me(Me._prestacionesTable.IDPrestacionColumn) = value
             End Set
         End Property
         
@@ -448,14 +448,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Rate() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_prima_real_dayColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.ISRGravadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_prima_real_day' en la tabla 'RRHH_NominaPrestaciones' es"& _ 
                             " DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_prima_real_dayColumn) = value
+                Me(Me._prestacionesTable.ISRGravadoColumn) = value
             End Set
         End Property
         
@@ -464,14 +464,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property BaseValue() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_sub_cubiertoColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.ISRExentoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_sub_cubierto' en la tabla 'RRHH_NominaPrestaciones' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_sub_cubiertoColumn) = value
+                Me(Me._prestacionesTable.ISRExentoColumn) = value
             End Set
         End Property
         
@@ -480,14 +480,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Ceiling() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_aux_trans_cubiertaColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.IMSSGravadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_aux_trans_cubierta' en la tabla 'RRHH_NominaPrestaciones"& _ 
                             "' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_aux_trans_cubiertaColumn) = value
+                Me(Me._prestacionesTable.IMSSGravadoColumn) = value
             End Set
         End Property
         
@@ -496,14 +496,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Floor() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_aux_hijos_cubiertoColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.IMSSExentoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_aux_hijos_cubierto' en la tabla 'RRHH_NominaPrestaciones'"& _ 
                             " es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_aux_hijos_cubiertoColumn) = value
+                Me(Me._prestacionesTable.IMSSExentoColumn) = value
             End Set
         End Property
         
@@ -512,14 +512,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Factor() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_aux_nocturno_cubiertoColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.ImporteColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_aux_nocturno_cubierto' en la tabla 'RRHH_NominaPrestacio"& _ 
                             "nes' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_aux_nocturno_cubiertoColumn) = value
+                Me(Me._prestacionesTable.ImporteColumn) = value
             End Set
         End Property
         
@@ -528,14 +528,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Months() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_cta_senadebColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.IDPrestamoColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_cta_senadeb' en la tabla 'RRHH_NominaPrestaciones' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_cta_senadebColumn) = value
+                Me(Me._prestacionesTable.IDPrestamoColumn) = value
             End Set
         End Property
         
@@ -544,14 +544,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Percent() As Double
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_turno_diurno_jncColumn),Double)
+                    Return CType(Me(Me._prestacionesTable.DeduccionesColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_turno_diurno_jnc' en la tabla 'RRHH_NominaPrestaciones' es"& _ 
                             " DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_turno_diurno_jncColumn) = value
+                Me(Me._prestacionesTable.DeduccionesColumn) = value
             End Set
         End Property
         
@@ -560,14 +560,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property ValidFrom() As Date
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_fecha_emisionColumn),Date)
+                    Return CType(Me(Me._prestacionesTable.FechaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_fecha_emision' en la tabla 'RRHH_NominaPrestaciones' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_fecha_emisionColumn) = value
+                Me(Me._prestacionesTable.FechaColumn) = value
             End Set
         End Property
         
@@ -576,14 +576,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Description() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_usuario_emitioColumn),String)
+                    Return CType(Me(Me._prestacionesTable.ConceptoAdicColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_usuario_emitio' en la tabla 'RRHH_NominaPrestaciones' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_usuario_emitioColumn) = value
+                Me(Me._prestacionesTable.ConceptoAdicColumn) = value
             End Set
         End Property
         
@@ -592,14 +592,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Label() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_usuario_anuloColumn),String)
+                    Return CType(Me(Me._prestacionesTable.U_IDColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_usuario_anulo' en la tabla 'RRHH_NominaPrestaciones' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_usuario_anuloColumn) = value
+                Me(Me._prestacionesTable.U_IDColumn) = value
             End Set
         End Property
         
@@ -608,13 +608,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Category() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_tipo_pagoColumn),String)
+                    Return CType(Me(Me._prestacionesTable.CreatedByColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_tipo_pago' en la tabla 'RRHH_NominaPrestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_tipo_pagoColumn) = value
+                Me(Me._prestacionesTable.CreatedByColumn) = value
             End Set
         End Property
         
@@ -623,14 +623,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property CreatedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_fecha_grabColumn),Date)
+                    Return CType(Me(Me._prestacionesTable.CreatedTimeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_fecha_grab' en la tabla 'RRHH_NominaPrestaciones' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_fecha_grabColumn) = value
+                Me(Me._prestacionesTable.CreatedTimeColumn) = value
             End Set
         End Property
         
@@ -639,13 +639,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property UpdatedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_fecha_anulacionColumn),Date)
+                    Return CType(Me(Me._prestacionesTable.ModifiedTimeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_fecha_anulacion' en la tabla 'RRHH_NominaPrestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_fecha_anulacionColumn) = value
+                Me(Me._prestacionesTable.ModifiedTimeColumn) = value
             End Set
         End Property
         
@@ -654,14 +654,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Reference() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_num_chequeColumn),String)
+                    Return CType(Me(Me._prestacionesTable.PartidaPresupuestalColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_num_cheque' en la tabla 'RRHH_NominaPrestaciones' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_num_chequeColumn) = value
+                Me(Me._prestacionesTable.PartidaPresupuestalColumn) = value
             End Set
         End Property
         
@@ -670,13 +670,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Remark() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_observacionColumn),String)
+                    Return CType(Me(Me._prestacionesTable.Class1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_observacion' en la tabla 'RRHH_NominaPrestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_observacionColumn) = value
+                Me(Me._prestacionesTable.Class1Column) = value
             End Set
         End Property
         
@@ -685,14 +685,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Order() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_cuadre_arribaColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.IntegracionIMSSColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_cuadre_arriba' en la tabla 'RRHH_NominaPrestaciones' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_cuadre_arribaColumn) = value
+                Me(Me._prestacionesTable.IntegracionIMSSColumn) = value
             End Set
         End Property
         
@@ -701,14 +701,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Level() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_porcent_dotacionColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.EstadoColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_porcent_dotacion' en la tabla 'RRHH_NominaPrestaciones' e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_porcent_dotacionColumn) = value
+                Me(Me._prestacionesTable.EstadoColumn) = value
             End Set
         End Property
         
@@ -717,14 +717,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Rank() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_incapa_norecupColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.SAT_HorasExtras_DiasColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_incapa_norecup' en la tabla 'RRHH_NominaPrestaciones' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_incapa_norecupColumn) = value
+                Me(Me._prestacionesTable.SAT_HorasExtras_DiasColumn) = value
             End Set
         End Property
         
@@ -733,13 +733,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Group() As String
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_cta_creditoColumn),String)
+                    Return CType(Me(Me._prestacionesTable.SAT_HorasExtras_TipoHorasColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_cta_credito' en la tabla 'RRHH_NominaPrestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_cta_creditoColumn) = value
+                Me(Me._prestacionesTable.SAT_HorasExtras_TipoHorasColumn) = value
             End Set
         End Property
         
@@ -748,14 +748,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Version() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._prestacionesTable.rle_id_empresaColumn),Integer)
+                    Return CType(Me(Me._prestacionesTable.SAT_HorasExtras_HorasColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'rle_id_empresa' en la tabla 'RRHH_NominaPrestaciones' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me._prestacionesTable.rle_id_empresaColumn) = value
+                Me(Me._prestacionesTable.SAT_HorasExtras_HorasColumn) = value
             End Set
         End Property
     End Class

@@ -17,7 +17,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_RRHHColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_RRHH' en la tabla 'Sucursales' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_RRHH' en la tabla 'Sucursales' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -32,7 +32,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_CONTROL_ACCESOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTROL_ACCESO' en la tabla 'Sucursales' es DBNu"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTROL_ACCESO' en la tabla 'Sucursales' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
@@ -48,7 +48,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_CONTENEDORColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTENEDOR' en la tabla 'Sucursales' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTENEDOR' en la tabla 'Sucursales' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -63,7 +63,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_CITACIONESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CITACIONES' en la tabla 'Sucursales' es DBNull."& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CITACIONES' en la tabla 'Sucursales' es DBNull."& _ 
                             "", e)
                 End Try
             End Get
@@ -79,7 +79,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_ASISTENCIASColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_ASISTENCIAS' en la tabla 'Sucursales' es DBNul"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_ASISTENCIAS' en la tabla 'Sucursales' es DBNul"& _ 
                             "l.", e)
                 End Try
             End Get
@@ -95,7 +95,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_EVALUACIONESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_EVALUACIONES' en la tabla 'Sucursales' es DBNu"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_EVALUACIONES' en la tabla 'Sucursales' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
@@ -111,7 +111,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_VIAJESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_VIAJES' en la tabla 'Sucursales' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_VIAJES' en la tabla 'Sucursales' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -126,7 +126,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me._sucursalesTable.GS_WORK_ID_NOMINAColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_NOMINA' en la tabla 'Sucursales' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_NOMINA' en la tabla 'Sucursales' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -154,10 +154,10 @@ Partial Friend NotInheritable Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property BenefitCode() As String
             Get
-                Return CType(Me(Me.tableRRHH_Prestaciones.ID_CONCEPTOColumn),String)
+                Return CType(Me(Me.tableRRHH_Prestaciones.IDPrestacionColumn),String)
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ID_CONCEPTOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.IDPrestacionColumn) = value
             End Set
         End Property
         
@@ -166,13 +166,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property BenefitDescription() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.CONCEPTOColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.NombrePrestacionColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'CONCEPTO' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'CONCEPTO' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.CONCEPTOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.NombrePrestacionColumn) = value
             End Set
         End Property
         
@@ -181,13 +181,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property IsTaxable() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.BSS_ESTATUSColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.ExentaISRColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'BSS_ESTATUS' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'BSS_ESTATUS' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.BSS_ESTATUSColumn) = value
+                Me(Me.tableRRHH_Prestaciones.ExentaISRColumn) = value
             End Set
         End Property
         
@@ -196,14 +196,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property IsActive() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.BSS_ESTATUS_FINIQUITOColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.ExentaIMSSColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'BSS_ESTATUS_FINIQUITO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'BSS_ESTATUS_FINIQUITO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.BSS_ESTATUS_FINIQUITOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.ExentaIMSSColumn) = value
             End Set
         End Property
         
@@ -212,14 +212,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property IsMandatory() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.BSS_ESTATUS_AGUINALDOColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.DeduccionColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'BSS_ESTATUS_AGUINALDO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'BSS_ESTATUS_AGUINALDO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.BSS_ESTATUS_AGUINALDOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.DeduccionColumn) = value
             End Set
         End Property
         
@@ -228,13 +228,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Frequency() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.USR_MODIFColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.VB_Code_ClienteColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'USR_MODIF' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'USR_MODIF' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.USR_MODIFColumn) = value
+                Me(Me.tableRRHH_Prestaciones.VB_Code_ClienteColumn) = value
             End Set
         End Property
         
@@ -243,14 +243,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property CalculationBasis() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.DT_FECHAHORA_ULTIMA_MODIFICACIONColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.VB_Code_ServidorColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'DT_FECHAHORA_ULTIMA_MODIFICACION' en la tabla 'RRHH_Prestacio"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DT_FECHAHORA_ULTIMA_MODIFICACION' en la tabla 'RRHH_Prestacio"& _ 
                             "nes' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.DT_FECHAHORA_ULTIMA_MODIFICACIONColumn) = value
+                Me(Me.tableRRHH_Prestaciones.VB_Code_ServidorColumn) = value
             End Set
         End Property
         
@@ -259,13 +259,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Days() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.GS_WORK_IDColumn),Integer)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.IntegraSalarioColumn),Integer)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.GS_WORK_IDColumn) = value
+                Me(Me.tableRRHH_Prestaciones.IntegraSalarioColumn) = value
             End Set
         End Property
         
@@ -274,13 +274,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Currency() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.TIPO_BASEColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.ClassSistemaColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'TIPO_BASE' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TIPO_BASE' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.TIPO_BASEColumn) = value
+                Me(Me.tableRRHH_Prestaciones.ClassSistemaColumn) = value
             End Set
         End Property
         
@@ -289,14 +289,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property IsProrated() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBOColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.MostrarColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO' en la tabla 'RRHH_Prestaciones' es D"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO' en la tabla 'RRHH_Prestaciones' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.MostrarColumn) = value
             End Set
         End Property
         
@@ -305,14 +305,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property BenefitNotes() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBO_FINIQUITOColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.IDEmpresaColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO_FINIQUITO' en la tabla 'RRHH_Prestac"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO_FINIQUITO' en la tabla 'RRHH_Prestac"& _ 
                             "iones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBO_FINIQUITOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.IDEmpresaColumn) = value
             End Set
         End Property
         
@@ -321,14 +321,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property IsApproved() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBO_AGUINALDOColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.PrestacionBaseColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO_AGUINALDO' en la tabla 'RRHH_Prestac"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_APARECER_RECIBO_AGUINALDO' en la tabla 'RRHH_Prestac"& _ 
                             "iones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ESTATUS_APARECER_RECIBO_AGUINALDOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.PrestacionBaseColumn) = value
             End Set
         End Property
         
@@ -337,13 +337,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property BenefitReference() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ID_RAZON_SOCIALColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.SQL_QueryColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ID_RAZON_SOCIAL' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ID_RAZON_SOCIAL' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ID_RAZON_SOCIALColumn) = value
+                Me(Me.tableRRHH_Prestaciones.SQL_QueryColumn) = value
             End Set
         End Property
         
@@ -352,13 +352,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Category() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.CUENTA_CONTABLEColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.NombreCortoColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'CUENTA_CONTABLE' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'CUENTA_CONTABLE' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.CUENTA_CONTABLEColumn) = value
+                Me(Me.tableRRHH_Prestaciones.NombreCortoColumn) = value
             End Set
         End Property
         
@@ -367,13 +367,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property BenefitStatus() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ID_PRESTACIONColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.PartidaColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ID_PRESTACION' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ID_PRESTACION' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ID_PRESTACIONColumn) = value
+                Me(Me.tableRRHH_Prestaciones.PartidaColumn) = value
             End Set
         End Property
         
@@ -382,13 +382,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Period() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.PRESTACIONColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.SubcuentaColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'PRESTACION' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'PRESTACION' en la tabla 'RRHH_Prestaciones' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.PRESTACIONColumn) = value
+                Me(Me.tableRRHH_Prestaciones.SubcuentaColumn) = value
             End Set
         End Property
         
@@ -397,14 +397,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property ApplicableFrom() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.TIPO_CALCULO_AGUINALDOColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.Clasificacion1Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'TIPO_CALCULO_AGUINALDO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TIPO_CALCULO_AGUINALDO' en la tabla 'RRHH_Prestaciones' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.TIPO_CALCULO_AGUINALDOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.Clasificacion1Column) = value
             End Set
         End Property
         
@@ -413,14 +413,14 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property ApplicableTo() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_Prestaciones.ESTATUS_RESTAR_FALTAS_AGUINALDOColumn),String)
+                    Return CType(Me(Me.tableRRHH_Prestaciones.Clasificacion2Column),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_RESTAR_FALTAS_AGUINALDO' en la tabla 'RRHH_Prestacion"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_RESTAR_FALTAS_AGUINALDO' en la tabla 'RRHH_Prestacion"& _ 
                             "es' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_Prestaciones.ESTATUS_RESTAR_FALTAS_AGUINALDOColumn) = value
+                Me(Me.tableRRHH_Prestaciones.Clasificacion2Column) = value
             End Set
         End Property
     End Class
@@ -458,7 +458,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_CONTROL_ACCESOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTROL_ACCESO' en la tabla 'RRHH_EMPLEADOS' es DB"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTROL_ACCESO' en la tabla 'RRHH_EMPLEADOS' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
@@ -474,7 +474,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_CONTENEDORColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTENEDOR' en la tabla 'RRHH_EMPLEADOS' es DBNul"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CONTENEDOR' en la tabla 'RRHH_EMPLEADOS' es DBNul"& _ 
                             "l.", e)
                 End Try
             End Get
@@ -490,7 +490,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_CITACIONESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_CITACIONES' en la tabla 'RRHH_EMPLEADOS' es DBNull"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_CITACIONES' en la tabla 'RRHH_EMPLEADOS' es DBNull"& _ 
                             ".", e)
                 End Try
             End Get
@@ -506,7 +506,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_EVALUACIONESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_EVALUACIONES' en la tabla 'RRHH_EMPLEADOS' es DBN"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_EVALUACIONES' en la tabla 'RRHH_EMPLEADOS' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
@@ -522,7 +522,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_RRHHColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_RRHH' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_RRHH' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -537,7 +537,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_VIAJESColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_VIAJES' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_VIAJES' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -552,7 +552,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.GS_WORK_ID_ASISTENCIASColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'GS_WORK_ID_ASISTENCIAS' en la tabla 'RRHH_EMPLEADOS' es DBN"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'GS_WORK_ID_ASISTENCIAS' en la tabla 'RRHH_EMPLEADOS' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
@@ -568,7 +568,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.FECHA_INICIO_PRIMA_SEGURO_SOCIALColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'FECHA_INICIO_PRIMA_SEGURO_SOCIAL' en la tabla 'RRHH_EMPLEADOS"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'FECHA_INICIO_PRIMA_SEGURO_SOCIAL' en la tabla 'RRHH_EMPLEADOS"& _ 
                             "' es DBNull.", e)
                 End Try
             End Get
@@ -584,7 +584,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.FECHA_TERMINO_PRIMA_SEGURO_SOCIALColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'FECHA_TERMINO_PRIMA_SEGURO_SOCIAL' en la tabla 'RRHH_EMPLEADOS"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'FECHA_TERMINO_PRIMA_SEGURO_SOCIAL' en la tabla 'RRHH_EMPLEADOS"& _ 
                             "' es DBNull.", e)
                 End Try
             End Get
@@ -600,7 +600,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_FINIQUITOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_FINIQUITO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_FINIQUITO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -615,7 +615,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ID_RELOJ_CHECADOR_USUARIOColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ID_RELOJ_CHECADOR_USUARIO' en la tabla 'RRHH_EMPLEADOS' es DB"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ID_RELOJ_CHECADOR_USUARIO' en la tabla 'RRHH_EMPLEADOS' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
@@ -631,7 +631,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_SUCURSALColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_SUCURSAL' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_SUCURSAL' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -646,7 +646,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_INICIO_FORMULA_DE_FINANCIAMIENTOColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_INICIO_FORMULA_DE_FINANCIAMIENTO' en la tabla 'RRHH_EM"& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_INICIO_FORMULA_DE_FINANCIAMIENTO' en la tabla 'RRHH_EM"& _ 
                             "PLEADOS' es DBNull.", e)
                 End Try
             End Get
@@ -662,7 +662,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.TARJETA_DE_CREDITO_INTERESESColumn),Date)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'TARJETA_DE_CREDITO INTERESES' en la tabla 'RRHH_EMPLEADOS' es "& _ 
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TARJETA_DE_CREDITO INTERESES' en la tabla 'RRHH_EMPLEADOS' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
@@ -678,7 +678,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.SUELDO_DIARIOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'SUELDO_DIARIO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'SUELDO_DIARIO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -693,7 +693,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.SUELDO_MENSUALColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'SUELDO_MENSUAL' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'SUELDO_MENSUAL' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -708,7 +708,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_REPARTO_PTUColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_REPARTO_PTU' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_REPARTO_PTU' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -723,7 +723,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.FECHA_INICIO_CARGOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'FECHA_INICIO_CARGO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'FECHA_INICIO_CARGO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -738,7 +738,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.FECHA_TERMINO_CARGOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'FECHA_TERMINO_CARGO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'FECHA_TERMINO_CARGO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -753,7 +753,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_ARCHIVOColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_ARCHIVO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_ARCHIVO' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
@@ -768,7 +768,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
                 Try 
                     Return CType(Me(Me.tableRRHH_EMPLEADOS.ESTATUS_SITUACIONColumn),String)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.StrongTypingException("El valor de la columna 'ESTATUS_SITUACION' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ESTATUS_SITUACION' en la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set

@@ -8,20 +8,18 @@ Partial Friend NotInheritable Class EmployeesDataSet
     Partial Public NotInheritable Class EmployeeRow
         Inherits Global.System.Data.DataRow
         
-        Private finf As RRHH_EMPLEADOSDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property StartDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_TPIAColumn),Date)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_TPIAColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_TPIA' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_TPIAColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_TPIAColumn) = value
             End Set
         End Property
         
@@ -30,13 +28,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property EndDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_TPCNColumn),Date)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_TPCNColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_TPCN' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_TPCNColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_TPCNColumn) = value
             End Set
         End Property
         
@@ -45,13 +43,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property FirstName2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_RFCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_RFCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_RFC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_RFCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_RFCColumn) = value
             End Set
         End Property
         
@@ -60,13 +58,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LastName2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_NSOCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_NSOCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_NSOC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_NSOCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_NSOCColumn) = value
             End Set
         End Property
         
@@ -75,13 +73,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property MiddleName2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CURPColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CURPColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CURP' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CURPColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CURPColumn) = value
             End Set
         End Property
         
@@ -90,13 +88,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Address() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_ESCVColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_ESCVColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_ESCV' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_ESCVColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_ESCVColumn) = value
             End Set
         End Property
         
@@ -105,13 +103,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property City() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_GNROColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_GNROColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_GNRO' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_GNROColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_GNROColumn) = value
             End Set
         End Property
         
@@ -120,13 +118,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Phone() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CVPSColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CVPSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CVPS' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CVPSColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CVPSColumn) = value
             End Set
         End Property
         
@@ -135,13 +133,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Email2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_MDCTColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_MDCTColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_MDCT' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_MDCTColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_MDCTColumn) = value
             End Set
         End Property
         
@@ -150,13 +148,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Department2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_MOVSColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_MOVSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_MOVS' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_MOVSColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_MOVSColumn) = value
             End Set
         End Property
         
@@ -165,13 +163,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Position2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_ALMCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_ALMCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_ALMC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_ALMCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_ALMCColumn) = value
             End Set
         End Property
         
@@ -180,13 +178,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Status() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTBLColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTBLColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTBL' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTBLColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTBLColumn) = value
             End Set
         End Property
         
@@ -195,13 +193,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Salary() As Double
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_INFLColumn),Double)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_INFLColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_INFL' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_INFLColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_INFLColumn) = value
             End Set
         End Property
         
@@ -210,13 +208,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Code() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_PUNVColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_PUNVColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_PUNV' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_PUNVColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_PUNVColumn) = value
             End Set
         End Property
         
@@ -225,13 +223,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Notes() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_SSVCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_SSVCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_SSVC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_SSVCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_SSVCColumn) = value
             End Set
         End Property
         
@@ -240,13 +238,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Region() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CRSSColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CRSSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CRSS' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CRSSColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CRSSColumn) = value
             End Set
         End Property
         
@@ -255,13 +253,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Country() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CAEXColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CAEXColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CAEX' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CAEXColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CAEXColumn) = value
             End Set
         End Property
         
@@ -270,13 +268,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property PostalCode() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_TELFColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_TELFColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_TELF' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_TELFColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_TELFColumn) = value
             End Set
         End Property
         
@@ -285,13 +283,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Title() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_VCNTColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_VCNTColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_VCNT' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_VCNTColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_VCNTColumn) = value
             End Set
         End Property
         
@@ -300,13 +298,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Gender2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_ANTSColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_ANTSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_ANTS' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_ANTSColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_ANTSColumn) = value
             End Set
         End Property
         
@@ -315,13 +313,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Nationality2() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_LTMIColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_LTMIColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_LTMI' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_LTMIColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_LTMIColumn) = value
             End Set
         End Property
         
@@ -330,13 +328,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Bonus() As Double
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_ALTRColumn),Double)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_ALTRColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_ALTR' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_ALTRColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_ALTRColumn) = value
             End Set
         End Property
         
@@ -345,13 +343,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Extension() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_PRVHColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_PRVHColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_PRVH' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_PRVHColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_PRVHColumn) = value
             End Set
         End Property
         
@@ -360,13 +358,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Badge() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_BNCRColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_BNCRColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_BNCR' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_BNCRColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_BNCRColumn) = value
             End Set
         End Property
         
@@ -375,13 +373,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Office() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_LBRFColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_LBRFColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_LBRF' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_LBRFColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_LBRFColumn) = value
             End Set
         End Property
         
@@ -390,13 +388,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Grade() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_NMOVColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_NMOVColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_NMOV' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_NMOVColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_NMOVColumn) = value
             End Set
         End Property
         
@@ -405,13 +403,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Shift() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_ESCLColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_ESCLColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_ESCL' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_ESCLColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_ESCLColumn) = value
             End Set
         End Property
         
@@ -420,13 +418,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Manager() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_BNVLColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_BNVLColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_BNVL' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_BNVLColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_BNVLColumn) = value
             End Set
         End Property
         
@@ -435,13 +433,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Cost() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_TPPGColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_TPPGColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_TPPG' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_TPPGColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_TPPGColumn) = value
             End Set
         End Property
         
@@ -450,13 +448,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Team() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CGPTColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CGPTColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CGPT' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CGPTColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CGPTColumn) = value
             End Set
         End Property
         
@@ -465,13 +463,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Rate() As Double
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_LPGNColumn),Double)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_LPGNColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_LPGN' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_LPGNColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_LPGNColumn) = value
             End Set
         End Property
         
@@ -480,13 +478,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Reference() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_SALTColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_SALTColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_SALT' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_SALTColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_SALTColumn) = value
             End Set
         End Property
         
@@ -495,13 +493,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Document() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_HRIOColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_HRIOColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_HRIO' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_HRIOColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_HRIOColumn) = value
             End Set
         End Property
         
@@ -510,13 +508,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Bank() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTPRColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTPRColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTPR' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTPRColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTPRColumn) = value
             End Set
         End Property
         
@@ -525,13 +523,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Account() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_TPSGColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_TPSGColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_TPSG' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_TPSGColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_TPSGColumn) = value
             End Set
         End Property
         
@@ -540,13 +538,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Contract() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_PLGPColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_PLGPColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_PLGP' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_PLGPColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_PLGPColumn) = value
             End Set
         End Property
         
@@ -555,13 +553,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Union() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CAEMColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CAEMColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CAEM' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CAEMColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CAEMColumn) = value
             End Set
         End Property
         
@@ -570,13 +568,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Benefit() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTSBColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTSBColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTSB' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTSBColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTSBColumn) = value
             End Set
         End Property
         
@@ -585,13 +583,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Comment() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTNNColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTNNColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTNN' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTNNColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTNNColumn) = value
             End Set
         End Property
         
@@ -600,13 +598,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Skill() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_FOTOColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_FOTOColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_FOTO' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_FOTOColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_FOTOColumn) = value
             End Set
         End Property
         
@@ -615,13 +613,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Language() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_PSDDColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_PSDDColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_PSDD' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_PSDDColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_PSDDColumn) = value
             End Set
         End Property
         
@@ -630,13 +628,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Schedule() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CUNTColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CUNTColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CUNT' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CUNTColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CUNTColumn) = value
             End Set
         End Property
         
@@ -645,13 +643,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Zone() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTFLColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTFLColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTFL' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTFLColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTFLColumn) = value
             End Set
         End Property
         
@@ -660,13 +658,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Route() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_VLCSColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_VLCSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_VLCS' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_VLCSColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_VLCSColumn) = value
             End Set
         End Property
         
@@ -675,13 +673,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Locker() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_DTAPColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_DTAPColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_DTAP' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_DTAPColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_DTAPColumn) = value
             End Set
         End Property
         
@@ -690,13 +688,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Uniform() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_DTNCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_DTNCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_DTNC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_DTNCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_DTNCColumn) = value
             End Set
         End Property
         
@@ -705,13 +703,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Parking() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_CTFBColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_CTFBColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_CTFB' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_CTFBColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_CTFBColumn) = value
             End Set
         End Property
         
@@ -720,13 +718,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Insurance() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_FTNCColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_FTNCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_FTNC' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_FTNCColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_FTNCColumn) = value
             End Set
         End Property
         
@@ -735,13 +733,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property Photo() As String
             Get
                 Try 
-                    Return CType(Me(Me.finf.EMPL_BTMEColumn),String)
+                    Return CType(Me(Me.tableRRHH_EMPLEADOS.EMPL_BTMEColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EMPL_BTME' de la tabla 'RRHH_EMPLEADOS' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.finf.EMPL_BTMEColumn) = value
+                Me(Me.tableRRHH_EMPLEADOS.EMPL_BTMEColumn) = value
             End Set
         End Property
     End Class

@@ -643,10 +643,10 @@ Partial Friend NotInheritable Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property LoanNumber01() As Integer
             Get
-                Return CType(Me(Me._loansTable.pres_cant_cuotasColumn),Integer)
+                Return CType(Me(Me._loansTable.IDPrestamoColumn),Integer)
             End Get
             Set
-                Me(Me._loansTable.pres_cant_cuotasColumn) = value
+                Me(Me._loansTable.IDPrestamoColumn) = value
             End Set
         End Property
         
@@ -655,13 +655,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanText01() As String
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_codColumn),String)
+                    Return CType(Me(Me._loansTable.NumeroPrestamoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_codColumn) = value
+                Me(Me._loansTable.NumeroPrestamoColumn) = value
             End Set
         End Property
         
@@ -670,13 +670,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanText02() As String
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_cod_emplColumn),String)
+                    Return CType(Me(Me._loansTable.OtorganteColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_cod_emplColumn) = value
+                Me(Me._loansTable.OtorganteColumn) = value
             End Set
         End Property
         
@@ -685,13 +685,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanDate01() As Date
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_fechaColumn),Date)
+                    Return CType(Me(Me._loansTable.FechaInicioColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_fechaColumn) = value
+                Me(Me._loansTable.FechaInicioColumn) = value
             End Set
         End Property
         
@@ -700,13 +700,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanDate02() As Date
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_fech_vencColumn),Date)
+                    Return CType(Me(Me._loansTable.FechaFinalColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_fech_vencColumn) = value
+                Me(Me._loansTable.FechaFinalColumn) = value
             End Set
         End Property
         
@@ -715,13 +715,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanAmount01() As Double
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_montoColumn),Double)
+                    Return CType(Me(Me._loansTable.ImportePrestamoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_montoColumn) = value
+                Me(Me._loansTable.ImportePrestamoColumn) = value
             End Set
         End Property
         
@@ -730,13 +730,13 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Public Property LoanAmount02() As Double
             Get
                 Try 
-                    Return CType(Me(Me._loansTable.pres_valor_cuotaColumn),Double)
+                    Return CType(Me(Me._loansTable.NumeroPagosColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("No se puede obtener el valor porque es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._loansTable.pres_valor_cuotaColumn) = value
+                Me(Me._loansTable.NumeroPagosColumn) = value
             End Set
         End Property
         

@@ -203,6 +203,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
             Me.columnSerie.MaxLength = 50
             Me.columnDataInfo.MaxLength = 2147483647
             Me.columnNombreJornada.MaxLength = 50
+            Me.InitRowColumns
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -199,10 +199,10 @@ Partial Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property IntValue1() As Integer
             Get
-                Return CType(Me(Me._detailTable.IntValue1Column),Integer)
+                Return CType(Me(Me._detailTable.IDNominaDetalleColumn),Integer)
             End Get
             Set
-                Me(Me._detailTable.IntValue1Column) = value
+                Me(Me._detailTable.IDNominaDetalleColumn) = value
             End Set
         End Property
         
@@ -211,13 +211,13 @@ Partial Class EmployeesDataSet
         Public Property IntValue2() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.IntValue2Column),Integer)
+                    Return CType(Me(Me._detailTable.IDEmpleadoColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'IntValue2' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.IntValue2Column) = value
+                Me(Me._detailTable.IDEmpleadoColumn) = value
             End Set
         End Property
         
@@ -226,13 +226,13 @@ Partial Class EmployeesDataSet
         Public Property BoolValue1() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.BoolValue1Column),Boolean)
+                    Return CType(Me(Me._detailTable.ActivoColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'BoolValue1' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.BoolValue1Column) = value
+                Me(Me._detailTable.ActivoColumn) = value
             End Set
         End Property
         
@@ -241,13 +241,13 @@ Partial Class EmployeesDataSet
         Public Property DateValue1() As Date
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DateValue1Column),Date)
+                    Return CType(Me(Me._detailTable.FechaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DateValue1' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DateValue1Column) = value
+                Me(Me._detailTable.FechaColumn) = value
             End Set
         End Property
         
@@ -256,13 +256,13 @@ Partial Class EmployeesDataSet
         Public Property IntValue3() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.IntValue3Column),Integer)
+                    Return CType(Me(Me._detailTable.IDDocumentoColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'IntValue3' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.IntValue3Column) = value
+                Me(Me._detailTable.IDDocumentoColumn) = value
             End Set
         End Property
         
@@ -271,13 +271,13 @@ Partial Class EmployeesDataSet
         Public Property IntValue4() As Integer
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.IntValue4Column),Integer)
+                    Return CType(Me(Me._detailTable.IDNominaColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'IntValue4' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.IntValue4Column) = value
+                Me(Me._detailTable.IDNominaColumn) = value
             End Set
         End Property
         
@@ -286,13 +286,13 @@ Partial Class EmployeesDataSet
         Public Property TextValue1() As String
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.TextValue1Column),String)
+                    Return CType(Me(Me._detailTable.NombreCompletoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TextValue1' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.TextValue1Column) = value
+                Me(Me._detailTable.NombreCompletoColumn) = value
             End Set
         End Property
         
@@ -301,13 +301,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue1() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue1Column),Double)
+                    Return CType(Me(Me._detailTable.SDINominaColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue1' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue1Column) = value
+                Me(Me._detailTable.SDINominaColumn) = value
             End Set
         End Property
         
@@ -316,13 +316,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue2() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue2Column),Double)
+                    Return CType(Me(Me._detailTable.SDIBimiestreColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue2' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue2Column) = value
+                Me(Me._detailTable.SDIBimiestreColumn) = value
             End Set
         End Property
         
@@ -331,13 +331,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue3() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue3Column),Double)
+                    Return CType(Me(Me._detailTable.SDIMensualColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue3' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue3Column) = value
+                Me(Me._detailTable.SDIMensualColumn) = value
             End Set
         End Property
         
@@ -346,13 +346,13 @@ Partial Class EmployeesDataSet
         Public Property TextValue2() As String
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.TextValue2Column),String)
+                    Return CType(Me(Me._detailTable.U_IDColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TextValue2' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.TextValue2Column) = value
+                Me(Me._detailTable.U_IDColumn) = value
             End Set
         End Property
         
@@ -361,13 +361,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue4() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue4Column),Double)
+                    Return CType(Me(Me._detailTable.ISRCorrespondidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue4' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue4Column) = value
+                Me(Me._detailTable.ISRCorrespondidoColumn) = value
             End Set
         End Property
         
@@ -376,13 +376,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue5() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue5Column),Double)
+                    Return CType(Me(Me._detailTable.ISRRetenidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue5' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue5Column) = value
+                Me(Me._detailTable.ISRRetenidoColumn) = value
             End Set
         End Property
         
@@ -391,13 +391,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue6() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue6Column),Double)
+                    Return CType(Me(Me._detailTable.SubsidioCorrespondidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue6' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue6Column) = value
+                Me(Me._detailTable.SubsidioCorrespondidoColumn) = value
             End Set
         End Property
         
@@ -406,13 +406,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue7() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue7Column),Double)
+                    Return CType(Me(Me._detailTable.SubsidioOtorgadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue7' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue7Column) = value
+                Me(Me._detailTable.SubsidioOtorgadoColumn) = value
             End Set
         End Property
         
@@ -421,13 +421,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue8() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue8Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_LimInfColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue8' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue8Column) = value
+                Me(Me._detailTable.ISR_LimInfColumn) = value
             End Set
         End Property
         
@@ -436,13 +436,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue9() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue9Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_PorcColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue9' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue9Column) = value
+                Me(Me._detailTable.ISR_PorcColumn) = value
             End Set
         End Property
         
@@ -451,13 +451,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue10() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue10Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_CuotaFijaColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue10' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue10Column) = value
+                Me(Me._detailTable.ISR_CuotaFijaColumn) = value
             End Set
         End Property
         
@@ -466,13 +466,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue11() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue11Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_LimInf2Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue11' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue11Column) = value
+                Me(Me._detailTable.ISR_LimInf2Column) = value
             End Set
         End Property
         
@@ -481,13 +481,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue12() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue12Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_Porc2Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue12' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue12Column) = value
+                Me(Me._detailTable.ISR_Porc2Column) = value
             End Set
         End Property
         
@@ -496,13 +496,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue13() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue13Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_CuotaFija2Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue13' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue13Column) = value
+                Me(Me._detailTable.ISR_CuotaFija2Column) = value
             End Set
         End Property
         
@@ -511,13 +511,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue14() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue14Column),Double)
+                    Return CType(Me(Me._detailTable.IMSS_RetenidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue14' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue14Column) = value
+                Me(Me._detailTable.IMSS_RetenidoColumn) = value
             End Set
         End Property
         
@@ -526,13 +526,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue15() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue15Column),Double)
+                    Return CType(Me(Me._detailTable.IMSS_FactorColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue15' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue15Column) = value
+                Me(Me._detailTable.IMSS_FactorColumn) = value
             End Set
         End Property
         
@@ -541,13 +541,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue16() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue16Column),Double)
+                    Return CType(Me(Me._detailTable.SUB_LinInfColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue16' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue16Column) = value
+                Me(Me._detailTable.SUB_LinInfColumn) = value
             End Set
         End Property
         
@@ -556,13 +556,13 @@ Partial Class EmployeesDataSet
         Public Property BoolValue2() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.BoolValue2Column),Boolean)
+                    Return CType(Me(Me._detailTable.BajaDefinitivaColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'BoolValue2' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.BoolValue2Column) = value
+                Me(Me._detailTable.BajaDefinitivaColumn) = value
             End Set
         End Property
         
@@ -571,13 +571,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue17() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue17Column),Double)
+                    Return CType(Me(Me._detailTable.ISR_Sueldo142Column),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue17' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue17Column) = value
+                Me(Me._detailTable.ISR_Sueldo142Column) = value
             End Set
         End Property
         
@@ -586,13 +586,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue18() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue18Column),Double)
+                    Return CType(Me(Me._detailTable.IMSSBaseColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue18' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue18Column) = value
+                Me(Me._detailTable.IMSSBaseColumn) = value
             End Set
         End Property
         
@@ -601,13 +601,13 @@ Partial Class EmployeesDataSet
         Public Property DecimalValue19() As Double
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.DecimalValue19Column),Double)
+                    Return CType(Me(Me._detailTable.ISRBaseColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'DecimalValue19' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.DecimalValue19Column) = value
+                Me(Me._detailTable.ISRBaseColumn) = value
             End Set
         End Property
         
@@ -616,13 +616,13 @@ Partial Class EmployeesDataSet
         Public Property TextValue3() As String
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.TextValue3Column),String)
+                    Return CType(Me(Me._detailTable.CertificadoEmisorColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TextValue3' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.TextValue3Column) = value
+                Me(Me._detailTable.CertificadoEmisorColumn) = value
             End Set
         End Property
         
@@ -631,13 +631,13 @@ Partial Class EmployeesDataSet
         Public Property TextValue4() As String
             Get
                 Try 
-                    Return CType(Me(Me._detailTable.TextValue4Column),String)
+                    Return CType(Me(Me._detailTable.CertificadoSATColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TextValue4' de la tabla 'RRHH_NominaDetalle' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me._detailTable.TextValue4Column) = value
+                Me(Me._detailTable.CertificadoSATColumn) = value
             End Set
         End Property
         

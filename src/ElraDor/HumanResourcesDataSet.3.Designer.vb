@@ -91,10 +91,10 @@ Partial Public Class HumanResourcesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property ApplicantNumber1() As Integer
             Get
-                Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantNumber1Column),Integer)
+                Return CType(Me(Me.tableRRHH_AspirantesEmpleo.IDAspiranteColumn),Integer)
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantNumber1Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.IDAspiranteColumn) = value
             End Set
         End Property
         
@@ -103,13 +103,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText1() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText1Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText1`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText1Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.NombreColumn) = value
             End Set
         End Property
         
@@ -118,13 +118,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText2() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText2Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApellidoPaternoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText2`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText2Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.ApellidoPaternoColumn) = value
             End Set
         End Property
         
@@ -133,13 +133,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText3() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText3Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApellidoMaternoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText3`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText3Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.ApellidoMaternoColumn) = value
             End Set
         End Property
         
@@ -148,13 +148,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText4() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText4Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText4`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText4Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.DomicilioColumn) = value
             End Set
         End Property
         
@@ -163,13 +163,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText5() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText5Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ColoniaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText5`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText5Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.ColoniaColumn) = value
             End Set
         End Property
         
@@ -178,13 +178,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText6() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText6Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EstadoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText6`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText6Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EstadoColumn) = value
             End Set
         End Property
         
@@ -193,13 +193,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText7() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText7Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.CodigoPostalColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText7`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText7Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.CodigoPostalColumn) = value
             End Set
         End Property
         
@@ -208,13 +208,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText8() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText8Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.RFCColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText8`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText8Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.RFCColumn) = value
             End Set
         End Property
         
@@ -223,13 +223,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText9() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText9Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.IMSSColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText9`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText9Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.IMSSColumn) = value
             End Set
         End Property
         
@@ -238,13 +238,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText10() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText10Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.FechaNacimientoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText10`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText10Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.FechaNacimientoColumn) = value
             End Set
         End Property
         
@@ -253,13 +253,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText11() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText11Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.CURPColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText11`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText11Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.CURPColumn) = value
             End Set
         End Property
         
@@ -268,13 +268,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText12() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText12Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmailColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText12`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText12Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmailColumn) = value
             End Set
         End Property
         
@@ -283,13 +283,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText13() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText13Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.SexoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText13`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText13Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.SexoColumn) = value
             End Set
         End Property
         
@@ -298,13 +298,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText14() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText14Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.LugarNacimientoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText14`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText14Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.LugarNacimientoColumn) = value
             End Set
         End Property
         
@@ -313,13 +313,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText15() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText15Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.NacionalidadColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText15`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText15Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.NacionalidadColumn) = value
             End Set
         End Property
         
@@ -328,13 +328,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText16() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText16Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ViveConColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText16`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText16Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.ViveConColumn) = value
             End Set
         End Property
         
@@ -343,13 +343,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText17() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText17Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EstadoCivilColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText17`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText17Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EstadoCivilColumn) = value
             End Set
         End Property
         
@@ -358,13 +358,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText18() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText18Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.LicenciaManejoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText18`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText18Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.LicenciaManejoColumn) = value
             End Set
         End Property
         
@@ -373,13 +373,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantFlag1() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag1Column),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.PadeceEnfermedadColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantFlag1`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag1Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.PadeceEnfermedadColumn) = value
             End Set
         End Property
         
@@ -388,13 +388,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantMeasure1() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantMeasure1Column),Double)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EstaturaColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantMeasure1`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantMeasure1Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EstaturaColumn) = value
             End Set
         End Property
         
@@ -403,13 +403,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantMeasure2() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantMeasure2Column),Double)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.PesoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantMeasure2`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantMeasure2Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.PesoColumn) = value
             End Set
         End Property
         
@@ -418,13 +418,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText19() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText19Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.PasatiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText19`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText19Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.PasatiempoColumn) = value
             End Set
         End Property
         
@@ -433,13 +433,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText20() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText20Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.MetaVidaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText20`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText20Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.MetaVidaColumn) = value
             End Set
         End Property
         
@@ -448,13 +448,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantNumber2() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantNumber2Column),Integer)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.IDVacanteColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantNumber2`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantNumber2Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.IDVacanteColumn) = value
             End Set
         End Property
         
@@ -463,13 +463,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText21() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText21Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.TelefonoFijoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText21`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText21Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.TelefonoFijoColumn) = value
             End Set
         End Property
         
@@ -478,13 +478,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText22() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText22Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.TelefonoCelularColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText22`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText22Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.TelefonoCelularColumn) = value
             End Set
         End Property
         
@@ -493,13 +493,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText23() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText23Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Daso_EstadoSaludColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText23`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText23Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Daso_EstadoSaludColumn) = value
             End Set
         End Property
         
@@ -508,13 +508,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText24() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText24Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Daso_DeporteColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText24`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText24Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Daso_DeporteColumn) = value
             End Set
         End Property
         
@@ -523,13 +523,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText25() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText25Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Daso_ClubColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText25`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText25Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Daso_ClubColumn) = value
             End Set
         End Property
         
@@ -538,13 +538,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText26() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText26Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Daso_PasatiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText26`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText26Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Daso_PasatiempoColumn) = value
             End Set
         End Property
         
@@ -553,13 +553,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText27() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText27Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Daso_MetavidaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText27`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText27Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Daso_MetavidaColumn) = value
             End Set
         End Property
         
@@ -568,13 +568,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText28() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText28Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText28`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText28Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_NombreColumn) = value
             End Set
         End Property
         
@@ -583,13 +583,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantFlag2() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag2Column),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_ViveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantFlag2`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag2Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_ViveColumn) = value
             End Set
         End Property
         
@@ -598,13 +598,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText29() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText29Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText29`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText29Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_OcupacionColumn) = value
             End Set
         End Property
         
@@ -613,13 +613,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText30() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText30Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText30`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText30Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Padre_DomicilioColumn) = value
             End Set
         End Property
         
@@ -628,13 +628,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText31() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText31Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText31`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText31Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_NombreColumn) = value
             End Set
         End Property
         
@@ -643,13 +643,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantFlag3() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag3Column),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_ViveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantFlag3`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantFlag3Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_ViveColumn) = value
             End Set
         End Property
         
@@ -658,13 +658,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText32() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText32Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText32`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText32Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_OcupacionColumn) = value
             End Set
         End Property
         
@@ -673,13 +673,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText33() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText33Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText33`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText33Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Madre_DomicilioColumn) = value
             End Set
         End Property
         
@@ -688,13 +688,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantText34() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText34Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Error obteniendo el valor en la columna `ApplicantText34`, debido al valor Nulo.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApplicantText34Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_NombreColumn) = value
             End Set
         End Property
     End Class

@@ -10,14 +10,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property IsApproved() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EsRetroactivoParaCedulaColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_ViveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EsRetroactivoParaCedula' en la tabla 'RRHH_AspirantesEmpleo' e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.EsRetroactivoParaCedulaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_ViveColumn) = value
             End Set
         End Property
         
@@ -26,14 +26,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantName() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Cargo_AspiranteColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Cargo_Aspirante' en la tabla 'RRHH_AspirantesEmpleo' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Cargo_AspiranteColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_OcupacionColumn) = value
             End Set
         End Property
         
@@ -42,14 +42,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantSurname() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Expectativa_SalarialColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Expectativa_Salarial' en la tabla 'RRHH_AspirantesEmpleo' e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Expectativa_SalarialColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Conyuge_DomicilioColumn) = value
             End Set
         End Property
         
@@ -58,14 +58,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ApplicantEmail() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referido_PorColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Referido_Por' en la tabla 'RRHH_AspirantesEmpleo' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Referido_PorColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_NombreColumn) = value
             End Set
         End Property
         
@@ -74,14 +74,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property IsHired() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EsPersonaPcdColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_ViveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'EsPersonaPcd' en la tabla 'RRHH_AspirantesEmpleo' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.EsPersonaPcdColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_ViveColumn) = value
             End Set
         End Property
         
@@ -90,13 +90,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Position() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Motivo_PcdColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Motivo_Pcd' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Motivo_PcdColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_OcupacionColumn) = value
             End Set
         End Property
         
@@ -105,14 +105,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Department() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Categoria_PcdColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Categoria_Pcd' en la tabla 'RRHH_AspirantesEmpleo' es DBNul"& _ 
                             "l.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Categoria_PcdColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo1_DomicilioColumn) = value
             End Set
         End Property
         
@@ -121,13 +121,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Status() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Carnet_PcdColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Carnet_Pcd' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Carnet_PcdColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_NombreColumn) = value
             End Set
         End Property
         
@@ -136,14 +136,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property IsInterviewed() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Vigencia_PcdColumn),Boolean)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_ViveColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Vigencia_Pcd' en la tabla 'RRHH_AspirantesEmpleo' es DBNul"& _ 
                             "l.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Vigencia_PcdColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_ViveColumn) = value
             End Set
         End Property
         
@@ -152,14 +152,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Source() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.TieneBeneficios_Ley_1780Column),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'TieneBeneficios_Ley_1780' en la tabla 'RRHH_AspirantesEmpl"& _ 
                             "eo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.TieneBeneficios_Ley_1780Column) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_OcupacionColumn) = value
             End Set
         End Property
         
@@ -168,14 +168,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Notes() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Primer_Nivel_Beneficiario_BENE_AColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_DomicilioColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Primer_Nivel_Beneficiario_BENE_A' en la tabla 'RRHH_Aspiran"& _ 
                             "tesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Primer_Nivel_Beneficiario_BENE_AColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Fam_Hijo2_DomicilioColumn) = value
             End Set
         End Property
         
@@ -184,14 +184,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Phone() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Primer_Nivel_Beneficiario_BENE_BColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_EscuelaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Primer_Nivel_Beneficiario_BENE_B' en la tabla 'RRHH_Aspiran"& _ 
                             "tesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Primer_Nivel_Beneficiario_BENE_BColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_EscuelaColumn) = value
             End Set
         End Property
         
@@ -200,14 +200,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Address() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Segundo_Nivel_Beneficiario_BENE_CColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Segundo_Nivel_Beneficiario_BENE_C' en la tabla 'RRHH_Aspiran"& _ 
                             "tesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Segundo_Nivel_Beneficiario_BENE_CColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DireccionColumn) = value
             End Set
         End Property
         
@@ -216,14 +216,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property AppliedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Ult_Actlzcn_DatosColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Fecha_Ult_Actlzcn_Datos' en la tabla 'RRHH_AspirantesEmpleo"& _ 
                             "' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Ult_Actlzcn_DatosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DesdeColumn) = value
             End Set
         End Property
         
@@ -232,14 +232,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property InterviewOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Ult_Revision_Visita_DomColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Fecha_Ult_Revision_Visita_Dom' en la tabla 'RRHH_Aspirante"& _ 
                             "sEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Ult_Revision_Visita_DomColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_HastaColumn) = value
             End Set
         End Property
         
@@ -248,14 +248,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property City() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_Conduccion_LCColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DocumentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_Conduccion_LC' en la tabla 'RRHH_AspirantesEmplee"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_Conduccion_LCColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Primaria_DocumentoColumn) = value
             End Set
         End Property
         
@@ -264,13 +264,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Province() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Categoria_LCColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_EscuelaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Categoria_LC' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Categoria_LCColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_EscuelaColumn) = value
             End Set
         End Property
         
@@ -279,14 +279,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property PostalCode() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Restricciones_LCColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Restricciones_LC' en la tabla 'RRHH_AspirantesEmpleo' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Restricciones_LCColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DireccionColumn) = value
             End Set
         End Property
         
@@ -295,14 +295,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ReviewedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Vigencia_LCColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Vigencia_LC' en la tabla 'RRHH_AspirantesEmpleo' es DBNull"& _ 
                             ".", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Vigencia_LCColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DesdeColumn) = value
             End Set
         End Property
         
@@ -311,14 +311,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ClosedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_TipoColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Tipo' en la tabla 'RRHH_AspirantesEmpleo' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_TipoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_HastaColumn) = value
             End Set
         End Property
         
@@ -327,14 +327,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Country() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_NivelColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DocumentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Nivel' en la tabla 'RRHH_AspirantesEmpleo' es "& _ 
                             "DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_NivelColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Secundaria_DocumentoColumn) = value
             End Set
         End Property
         
@@ -343,14 +343,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property IdNumber() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_CategoriaColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_EscuelaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Categoria' en la tabla 'RRHH_AspirantesEmplee"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_CategoriaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_EscuelaColumn) = value
             End Set
         End Property
         
@@ -359,14 +359,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Education() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_ConsecutivoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Consecutivo' en la tabla 'RRHH_AspirantesEmple"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_ConsecutivoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DireccionColumn) = value
             End Set
         End Property
         
@@ -375,14 +375,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property BirthDate() As System.DateTime
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_VencmtnColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Vencmtn' en la tabla 'RRHH_AspirantesEmpleo' es"& _ 
                             " DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_VencmtnColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DesdeColumn) = value
             End Set
         End Property
         
@@ -391,14 +391,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property HiredOn() As System.DateTime
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_VigenciaColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Licencia_SST_Vigencia' en la tabla 'RRHH_AspirantesEmpleo' e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Licencia_SST_VigenciaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_HastaColumn) = value
             End Set
         End Property
         
@@ -407,14 +407,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Experience() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_PENSIONESColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DocumentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'SISTEMA_GENERAL_PENSIONES' en la tabla 'RRHH_AspirantesEmp"& _ 
                             "leo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_PENSIONESColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Preparatoria_DocumentoColumn) = value
             End Set
         End Property
         
@@ -423,14 +423,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Skills() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_SEGURIDAD_SOCIAL_SALUDColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_EscuelaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'SISTEMA_GENERAL_SEGURIDAD_SOCIAL_SALUD' en la tabla 'RRHH_A"& _ 
                             "spirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_SEGURIDAD_SOCIAL_SALUDColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_EscuelaColumn) = value
             End Set
         End Property
         
@@ -439,14 +439,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Languages() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_RIESGOS_LABORALESColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'SISTEMA_GENERAL_RIESGOS_LABORALES' en la tabla 'RRHH_Aspira"& _ 
                             "ntesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.SISTEMA_GENERAL_RIESGOS_LABORALESColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DireccionColumn) = value
             End Set
         End Property
         
@@ -455,14 +455,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ContractEndOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Eval_Medica_OcupacionalColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Eval_Medica_Ocupacional' en la tabla 'RRHH_AspirantesEmplee"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Eval_Medica_OcupacionalColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DesdeColumn) = value
             End Set
         End Property
         
@@ -471,14 +471,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property ReturnedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Nivel_EstudiosColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Nivel_Estudios' en la tabla 'RRHH_AspirantesEmpleo' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Nivel_EstudiosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_HastaColumn) = value
             End Set
         End Property
         
@@ -487,14 +487,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Reference() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosVehiculosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DocumentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ConocimientosVehiculos' en la tabla 'RRHH_AspirantesEmplea"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosVehiculosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_DocumentoColumn) = value
             End Set
         End Property
         
@@ -503,14 +503,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Gender() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosElectricosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_TituloColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ConocimientosElectricos' en la tabla 'RRHH_AspirantesEmplea"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosElectricosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_TituloColumn) = value
             End Set
         End Property
         
@@ -519,14 +519,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Nationality() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosSistemasColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_EscuelaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ConocimientosSistemas' en la tabla 'RRHH_AspirantesEmplead"& _ 
                             "o' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosSistemasColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_EscuelaColumn) = value
             End Set
         End Property
         
@@ -535,14 +535,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property MaritalStatus() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosHerramientasColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ConocimientosHerramientas' en la tabla 'RRHH_AspirantesEmp"& _ 
                             "leo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ConocimientosHerramientasColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DireccionColumn) = value
             End Set
         End Property
         
@@ -551,13 +551,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property ModifiedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.NombresColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Nombres' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.NombresColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DesdeColumn) = value
             End Set
         End Property
         
@@ -566,13 +566,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property CreatedOn() As Date
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApellidosColumn),Date)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Apellidos' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApellidosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_HastaColumn) = value
             End Set
         End Property
         
@@ -581,13 +581,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Comments() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.BarrioColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DocumentoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Barrio' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.BarrioColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DocumentoColumn) = value
             End Set
         End Property
         
@@ -596,13 +596,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Recruiter() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.DireccionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_OtrosEstudiosColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Direccion' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.DireccionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_OtrosEstudiosColumn) = value
             End Set
         End Property
         
@@ -611,14 +611,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Channel() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Telefono_FijoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Cono_IdiomaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Telefono_Fijo' en la tabla 'RRHH_AspirantesEmpleo' es DBNul"& _ 
                             "l.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Telefono_FijoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Cono_IdiomaColumn) = value
             End Set
         End Property
         
@@ -627,14 +627,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Priority() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Telefono_CelularColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Cono_FuncionesOficinaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Telefono_Celular' en la tabla 'RRHH_AspirantesEmpleo' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Telefono_CelularColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Cono_FuncionesOficinaColumn) = value
             End Set
         End Property
         
@@ -643,13 +643,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Grade() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmailColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Cono_PaquetesComputoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Email' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.EmailColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Cono_PaquetesComputoColumn) = value
             End Set
         End Property
         
@@ -658,14 +658,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Shift() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_NacimientoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Fecha_Nacimiento' en la tabla 'RRHH_AspirantesEmpleo' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_NacimientoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_TiempoColumn) = value
             End Set
         End Property
         
@@ -674,14 +674,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Rank() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_AspiracionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_EmpresaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Fecha_Aspiracion' en la tabla 'RRHH_AspirantesEmpleo' es DB"& _ 
                             "Null.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_AspiracionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_EmpresaColumn) = value
             End Set
         End Property
         
@@ -690,14 +690,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Category() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Documento_identidadColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Documento_identidad' en la tabla 'RRHH_AspirantesEmpleo' e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Documento_identidadColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_DireccionColumn) = value
             End Set
         End Property
         
@@ -706,14 +706,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Team() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ID_ExpedicionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'ID_Expedicion' en la tabla 'RRHH_AspirantesEmpleo' es DBN"& _ 
                             "ull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ID_ExpedicionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_TelefonoColumn) = value
             End Set
         End Property
         
@@ -722,13 +722,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Office() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.GeneroColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_PuestoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Genero' en la tabla 'RRHH_AspirantesEmpleo' es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.GeneroColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_PuestoColumn) = value
             End Set
         End Property
         
@@ -737,14 +737,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Score() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Estado_CivilColumn),Double)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_SueldoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Estado_Civil' en la tabla 'RRHH_AspirantesEmpleo' es DBNu"& _ 
                             "ll.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Estado_CivilColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_SueldoColumn) = value
             End Set
         End Property
         
@@ -753,14 +753,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property Remarks() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EstratificacionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_MotivoSeparacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'Estratificacion' en la tabla 'RRHH_AspirantesEmpleo' es D"& _ 
                             "BNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.EstratificacionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_MotivoSeparacionColumn) = value
             End Set
         End Property
         

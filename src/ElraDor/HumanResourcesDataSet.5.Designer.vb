@@ -13,14 +13,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField01() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Nombre_ApellidoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_JefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Nombre_Apellido, de la tabla RRHH_AspirantesE"& _ 
                             "mpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Nombre_ApellidoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_JefeColumn) = value
             End Set
         End Property
         
@@ -29,14 +29,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField02() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.DocumentoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_PuestoJefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Documento, de la tabla RRHH_AspirantesEmp"& _ 
                             "leo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.DocumentoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior1_PuestoJefeColumn) = value
             End Set
         End Property
         
@@ -45,14 +45,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField03() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Cargo_Al_Que_AspiraColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Cargo_Al_Que_Aspira, de la tabla RRHH_Aspira"& _ 
                             "ntesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Cargo_Al_Que_AspiraColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_TiempoColumn) = value
             End Set
         End Property
         
@@ -61,14 +61,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField04() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Correo_ElectronicoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_EmpresaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Correo_Electronico, de la tabla RRHH_Aspiran"& _ 
                             "tesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Correo_ElectronicoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_EmpresaColumn) = value
             End Set
         End Property
         
@@ -77,14 +77,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField05() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.CelularColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Celular, de la tabla RRHH_AspirantesEmple"& _ 
                             "o, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.CelularColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_DireccionColumn) = value
             End Set
         End Property
         
@@ -93,14 +93,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField06() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ResidenciaColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Residencia, de la tabla RRHH_AspirantesEmple"& _ 
                             "o, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ResidenciaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_TelefonoColumn) = value
             End Set
         End Property
         
@@ -109,14 +109,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField07() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aspiracion_PretensionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_PuestoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Aspiracion_Pretension, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Aspiracion_PretensionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_PuestoColumn) = value
             End Set
         End Property
         
@@ -125,14 +125,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property NumberField08() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Ingreso_Real_ActualColumn),Double)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_SueldoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Ingreso_Real_Actual, de la tabla RRHH_Aspiran"& _ 
                             "tesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Ingreso_Real_ActualColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_SueldoColumn) = value
             End Set
         End Property
         
@@ -141,14 +141,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField09() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Aproximada_IngresoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_MotivoSeparacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Fecha_Aproximada_Ingreso, de la tabla RRHH_"& _ 
                             "AspirantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_Aproximada_IngresoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_MotivoSeparacionColumn) = value
             End Set
         End Property
         
@@ -157,14 +157,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField10() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Medio_Por_El_Que_Se_Entero_De_VacanteColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_JefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Medio_Por_El_Que_Se_Entero_De_Vacante, de l"& _ 
                             "a tabla RRHH_AspirantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Medio_Por_El_Que_Se_Entero_De_VacanteColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_JefeColumn) = value
             End Set
         End Property
         
@@ -173,14 +173,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField11() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Redes_Sociales_ActivoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_PuestoJefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Redes_Sociales_Activo, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Redes_Sociales_ActivoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior2_PuestoJefeColumn) = value
             End Set
         End Property
         
@@ -189,14 +189,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField12() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Jefe_Del_Aspirante_De_La_EmpresaColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Jefe_Del_Aspirante_De_La_Empresa, de la tabl"& _ 
                             "a RRHH_AspirantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Jefe_Del_Aspirante_De_La_EmpresaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_TiempoColumn) = value
             End Set
         End Property
         
@@ -205,14 +205,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField13() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.IdentificacionesColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_EmpresaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Identificaciones, de la tabla RRHH_Aspirant"& _ 
                             "esEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.IdentificacionesColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_EmpresaColumn) = value
             End Set
         End Property
         
@@ -221,14 +221,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField14() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Direccion_AspiranteColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Direccion_Aspirante, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Direccion_AspiranteColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_DireccionColumn) = value
             End Set
         End Property
         
@@ -237,14 +237,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField15() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Fecha_De_NacimientoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Fecha_De_Nacimiento, de la tabla RRHH_Aspira"& _ 
                             "ntesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Fecha_De_NacimientoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_TelefonoColumn) = value
             End Set
         End Property
         
@@ -253,14 +253,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField16() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.CapacitacionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_PuestoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Capacitacion, de la tabla RRHH_AspirantesEmp"& _ 
                             "leo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.CapacitacionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_PuestoColumn) = value
             End Set
         End Property
         
@@ -269,14 +269,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property NumberField17() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.CursosColumn),Double)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_SueldoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Cursos, de la tabla RRHH_AspirantesEmpleo,"& _ 
                             " es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.CursosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_SueldoColumn) = value
             End Set
         End Property
         
@@ -285,14 +285,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField18() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.IdiomasColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_MotivoSeparacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Idiomas, de la tabla RRHH_AspirantesEmpleo,"& _ 
                             " es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.IdiomasColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_MotivoSeparacionColumn) = value
             End Set
         End Property
         
@@ -301,14 +301,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField19() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.SueldosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_JefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Sueldos, de la tabla RRHH_AspirantesEmpleo,"& _ 
                             " es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.SueldosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_JefeColumn) = value
             End Set
         End Property
         
@@ -317,14 +317,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField20() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencias_LaboralesColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_PuestoJefeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Referencias_Laborales, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Referencias_LaboralesColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.EmpleoAnterior3_PuestoJefeColumn) = value
             End Set
         End Property
         
@@ -333,14 +333,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField21() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencias_PersonalesColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Referencias_Personales, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Referencias_PersonalesColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_NombreColumn) = value
             End Set
         End Property
         
@@ -349,14 +349,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField22() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Nivel_EstudiosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_HastaColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Nivel_Estudios, de la tabla RRHH_Aspirante"& _ 
                             "sEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Nivel_EstudiosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Carrera_HastaColumn) = value
             End Set
         End Property
         
@@ -365,14 +365,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField23() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.MotivoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Motivo, de la tabla RRHH_AspirantesEmpleo, "& _ 
                             "es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.MotivoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_DireccionColumn) = value
             End Set
         End Property
         
@@ -381,14 +381,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField24() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Medio_Por_El_Que_Capto_La_VacanteColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Medio_Por_El_Que_Capto_La_Vacante, de la t"& _ 
                             "abla RRHH_AspirantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Medio_Por_El_Que_Capto_La_VacanteColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_TelefonoColumn) = value
             End Set
         End Property
         
@@ -397,14 +397,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField25() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ApruebaColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Aprueba, de la tabla RRHH_AspirantesEmple"& _ 
                             "o, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ApruebaColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_OcupacionColumn) = value
             End Set
         End Property
         
@@ -413,14 +413,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField26() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.ObservacionesColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Observaciones, de la tabla RRHH_Aspirantes"& _ 
                             "Empleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.ObservacionesColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia1_TiempoColumn) = value
             End Set
         End Property
         
@@ -429,14 +429,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField27() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Estado_ProcesoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Estado_Proceso, de la tabla RRHH_Aspirantes"& _ 
                             "Empleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Estado_ProcesoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_NombreColumn) = value
             End Set
         End Property
         
@@ -445,14 +445,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField28() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.AnuladasColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Anuladas, de la tabla RRHH_AspirantesEmple"& _ 
                             "o, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.AnuladasColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_DireccionColumn) = value
             End Set
         End Property
         
@@ -461,14 +461,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField29() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Agregado_PORColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Agregado_POR, de la tabla RRHH_AspirantesEmp"& _ 
                             "leo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Agregado_PORColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_TelefonoColumn) = value
             End Set
         End Property
         
@@ -477,14 +477,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField30() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Actualizado_PORColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Actualizado_POR, de la tabla RRHH_Aspirantes"& _ 
                             "Empleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Actualizado_PORColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_OcupacionColumn) = value
             End Set
         End Property
         
@@ -493,14 +493,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField31() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Tipo_ContratoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Tipo_Contrato, de la tabla RRHH_AspirantesEm"& _ 
                             "pleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Tipo_ContratoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia2_TiempoColumn) = value
             End Set
         End Property
         
@@ -509,14 +509,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField32() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Numero_EmpleadosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_NombreColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Numero_Empleados, de la tabla RRHH_Aspirante"& _ 
                             "sEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Numero_EmpleadosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_NombreColumn) = value
             End Set
         End Property
         
@@ -525,14 +525,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField33() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Descuentos_Por_TurnoColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_DireccionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Descuentos_Por_Turno, de la tabla RRHH_Aspir"& _ 
                             "antesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Descuentos_Por_TurnoColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_DireccionColumn) = value
             End Set
         End Property
         
@@ -541,14 +541,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField34() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Prestaciones_SocialesColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_TelefonoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Prestaciones_Sociales, de la tabla RRHH_Asp"& _ 
                             "irantesEmpleo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.Prestaciones_SocialesColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_TelefonoColumn) = value
             End Set
         End Property
         
@@ -557,14 +557,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField35() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.BonosColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_OcupacionColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Bonos, de la tabla RRHH_AspirantesEmpleo, e"& _ 
                             "s DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.BonosColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_OcupacionColumn) = value
             End Set
         End Property
         
@@ -573,14 +573,14 @@ Partial Public Class HumanResourcesDataSet
         Public Property TextField36() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.AlimentacionColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_TiempoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de LinqToDataSet para el elemento Alimentacion, de la tabla RRHH_AspirantesEmp"& _ 
                             "leo, es DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.AlimentacionColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Referencia3_TiempoColumn) = value
             End Set
         End Property
         

@@ -193,13 +193,13 @@ Partial Public Class HumanResourcesDataSet
         Public Property Phone2() As String
             Get
                 Try 
-                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.NombresColumn),String)
+                    Return CType(Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DesdeColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(&H4CEDE9), e)
                 End Try
             End Get
             Set
-                Me(Me.tableRRHH_AspirantesEmpleo.NombresColumn) = value
+                Me(Me.tableRRHH_AspirantesEmpleo.Aca_Otro_DesdeColumn) = value
             End Set
         End Property
         

@@ -95,9 +95,219 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Folio() As String
             Get
                 Try 
-                    Return CType(Me(Me._timbradoXTable.FolioColumn),String)
+                    Return CType(Me(Me._timbradoXTable.NumeroColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155131), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.NumeroColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Uuid() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.RFCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155265), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.RFCColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property SerialNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.IMSSColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155392), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.IMSSColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property RfcCode() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.NombreCompletoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155522), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.NombreCompletoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Year() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.IDNominaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155672), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.IDNominaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Series() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.CertificadoEmisorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155810), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.CertificadoEmisorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Description() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.CertificadoSATColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155966), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.CertificadoSATColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property IssuedAt() As Date
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.FechaTimbradoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156116), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.FechaTimbradoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ReceiverName() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.SelloEmisorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156264), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.SelloEmisorColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ReceiverRfc() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.SelloSATColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156408), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.SelloSATColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PaymentMethod() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.CadenaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156546), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.CadenaColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property PaymentForm() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.UUIDSATColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156680), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.UUIDSATColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property CertifiedAt() As Date
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.FechaCanceladoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156816), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.FechaCanceladoColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property CertificateNumber() As String
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156966), e)
+                End Try
+            End Get
+            Set
+                Me(Me._timbradoXTable.SerieColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property Month() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me._timbradoXTable.FolioColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157098), e)
                 End Try
             End Get
             Set
@@ -107,226 +317,16 @@ Partial Public Class SYSAVIA_RRHH2
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Uuid() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.UuidColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155265), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.UuidColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property SerialNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.SerialNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155392), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.SerialNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property RfcCode() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.RfcCodeColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155522), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.RfcCodeColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Year() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.YearColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155672), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.YearColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Series() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.SeriesColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155810), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.SeriesColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Description() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.DescriptionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5155966), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.DescriptionColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property IssuedAt() As Date
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.IssuedAtColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156116), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.IssuedAtColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReceiverName() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.ReceiverNameColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156264), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.ReceiverNameColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property ReceiverRfc() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.ReceiverRfcColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156408), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.ReceiverRfcColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PaymentMethod() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.PaymentMethodColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156546), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.PaymentMethodColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property PaymentForm() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.PaymentFormColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156680), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.PaymentFormColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CertifiedAt() As Date
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.CertifiedAtColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156816), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.CertifiedAtColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property CertificateNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.CertificateNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5156966), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.CertificateNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Month() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me._timbradoXTable.MonthColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157098), e)
-                End Try
-            End Get
-            Set
-                Me(Me._timbradoXTable.MonthColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Currency() As String
             Get
                 Try 
-                    Return CType(Me(Me._timbradoXTable.CurrencyColumn),String)
+                    Return CType(Me(Me._timbradoXTable.CanceladoIDUserColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157230), e)
                 End Try
             End Get
             Set
-                Me(Me._timbradoXTable.CurrencyColumn) = value
+                Me(Me._timbradoXTable.CanceladoIDUserColumn) = value
             End Set
         End Property
         
@@ -335,13 +335,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property IsCancelled() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._timbradoXTable.IsCancelledColumn),Boolean)
+                    Return CType(Me(Me._timbradoXTable.SeleccionadoColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157382), e)
                 End Try
             End Get
             Set
-                Me(Me._timbradoXTable.IsCancelledColumn) = value
+                Me(Me._timbradoXTable.SeleccionadoColumn) = value
             End Set
         End Property
         
@@ -350,13 +350,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Status() As String
             Get
                 Try 
-                    Return CType(Me(Me._timbradoXTable.StatusColumn),String)
+                    Return CType(Me(Me._timbradoXTable.ResultadoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157528), e)
                 End Try
             End Get
             Set
-                Me(Me._timbradoXTable.StatusColumn) = value
+                Me(Me._timbradoXTable.ResultadoColumn) = value
             End Set
         End Property
         
@@ -364,10 +364,10 @@ Partial Public Class SYSAVIA_RRHH2
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Version() As Integer
             Get
-                Return CType(Me(Me._timbradoXTable.VersionColumn),Integer)
+                Return CType(Me(Me._timbradoXTable.IDNominaDetalleColumn),Integer)
             End Get
             Set
-                Me(Me._timbradoXTable.VersionColumn) = value
+                Me(Me._timbradoXTable.IDNominaDetalleColumn) = value
             End Set
         End Property
     End Class
@@ -391,10 +391,10 @@ Partial Public Class SYSAVIA_RRHH2
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property Id() As Integer
             Get
-                Return CType(Me(Me._decAnualTable.IdColumn),Integer)
+                Return CType(Me(Me._decAnualTable.EjercicioColumn),Integer)
             End Get
             Set
-                Me(Me._decAnualTable.IdColumn) = value
+                Me(Me._decAnualTable.EjercicioColumn) = value
             End Set
         End Property
         
@@ -402,10 +402,10 @@ Partial Public Class SYSAVIA_RRHH2
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Property DaysWorked() As Integer
             Get
-                Return CType(Me(Me._decAnualTable.DaysWorkedColumn),Integer)
+                Return CType(Me(Me._decAnualTable.IDEmpleadoColumn),Integer)
             End Get
             Set
-                Me(Me._decAnualTable.DaysWorkedColumn) = value
+                Me(Me._decAnualTable.IDEmpleadoColumn) = value
             End Set
         End Property
         
@@ -414,13 +414,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Amount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.AmountColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISRGravadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157668), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.AmountColumn) = value
+                Me(Me._decAnualTable.ISRGravadoColumn) = value
             End Set
         End Property
         
@@ -429,13 +429,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Balance() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.BalanceColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISRExentoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157818), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.BalanceColumn) = value
+                Me(Me._decAnualTable.ISRExentoColumn) = value
             End Set
         End Property
         
@@ -444,13 +444,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property StartDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.StartDateColumn),Date)
+                    Return CType(Me(Me._decAnualTable.DesdeColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5157966), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.StartDateColumn) = value
+                Me(Me._decAnualTable.DesdeColumn) = value
             End Set
         End Property
         
@@ -459,13 +459,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property EndDate() As Date
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.EndDateColumn),Date)
+                    Return CType(Me(Me._decAnualTable.HastaColumn),Date)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158106), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.EndDateColumn) = value
+                Me(Me._decAnualTable.HastaColumn) = value
             End Set
         End Property
         
@@ -474,13 +474,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Rate() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.RateColumn),Double)
+                    Return CType(Me(Me._decAnualTable.SubsidioCorrespondidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158246), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.RateColumn) = value
+                Me(Me._decAnualTable.SubsidioCorrespondidoColumn) = value
             End Set
         End Property
         
@@ -489,13 +489,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Bonus() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.BonusColumn),Double)
+                    Return CType(Me(Me._decAnualTable.SubsidioOtorgadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158418), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.BonusColumn) = value
+                Me(Me._decAnualTable.SubsidioOtorgadoColumn) = value
             End Set
         End Property
         
@@ -504,13 +504,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Deduction() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.DeductionColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISRRetenidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158580), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.DeductionColumn) = value
+                Me(Me._decAnualTable.ISRRetenidoColumn) = value
             End Set
         End Property
         
@@ -519,13 +519,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Total() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.TotalColumn),Double)
+                    Return CType(Me(Me._decAnualTable.IMSSRetenidoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158732), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.TotalColumn) = value
+                Me(Me._decAnualTable.IMSSRetenidoColumn) = value
             End Set
         End Property
         
@@ -534,13 +534,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property IsActive() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.IsActiveColumn),Boolean)
+                    Return CType(Me(Me._decAnualTable.CalculaISRColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5158886), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.IsActiveColumn) = value
+                Me(Me._decAnualTable.CalculaISRColumn) = value
             End Set
         End Property
         
@@ -549,13 +549,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Factor() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.FactorColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISR_LimInfColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159036), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.FactorColumn) = value
+                Me(Me._decAnualTable.ISR_LimInfColumn) = value
             End Set
         End Property
         
@@ -564,13 +564,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property BaseAmount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.BaseAmountColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISR_PorcColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159186), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.BaseAmountColumn) = value
+                Me(Me._decAnualTable.ISR_PorcColumn) = value
             End Set
         End Property
         
@@ -579,13 +579,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Surcharge() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.SurchargeColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISR_CuotaFijaColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159332), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.SurchargeColumn) = value
+                Me(Me._decAnualTable.ISR_CuotaFijaColumn) = value
             End Set
         End Property
         
@@ -594,13 +594,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Adjustment() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.AdjustmentColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ISRCalculadoAnualColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159488), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.AdjustmentColumn) = value
+                Me(Me._decAnualTable.ISRCalculadoAnualColumn) = value
             End Set
         End Property
         
@@ -609,13 +609,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Notes() As String
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.NotesColumn),String)
+                    Return CType(Me(Me._decAnualTable.ResultadoColumn),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159652), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.NotesColumn) = value
+                Me(Me._decAnualTable.ResultadoColumn) = value
             End Set
         End Property
         
@@ -624,13 +624,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property GrossAmount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.GrossAmountColumn),Double)
+                    Return CType(Me(Me._decAnualTable.SaldoPorRetenerColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159800), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.GrossAmountColumn) = value
+                Me(Me._decAnualTable.SaldoPorRetenerColumn) = value
             End Set
         End Property
         
@@ -639,13 +639,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property NetAmount() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.NetAmountColumn),Double)
+                    Return CType(Me(Me._decAnualTable.SaldoPorAplicarColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5159960), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.NetAmountColumn) = value
+                Me(Me._decAnualTable.SaldoPorAplicarColumn) = value
             End Set
         End Property
         
@@ -654,13 +654,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Tax() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.TaxColumn),Double)
+                    Return CType(Me(Me._decAnualTable.SaldoFavorEjerAntAplicadoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5160120), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.TaxColumn) = value
+                Me(Me._decAnualTable.SaldoFavorEjerAntAplicadoColumn) = value
             End Set
         End Property
         
@@ -669,13 +669,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Subsidy() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.SubsidyColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ResultadoCalculoColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5160300), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.SubsidyColumn) = value
+                Me(Me._decAnualTable.ResultadoCalculoColumn) = value
             End Set
         End Property
         
@@ -684,13 +684,13 @@ Partial Public Class SYSAVIA_RRHH2
         Public Property Reserve() As Double
             Get
                 Try 
-                    Return CType(Me(Me._decAnualTable.ReserveColumn),Double)
+                    Return CType(Me(Me._decAnualTable.ImportePercepcionesColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Global.Singletons.SecondaryResource.GetString2(5160462), e)
                 End Try
             End Get
             Set
-                Me(Me._decAnualTable.ReserveColumn) = value
+                Me(Me._decAnualTable.ImportePercepcionesColumn) = value
             End Set
         End Property
     End Class
@@ -701,13 +701,13 @@ Partial Public Class SYSAVIA_RRHH2
     Partial Public NotInheritable Class PrestacionesRow
         Inherits Global.System.Data.DataRow
         
-        Private _prestacionesTable As RRHH_PrestacionesDataTable
+        Private _prestacionesTable As EmployeesDataSet.RRHH_PrestacionesDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
-            Me._prestacionesTable = CType(Me.Table,RRHH_PrestacionesDataTable)
+            Me._prestacionesTable = CType(Me.Table,EmployeesDataSet.RRHH_PrestacionesDataTable)
         End Sub
         
     End Class

@@ -443,5 +443,427 @@ Partial Public Class SYSAVIA_RRHH2
         
     End Class
     
+    
+    Private tableTimbradoX As TimbradoXDataTable
+    
+    Private tableRRHH_DecAnual As RRHH_DecAnualDataTable
+    
+    Private tableRRHH_EMPLEADOS_Dataware As RRHH_EMPLEADOS_DatawareDataTable
+    
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    Public ReadOnly Property TimbradoX() As TimbradoXDataTable
+        Get
+            Return Me.tableTimbradoX
+        End Get
+    End Property
+    
+    Public ReadOnly Property RRHH_DecAnual() As RRHH_DecAnualDataTable
+        Get
+            Return Me.tableRRHH_DecAnual
+        End Get
+    End Property
+    
+    Public ReadOnly Property RRHH_EMPLEADOS_Dataware() As RRHH_EMPLEADOS_DatawareDataTable
+        Get
+            Return Me.tableRRHH_EMPLEADOS_Dataware
+        End Get
+    End Property
+    
+    Private Sub InitClass()
+        Me.DataSetName = "SYSAVIA_RRHH2"
+        Me.tableTimbradoX = New TimbradoXDataTable()
+        MyBase.Tables.Add(Me.tableTimbradoX)
+        Me.tableRRHH_DecAnual = New RRHH_DecAnualDataTable()
+        MyBase.Tables.Add(Me.tableRRHH_DecAnual)
+        Me.tableRRHH_EMPLEADOS_Dataware = New RRHH_EMPLEADOS_DatawareDataTable()
+        MyBase.Tables.Add(Me.tableRRHH_EMPLEADOS_Dataware)
+    End Sub
+    
+    
+    Partial Public Class TimbradoXDataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TimbradoX"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+        
+        Public ReadOnly Property RFCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRFC
+            End Get
+        End Property
+        
+        Public ReadOnly Property IMSSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMSS
+            End Get
+        End Property
+        
+        Public ReadOnly Property NombreCompletoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombreCompleto
+            End Get
+        End Property
+        
+        Public ReadOnly Property IDNominaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDNomina
+            End Get
+        End Property
+        
+        Public ReadOnly Property CertificadoEmisorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCertificadoEmisor
+            End Get
+        End Property
+        
+        Public ReadOnly Property CertificadoSATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCertificadoSAT
+            End Get
+        End Property
+        
+        Public ReadOnly Property FechaTimbradoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechaTimbrado
+            End Get
+        End Property
+        
+        Public ReadOnly Property SelloEmisorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSelloEmisor
+            End Get
+        End Property
+        
+        Public ReadOnly Property SelloSATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSelloSAT
+            End Get
+        End Property
+        
+        Public ReadOnly Property CadenaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCadena
+            End Get
+        End Property
+        
+        Public ReadOnly Property UUIDSATColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUUIDSAT
+            End Get
+        End Property
+        
+        Public ReadOnly Property FechaCanceladoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechaCancelado
+            End Get
+        End Property
+        
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+        
+        Public ReadOnly Property FolioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFolio
+            End Get
+        End Property
+        
+        Public ReadOnly Property CanceladoIDUserColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCanceladoIDUser
+            End Get
+        End Property
+        
+        Public ReadOnly Property SeleccionadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSeleccionado
+            End Get
+        End Property
+        
+        Public ReadOnly Property ResultadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnResultado
+            End Get
+        End Property
+        
+        Public ReadOnly Property IDNominaDetalleColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIDNominaDetalle
+            End Get
+        End Property
+        
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TimbradoXRow
+            Get
+                Return CType(Me.Rows(index),TimbradoXRow)
+            End Get
+        End Property
+        
+        Public Event TimbradoXRowChanging As TimbradoXRowChangeEventHandler
+    End Class
+    
+    Public Delegate Sub TimbradoXRowChangeEventHandler(ByVal sender As Object, ByVal e As PrimaryRowChangeEvent)
+    
+    Public NotInheritable Class PrimaryRowChangeEvent
+        Inherits Global.System.EventArgs
+        
+        Private eventRow As TimbradoXRow
+        
+        Private eventAction As Global.System.Data.DataRowAction
+        
+        Public Sub New(ByVal row As TimbradoXRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+        
+        Public ReadOnly Property Row() As TimbradoXRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+        
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+    
+    Partial Public Class RRHH_DecAnualDataTable
+        
+        Public ReadOnly Property SubsidioCorrespondidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubsidioCorrespondido
+            End Get
+        End Property
+        
+        Public ReadOnly Property SubsidioOtorgadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubsidioOtorgado
+            End Get
+        End Property
+        
+        Public ReadOnly Property ISRRetenidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISRRetenido
+            End Get
+        End Property
+        
+        Public ReadOnly Property IMSSRetenidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIMSSRetenido
+            End Get
+        End Property
+        
+        Public ReadOnly Property CalculaISRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCalculaISR
+            End Get
+        End Property
+        
+        Public ReadOnly Property ISR_LimInfColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISR_LimInf
+            End Get
+        End Property
+        
+        Public ReadOnly Property ISR_PorcColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISR_Porc
+            End Get
+        End Property
+        
+        Public ReadOnly Property ISR_CuotaFijaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISR_CuotaFija
+            End Get
+        End Property
+        
+        Public ReadOnly Property ISRCalculadoAnualColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnISRCalculadoAnual
+            End Get
+        End Property
+        
+        Public ReadOnly Property ResultadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnResultado
+            End Get
+        End Property
+        
+        Public ReadOnly Property SaldoPorRetenerColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaldoPorRetener
+            End Get
+        End Property
+        
+        Public ReadOnly Property SaldoPorAplicarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaldoPorAplicar
+            End Get
+        End Property
+        
+        Public ReadOnly Property SaldoFavorEjerAntAplicadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSaldoFavorEjerAntAplicado
+            End Get
+        End Property
+        
+        Public ReadOnly Property ResultadoCalculoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnResultadoCalculo
+            End Get
+        End Property
+        
+        Public ReadOnly Property ImportePercepcionesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImportePercepciones
+            End Get
+        End Property
+        
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RRHH_DecAnualRow
+            Get
+                Return CType(Me.Rows(index),RRHH_DecAnualRow)
+            End Get
+        End Property
+        
+        Friend Sub InitVars()
+            Me.columnEjercicio = MyBase.Columns("Ejercicio")
+            Me.columnIDEmpleado = MyBase.Columns("IDEmpleado")
+            Me.columnISRGravado = MyBase.Columns("ISRGravado")
+            Me.columnISRExento = MyBase.Columns("ISRExento")
+            Me.columnDesde = MyBase.Columns("Desde")
+            Me.columnHasta = MyBase.Columns("Hasta")
+            Me.columnSubsidioCorrespondido = MyBase.Columns("SubsidioCorrespondido")
+            Me.columnSubsidioOtorgado = MyBase.Columns("SubsidioOtorgado")
+            Me.columnISRRetenido = MyBase.Columns("ISRRetenido")
+            Me.columnIMSSRetenido = MyBase.Columns("IMSSRetenido")
+            Me.columnCalculaISR = MyBase.Columns("CalculaISR")
+            Me.columnISR_LimInf = MyBase.Columns("ISR_LimInf")
+            Me.columnISR_Porc = MyBase.Columns("ISR_Porc")
+            Me.columnISR_CuotaFija = MyBase.Columns("ISR_CuotaFija")
+            Me.columnISRCalculadoAnual = MyBase.Columns("ISRCalculadoAnual")
+            Me.columnResultado = MyBase.Columns("Resultado")
+            Me.columnSaldoPorRetener = MyBase.Columns("SaldoPorRetener")
+            Me.columnSaldoPorAplicar = MyBase.Columns("SaldoPorAplicar")
+            Me.columnSaldoFavorEjerAntAplicado = MyBase.Columns("SaldoFavorEjerAntAplicado")
+            Me.columnResultadoCalculo = MyBase.Columns("ResultadoCalculo")
+            Me.columnImportePercepciones = MyBase.Columns("ImportePercepciones")
+        End Sub
+        
+        Private Sub InitClass()
+            Me.columnEjercicio = New Global.System.Data.DataColumn("Ejercicio", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEjercicio)
+            Me.columnIDEmpleado = New Global.System.Data.DataColumn("IDEmpleado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDEmpleado)
+            Me.columnISRGravado = New Global.System.Data.DataColumn("ISRGravado", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISRGravado)
+            Me.columnISRExento = New Global.System.Data.DataColumn("ISRExento", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISRExento)
+            Me.columnDesde = New Global.System.Data.DataColumn("Desde", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDesde)
+            Me.columnHasta = New Global.System.Data.DataColumn("Hasta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHasta)
+            Me.columnSubsidioCorrespondido = New Global.System.Data.DataColumn("SubsidioCorrespondido", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubsidioCorrespondido)
+            Me.columnSubsidioOtorgado = New Global.System.Data.DataColumn("SubsidioOtorgado", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubsidioOtorgado)
+            Me.columnISRRetenido = New Global.System.Data.DataColumn("ISRRetenido", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISRRetenido)
+            Me.columnIMSSRetenido = New Global.System.Data.DataColumn("IMSSRetenido", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIMSSRetenido)
+            Me.columnCalculaISR = New Global.System.Data.DataColumn("CalculaISR", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCalculaISR)
+            Me.columnISR_LimInf = New Global.System.Data.DataColumn("ISR_LimInf", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISR_LimInf)
+            Me.columnISR_Porc = New Global.System.Data.DataColumn("ISR_Porc", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISR_Porc)
+            Me.columnISR_CuotaFija = New Global.System.Data.DataColumn("ISR_CuotaFija", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISR_CuotaFija)
+            Me.columnISRCalculadoAnual = New Global.System.Data.DataColumn("ISRCalculadoAnual", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnISRCalculadoAnual)
+            Me.columnResultado = New Global.System.Data.DataColumn("Resultado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnResultado)
+            Me.columnSaldoPorRetener = New Global.System.Data.DataColumn("SaldoPorRetener", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSaldoPorRetener)
+            Me.columnSaldoPorAplicar = New Global.System.Data.DataColumn("SaldoPorAplicar", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSaldoPorAplicar)
+            Me.columnSaldoFavorEjerAntAplicado = New Global.System.Data.DataColumn("SaldoFavorEjerAntAplicado", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSaldoFavorEjerAntAplicado)
+            Me.columnResultadoCalculo = New Global.System.Data.DataColumn("ResultadoCalculo", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnResultadoCalculo)
+            Me.columnImportePercepciones = New Global.System.Data.DataColumn("ImportePercepciones", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImportePercepciones)
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New RRHH_DecAnualRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(RRHH_DecAnualRow)
+        End Function
+    End Class
+    
+    Partial Public Class RRHH_EMPLEADOS_DatawareDataTable
+        
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RRHH_EMPLEADOS_Dataware"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        Private Sub InitClass()
+        End Sub
+        
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New EmpleadosDatawareRow(builder)
+        End Function
+        
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(EmpleadosDatawareRow)
+        End Function
+    End Class
+    
+    Public NotInheritable Class EmpleadosDatawareRow
+        Inherits Global.System.Data.DataRow
+        
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+        End Sub
+    End Class
+    
 End Class
 End Namespace

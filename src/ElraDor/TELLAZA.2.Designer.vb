@@ -526,6 +526,9 @@ Partial Friend NotInheritable Class TELLAZA
             Me.columnIDNominaDetalle = MyBase.Columns("IDNominaDetalle")
             Me.columnIDEmpleado = MyBase.Columns("IDEmpleado")
             Me.columnCantidadPago = MyBase.Columns("CantidadPago")
+            Me.columnCodigoBanco = MyBase.Columns("CodigoBanco")
+            Me.columnTipo = MyBase.Columns("Tipo")
+            Me.columnCodigo = MyBase.Columns("Codigo")
         End Sub
         
     End Class

@@ -382,6 +382,12 @@ Partial Friend NotInheritable Class TELLAZA
             Me.columnAuditor_Nombre.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1955996)
             Me.columnAuditor_Observaciones.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1956000)
             Me.columnOrdenaDebes.ReadOnly = true
+            Me.columnCodigoAnexo = New Global.System.Data.DataColumn("CodigoAnexo", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoAnexo)
+            Me.columnCodigoCuenta = New Global.System.Data.DataColumn("CodigoCuenta", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoCuenta)
+            Me.columnTipoTercero = New Global.System.Data.DataColumn("TipoTercero", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoTercero)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

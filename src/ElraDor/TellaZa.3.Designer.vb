@@ -218,6 +218,12 @@ Partial Friend NotInheritable Class TELLAZA
             Me.columnSPEI_SelloPago.MaxLength = 50
             Me.columnSPEI_TipoCadena.MaxLength = 50
             Me.columnSPEI_ClaveRastreo.MaxLength = 50
+            Me.columnCodigoBanco = New Global.System.Data.DataColumn("CodigoBanco", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoBanco)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -242,28 +248,28 @@ Partial Friend NotInheritable Class TELLAZA
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanged(e)
-            RaiseEvent CHEQUESRowChanged(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
+            RaiseEvent RowChanged(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
-            RaiseEvent CHEQUESRowChanging(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
+            RaiseEvent RowChanging(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            RaiseEvent CHEQUESRowDeleted(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
+            RaiseEvent RowDeleted(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            RaiseEvent CHEQUESRowDeleting(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
+            RaiseEvent RowDeleting(Me, New ChequeRowChangeEvent(CType(e.Row,ChequeRow), e.Action))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

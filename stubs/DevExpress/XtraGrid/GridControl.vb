@@ -36,6 +36,14 @@ Namespace DevExpress.XtraGrid
             If _mainView IsNot Nothing Then _mainView.LayoutChanged()
         End Sub
 
+        ' Mono's DataView announces a committed new row a second time, and the grid would show it twice: the grid then reads its rows again.
+        Protected Overrides Sub OnRowsAdded(e As DataGridViewRowsAddedEventArgs)
+            MyBase.OnRowsAdded(e)
+            If DataSource Is Nothing OrElse BindingContext Is Nothing OrElse Not IsHandleCreated Then Return
+            Dim source = TryCast(BindingContext(DataSource, DataMember), CurrencyManager)
+            If source IsNot Nothing AndAlso Rows.Count - If(NewRowIndex >= 0, 1, 0) > source.Count Then BeginInvoke(New MethodInvoker(AddressOf source.Refresh))
+        End Sub
+
         ' A value the grid can't show (an image column over bytes that are no picture) stays blank instead of opening a dialog.
         Protected Overrides Sub OnDataError(displayErrorDialogIfNoHandler As Boolean, e As DataGridViewDataErrorEventArgs)
             MyBase.OnDataError(False, e)

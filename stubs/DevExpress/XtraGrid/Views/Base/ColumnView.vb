@@ -8,7 +8,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private _focusedRow As Integer = DevExpress.XtraGrid.GridControl.InvalidRowHandle
         Private _focusedColumn As GridColumn
-        Private _rowEdited As Boolean
+        Private _editedRow As Integer = -1
 
         Public Event FocusedRowChanged As FocusedRowChangedEventHandler
         Public Event FocusedColumnChanged As FocusedColumnChangedEventHandler
@@ -33,7 +33,9 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public ReadOnly Property RowCount As Integer
             Get
                 If GridControl Is Nothing Then Return 0
-                Return GridControl.Rows.Count - If(GridControl.NewRowIndex >= 0, 1, 0)
+                Dim rows = GridControl.Rows.Count - If(GridControl.NewRowIndex >= 0, 1, 0)
+                Dim source = CurrencyManagerOf()
+                Return If(source Is Nothing, rows, Math.Min(rows, source.Count))
             End Get
         End Property
 
@@ -233,17 +235,24 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim order = Columns.Where(Function(c) c.Visible).OrderBy(Function(c) If(c.VisibleIndex < 0, Integer.MaxValue, c.VisibleIndex)).
                 Select(Function(c) GridColumnOf(c.FieldName)).Where(Function(c) c IsNot Nothing).ToList()
             order.AddRange(grid.Columns.Cast(Of DataGridViewColumn)().Except(order).ToList())
-            For place = 0 To order.Count - 1
-                order(place).DisplayIndex = place
+            For Each gridColumn In order
+                MoveToEnd(gridColumn)
             Next
+        End Sub
+
+        ' .NET's grid moves a column to the end at the last place, Mono's one past it.
+        Private Sub MoveToEnd(column As DataGridViewColumn)
+            Try
+                column.DisplayIndex = GridControl.Columns.Count
+            Catch ex As ArgumentOutOfRangeException
+                column.DisplayIndex = GridControl.Columns.Count - 1
+            End Try
         End Sub
 
         Protected Overrides Sub Attach(grid As GridControl)
             MyBase.Attach(grid)
             AddHandler grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             AddHandler grid.CellValueChanged, AddressOf Grid_CellValueChanged
-            AddHandler grid.RowValidating, AddressOf Grid_RowValidating
-            AddHandler grid.RowValidated, AddressOf Grid_RowValidated
             AddHandler grid.SelectionChanged, AddressOf Grid_SelectionChanged
             AddHandler grid.CellFormatting, AddressOf Grid_CellFormatting
         End Sub
@@ -252,15 +261,20 @@ Namespace DevExpress.XtraGrid.Views.Base
             MyBase.Detach(grid)
             RemoveHandler grid.CurrentCellChanged, AddressOf Grid_CurrentCellChanged
             RemoveHandler grid.CellValueChanged, AddressOf Grid_CellValueChanged
-            RemoveHandler grid.RowValidating, AddressOf Grid_RowValidating
-            RemoveHandler grid.RowValidated, AddressOf Grid_RowValidated
             RemoveHandler grid.SelectionChanged, AddressOf Grid_SelectionChanged
             RemoveHandler grid.CellFormatting, AddressOf Grid_CellFormatting
         End Sub
 
+        ' Leaving an edited row validates it: an invalid row takes the focus back, a valid one is posted to its data source.
         Private Sub Grid_CurrentCellChanged(sender As Object, e As EventArgs)
             If Not IsShown Then Return
             Dim previousRow = _focusedRow
+            If _editedRow >= 0 AndAlso _editedRow = previousRow AndAlso FocusedRowHandle <> previousRow Then
+                If Not PostRow(previousRow) Then
+                    GridControl.BeginInvoke(New MethodInvoker(Sub() FocusedRowHandle = previousRow))
+                    Return
+                End If
+            End If
             Dim previousColumn = _focusedColumn
             _focusedRow = FocusedRowHandle
             _focusedColumn = FocusedColumn
@@ -270,7 +284,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Private Sub Grid_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
             If Not IsShown OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            _rowEdited = True
+            _editedRow = e.RowIndex
             Dim gridColumn = GridControl.Columns(e.ColumnIndex)
             Dim column = ColumnOf(gridColumn)
             Dim value = GridControl.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
@@ -280,24 +294,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(e.RowIndex, column, value))
         End Sub
 
-        Private Sub Grid_RowValidating(sender As Object, e As DataGridViewCellCancelEventArgs)
-            If Not IsShown OrElse Not (_rowEdited OrElse GridControl.IsCurrentRowDirty) Then Return
-            _rowEdited = True
-            Dim args As New ValidateRowEventArgs(e.RowIndex, GetRow(e.RowIndex))
+        ' Raises ValidateRow for an edited row; a valid row is posted to its data source and RowUpdated follows.
+        Private Function PostRow(rowHandle As Integer) As Boolean
+            Dim row = GetRow(rowHandle)
+            Dim args As New ValidateRowEventArgs(rowHandle, row)
             RaiseEvent ValidateRow(Me, args)
-            GridControl.Rows(e.RowIndex).ErrorText = If(args.Valid, String.Empty, args.ErrorText)
-            e.Cancel = Not args.Valid
-        End Sub
-
-        ' The edited row is posted to its data source, then RowUpdated is raised.
-        Private Sub Grid_RowValidated(sender As Object, e As DataGridViewCellEventArgs)
-            If Not IsShown OrElse Not _rowEdited Then Return
-            _rowEdited = False
-            Dim row = GetRow(e.RowIndex)
+            If IsDataRow(rowHandle) Then GridControl.Rows(rowHandle).ErrorText = If(args.Valid, String.Empty, args.ErrorText)
+            If Not args.Valid Then Return False
+            _editedRow = -1
             Dim editable = TryCast(row, IEditableObject)
             If editable IsNot Nothing Then editable.EndEdit()
-            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(e.RowIndex, row))
-        End Sub
+            RaiseEvent RowUpdated(Me, New RowObjectEventArgs(rowHandle, row))
+            Return True
+        End Function
 
         Private Sub Grid_SelectionChanged(sender As Object, e As EventArgs)
             If IsShown Then RaiseEvent SelectionChanged(Me, New SelectionChangedEventArgs(FocusedRowHandle))
