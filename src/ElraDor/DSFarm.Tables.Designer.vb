@@ -893,6 +893,12 @@ Partial Public Class DSFarm
             MyBase.Columns.Add(Me.columnxhaArchivoKeyCSD)
             Me.columnxhaClaveKeyCSD = New Global.System.Data.DataColumn("xhaClaveKeyCSD", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnxhaClaveKeyCSD)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIDCliente}, true))
+            Me.columnIDCliente.AutoIncrement = true
+            Me.columnIDCliente.AutoIncrementSeed = -1
+            Me.columnIDCliente.AutoIncrementStep = -1
+            Me.columnIDCliente.AllowDBNull = false
+            Me.columnIDCliente.Unique = true
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -5434,6 +5434,9 @@ Partial Public Class DS_HOTEL
             MyBase.Columns.Add(Me.columnCantidad_Dias)
             Me.columnCantidad_Reserva = New Global.System.Data.DataColumn("Cantidad_Reserva", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCantidad_Reserva)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIDCheque}, true))
+            Me.columnIDCheque.AllowDBNull = false
+            Me.columnIDCheque.Unique = true
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -191,6 +191,54 @@ Partial Public Class ReciboElectronicoDS
             Me.columnUserAprobado6.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1898256)
             Me.columnUserAprobado7.MaxLength = Global.Singletons.PrimaryResource.GetConstant(1898260)
             Me.columnSaldo.ReadOnly = Global.Singletons.PrimaryResource.GetConstant(1898264) <> 0
+            Me.columnORDEN = New Global.System.Data.DataColumn("ORDEN", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnORDEN)
+            Me.columnCAJA = New Global.System.Data.DataColumn("CAJA", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCAJA)
+            Me.columnBODREG = New Global.System.Data.DataColumn("BODREG", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBODREG)
+            Me.columnSUCURSAL = New Global.System.Data.DataColumn("SUCURSAL", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSUCURSAL)
+            Me.columnINSTITUCION = New Global.System.Data.DataColumn("INSTITUCION", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINSTITUCION)
+            Me.columnDOC_CORREL = New Global.System.Data.DataColumn("DOC_CORREL", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDOC_CORREL)
+            Me.columnPAQUETE = New Global.System.Data.DataColumn("PAQUETE", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPAQUETE)
+            Me.columnDocumentDate1 = New Global.System.Data.DataColumn("DocumentDate1", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate1)
+            Me.columnDocumentText3 = New Global.System.Data.DataColumn("DocumentText3", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText3)
+            Me.columnDocumentInt5 = New Global.System.Data.DataColumn("DocumentInt5", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentInt5)
+            Me.columnDocumentText4 = New Global.System.Data.DataColumn("DocumentText4", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText4)
+            Me.columnDocumentText5 = New Global.System.Data.DataColumn("DocumentText5", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText5)
+            Me.columnDocumentAmount1 = New Global.System.Data.DataColumn("DocumentAmount1", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentAmount1)
+            Me.columnDocumentAmount2 = New Global.System.Data.DataColumn("DocumentAmount2", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentAmount2)
+            Me.columnDocumentDate2 = New Global.System.Data.DataColumn("DocumentDate2", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate2)
+            Me.columnDocumentDate3 = New Global.System.Data.DataColumn("DocumentDate3", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate3)
+            Me.columnDocumentDate4 = New Global.System.Data.DataColumn("DocumentDate4", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentDate4)
+            Me.columnDocumentInt6 = New Global.System.Data.DataColumn("DocumentInt6", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentInt6)
+            Me.columnDocumentText6 = New Global.System.Data.DataColumn("DocumentText6", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText6)
+            Me.columnDocumentText7 = New Global.System.Data.DataColumn("DocumentText7", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText7)
+            Me.columnDocumentText8 = New Global.System.Data.DataColumn("DocumentText8", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText8)
+            Me.columnDocumentText9 = New Global.System.Data.DataColumn("DocumentText9", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText9)
+            Me.columnDocumentText10 = New Global.System.Data.DataColumn("DocumentText10", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText10)
+            Me.columnDocumentText11 = New Global.System.Data.DataColumn("DocumentText11", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDocumentText11)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -239,8 +287,8 @@ Partial Public Class ReciboElectronicoDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
-            If (Not (Me.DocumentosRowDeletedEvent) Is Nothing) Then
-                RaiseEvent DocumentosRowDeleted(Me, New DocumentosRowChangeEvent3(CType(e.Row,DocumentosRow2), e.Action))
+            If (Not (Me.RowDeletedEvent) Is Nothing) Then
+                RaiseEvent RowDeleted(Me, New DocumentosRowChangeEvent3(CType(e.Row,DocumentosRow2), e.Action))
             End If
         End Sub
         
@@ -248,8 +296,8 @@ Partial Public Class ReciboElectronicoDS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleting(e)
-            If (Not (Me.DocumentosRowDeletingEvent) Is Nothing) Then
-                RaiseEvent DocumentosRowDeleting(Me, New DocumentosRowChangeEvent3(CType(e.Row,DocumentosRow2), e.Action))
+            If (Not (Me.RowDeletingEvent) Is Nothing) Then
+                RaiseEvent RowDeleting(Me, New DocumentosRowChangeEvent3(CType(e.Row,DocumentosRow2), e.Action))
             End If
         End Sub
         

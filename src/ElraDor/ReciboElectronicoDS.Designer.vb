@@ -146,10 +146,10 @@ Partial Public Class ReciboElectronicoDS
         Private columnSaldo As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Shadows Event RowDeleting As DocumentosRowChangeEvent
+        Public Shadows Event RowDeleting As DocumentosRowChangeEvent3Handler
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Shadows Event RowDeleted As DocumentosRowChangeEvent
+        Public Shadows Event RowDeleted As DocumentosRowChangeEvent3Handler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _

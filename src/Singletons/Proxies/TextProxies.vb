@@ -183,7 +183,7 @@ Namespace Singletons
 
     Friend NotInheritable Class DateParser
         Friend Shared Function Parse(ByVal text As String) As Date
-            Return Date.Parse(text)
+            Return CDate(text)
         End Function
     End Class
 

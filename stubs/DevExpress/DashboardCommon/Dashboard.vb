@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.DashboardCommon.Dashboard: a plain class that holds no dashboard layout.
+' Plain stand-in for DevExpress.DashboardCommon.Dashboard: a plain class, dashboard layouts are not rebuilt.
 Namespace DevExpress.DashboardCommon
     Public Class Dashboard
     End Class

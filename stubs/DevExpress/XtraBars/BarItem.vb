@@ -18,7 +18,6 @@ Namespace DevExpress.XtraBars
         Public Property Id As Integer
         Public Property Glyph As Image
         Public Property LargeGlyph As Image
-        Public Property Tag As Object
         Public Property Manager As BarManager
 
         Public Event ItemClick As ItemClickEventHandler

@@ -10,8 +10,10 @@ Namespace DevExpress.XtraGrid
 
         Private _mainView As BaseView
 
+        ' Rows are added and deleted through the view, not by the grid's own new row or Delete key.
         Public Sub New()
             AllowUserToAddRows = False
+            AllowUserToDeleteRows = False
             SelectionMode = DataGridViewSelectionMode.FullRowSelect
         End Sub
 
@@ -25,7 +27,6 @@ Namespace DevExpress.XtraGrid
             Set(value As BaseView)
                 _mainView = value
                 If value Is Nothing Then Return
-                If Not ViewCollection.Contains(value) Then ViewCollection.Add(value)
                 If value.GridControl IsNot Me Then value.GridControl = Me
                 value.LayoutChanged()
             End Set
@@ -33,7 +34,7 @@ Namespace DevExpress.XtraGrid
 
         Protected Overrides Sub OnDataBindingComplete(e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
-            If _mainView IsNot Nothing Then _mainView.LayoutChanged()
+            If _mainView IsNot Nothing Then _mainView.DataBound()
         End Sub
 
         ' Mono's DataView announces a committed new row a second time, and the grid would show it twice: the grid then reads its rows again.

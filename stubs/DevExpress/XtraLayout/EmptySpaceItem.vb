@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraLayout.EmptySpaceItem: .
+' Plain stand-in for DevExpress.XtraLayout.EmptySpaceItem: a plain layout item.
 Namespace DevExpress.XtraLayout
     Public Class EmptySpaceItem
         Inherits BaseLayoutItem

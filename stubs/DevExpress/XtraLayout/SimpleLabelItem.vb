@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraLayout.SimpleLabelItem: .
+' Plain stand-in for DevExpress.XtraLayout.SimpleLabelItem: a plain layout item.
 Namespace DevExpress.XtraLayout
     Public Class SimpleLabelItem
         Inherits BaseLayoutItem

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraLayout.SimpleSeparator: .
+' Plain stand-in for DevExpress.XtraLayout.SimpleSeparator: a plain layout item.
 Namespace DevExpress.XtraLayout
     Public Class SimpleSeparator
         Inherits BaseLayoutItem

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraLayout.TabbedControlGroup: .
+' Plain stand-in for DevExpress.XtraLayout.TabbedControlGroup: a plain layout group.
 Namespace DevExpress.XtraLayout
     Public Class TabbedControlGroup
         Inherits LayoutGroup

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraPivotGrid.PivotGridControl: .
+' Plain stand-in for DevExpress.XtraPivotGrid.PivotGridControl: a plain WinForms UserControl.
 Namespace DevExpress.XtraPivotGrid
     Public Class PivotGridControl
         Inherits UserControl

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraPivotGrid.PivotGridField: .
+' Plain stand-in for DevExpress.XtraPivotGrid.PivotGridField: a plain component.
 Namespace DevExpress.XtraPivotGrid
     Public Class PivotGridField
         Inherits Component

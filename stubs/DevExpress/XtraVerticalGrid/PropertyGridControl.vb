@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraVerticalGrid.PropertyGridControl: .
+' Plain stand-in for DevExpress.XtraVerticalGrid.PropertyGridControl: a plain WinForms UserControl.
 Namespace DevExpress.XtraVerticalGrid
     Public Class PropertyGridControl
         Inherits UserControl

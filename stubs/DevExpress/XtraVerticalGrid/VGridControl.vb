@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraVerticalGrid.VGridControl: .
+' Plain stand-in for DevExpress.XtraVerticalGrid.VGridControl: a plain WinForms UserControl.
 Namespace DevExpress.XtraVerticalGrid
     Public Class VGridControl
         Inherits UserControl

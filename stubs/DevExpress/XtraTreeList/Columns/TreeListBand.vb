@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraTreeList.Columns.TreeListBand: .
+' Plain stand-in for DevExpress.XtraTreeList.Columns.TreeListBand: a plain component.
 Namespace DevExpress.XtraTreeList.Columns
     Public Class TreeListBand
         Inherits Component

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraVerticalGrid.Rows.CategoryRow: .
+' Plain stand-in for DevExpress.XtraVerticalGrid.Rows.CategoryRow: an EditorRow (a plain component).
 Namespace DevExpress.XtraVerticalGrid.Rows
     Public Class CategoryRow
         Inherits EditorRow

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraVerticalGrid.Rows.EditorRow: .
+' Plain stand-in for DevExpress.XtraVerticalGrid.Rows.EditorRow: a plain component.
 Namespace DevExpress.XtraVerticalGrid.Rows
     Public Class EditorRow
         Inherits Component

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn: .
+' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn: a GridColumn.
 Namespace DevExpress.XtraGrid.Views.BandedGrid
     Public Class BandedGridColumn
         Inherits DevExpress.XtraGrid.Columns.GridColumn

@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.BandedGridView: .
+' Plain stand-in for DevExpress.XtraGrid.Views.BandedGrid.BandedGridView: a GridView (its bands are not shown).
 Namespace DevExpress.XtraGrid.Views.BandedGrid
     Public Class BandedGridView
         Inherits DevExpress.XtraGrid.Views.Grid.GridView

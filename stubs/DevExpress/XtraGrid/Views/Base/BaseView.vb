@@ -55,6 +55,11 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Overridable Sub LayoutChanged()
         End Sub
 
+        ' Called once the grid has made the columns of its data source.
+        Protected Friend Overridable Sub DataBound()
+            LayoutChanged()
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

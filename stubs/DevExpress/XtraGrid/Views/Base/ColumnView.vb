@@ -214,19 +214,22 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Function(c) String.Equals(If(String.IsNullOrEmpty(c.DataPropertyName), c.Name, c.DataPropertyName), fieldName, StringComparison.OrdinalIgnoreCase))
         End Function
 
-        ' Shows the columns that are Visible, by VisibleIndex and under their Caption; a column whose field the data source lacks gets an unbound column.
+        ' A column whose field the data source lacks gets an unbound column of the grid.
+        Protected Friend Overrides Sub DataBound()
+            If IsShown Then
+                For Each column In Columns.Where(Function(c) c.FieldName <> String.Empty AndAlso GridColumnOf(c.FieldName) Is Nothing)
+                    GridControl.Columns.Add(column.FieldName, column.FieldName)
+                Next
+            End If
+            MyBase.DataBound()
+        End Sub
+
+        ' Shows the columns that are Visible, by VisibleIndex and under their Caption.
         Public Overrides Sub LayoutChanged()
             If Not IsShown Then Return
             Dim grid = GridControl
             grid.ReadOnly = Not OptionsBehavior.Editable OrElse OptionsBehavior.ReadOnly
             If Columns.Count = 0 Then Return
-            Dim list = If(grid.DataSource Is Nothing, Nothing, ListBindingHelper.GetList(grid.DataSource, grid.DataMember))
-            Dim fields = If(list Is Nothing, New PropertyDescriptorCollection(Nothing), ListBindingHelper.GetListItemProperties(list))
-            For Each column In Columns
-                If column.FieldName <> String.Empty AndAlso fields.Find(column.FieldName, True) Is Nothing AndAlso GridColumnOf(column.FieldName) Is Nothing Then
-                    grid.Columns.Add(column.FieldName, column.FieldName)
-                End If
-            Next
             For Each gridColumn As DataGridViewColumn In grid.Columns
                 Dim column = ColumnOf(gridColumn)
                 gridColumn.Visible = column IsNot Nothing AndAlso column.Visible

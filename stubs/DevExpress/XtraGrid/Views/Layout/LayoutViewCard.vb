@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraGrid.Views.Layout.LayoutViewCard: .
+' Plain stand-in for DevExpress.XtraGrid.Views.Layout.LayoutViewCard: a plain component.
 Namespace DevExpress.XtraGrid.Views.Layout
     Public Class LayoutViewCard
         Inherits Component

@@ -1,0 +1,877 @@
+' One-line helpers that the screens call to reach their own controls and data and to set one
+' property of them. Each forwards one plain member access, late bound because the screens and the
+' DevExpress stand-in hand them in as their own types. The first commit names none of the
+' members that a Resolve/GetTarget helper reads: each reads the screen's member that the setter
+' it feeds and the screen's fields fit (see the issue notes).
+Imports System.Reflection
+
+Namespace Singletons
+    ' --- setters on a control, an item or an options object -------------------------------------
+    Friend NotInheritable Class SingletonHolder3216
+        Friend Shared Sub iohf(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub Assign(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub SetCaption(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub SetItemCaption(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub SetText(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+
+        Friend Shared Sub SetValue(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder39920
+        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
+            item.Caption = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder32031
+        Friend Shared Sub fslz(ByVal control As Object, ByVal value As String)
+            control.Text = value
+        End Sub
+
+        Friend Shared Sub SetCaption(ByVal control As Object, ByVal value As String)
+            control.Text = value
+        End Sub
+
+        Friend Shared Sub SetText(ByVal control As Object, ByVal value As String)
+            control.Text = value
+        End Sub
+
+        Friend Shared Sub Assign(ByVal control As Object, ByVal value As String)
+            control.Text = value
+        End Sub
+
+        Friend Shared Sub AsignarValor(ByVal control As Object, ByVal value As String)
+            control.Text = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder32427
+        Friend Shared Sub SetText(ByVal form As Control, ByVal value As String)
+            form.Text = value
+        End Sub
+
+        Friend Shared Sub SetCaption(ByVal form As Control, ByVal value As String)
+            form.Text = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder20829
+        Friend Shared Sub SetCaption(ByVal editor As Object, ByVal value As Object)
+            editor.EditValue = value
+        End Sub
+
+        Friend Shared Sub SetEditValue(ByVal editor As Object, ByVal value As Object)
+            editor.EditValue = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Marker334
+        Friend Shared Function GetCaption(ByVal editor As Object) As Object
+            Return editor.EditValue
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder20334
+        Friend Shared Function ToText(ByVal value As Object) As String
+            Return CStr(value)
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder05812
+        Friend Shared Sub jkel(ByVal item As Object, ByVal value As Object)
+            item.EditValue = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class EnabledStateSetter
+        Friend Shared Sub SetEnabled(ByVal control As Object, ByVal value As Boolean)
+            control.Enabled = value
+        End Sub
+
+        Friend Shared Sub jclg(ByVal control As Object, ByVal value As Boolean)
+            control.Enabled = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder14321
+        Friend Shared Sub lqaq(ByVal control As Object, ByVal value As Boolean)
+            control.Enabled = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class GridFlagSetter
+        Friend Shared Sub Apply(ByVal control As Object, ByVal value As Boolean)
+            control.Enabled = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SharedInstanceHolder0093
+        Friend Shared Sub SetEnabled(ByVal logger As Object, ByVal value As Boolean)
+            logger.Enabled = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class ValueHolder266
+        Friend Shared Sub Assign(ByVal target As Object, ByVal value As Boolean)
+            target.Visible = value
+        End Sub
+
+        Friend Shared Sub SetFlag(ByVal target As Object, ByVal value As Boolean)
+            target.Visible = value
+        End Sub
+
+        Friend Shared Sub SetValue(ByVal target As Object, ByVal value As Boolean)
+            target.Visible = value
+        End Sub
+
+        Friend Shared Sub SolicitarAcceso(ByVal target As Object, ByVal value As Boolean)
+            target.Visible = value
+        End Sub
+
+        Friend Shared Sub jgir(ByVal target As Object, ByVal value As Boolean)
+            target.Visible = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder2737
+        Friend Shared Function GetOptions(ByVal view As Object) As Object
+            Return view.OptionsBehavior
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel2448
+        Friend Shared Function Resolve(ByVal view As Object) As Object
+            Return view.OptionsBehavior
+        End Function
+    End Class
+
+    Friend NotInheritable Class SaddleVault
+        Friend Shared Sub SetState(ByVal options As Object, ByVal value As Boolean)
+            options.Editable = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel3423
+        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Boolean)
+            options.Editable = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder2952
+        Friend Shared Function Resolve(ByVal view As Object) As Object
+            Return view.OptionsView
+        End Function
+    End Class
+
+    Friend NotInheritable Class Holder3603
+        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Object)
+            options.NewItemRowPosition = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel0202
+        Friend Shared Function GetColumnOptions(ByVal column As Object) As Object
+            Return column.OptionsColumn
+        End Function
+
+        Friend Shared Function iemh(ByVal column As Object) As Object
+            Return column.OptionsColumn
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder38036
+        Friend Shared Sub SetFlag(ByVal options As Object, ByVal value As Boolean)
+            options.AllowEdit = value
+        End Sub
+
+        Friend Shared Sub hecw(ByVal options As Object, ByVal value As Boolean)
+            options.AllowEdit = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder0918
+        Friend Shared Sub Apply(ByVal item As Object, ByVal value As Object)
+            item.Visibility = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder513
+        Friend Shared Sub Clear(ByVal table As DataTable)
+            table.Clear()
+        End Sub
+
+        Friend Shared Sub mgnq(ByVal table As DataTable)
+            table.Clear()
+        End Sub
+    End Class
+
+    ' --- members of a data set --------------------------------------------------------------------
+    Friend NotInheritable Class TableAccessor
+        Friend Shared Function GetDocumentsTable(ByVal dataSet As Object) As DataTable
+            Return dataSet.Documentos
+        End Function
+    End Class
+
+    Friend NotInheritable Class hyn
+        Friend Shared Function gakq(ByVal dataSet As Object) As DataTable
+            Return dataSet.Documentos
+        End Function
+    End Class
+
+    Friend NotInheritable Class IrisRouter
+        Friend Shared Function GetDetailsTable(ByVal dataSet As Object) As DataTable
+            Return dataSet.DetalleCompras
+        End Function
+
+        Friend Shared Function mdbv(ByVal dataSet As Object) As DataTable
+            Return dataSet.DetalleCompras
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder10638
+        Friend Shared Function GetFirst(ByVal dataSet As Object) As DataTable
+            Return dataSet.RRHH_NominaInfo
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder03421
+        Friend Shared Function GetSecond(ByVal dataSet As Object) As DataTable
+            Return dataSet.RRHH_NominaPrestaciones
+        End Function
+    End Class
+
+    Friend NotInheritable Class Holder2497
+        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+            Return dataSet.Productos
+        End Function
+    End Class
+
+    Friend NotInheritable Class OnyxParser
+        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+            Return dataSet.Clientes
+        End Function
+    End Class
+
+    ' --- members of a screen ----------------------------------------------------------------------
+    Friend NotInheritable Class Sentinel0452
+        Friend Shared Function GetDataSet(ByVal form As Object) As Object
+            Return form.SYSAVIA
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel3538
+        Friend Shared Function ljpq(ByVal form As Object) As Object
+            Return form.SysaVia
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel1910
+        Friend Shared Function GetDataSource(ByVal form As Object) As Object
+            Return form.SYSAVIA
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder17631
+        Friend Shared Function GetSource(ByVal form As Object) As Object
+            Return form.SYSAVIA_RRHH
+        End Function
+    End Class
+
+    Friend NotInheritable Class ControlAccessor
+        Friend Shared Function GetFirstControl(ByVal form As Object) As Object
+            Return form.NumSucLookUpEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder24325
+        Friend Shared Function lvgw(ByVal form As Object) As Object
+            Return form.NumSucLookUpEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder1785
+        Friend Shared Function GetSecondControl(ByVal form As Object) As Object
+            Return form.TipoMovimientoLookUpEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder05719
+        Friend Shared Function lpnm(ByVal form As Object) As Object
+            Return form.TipoMovimientoLookUpEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder0254
+        Friend Shared Function hrpo(ByVal form As Object) As Object
+            Return form.AlmacenLookUpEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder28423
+        Friend Shared Function lmbs(ByVal form As Object) As Object
+            Return form.GridControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedHolder2292
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.GridControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedHolder3125
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.DataLayoutControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder13410
+        Friend Shared Function GetView(ByVal form As Object) As Object
+            Return form.GridView1
+        End Function
+    End Class
+
+    Friend NotInheritable Class Singleton0812
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.GridView1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder2476
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.RibbonControl
+        End Function
+    End Class
+
+    Friend NotInheritable Class HollowPool
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.RibbonControl
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder2083
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.RibbonControl
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder39518
+        Friend Shared Function mouy(ByVal form As Object) As Object
+            Return form.RibbonControl
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder3562
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.PanelControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder38021
+        Friend Shared Function ldjy(ByVal form As Object) As Object
+            Return form.colMostrarEstadoFinanciero
+        End Function
+    End Class
+
+    Friend NotInheritable Class StateHolder395
+        Friend Shared Function GetFirstColumn(ByVal form As Object) As Object
+            Return form.colCantidad
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder13819
+        Friend Shared Function lnqt(ByVal form As Object) As Object
+            Return form.colCantidad
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedHolder416
+        Friend Shared Function GetSecondColumn(ByVal form As Object) As Object
+            Return form.colPrecioVenta
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder22517
+        Friend Shared Function ldze(ByVal form As Object) As Object
+            Return form.colPrecioCosto
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel1817
+        Friend Shared Function GetNumberControl(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder07623
+        Friend Shared Function lkvy(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class Holder3784
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class EngineGate
+        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder33114
+        Friend Shared Function jvyr(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder11933
+        Friend Shared Function gndv(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class ContextProvider
+        Friend Shared Function gyak(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder25229
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder05211
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.BarStaticItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class Holder3699
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.BarStaticItem2
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedInstanceHolder1004
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.BarSubItem1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder345
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.BarSubItem2
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder20912
+        Friend Shared Function Resolve(ByVal form As Object) As Object
+            Return form.BarEditItem4
+        End Function
+    End Class
+
+    Friend NotInheritable Class Holder0136
+        Friend Shared Function GetSubtotalLabel(ByVal form As Object) As Object
+            Return form.SubTotalLbl
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder06525
+        Friend Shared Function lufn(ByVal form As Object) As Object
+            Return form.ImporteLbl
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder05325
+        Friend Shared Function ludr(ByVal form As Object) As Object
+            Return form.DescuentoLbl
+        End Function
+    End Class
+
+    Friend NotInheritable Class StaticHolder313
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.Status
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedHolder1465
+        Friend Shared Function GetStatusItem(ByVal form As Object) As Object
+            Return form.Status
+        End Function
+    End Class
+
+    Friend NotInheritable Class SentinelHolder332
+        Friend Shared Function Fetch(ByVal form As Object) As Object
+            Return form.Status
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel1525
+        Friend Shared Function GetSource(ByVal form As Object) As Object
+            Return form.StatusA
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel055
+        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
+            Return form.documentTypeLabel
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder14414
+        Friend Shared Function kqem(ByVal form As Object) As Object
+            Return form.InformacionDocumentoPanel
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel582
+        Friend Shared Function GetHeader(ByVal form As Object) As Object
+            Return form.GroupControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder28925
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.LabelControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder26821
+        Friend Shared Function lcsu(ByVal form As Object) As Object
+            Return form.LabelControl1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SlateDynamo
+        Friend Shared Function GetTarget(ByVal form As Object) As Object
+            Return form.TextEdit1
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder07118
+        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
+            Return form.TextEdit1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SharedRef290
+        Friend Shared Function ObtenerDestino(ByVal form As Object) As Object
+            Return form.DockPanel1
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder30019
+        Friend Shared Function kybf(ByVal form As Object) As Object
+            Return form.EjercicioEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class InstanceHolder29627
+        Friend Shared Function GetNotaEditor(ByVal form As Object) As Object
+            Return form.Categoria1TextEdit
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder05219
+        Friend Shared Function Fetch(ByVal form As Object) As Integer
+            Return form._IDCheque
+        End Function
+    End Class
+
+    Friend NotInheritable Class SingletonHolder12534
+        Friend Shared Function GetNumber(ByVal form As Object) As Integer
+            Return form._LastNumSuc
+        End Function
+    End Class
+
+    Friend NotInheritable Class Sentinel11514
+        Friend Shared Function GetPrintingSystem(ByVal tool As Object) As Object
+            Return tool.PrintingSystem
+        End Function
+    End Class
+
+    Friend NotInheritable Class PropertyAccessor
+        Friend Shared Function GetValue(ByVal layout As Object) As String
+            Return layout.NombreTabla
+        End Function
+    End Class
+
+    ' --- properties of a screen or class set from its constructor --------------------------------
+    Friend NotInheritable Class FormCaptionSetter
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDGuia = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder10637
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.TipoMovimiento = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel1274
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDEvento = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder30732
+        Friend Shared Sub ApplyFormSetting(ByVal form As Object, ByVal value As Integer)
+            form.IDNomina = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder34331
+        Friend Shared Sub ApplyText(ByVal form As Object, ByVal value As Integer)
+            form.IDCorte = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder10434
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDCliente = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class FormTextLocalizer
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDAutorizado = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class FormSettings
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDLineaSelected = value
+        End Sub
+    End Class
+
+    Public NotInheritable Class FormLocalizer
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+            form.IDCheque = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SelfInstanceHolder406
+        Friend Shared Sub Configure(ByVal form As Object, ByVal value As String)
+            form.IDProducto_IMP_Hospedaje = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel2685
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
+            form._NumSuc = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SentinelAA
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
+            form._RFCProveedor = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class FormTagSetter
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
+            form._ProveedorName = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder682
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Object)
+            form._ImporteTotal = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder3605
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
+            form._Concepto = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder2114
+        Friend Shared Sub Apply(ByVal form As Object, ByVal value As DataRow)
+            form.drCliente = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel199
+        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Boolean)
+            target.IsActivo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder1377
+        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Object)
+            target.Modelo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class ValueHelper
+        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Integer)
+            target.SincronizarCadaMin = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class FlagHelper
+        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Boolean)
+            target.BorrarLogsDispositivo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SelfHolder252
+        Friend Shared Sub Initialize(ByVal tracker As Object, ByVal value As String)
+            tracker.LogHistorial = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder29919
+        Friend Shared Sub Assign(ByVal tracker As Object, ByVal value As Integer)
+            tracker.MaxLength = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder32110
+        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
+            layout.NombreTabla = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class OnyxVessel2
+        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
+            layout.LayoutName = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder13335
+        Friend Shared Sub SetEntry(ByVal store As Object, ByVal key As String, ByVal value As Object)
+            store(key) = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel32614
+        Friend Shared Sub ApplyValue(ByVal form As Object, ByVal value As Integer)
+            form._OnLoadFuncion = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder27824
+        Friend Shared Sub ApplyTable(ByVal form As Object, ByVal value As Hashtable)
+            form.CamposValidarDocumentos = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SharedHolder0572
+        Friend Shared Sub ApplyOption(ByVal form As Object, ByVal value As Integer)
+            form.TipoMovimientoNuevo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class ValueHolder371
+        Friend Shared Sub Apply(ByVal form As Control, ByVal value As String)
+            form.Text = value
+        End Sub
+    End Class
+
+    ' --- event hook-ups -----------------------------------------------------------------------------
+    Friend NotInheritable Class Marker262
+        Friend Shared Sub AttachHandler(ByVal form As Form, ByVal handler As EventHandler)
+            AddHandler form.Load, handler
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder31819
+        Friend Shared Sub Attach(ByVal form As Form, ByVal handler As EventHandler)
+            AddHandler form.Shown, handler
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel323
+        Friend Shared Sub AttachFormHandler(ByVal form As Form, ByVal handler As EventHandler)
+            AddHandler form.Shown, handler
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder2846
+        Friend Shared Sub AttachBindingSourceHandler(ByVal source As BindingSource, ByVal handler As EventHandler)
+            AddHandler source.CurrentChanged, handler
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel2345
+        Friend Shared Sub AttachDateEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
+            editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder31219
+        Friend Shared Sub AttachLookUpEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
+            editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SharedInstanceHolder3163
+        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder10423
+        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder04424
+        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+            item.GetType().GetEvent("ItemDoubleClick").AddEventHandler(item, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class InstanceHolder38621
+        Friend Shared Sub Attach(ByVal view As Object, ByVal handler As [Delegate])
+            view.GetType().GetEvent("ColumnFilterChanged").AddEventHandler(view, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder2009
+        Friend Shared Sub AttachGridViewHandler(ByVal view As Object, ByVal handler As [Delegate])
+            view.GetType().GetEvent("DataSourceChanged").AddEventHandler(view, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SharedInstanceHolder3952
+        Friend Shared Sub Attach(ByVal ribbon As Object, ByVal handler As [Delegate])
+            ribbon.GetType().GetEvent("SelectedPageChanged").AddEventHandler(ribbon, handler)
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Sentinel37310
+        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+            item.GetType().GetEvent("ButtonPressed").AddEventHandler(item, handler)
+        End Sub
+    End Class
+End Namespace
