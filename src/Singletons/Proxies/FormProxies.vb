@@ -127,7 +127,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SharedInstanceHolder0093
         Friend Shared Sub SetEnabled(ByVal logger As Object, ByVal value As Boolean)
-            logger.Enabled = value
+            logger.LogOnlyIFAdmin = value
         End Sub
     End Class
 
@@ -273,339 +273,352 @@ Namespace Singletons
     End Class
 
     ' --- members of a screen ----------------------------------------------------------------------
+    Friend NotInheritable Class FormMember
+        ''' <summary>
+        ''' Reads a member of a screen by name. The designer declares its controls Friend WithEvents,
+        ''' which late binding cannot reach, so the member is read through reflection.
+        ''' </summary>
+        Friend Shared Function Read(ByVal owner As Object, ByVal name As String) As Object
+            Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.IgnoreCase
+            Dim member As PropertyInfo = owner.GetType().GetProperty(name, flags)
+            If member IsNot Nothing Then Return member.GetValue(owner, Nothing)
+            Return owner.GetType().GetField(name, flags).GetValue(owner)
+        End Function
+    End Class
+
     Friend NotInheritable Class Sentinel0452
         Friend Shared Function GetDataSet(ByVal form As Object) As Object
-            Return form.SYSAVIA
+            Return FormMember.Read(form, "SYSAVIA")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel3538
         Friend Shared Function ljpq(ByVal form As Object) As Object
-            Return form.SysaVia
+            Return FormMember.Read(form, "SysaVia")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel1910
         Friend Shared Function GetDataSource(ByVal form As Object) As Object
-            Return form.SYSAVIA
+            Return FormMember.Read(form, "SYSAVIA")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder17631
         Friend Shared Function GetSource(ByVal form As Object) As Object
-            Return form.SYSAVIA_RRHH
+            Return FormMember.Read(form, "SYSAVIA_RRHH")
         End Function
     End Class
 
     Friend NotInheritable Class ControlAccessor
         Friend Shared Function GetFirstControl(ByVal form As Object) As Object
-            Return form.NumSucLookUpEdit
+            Return FormMember.Read(form, "NumSucLookUpEdit")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder24325
         Friend Shared Function lvgw(ByVal form As Object) As Object
-            Return form.NumSucLookUpEdit
+            Return FormMember.Read(form, "NumSucLookUpEdit")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder1785
         Friend Shared Function GetSecondControl(ByVal form As Object) As Object
-            Return form.TipoMovimientoLookUpEdit
+            Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder05719
         Friend Shared Function lpnm(ByVal form As Object) As Object
-            Return form.TipoMovimientoLookUpEdit
+            Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder0254
         Friend Shared Function hrpo(ByVal form As Object) As Object
-            Return form.AlmacenLookUpEdit
+            Return FormMember.Read(form, "AlmacenLookUpEdit")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder28423
         Friend Shared Function lmbs(ByVal form As Object) As Object
-            Return form.GridControl1
+            Return FormMember.Read(form, "GridControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SharedHolder2292
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.GridControl1
+            Return FormMember.Read(form, "GridControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SharedHolder3125
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.DataLayoutControl1
+            Return FormMember.Read(form, "DataLayoutControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder13410
         Friend Shared Function GetView(ByVal form As Object) As Object
-            Return form.GridView1
+            Return FormMember.Read(form, "GridView1")
         End Function
     End Class
 
     Friend NotInheritable Class Singleton0812
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.GridView1
+            Return FormMember.Read(form, "GridView1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder2476
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.RibbonControl
+            Return FormMember.Read(form, "RibbonControl")
         End Function
     End Class
 
     Friend NotInheritable Class HollowPool
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.RibbonControl
+            Return FormMember.Read(form, "RibbonControl")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder2083
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.RibbonControl
+            Return FormMember.Read(form, "RibbonControl")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder39518
         Friend Shared Function mouy(ByVal form As Object) As Object
-            Return form.RibbonControl
+            Return FormMember.Read(form, "RibbonControl")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder3562
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.PanelControl1
+            Return FormMember.Read(form, "PanelControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder38021
         Friend Shared Function ldjy(ByVal form As Object) As Object
-            Return form.colMostrarEstadoFinanciero
+            Return FormMember.Read(form, "colMostrarEstadoFinanciero")
         End Function
     End Class
 
     Friend NotInheritable Class StateHolder395
         Friend Shared Function GetFirstColumn(ByVal form As Object) As Object
-            Return form.colCantidad
+            Return FormMember.Read(form, "colCantidad")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder13819
         Friend Shared Function lnqt(ByVal form As Object) As Object
-            Return form.colCantidad
+            Return FormMember.Read(form, "colCantidad")
         End Function
     End Class
 
     Friend NotInheritable Class SharedHolder416
         Friend Shared Function GetSecondColumn(ByVal form As Object) As Object
-            Return form.colPrecioVenta
+            Return FormMember.Read(form, "colPrecioVenta")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder22517
         Friend Shared Function ldze(ByVal form As Object) As Object
-            Return form.colPrecioCosto
+            Return FormMember.Read(form, "colPrecioCosto")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel1817
         Friend Shared Function GetNumberControl(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder07623
         Friend Shared Function lkvy(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class Holder3784
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class EngineGate
         Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder33114
         Friend Shared Function jvyr(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder11933
         Friend Shared Function gndv(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class ContextProvider
         Friend Shared Function gyak(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder25229
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder05211
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.BarStaticItem1
+            Return FormMember.Read(form, "BarStaticItem1")
         End Function
     End Class
 
     Friend NotInheritable Class Holder3699
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.BarStaticItem2
+            Return FormMember.Read(form, "BarStaticItem2")
         End Function
     End Class
 
     Friend NotInheritable Class SharedInstanceHolder1004
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.BarSubItem1
+            Return FormMember.Read(form, "BarSubItem1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder345
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.BarSubItem2
+            Return FormMember.Read(form, "BarSubItem2")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder20912
         Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return form.BarEditItem4
+            Return FormMember.Read(form, "BarEditItem4")
         End Function
     End Class
 
     Friend NotInheritable Class Holder0136
         Friend Shared Function GetSubtotalLabel(ByVal form As Object) As Object
-            Return form.SubTotalLbl
+            Return FormMember.Read(form, "SubTotalLbl")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder06525
         Friend Shared Function lufn(ByVal form As Object) As Object
-            Return form.ImporteLbl
+            Return FormMember.Read(form, "ImporteLbl")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder05325
         Friend Shared Function ludr(ByVal form As Object) As Object
-            Return form.DescuentoLbl
+            Return FormMember.Read(form, "DescuentoLbl")
         End Function
     End Class
 
     Friend NotInheritable Class StaticHolder313
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.Status
+            Return FormMember.Read(form, "Status")
         End Function
     End Class
 
     Friend NotInheritable Class SharedHolder1465
         Friend Shared Function GetStatusItem(ByVal form As Object) As Object
-            Return form.Status
+            Return FormMember.Read(form, "Status")
         End Function
     End Class
 
     Friend NotInheritable Class SentinelHolder332
         Friend Shared Function Fetch(ByVal form As Object) As Object
-            Return form.Status
+            Return FormMember.Read(form, "Status")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel1525
         Friend Shared Function GetSource(ByVal form As Object) As Object
-            Return form.StatusA
+            Return FormMember.Read(form, "StatusA")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel055
         Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return form.documentTypeLabel
+            Return FormMember.Read(form, "documentTypeLabel")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder14414
         Friend Shared Function kqem(ByVal form As Object) As Object
-            Return form.InformacionDocumentoPanel
+            Return FormMember.Read(form, "InformacionDocumentoPanel")
         End Function
     End Class
 
     Friend NotInheritable Class Sentinel582
         Friend Shared Function GetHeader(ByVal form As Object) As Object
-            Return form.GroupControl1
+            Return FormMember.Read(form, "GroupControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder28925
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.LabelControl1
+            Return FormMember.Read(form, "LabelControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder26821
         Friend Shared Function lcsu(ByVal form As Object) As Object
-            Return form.LabelControl1
+            Return FormMember.Read(form, "LabelControl1")
         End Function
     End Class
 
     Friend NotInheritable Class SlateDynamo
         Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return form.TextEdit1
+            Return FormMember.Read(form, "TextEdit1")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder07118
         Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return form.TextEdit1
+            Return FormMember.Read(form, "TextEdit1")
         End Function
     End Class
 
     Friend NotInheritable Class SharedRef290
         Friend Shared Function ObtenerDestino(ByVal form As Object) As Object
-            Return form.DockPanel1
+            Return FormMember.Read(form, "DockPanel1")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder30019
         Friend Shared Function kybf(ByVal form As Object) As Object
-            Return form.EjercicioEdit
+            Return FormMember.Read(form, "EjercicioEdit")
         End Function
     End Class
 
     Friend NotInheritable Class InstanceHolder29627
         Friend Shared Function GetNotaEditor(ByVal form As Object) As Object
-            Return form.Categoria1TextEdit
+            Return FormMember.Read(form, "Categoria1TextEdit")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder05219
         Friend Shared Function Fetch(ByVal form As Object) As Integer
-            Return form._IDCheque
+            Return FormMember.Read(form, "_IDCheque")
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder12534
         Friend Shared Function GetNumber(ByVal form As Object) As Integer
-            Return form._LastNumSuc
+            Return FormMember.Read(form, "_LastNumSuc")
         End Function
     End Class
 

@@ -1,6 +1,9 @@
 ' One-line helpers whose callers leave the operation open, and the ones that forward to the
-' framework outside the screens. Where the first commit does not show the operation, or where it is
-' a base-class call that no other class can make, the member does nothing and says so.
+' framework outside the screens. Where the first commit does not show the operation, the member
+' does nothing and says so.
+Imports System.Reflection
+Imports System.Reflection.Emit
+
 Namespace Singletons
     Friend NotInheritable Class InstanceHolder15525
         Friend Shared Function GetInstance() As Microsoft.Win32.RegistryKey
@@ -15,22 +18,34 @@ Namespace Singletons
     End Class
 
     Friend NotInheritable Class SingletonHolder15337
-        ''' <summary>
-        ''' The callers hand on the key as their base class's ProcessDialogKey would; that protected
-        ''' base call cannot be made from another class, so the key is reported as not handled.
-        ''' </summary>
         Friend Shared Function RouteKey(ByVal form As Form, ByVal keyData As Keys) As Boolean
-            Return False
+            Return CBool(BaseMethodCaller.Invoke(form, "ProcessDialogKey", GetType(Keys), keyData))
         End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder39332
-        ''' <summary>
-        ''' The caller's base Dispose(disposing) is protected and cannot be called from another
-        ''' class; nothing is done here.
-        ''' </summary>
         Friend Shared Sub ReleaseReport(ByVal report As Object, ByVal disposing As Boolean)
+            BaseMethodCaller.Invoke(report, "Dispose", GetType(Boolean), disposing)
         End Sub
+    End Class
+
+    Friend NotInheritable Class BaseMethodCaller
+        ''' <summary>
+        ''' RouteKey and ReleaseReport stand for the caller's MyBase call, which is protected: the
+        ''' base class's method is called here without virtual dispatch, so the caller's own
+        ''' override is not entered again.
+        ''' </summary>
+        Friend Shared Function Invoke(ByVal target As Object, ByVal name As String, ByVal argumentType As Type, ByVal argument As Object) As Object
+            Dim method As MethodInfo = target.GetType().BaseType.GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic, Nothing, {argumentType}, Nothing)
+            Dim caller As New DynamicMethod(name, method.ReturnType, {GetType(Object), argumentType}, GetType(BaseMethodCaller).Module, True)
+            Dim il As ILGenerator = caller.GetILGenerator()
+            il.Emit(OpCodes.Ldarg_0)
+            il.Emit(OpCodes.Castclass, method.DeclaringType)
+            il.Emit(OpCodes.Ldarg_1)
+            il.Emit(OpCodes.Call, method)
+            il.Emit(OpCodes.Ret)
+            Return caller.Invoke(Nothing, {target, argument})
+        End Function
     End Class
 
     Friend NotInheritable Class SingletonHolder0087
