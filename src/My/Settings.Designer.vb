@@ -72,6 +72,78 @@ Namespace My
                 Return CType(Me("ValleNexConnectionString1"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("True")>  _
+        Public Property Skin() As Boolean
+            Get
+                Return CType(Me("Skin"),Boolean)
+            End Get
+            Set
+                Me("Skin") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property SkinMaximize() As Integer
+            Get
+                Return CType(Me("SkinMaximize"),Integer)
+            End Get
+            Set
+                Me("SkinMaximize") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("60")>  _
+        Public Property SegundosChequeoPermisos() As Integer
+            Get
+                Return CType(Me("SegundosChequeoPermisos"),Integer)
+            End Get
+            Set
+                Me("SegundosChequeoPermisos") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Microsoft Sans Serif, 8.25pt")>  _
+        Public Property fuente() As Global.System.Drawing.Font
+            Get
+                Return CType(Me("fuente"),Global.System.Drawing.Font)
+            End Get
+            Set
+                Me("fuente") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property Property_Is_OFFLINE() As Boolean
+            Get
+                Return CType(Me("Property_Is_OFFLINE"),Boolean)
+            End Get
+            Set
+                Me("Property_Is_OFFLINE") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property IsPalm() As Integer
+            Get
+                Return CType(Me("IsPalm"),Integer)
+            End Get
+            Set
+                Me("IsPalm") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
