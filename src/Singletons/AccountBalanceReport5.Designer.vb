@@ -15,6 +15,67 @@ Partial Public NotInheritable Class AccountBalanceReport5
     'Requerido por el Diseñador de informes
     Private components As System.ComponentModel.IContainer
 
+    '''<summary>
+    '''Required method for Designer support - do not modify
+    '''the contents of this method with the code editor.
+    '''</summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow2 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.AñoActual = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.AñoAnterior = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell12 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.GroupHeader1 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.XrTableRow4 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell17 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell19 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell20 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.SaldoFinal = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.XrTableCell14 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.NombreGrupo = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.XrTableCell10 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTable1 = New DevExpress.XtraReports.UI.XRTable()
+        Me.XrTableRow1 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.XrTableCell2 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell9 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.XrTableCell15 = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.XrTableRow3 = New DevExpress.XtraReports.UI.XRTableRow()
+        Me.ReportFooter = New DevExpress.XtraReports.UI.ReportFooterBand()
+        Me.XrTable4 = New DevExpress.XtraReports.UI.XRTable()
+        Me.GroupFooter1 = New DevExpress.XtraReports.UI.GroupFooterBand()
+        Me.XrTable3 = New DevExpress.XtraReports.UI.XRTable()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.SaldoAnterior = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.MovimentoMes = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.GroupHeader2 = New DevExpress.XtraReports.UI.GroupHeaderBand()
+        Me.TELLAZA1 = New ElraDor.TELLAZA()
+        Me.CUENTAS2TableAdapter = New SelectTableAdapter()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Grupo1 = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.Grupo2 = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.CuentaGrupo1 = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.CuentaGrupo2 = New DevExpress.XtraReports.UI.CalculatedField()
+        Me.XrTableCell1 = New DevExpress.XtraReports.UI.XRTableCell()
+        '
+        'TELLAZA1
+        '
+        Me.TELLAZA1.DataSetName = "TELLAZA"
+        Me.TELLAZA1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'AccountBalanceReport5
+        '
+        Me.Name = "AccountBalanceReport5"
+
+    End Sub
+
+
     Friend WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents XrTableRow2 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents XrTableCell5 As DevExpress.XtraReports.UI.XRTableCell

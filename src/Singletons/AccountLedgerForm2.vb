@@ -28,5 +28,17 @@ Public Class AccountLedgerForm2
         AddHandler TreeList1.Click, AddressOf ShowDetail
     End Sub
 
+    Private Sub RefreshData(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub ShowDetail(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

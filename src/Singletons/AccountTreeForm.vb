@@ -56,5 +56,29 @@ Partial Public NotInheritable Class AccountTreeForm
     End Sub
 #End Region
 
+    Private Sub FrmPrincipal_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub TreeList1_CellValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit1_ButtonPressed(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -55,5 +55,17 @@ Public NotInheritable Class AccountingRibbonForm
 
 #End Region
 
+    Private Sub ButtonEdit1_ButtonPressed(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ButtonEdit1_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

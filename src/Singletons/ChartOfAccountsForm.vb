@@ -100,5 +100,54 @@ Public NotInheritable Class ChartOfAccountsForm
             SingletonHolder32031.fslz(SingletonHolder26821.lcsu(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3660971), EjercicioActual))
         End Set
     End Property
+
+    Private Sub InitializeForm(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RefreshAccounts(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SelectAccount(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ApplyFilter(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ExportAccounts(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub PrintReport(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SaveChanges(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub DeleteAccount(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub AddAccount(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub CollapseTree(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ExpandTree(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RefreshTree(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ExportToExcel(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub PrintAccounts(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ImportBalances(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ShowHelp(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

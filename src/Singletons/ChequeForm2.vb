@@ -159,5 +159,134 @@ Public NotInheritable Class ChequeForm2
 
 #End Region
 
+    Private Sub frm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub frm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BeneficiarioButtonEdit_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub DIARIOBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub TipoMovimientoLookUpEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub CargaAsync_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit1_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    End Sub
+
+    Private Sub RibbonControl1_SelectedPageChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemCalcEdit1_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    End Sub
+
+    Private Sub GridView2_CustomColumnDisplayText(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView2_CustomRowCellEdit(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView2_RowCellStyle(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView2_ShowingEditor(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView1_FocusedColumnChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView1_RowUpdated(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit4_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit5_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub CargaAsync2_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub CargaAsync2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemGridLookUpEdit1_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem8_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem10_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemButtonEdit1_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem11_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem12_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem13_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem14_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem15_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem16_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem17_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem18_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -55,5 +55,17 @@ Partial Public Class ChequeRegisterForm
 
     End Sub
 
+    Private Sub LoadCheques(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridControl1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit1_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -97,5 +97,41 @@ Public NotInheritable Class CollectionForm
         Deferred = 3000
     End Enum
 
+    Private Sub OnBarButton6Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnBarButton4Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnBarButton5Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnBarButton2Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub OnUsdTotalChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnCadTotalChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnEurTotalChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnBarButton3Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub OnSaveButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub OnBarButton7Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub OnBarButton8Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub OnBarButton9Click(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

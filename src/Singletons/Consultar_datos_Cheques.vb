@@ -24,6 +24,9 @@ Public Class ChequesForm
         End If
     End Function
 
+    Private Sub ChequesForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 
 Public Class ChequeState

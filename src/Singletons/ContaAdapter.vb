@@ -73,6 +73,9 @@ Partial Public Class QueryRunner
     End Property
 
 
+    Private Sub RunMethod(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
 End Class
 
 ''' <summary>

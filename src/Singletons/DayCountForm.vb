@@ -22,5 +22,23 @@ Public NotInheritable Class DayCountForm
         AddHandler SimpleButton2.Click, AddressOf SimpleButton2_Click
     End Sub
 
+    Private Sub DayCountForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub DateEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RadioGroup1_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

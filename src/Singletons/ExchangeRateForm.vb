@@ -8,5 +8,11 @@ Partial Public NotInheritable Class ExchangeRateForm
         AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
     End Sub
 
+    Private Sub ExchangeRateForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -76,7 +76,6 @@ Public NotInheritable Class MainMenuForm
         AddHandler TileItem5.ItemClick, AddressOf TileItem5_ItemClick
         AddHandler TileItem6.ItemClick, AddressOf TileItem6_ItemClick
         AddHandler ActivosFijosBtn.ItemClick, AddressOf ActivosFijosBtn_ItemClick
-        AddHandler ActivosFijosBtn.ItemClick, AddressOf ActivosFijosBtn_ItemClick
         ' TileItem7 shares the fixed-assets handler, so changing that handler changes both tiles.
         AddHandler TileItem7.ItemClick, AddressOf ActivosFijosBtn_ItemClick
         AddHandler TileItem22.ItemClick, AddressOf TileItem22_ItemClick
@@ -140,12 +139,15 @@ Public NotInheritable Class MainMenuForm
     End Sub
 
     Private Sub ContabilidadBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("Contabilidad")
     End Sub
 
     Private Sub ComprasBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("Compras")
     End Sub
 
     Private Sub VentasBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("Ventas")
     End Sub
 
     Private Sub TileItem9_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
@@ -179,6 +181,7 @@ Public NotInheritable Class MainMenuForm
     End Sub
 
     Private Sub RoomSoftItem_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("RoomSoft")
     End Sub
 
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
@@ -194,6 +197,7 @@ Public NotInheritable Class MainMenuForm
     End Sub
 
     Private Sub GasItem_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("Gas")
     End Sub
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
@@ -209,6 +213,7 @@ Public NotInheritable Class MainMenuForm
     End Sub
 
     Private Sub AdminTurnos_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("Turnos")
     End Sub
 
     Private Sub TileItem18_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
@@ -248,6 +253,15 @@ Public NotInheritable Class MainMenuForm
     End Sub
 
     Private Sub ActivosFijosBtn_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)
+        AbrirModulo("ActivosFijos")
+    End Sub
+
+    ''' <summary>
+    ''' A module tile opens the module's window, which shows the menu of that Area.
+    ''' </summary>
+    Private Sub AbrirModulo(Area As String)
+        Dim Modulo As New RibbonMainForm2 With {.Area = Area}
+        Modulo.Show()
     End Sub
 
     Private Sub TileItem22_ItemClick(sender As Object, e As DevExpress.XtraEditors.TileItemEventArgs)

@@ -20,5 +20,8 @@ Public Class PaymentAuthorizationForm
     ''' </summary>
     Public Property PuedeAutorizarPago As Boolean = False
 
+    Private Sub PaymentAuthorizationForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -6,6 +6,6 @@ Module SchedulerHost
     ''' <summary>
     ''' Evaluated on first use of the module; every caller then shares the scheduler held here.
     ''' </summary>
-    Property Scheduler() As Quartz.IScheduler = Quartz.Impl.StdSchedulerFactory.GetDefaultScheduler()
+    Property Scheduler() As Quartz.IScheduler = Quartz.Impl.StdSchedulerFactory.GetDefaultScheduler().Result
 End Module
 End Namespace

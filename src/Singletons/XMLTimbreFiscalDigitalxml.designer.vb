@@ -48,6 +48,9 @@ Partial Public NotInheritable Class FormAlerter
     End Sub
 #End Region
 
+    Private Sub AltertaControl_Alert(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 
 Public NotInheritable Class FormContext
