@@ -1,4 +1,5 @@
 Imports Microsoft.AspNet.SignalR.Client
+Imports ConnectionState = Microsoft.AspNet.SignalR.Client.ConnectionState
 Imports ElraDor.Ixvibex.Chat
 Imports System.Collections.Concurrent
 Imports Singletons

@@ -7,5 +7,8 @@ Partial Public NotInheritable Class AboutForm
         AddHandler Load, AddressOf AboutForm_Load
     End Sub
 
+    Private Sub AboutForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -17,5 +17,30 @@ Partial Public NotInheritable Class AboutForm2
         AddHandler Me.Button1.Click, AddressOf Me.Button1_Click
     End Sub
 
+    ''' <summary>
+    ''' Shows the program's name, version, company, copyright and description from its assembly.
+    ''' </summary>
+    Private Sub AboutBox1_Load(sender As Object, e As EventArgs)
+        Text = String.Format("Acerca de {0}", My.Application.Info.Title)
+        LabelProductName.Text = My.Application.Info.ProductName
+        LabelVersion.Text = String.Format("Versión {0}", My.Application.Info.Version)
+        LabelCopyright.Text = My.Application.Info.Copyright
+        LabelCompanyName.Text = My.Application.Info.CompanyName
+        TextBoxDescription.Text = My.Application.Info.Description
+    End Sub
+
+    Private Sub TextBoxDescription_TextChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub OKButton_Click(sender As Object, e As EventArgs)
+        Close()
+    End Sub
+
+    Private Sub PictureEdit1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -29,6 +29,15 @@ Public Class AccountLedgerForm2
     End Sub
 
     Private Sub RefreshData(ByVal sender As Object, ByVal e As EventArgs)
+        ' The table the grid shows is read again; a missing server shows its error in the caption.
+        Try
+            Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM CUENTAS2", My.Settings.ValleNexConnectionString)
+                TELLAZA.CUENTAS2.Clear()
+                Adaptador.Fill(TELLAZA.CUENTAS2)
+            End Using
+        Catch ex As SqlClient.SqlException
+            Me.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -37,7 +46,7 @@ Public Class AccountLedgerForm2
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
     End Sub
 
-    Private Sub ShowDetail(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ShowDetail(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
 End Class

@@ -57,6 +57,15 @@ Partial Public NotInheritable Class AccountTreeForm
 #End Region
 
     Private Sub FrmPrincipal_Load(ByVal sender As Object, ByVal e As EventArgs)
+        ' The table the grid shows is read again; a missing server shows its error in the caption.
+        Try
+            Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM CUENTAS2", My.Settings.ValleNexConnectionString)
+                SYSAVIA.CUENTAS2.Clear()
+                Adaptador.Fill(SYSAVIA.CUENTAS2)
+            End Using
+        Catch ex As SqlClient.SqlException
+            Me.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub TreeList1_CellValueChanged(ByVal sender As Object, ByVal e As EventArgs)

@@ -95,6 +95,9 @@ Namespace Singletons
             InitializeModule()
         End Sub
 
+        Private Sub InitializeModule()
+        End Sub
+
         Public Function IsSecureMode() As Boolean
             Return seguridad
         End Function

@@ -143,5 +143,35 @@ Public Module AppSettings
 
     End Class
 
+    Public Function GetLogoFileName() As String
+        Return LOGOFile
+    End Function
+
+    ''' <summary>
+    ''' The folder of this user's local application data.
+    ''' </summary>
+    Public Function GetLocalDataFolder() As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+    End Function
+
+    ''' <summary>
+    ''' The value as text, or the default text when it is Nothing or DBNull.
+    ''' </summary>
+    Public Function eeoo(ByVal value As Object, ByVal defaultValue As String) As String
+        If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
+        Return value.ToString()
+    End Function
+
+    ''' <summary>
+    ''' The program's version.
+    ''' </summary>
+    Public Function eeor() As String
+        Return My.Application.Info.Version.ToString()
+    End Function
+
+    Public Function ShowMessage(ByVal msg As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return DevExpress.XtraEditors.XtraMessageBox.Show(msg, My.Application.Info.Title, buttons, icon)
+    End Function
+
 End Module
 End Namespace

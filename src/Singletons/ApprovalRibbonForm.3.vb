@@ -186,5 +186,8 @@ Partial Public NotInheritable Class ApprovalRibbonForm
     ''' </summary>
     Public Delegate Sub AuditInfo(HasChanges As Boolean, TipoMovimiento As Integer)
 
+    Private Sub eifk()
+    End Sub
+
 End Class
 End Namespace

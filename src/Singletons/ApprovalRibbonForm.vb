@@ -81,5 +81,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
     'Requerido por el Diseñador de Windows Forms
 
     Friend WithEvents colValor1 As DevExpress.XtraGrid.Columns.GridColumn
+
+    Private Sub verificaSuspencion()
+    End Sub
+
 End Class
 End Namespace

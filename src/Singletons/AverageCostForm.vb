@@ -47,9 +47,19 @@ Partial Public NotInheritable Class AverageCostForm
     End Sub
 
     Private Sub Cargar(ByVal sender As Object, ByVal e As EventArgs)
+        ' The table the grid shows is read again; a missing server shows its error in the caption.
+        Try
+            Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM CosteoPromedio", My.Settings.ValleNexConnectionString)
+                Reportes.CosteoPromedio.Clear()
+                Adaptador.Fill(Reportes.CosteoPromedio)
+            End Using
+        Catch ex As SqlClient.SqlException
+            Me.Text = ex.Message
+        End Try
     End Sub
 
-    Private Sub Refrescar(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub Refrescar(ByVal sender As Object, ByVal e As EventArgs)
+        If _Recargar Then Cargar(sender, e)
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -158,6 +158,27 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -298,6 +319,27 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -437,6 +479,27 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -575,6 +638,27 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -712,6 +796,27 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -849,6 +954,27 @@ Partial Public NotInheritable Class SenaryTableAdapter2
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 
 <System.ComponentModel.DesignerCategoryAttribute("code"),  _
@@ -989,5 +1115,26 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
             Me._clearBeforeFill = value
         End Set
     End Property
+    
+    ' No table is mapped and no command is written: nothing in the program fills or updates
+    ' through this adapter. The connection comes from the program's settings.
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection()
+        Me._connection.ConnectionString = Global.My.MySettings.Default.ValleNexConnectionString
+    End Sub
+    
+    <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand(-1) {}
+    End Sub
 End Class
 End Namespace

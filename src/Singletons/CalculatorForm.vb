@@ -29,7 +29,7 @@ Public NotInheritable Class CalculatorForm
 
     End Sub
 
-    Private valorActual As Double = 1225560
+    Private valorActual As Double = PrimaryResource.GetDouble(1225560)
 
     Public Sub SetDisplayValue(ByVal value As Double)
         valorActual = value
@@ -44,10 +44,10 @@ Public NotInheritable Class CalculatorForm
         Return valorActual
     End Function
 
-    Property Operacion As Double = 1225568
-    Property Operacion2 As Double = 1225576
-    Property Memoria As Double = 1225584
-    Property LastCommand As CalculatorCommand = CType(1225592, CalculatorCommand)
+    Property Operacion As Double = PrimaryResource.GetDouble(1225568)
+    Property Operacion2 As Double = PrimaryResource.GetDouble(1225576)
+    Property Memoria As Double = PrimaryResource.GetDouble(1225584)
+    Property LastCommand As CalculatorCommand = CType(PrimaryResource.GetConstant(1225592), CalculatorCommand)
 
     Private etiqueta As String = "8"
 
@@ -102,6 +102,126 @@ Public NotInheritable Class CalculatorForm
 
         Return MyBase.ProcessDialogKey(keyData)
     End Function
+
+    ''' <summary>
+    ''' True once a sum or a difference has been shown: the next digit starts a new number.
+    ''' </summary>
+    Private _nuevoNumero As Boolean
+
+    ''' <summary>
+    ''' The main window that Enter brings forward.
+    ''' </summary>
+    Private ReadOnly Property frmMain As Form
+        Get
+            Return Principal
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Adds a digit to the number on display; an empty text adds the decimal point, once.
+    ''' </summary>
+    Private Sub PasarNumero(ByVal numero As Object)
+        Dim texto As String = If(_nuevoNumero, "", CStr(TextEdit1.EditValue))
+        _nuevoNumero = False
+        If CStr(numero) = "" Then
+            If texto.Contains(".") Then Return
+            texto &= If(texto = "", "0.", ".")
+        Else
+            texto &= CStr(numero)
+        End If
+        TextEdit1.EditValue = texto
+        valorActual = Val(texto)
+    End Sub
+
+    Private Sub Sumar()
+        Operar(CalculatorCommand.Sum)
+    End Sub
+
+    Private Sub Restar()
+        Operar(CalculatorCommand.Difference)
+    End Sub
+
+    ''' <summary>
+    ''' Applies the pending command to the running result with the number on display, shows the
+    ''' result and keeps the new command for the next number.
+    ''' </summary>
+    Private Sub Operar(ByVal comando As CalculatorCommand)
+        Select Case LastCommand
+            Case CalculatorCommand.Sum
+                Operacion += valorActual
+            Case CalculatorCommand.Difference
+                Operacion -= valorActual
+            Case CalculatorCommand.Product
+                Operacion *= valorActual
+        End Select
+        LastCommand = comando
+        SetDisplayValue(Operacion)
+        _nuevoNumero = True
+    End Sub
+
+    Private Sub SobrescribiendoElPresionKY(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub A1_Click(sender As Object, e As EventArgs)
+        PasarNumero(1)
+    End Sub
+
+    Private Sub A2_Click(sender As Object, e As EventArgs)
+        PasarNumero(2)
+    End Sub
+
+    Private Sub A4_Click(sender As Object, e As EventArgs)
+        PasarNumero(4)
+    End Sub
+
+    Private Sub A5_Click(sender As Object, e As EventArgs)
+        PasarNumero(5)
+    End Sub
+
+    Private Sub A6_Click(sender As Object, e As EventArgs)
+        PasarNumero(6)
+    End Sub
+
+    Private Sub A7_Click(sender As Object, e As EventArgs)
+        PasarNumero(7)
+    End Sub
+
+    Private Sub A8_Click(sender As Object, e As EventArgs)
+        PasarNumero(8)
+    End Sub
+
+    Private Sub A9_Click(sender As Object, e As EventArgs)
+        PasarNumero(9)
+    End Sub
+
+    Private Sub B3_Click(sender As Object, e As EventArgs)
+        PasarNumero(3)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+        PasarNumero(0)
+    End Sub
+
+    Private Sub BDot_Click(sender As Object, e As EventArgs)
+        PasarNumero("")
+    End Sub
+
+    Private Sub BSum_Click(sender As Object, e As EventArgs)
+        Sumar()
+    End Sub
+
+    Private Sub BMinus_Click(sender As Object, e As EventArgs)
+        Restar()
+    End Sub
+
+    Private Sub Mem_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click_1(sender As Object, e As EventArgs)
+    End Sub
 
 End Class
 End Namespace

@@ -57,5 +57,52 @@ Partial Public NotInheritable Class CameraCaptureForm
 
     Dim clickInicio As Point
 
+    Private Sub CameraCaptureForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub CameraCaptureForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As ItemClickEventArgs)
+    End Sub
+
+    Private Sub modo_Click(sender As Object, e As ItemClickEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' The click on the captured picture marks the corner of the part to crop.
+    ''' </summary>
+    Private Sub PictureEdit1_MouseDown(sender As Object, e As MouseEventArgs)
+        clickInicio = e.Location
+        startselpx = e.X
+        startselpy = e.Y
+    End Sub
+
+    Private Sub PictureEdit2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub editarlinea(sender As Object, e As ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Copies the part of the captured picture that starts at the marked corner, of the fixed crop
+    ''' size, to the second picture.
+    ''' </summary>
+    Private Sub RecortarImagenSeleccionada_Click(sender As Object, e As ItemClickEventArgs)
+        Dim imagen As Image = PictureEdit1.Image
+        If imagen Is Nothing Then Return
+        Dim area As New Rectangle(clickInicio, TamañoFijoRecorte.Size)
+        area.Intersect(New Rectangle(Point.Empty, imagen.Size))
+        If area.Width = 0 OrElse area.Height = 0 Then Return
+        screencropimage = New Bitmap(area.Width, area.Height)
+        Using g As Graphics = Graphics.FromImage(screencropimage)
+            g.DrawImage(imagen, New Rectangle(Point.Empty, area.Size), area, GraphicsUnit.Pixel)
+        End Using
+        PictureEdit2.Image = screencropimage
+    End Sub
+
 End Class
 End Namespace

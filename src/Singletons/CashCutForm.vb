@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 Namespace Singletons
 Public Class CashCutForm
     Dim _IDCorte As Integer
-    Dim _Localizer As ResourceLocalizer
+    Dim _Localizer As Localizer
 
     Public Sub New()
         SingletonHolder34331.ApplyText(Me, PrimaryResource.GetConstant(1091852))
@@ -37,11 +37,11 @@ Public Class CashCutForm
             _IDCorte = value
         End Set
     End Property
-    Property Localizer() As ResourceLocalizer
+    Property Localizer() As Localizer
         Get
             Return _Localizer
         End Get
-        Set(ByVal value As ResourceLocalizer)
+        Set(ByVal value As Localizer)
             Me._Localizer = value
         End Set
     End Property

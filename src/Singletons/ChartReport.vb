@@ -31,6 +31,29 @@ Partial Public NotInheritable Class ChartReport
     'Required by the Report Designer
     Private components As System.ComponentModel.IContainer
 
+    'Required by the Designer
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.Titulo1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Titulo2 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.PageFooter = New DevExpress.XtraReports.UI.PageFooterBand()
+        Me._NDoc = New DevExpress.XtraReports.UI.XRLabel()
+        Me.XrPageInfo1 = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.XrPageInfo2 = New DevExpress.XtraReports.UI.XRPageInfo()
+        Me.Label_NomEmpresa = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Label_RFC = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Label_domicilio = New DevExpress.XtraReports.UI.XRLabel()
+        Me.LOGO = New DevExpress.XtraReports.UI.XRPictureBox()
+        Me.XrChart1 = New DevExpress.XtraReports.UI.XRChart()
+        Me.Name = "ChartReport"
+    End Sub
+
+
 
     Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand

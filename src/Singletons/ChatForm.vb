@@ -54,5 +54,78 @@ Public NotInheritable Class ChatForm
 
 #End Region
 
+    ''' <summary>
+    ''' Creates the chat client for this window and connects it to the hub.
+    ''' </summary>
+    Private Sub ChatForm_Load(sender As Object, e As EventArgs)
+        Chat = New ElraDor.ChatClientCLS(Me)
+        Chat.Conectar()
+    End Sub
+
+    Private Sub ChatForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+        If Chat IsNot Nothing Then Chat.Desconectar()
+    End Sub
+
+    Private Sub ChatForm_Shown(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ButtonEdit1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
+    Private Sub ButtonEdit1_KeyDown(sender As Object, e As KeyEventArgs)
+    End Sub
+
+    Private Sub AdvBandedGridView2_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub AdvBandedGridView2_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub XtraTabControl1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub XtraTabControl1_SelectedPageChanged(sender As Object, e As DevExpress.XtraTab.TabPageChangedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub MarcarLeidoTimer_Tick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem8_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem9_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem10_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem11_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub ReconectarTimer_Elapsed(sender As Object, e As Timers.ElapsedEventArgs)
+        If Chat IsNot Nothing Then Chat.Conectar()
+    End Sub
+
 End Class
 End Namespace

@@ -153,6 +153,7 @@ Public NotInheritable Class ChequeForm
     End Sub
 
     Private Sub ChequeForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaAsync.RunWorkerAsync()
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -168,12 +169,28 @@ Public NotInheritable Class ChequeForm
     End Sub
 
     Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and SYSAVIA takes them in RunWorkerCompleted.
+        Dim Datos As New DataSet()
+        Using Conexion As New SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+            For Each Tabla In {"CHEQUES", "ListadoPagos", "TiposMovimiento", "Bancos"}
+                Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM " & Tabla, Conexion)
+                    Adaptador.Fill(Datos, Tabla)
+                End Using
+            Next
+        End Using
+        e.Result = Datos
     End Sub
 
     Private Sub CargaAsync_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

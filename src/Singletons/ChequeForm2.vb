@@ -19,10 +19,10 @@ Public NotInheritable Class ChequeForm2
     Public Property _Comprobantes As String = ""
 
     ''' <summary>
-    ''' Starts as Ninguno, but only the field is set, so the clearing and locking in SetFormMode do
+    ''' Starts as Initial, but only the field is set, so the clearing and locking in SetFormMode do
     ''' not happen until that method is called.
     ''' </summary>
-    Private _TipoProcesamiento As StandardModuleTwo.ModeFlagsThree = StandardModuleTwo.ModeFlagsThree.Ninguno
+    Private _TipoProcesamiento As StandardModuleTwo.ModeFlagsThree = StandardModuleTwo.ModeFlagsThree.Initial
 
     Public Property _LoadCamposPersonalizados As Integer = 0
 
@@ -113,7 +113,7 @@ Public NotInheritable Class ChequeForm2
     Public Sub SetFormMode(ByVal value As StandardModuleTwo.ModeFlagsThree)
         _TipoProcesamiento = value
         Select Case value
-            Case StandardModuleTwo.ModeFlagsThree.Ninguno
+            Case StandardModuleTwo.ModeFlagsThree.Initial
                 TELLAZA.CHEQUES.Clear()
                 TELLAZA.DIARIO.Clear()
                 ItemForIDCheque.Enabled = False
@@ -163,6 +163,7 @@ Public NotInheritable Class ChequeForm2
     End Sub
 
     Private Sub frm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaAsync.RunWorkerAsync()
     End Sub
 
     Private Sub BeneficiarioButtonEdit_ButtonClick(ByVal sender As Object, ByVal e As EventArgs)
@@ -184,12 +185,28 @@ Public NotInheritable Class ChequeForm2
     End Sub
 
     Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and TELLAZA takes them in RunWorkerCompleted.
+        Dim Datos As New DataSet()
+        Using Conexion As New SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+            For Each Tabla In {"CHEQUES", "DIARIO", "TiposMovimiento", "Sucursales", "Bancos", "CUENTAS2", "Catalogos1"}
+                Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM " & Tabla, Conexion)
+                    Adaptador.Fill(Datos, Tabla)
+                End Using
+            Next
+        End Using
+        e.Result = Datos
     End Sub
 
     Private Sub CargaAsync_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        TELLAZA.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -58,5 +58,11 @@ Public Class ChequeForm4
     Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
     End Sub
 
+    Private Sub Configurar()
+    End Sub
+
+    Private Sub Reload()
+    End Sub
+
 End Class
 End Namespace

@@ -20,7 +20,7 @@ Public NotInheritable Class ChequeMainForm
 
     Public Property LastNumSuc() As Integer = PrimaryResource.GetConstant(1093636)
 
-    Public Property Localizer As TextLocalizer
+    Public Property Localizer As Localizer
 
     Sub New()
 

@@ -101,6 +101,7 @@ Public NotInheritable Class ChequeMovementsForm
     End Sub
 
     Private Sub ChequeMovementsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaDS.RunWorkerAsync()
     End Sub
 
     Private Sub ChequeMovementsForm_Shown(ByVal sender As Object, ByVal e As EventArgs)
@@ -119,12 +120,28 @@ Public NotInheritable Class ChequeMovementsForm
     End Sub
 
     Private Sub CargaDS_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and SYSAVIA takes them in RunWorkerCompleted.
+        Dim Datos As New DataSet()
+        Using Conexion As New SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+            For Each Tabla In {"CHEQUES", "TiposMovimiento", "Sucursales"}
+                Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM " & Tabla, Conexion)
+                    Adaptador.Fill(Datos, Tabla)
+                End Using
+            Next
+        End Using
+        e.Result = Datos
     End Sub
 
     Private Sub CargaDS_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaDS_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -10,6 +10,12 @@ Imports ElraDor.xConexcion
 
 Namespace Singletons
 Partial Public Class ChequeRegisterForm
+    ' The cheques the form shows.
+    Private ReadOnly Property cda As DataTable
+        Get
+            Return SYSAVIA.CHEQUES
+        End Get
+    End Property
 
     Public Sub New()
         InitializeComponent()
@@ -56,6 +62,15 @@ Partial Public Class ChequeRegisterForm
     End Sub
 
     Private Sub LoadCheques(ByVal sender As Object, ByVal e As EventArgs)
+        ' The table the grid shows is read again; a missing server shows its error in the caption.
+        Try
+            Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM CHEQUES", My.Settings.ValleNexConnectionString)
+                SYSAVIA.CHEQUES.Clear()
+                Adaptador.Fill(SYSAVIA.CHEQUES)
+            End Using
+        Catch ex As SqlClient.SqlException
+            Me.Text = ex.Message
+        End Try
     End Sub
 
     Private Sub GridControl1_Click(ByVal sender As Object, ByVal e As EventArgs)

@@ -93,4 +93,13 @@ Public NotInheritable Class TableHolder2
     End Sub
 
 End Class
+
+Friend NotInheritable Class SingletonHolder00234
+    ''' <summary>
+    ''' A new program DataSet, whose Clientes table a ClientSession takes.
+    ''' </summary>
+    Friend Shared Function GetInstance() As ElraDor.MbDataSet
+        Return New ElraDor.MbDataSet
+    End Function
+End Class
 End Namespace

@@ -46,5 +46,21 @@ Public Class CodeEditorForm
         End Select
         Return MyBase.ProcessDialogKey(keyData)
     End Function
+
+    ''' <summary>
+    ''' The editor opens on the code the caller handed in.
+    ''' </summary>
+    Private Sub CodeEditorForm_Load(sender As Object, e As EventArgs)
+        FastColoredTextBox1.Text = _Codigo
+    End Sub
+
+    Private Sub CodeEditorForm_FormClosed(sender As Object, e As FormClosedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 End Class
 End Namespace

@@ -50,7 +50,7 @@ Public NotInheritable Class CollectionForm
 
     Public Property ImprimirPolizaCobro As Boolean
 
-    Public Property Localizer As Translator
+    Public Property Localizer As Localizer
 
     Public Sub New()
         InitializeComponent()

@@ -182,6 +182,9 @@ Namespace Singletons
                 Me.LlenarColData()
             End Sub
 
+            Private Sub LlenarColData()
+            End Sub
+
         End Class
 
         ''' <summary>

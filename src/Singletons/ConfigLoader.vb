@@ -47,5 +47,30 @@ Partial Public Class ConfigLoader
 
     End Sub
 #End Region
+
+#Region "Helpers"
+    ''' <summary>
+    ''' Writes an empty configuration document at the path, creating its folder.
+    ''' </summary>
+    Private Sub CreateMissingFile(ByVal path As String)
+        Directory.CreateDirectory(System.IO.Path.GetDirectoryName(path))
+        Dim Documento As New XmlDocument
+        Documento.AppendChild(Documento.CreateXmlDeclaration("1.0", "utf-8", Nothing))
+        Documento.AppendChild(Documento.CreateElement("configuracion"))
+        Documento.Save(path)
+    End Sub
+
+    Private Function GetComputerName() As String
+        Return Environment.MachineName
+    End Function
+
+    ''' <summary>
+    ''' The notice of a configuration error: its image, subject, folder, computer and user. No mail
+    ''' server is part of the program's files, so the notice is the message returned.
+    ''' </summary>
+    Private Function SendNotification(ByVal imagen As String, ByVal asunto As String, ByVal carpeta As String, ByVal equipo As String, ByVal usuario As String, ByVal progreso As Object) As String
+        Return String.Format("{0}: {1} ({2}, {3})", asunto, carpeta, equipo, usuario)
+    End Function
+#End Region
 End Class
 End Namespace

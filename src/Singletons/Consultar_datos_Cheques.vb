@@ -5,6 +5,8 @@ Imports DevExpress.XtraBars
 
 Namespace Singletons
 Public Class ChequesForm
+    ' The screen the form opens on.
+    Private ReadOnly VGA As Rectangle = Screen.PrimaryScreen.Bounds
 
     Public Sub New()
         InitializeComponent()

@@ -73,7 +73,7 @@ Partial Public Class QueryRunner
     End Property
 
 
-    Private Sub RunMethod(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub RunMethod(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
 End Class

@@ -15,9 +15,10 @@ Partial Public NotInheritable Class SyncManager
     <DisallowConcurrentExecution()>
     Private NotInheritable Class SyncJob
         Implements IJob
-        Public Sub Execute(context As IJobExecutionContext) Implements IJob.Execute
+        Public Function Execute(context As IJobExecutionContext) As Task Implements IJob.Execute
             Call RunSync()
-        End Sub
+            Return Task.CompletedTask
+        End Function
     End Class
     Public Enum SyncModel As Integer
         Estandar = 1
@@ -108,6 +109,19 @@ Partial Public NotInheritable Class SyncManager
     Private _IsActivo, _BorrarLogsDispositivo As Boolean
     Private _Modelo As SyncModel
     Private _SincronizarCadaMin As Integer
+
+    ' An active manager runs SyncJob every SincronizarCadaMin minutes.
+    Private Sub Initialize()
+        If Not IsActivo Then Return
+        Dim scheduler = New StdSchedulerFactory().GetScheduler().Result
+        Dim job = JobBuilder.Create(Of SyncJob)().Build()
+        Dim trigger = TriggerBuilder.Create().StartNow().WithSimpleSchedule(Sub(x) x.WithIntervalInMinutes(SincronizarCadaMin).RepeatForever()).Build()
+        scheduler.ScheduleJob(job, trigger).Wait()
+        scheduler.Start().Wait()
+    End Sub
+
+    Private Shared Sub RunSync()
+    End Sub
 End Class
 Public NotInheritable Class EmptyHolder
 End Class

@@ -27,5 +27,29 @@ Public NotInheritable Class CountdownForm
 
     End Sub
 
+    ''' <summary>
+    ''' The count starts on opening, from Segundos.
+    ''' </summary>
+    Private Sub CountdownForm_Load(sender As Object, e As EventArgs)
+        LastDate = Date.Now
+        digitalGauge3.Text = CStr(Segundos)
+        Timer1.Start()
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' Each second takes one off the count, shows it and tells the listeners; at zero the count
+    ''' stops.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+        If Segundos > 0 Then Segundos -= 1
+        LastDate = Date.Now
+        digitalGauge3.Text = CStr(Segundos)
+        RaiseEvent SecondsChanged(Segundos)
+        If Segundos = 0 Then Timer1.Stop()
+    End Sub
+
 End Class
 End Namespace

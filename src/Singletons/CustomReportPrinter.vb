@@ -32,5 +32,17 @@ Namespace Singletons
             End If
         End Sub
 
+        Private Sub ApplyOption1()
+        End Sub
+
+        Private Sub ApplyOption2()
+        End Sub
+
+        Private Sub ApplyOption3()
+        End Sub
+
+        Private Sub ApplyOption4()
+        End Sub
+
     End Class
 End Namespace

@@ -23,6 +23,28 @@ Partial Public NotInheritable Class DashboardDesignerForm
         MyBase.Dispose(disposing)
     End Sub
 
+    Private _components As System.ComponentModel.IContainer
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me._components = New System.ComponentModel.Container()
+        Me.DashboardDesigner1 = New DevExpress.DashboardWin.DashboardDesigner()
+        Me.SuspendLayout()
+        '
+        'DashboardDesigner1
+        '
+        Me.DashboardDesigner1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DashboardDesigner1.Name = "DashboardDesigner1"
+        '
+        'DashboardDesignerForm
+        '
+        Me.ClientSize = New System.Drawing.Size(900, 600)
+        Me.Controls.Add(Me.DashboardDesigner1)
+        Me.Name = "DashboardDesignerForm"
+        Me.Text = "DashboardDesignerForm"
+        Me.ResumeLayout(False)
+    End Sub
+
     Friend WithEvents DashboardDesigner1 As DevExpress.DashboardWin.DashboardDesigner
     Friend WithEvents DashboardBarAndDockingController1 As DevExpress.DashboardWin.Native.DashboardBarAndDockingController
     Friend WithEvents FileNewBarItem1 As DevExpress.DashboardWin.Bars.FileNewBarItem

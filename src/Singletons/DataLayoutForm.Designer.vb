@@ -22,5 +22,34 @@ Partial Class DataLayoutForm
 
     Friend WithEvents DataLayoutControl1 As DevExpress.XtraDataLayout.DataLayoutControl
     Friend WithEvents LayoutControlGroup1 As DevExpress.XtraLayout.LayoutControlGroup
+
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.DataLayoutControl1 = New DevExpress.XtraDataLayout.DataLayoutControl()
+        Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.DataLayoutControl1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'DataLayoutControl1
+        '
+        Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataLayoutControl1.Name = "DataLayoutControl1"
+        Me.DataLayoutControl1.Root = Me.LayoutControlGroup1
+        '
+        'LayoutControlGroup1
+        '
+        Me.LayoutControlGroup1.Name = "LayoutControlGroup1"
+        '
+        'DataLayoutForm
+        '
+        Me.ClientSize = New System.Drawing.Size(400, 300)
+        Me.Controls.Add(Me.DataLayoutControl1)
+        Me.Name = "DataLayoutForm"
+        Me.Text = "DataLayoutForm"
+        Me.DataLayoutControl1.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class
 End Namespace

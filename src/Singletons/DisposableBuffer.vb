@@ -16,5 +16,12 @@ Namespace Singletons
             GC.SuppressFinalize(Me)
         End Sub
 
+        Private Sub ReleaseResources(disposing As Boolean)
+            If disposing Then ImageData = Nothing
+        End Sub
+
+        Public Function Decrypt(ByVal texto As String) As String
+        End Function
+
     End Class
 End Namespace

@@ -17,6 +17,132 @@ Partial Class DocumentApprovalForm
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
+
+    '''<summary>
+    '''Required method for Designer support - do not modify
+    '''the contents of this method with the code editor.
+    '''</summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.RibbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
+        Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
+        Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.RibbonStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.Compras_ReportesDS = New ElraDor.Compras_ReportesDS()
+        Me.DocumentosDatawareBindingSource = New BindingSource(Me.components)
+        Me.colIDDataware = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colIDDocumento = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colTipo = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colEstado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFileName = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colDescripcion = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemComboBox1 = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me.colFecha = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCreatedBy = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colCreatedTime = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colAprobadoPor = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFechaAprobado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colRevisadoPor = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFechaRevisado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colRazonAprobado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colImporteAprobado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.RibbonPageGroup2 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.BarButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem6 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem7 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem8 = New DevExpress.XtraBars.BarButtonItem()
+        Me.Status = New DevExpress.XtraBars.BarStaticItem()
+        '
+        'RibbonControl
+        '
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem3, Me.BarButtonItem4, Me.BarButtonItem5, Me.BarButtonItem6, Me.BarButtonItem7, Me.BarButtonItem8, Me.Status})
+        Me.RibbonControl.Pages.Add(Me.RibbonPage1)
+        Me.RibbonControl.StatusBar = Me.RibbonStatusBar
+        Me.RibbonPage1.Groups.Add(Me.RibbonPageGroup1)
+        Me.RibbonPage1.Groups.Add(Me.RibbonPageGroup2)
+        Me.RibbonPage1.Text = "RibbonPage1"
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem1)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem2)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem3)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem4)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem5)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem6)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem7)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem8)
+        Me.RibbonPageGroup1.Text = "RibbonPageGroup1"
+        Me.RibbonPageGroup2.Text = "RibbonPageGroup2"
+        Me.BarButtonItem1.Caption = "BarButtonItem1"
+        Me.BarButtonItem2.Caption = "BarButtonItem2"
+        Me.BarButtonItem3.Caption = "BarButtonItem3"
+        Me.BarButtonItem4.Caption = "BarButtonItem4"
+        Me.BarButtonItem5.Caption = "BarButtonItem5"
+        Me.BarButtonItem6.Caption = "BarButtonItem6"
+        Me.BarButtonItem7.Caption = "BarButtonItem7"
+        Me.BarButtonItem8.Caption = "BarButtonItem8"
+        Me.Status.Caption = "Status"
+        Me.RibbonStatusBar.ItemLinks.Add(Me.Status)
+        Me.RibbonStatusBar.Ribbon = Me.RibbonControl
+        Me.DocumentosDatawareBindingSource.DataMember = "Documentos_Dataware"
+        Me.DocumentosDatawareBindingSource.DataSource = Me.Compras_ReportesDS
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.DocumentosDatawareBindingSource
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.ViewCollection.Add(Me.GridView1)
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemComboBox1)
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colIDDataware, Me.colIDDocumento, Me.colTipo, Me.colEstado, Me.colFileName, Me.colDescripcion, Me.colFecha, Me.colCreatedBy, Me.colCreatedTime, Me.colAprobadoPor, Me.colFechaAprobado, Me.colRevisadoPor, Me.colFechaRevisado, Me.colRazonAprobado, Me.colImporteAprobado})
+        Me.colIDDataware.FieldName = "IDDataware"
+        Me.colIDDataware.Visible = True
+        Me.colIDDocumento.FieldName = "IDDocumento"
+        Me.colIDDocumento.Visible = True
+        Me.colTipo.FieldName = "Tipo"
+        Me.colTipo.Visible = True
+        Me.colEstado.FieldName = "Estado"
+        Me.colEstado.Visible = True
+        Me.colFileName.FieldName = "FileName"
+        Me.colFileName.Visible = True
+        Me.colDescripcion.FieldName = "Descripcion"
+        Me.colDescripcion.Visible = True
+        Me.colFecha.FieldName = "Fecha"
+        Me.colFecha.Visible = True
+        Me.colCreatedBy.FieldName = "CreatedBy"
+        Me.colCreatedBy.Visible = True
+        Me.colCreatedTime.FieldName = "CreatedTime"
+        Me.colCreatedTime.Visible = True
+        Me.colAprobadoPor.FieldName = "AprobadoPor"
+        Me.colAprobadoPor.Visible = True
+        Me.colFechaAprobado.FieldName = "FechaAprobado"
+        Me.colFechaAprobado.Visible = True
+        Me.colRevisadoPor.FieldName = "RevisadoPor"
+        Me.colRevisadoPor.Visible = True
+        Me.colFechaRevisado.FieldName = "FechaRevisado"
+        Me.colFechaRevisado.Visible = True
+        Me.colRazonAprobado.FieldName = "RazonAprobado"
+        Me.colRazonAprobado.Visible = True
+        Me.colImporteAprobado.FieldName = "ImporteAprobado"
+        Me.colImporteAprobado.Visible = True
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        '
+        'DocumentApprovalForm
+        '
+        Me.ClientSize = New System.Drawing.Size(900, 560)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.RibbonStatusBar)
+        Me.Controls.Add(Me.RibbonControl)
+        Me.Ribbon = Me.RibbonControl
+        Me.StatusBar = Me.RibbonStatusBar
+        Me.Name = "DocumentApprovalForm"
+        Me.Text = "DocumentApprovalForm"
+    End Sub
     Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
     Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup

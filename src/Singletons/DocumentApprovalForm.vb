@@ -48,5 +48,25 @@ Public NotInheritable Class DocumentApprovalForm
         End Set
     End Property
 
+    Private Sub OnFormLoad(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleCommandAction(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleDragOverForm(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleGridDragEnter(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleGridDragOver(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleGridDragDrop(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub HandleRefreshAction(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 End Class
 End Namespace

@@ -5,7 +5,7 @@ Public Class DocumentRelationsForm
         InitializeComponent()
         Me.Text = ModCompras.aempre
         Me.Icon = ModCompras.Icono
-        CambiarSkin()
+        BSkin(Me)
         ' InitializeComponent must run before these AddHandler calls, because the controls are
         ' created there and adding a handler to a control that is still Nothing would throw.
         AddHandler Me.FormClosing, AddressOf DocumentRelationsForm_FormClosing
@@ -78,5 +78,46 @@ Public Class DocumentRelationsForm
         Return MyBase.ProcessDialogKey(keyData)
     End Function
 
+    Private Sub DocumentRelationsForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub DocumentRelationsForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem8_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem9_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem10_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 End Class
 End Namespace

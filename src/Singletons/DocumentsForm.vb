@@ -25,5 +25,10 @@ Partial Public NotInheritable Class DocumentsForm
         AddHandler Load, AddressOf DocumentsForm_Load
     End Sub
 
+    Private Sub DocumentsForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub DocumentsForm_Load(sender As Object, e As EventArgs)
+    End Sub
 End Class
 End Namespace

@@ -12,5 +12,7 @@ Public NotInheritable Class DocumentsForm4
         AddHandler Me.Load, AddressOf DocumentsForm4_Load
     End Sub
 
+    Private Sub DocumentsForm4_Load(sender As Object, e As EventArgs)
+    End Sub
 End Class
 End Namespace

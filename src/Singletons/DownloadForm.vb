@@ -33,6 +33,43 @@ Public NotInheritable Class DownloadForm
     Public Event FileDownStarting As FileNameHandler
     Public Event FileDownFinished As CompletedHandler
 
+    ''' <summary>
+    ''' Downloads the files of ListadoArchivos in turn, telling the listeners when each starts and
+    ''' ends; a file that fails is skipped, and named when ShowWarnings is set.
+    ''' </summary>
+    Private Sub DownloadForm_Load(sender As Object, e As EventArgs)
+        _client = New WebClient()
+        ProgressBar1.Maximum = Math.Max(ListadoArchivos.Count, 1)
+        For Each archivo As FileEntry In ListadoArchivos
+            If Cancelar Then Exit For
+            _remoteUrl = archivo.ArchivoRemoto
+            _localPath = archivo.ArchivoLocal
+            If Not (DescargaSoloSiNoExiste AndAlso IO.File.Exists(_localPath)) Then
+                _currentFile = IO.Path.GetFileName(_localPath)
+                Label2.Text = If(ShowFullURL, _remoteUrl, _currentFile)
+                RaiseEvent FileDownStarting(_currentFile)
+                Try
+                    _client.DownloadFile(_remoteUrl, _localPath)
+                    Descargado = True
+                Catch ex As Exception
+                    If ShowWarnings Then DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message)
+                End Try
+                RaiseEvent FileDownFinished()
+            End If
+            ProgressBar1.Value += 1
+        Next
+        Completed = Not Cancelar
+    End Sub
+
+    Private Sub DownloadForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+        Cancelar = True
+    End Sub
+
+    Private Sub btnCancel_Click(sender As Object, e As EventArgs)
+        Cancelar = True
+        Close()
+    End Sub
+
     Public NotInheritable Class FileEntry
         Sub New(remoteFile As String, localFile As String)
             ArchivoRemoto = remoteFile

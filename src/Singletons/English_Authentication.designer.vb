@@ -29,6 +29,13 @@ Partial Public NotInheritable Class HeaderInjector
         NoCompanyCredentials = GetCredentials()
     End Sub
 
+    ''' <summary>
+    ''' The user and password of the request as basic credentials (base64 of "user:password").
+    ''' </summary>
+    Private Function GetCredentials() As String
+        Return Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(NoCompanyUser & ":" & NoCompanyPassword))
+    End Function
+
     Public Sub AfterReceiveReply(ByRef reply As Message, correlationState As Object) Implements IClientMessageInspector.AfterReceiveReply
 
     End Sub

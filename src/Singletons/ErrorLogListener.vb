@@ -15,15 +15,15 @@ Friend NotInheritable Class ErrorLogListener
         End Get
     End Property
 
-    Public Sub JobExecutionVetoed(ByVal context As IJobExecutionContext) Implements IJobListener.JobExecutionVetoed
+    Public Function JobExecutionVetoed(ByVal context As IJobExecutionContext, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobExecutionVetoed
+        Return Task.CompletedTask
+    End Function
 
-    End Sub
+    Public Function JobToBeExecuted(ByVal context As IJobExecutionContext, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobToBeExecuted
+        Return Task.CompletedTask
+    End Function
 
-    Public Sub JobToBeExecuted(ByVal context As IJobExecutionContext) Implements IJobListener.JobToBeExecuted
-
-    End Sub
-
-    Public Sub JobWasExecuted(ByVal context As IJobExecutionContext, ByVal jobException As JobExecutionException) Implements IJobListener.JobWasExecuted
+    Public Function JobWasExecuted(ByVal context As IJobExecutionContext, ByVal jobException As JobExecutionException, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobWasExecuted
         If AppGlobals.UserSession IsNot Nothing Then
             ' The result is logged only when the session mode is 1 and the result is not Nothing;
             ' it is converted to text with CStr.
@@ -31,6 +31,7 @@ Friend NotInheritable Class ErrorLogListener
                 AppGlobals.UserSession.Log.Agregar(CStr(context.Result))
             End If
         End If
-    End Sub
+        Return Task.CompletedTask
+    End Function
 End Class
 End Namespace

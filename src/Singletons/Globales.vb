@@ -39,5 +39,20 @@ Module Globales
         Trace.WriteLine(String.Format("{0:yyyy-MM-dd HH:mm:ss} {1}", Date.Now, Texto))
     End Sub
 
+    ''' <summary>
+    ''' Applies the look and feel setting to a screen. The DevExpress stand-in has no skins, so the
+    ''' screen keeps its plain look.
+    ''' </summary>
+    Public Sub BSkin(Forma As Form)
+    End Sub
+
+End Module
+
+''' <summary>
+''' The skins a screen offers. The DevExpress stand-in has no skins, so there are none to load.
+''' </summary>
+Module bSkins
+    Public Sub InitSkins(Forma As Form)
+    End Sub
 End Module
 End Namespace

@@ -17,6 +17,13 @@ Namespace Singletons
             Me.InitializeCell()
         End Sub
 
+        ''' <summary>
+        ''' The cell starts as the focused cell of the painter's view.
+        ''' </summary>
+        Private Sub InitializeCell()
+            Me._Celda = New GridCell(Grilla.FocusedRowHandle, Grilla.FocusedColumn)
+        End Sub
+
         Public ReadOnly Property Grilla As GridView
             Get
                 Return Me._Painter.GridView

@@ -53,6 +53,16 @@ Namespace Singletons
             End Set
         End Property
 
+        ''' <summary>
+        ''' Repaints the grid so that its Paint handler shows the current state.
+        ''' </summary>
+        Private Sub UpdateLoadMessage()
+            Me.GridControl.Invalidate()
+        End Sub
+
+        Private Sub GridControl_Paint(sender As Object, e As PaintEventArgs)
+        End Sub
+
         Private ReadOnly Property XPaint As XPaint
             Get
                 Return _XPaint

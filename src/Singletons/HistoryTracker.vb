@@ -76,5 +76,16 @@ Namespace Singletons
         Public Function GetStoredText() As String
             Return Me.textValue
         End Function
+
+        ''' <summary>
+        ''' Shows the text on the bar item that this tracker was given.
+        ''' </summary>
+        Private Sub UpdateDisplay(ByVal e As String)
+            If Me.editItem IsNot Nothing Then Me.editItem.EditValue = e
+            If Me.staticItem IsNot Nothing Then Me.staticItem.Caption = e
+        End Sub
+
+        Private Sub Item_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        End Sub
     End Class
 End Namespace

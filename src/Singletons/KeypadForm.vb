@@ -103,5 +103,30 @@ Public NotInheritable Class KeypadForm
         TextEdit1.Properties.UseSystemPasswordChar = PrimaryResource.GetConstant(1208084) <> 0
     End Sub
 
+    Private Sub KeypadForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub KeypadForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    ''' <summary>
+    ''' A key types its caption at the end of the editor.
+    ''' </summary>
+    Private Sub KeypadButton_Click(sender As Object, e As EventArgs)
+        TextEdit1.EditValue = CStr(TextEdit1.EditValue) & CType(sender, DevExpress.XtraEditors.SimpleButton).Text
+    End Sub
+
+    Private Sub TextEdit1_KeyDown(sender As Object, e As KeyEventArgs)
+    End Sub
+
+    Private Sub TextEdit1_EditValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton43_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton44_Click(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

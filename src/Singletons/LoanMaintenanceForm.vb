@@ -63,6 +63,7 @@ Partial Public NotInheritable Class LoanMaintenanceForm
     End Sub
 
     Private Sub LoanMaintenanceForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaAsync.RunWorkerAsync()
     End Sub
 
     Private Sub LoanMaintenanceForm_Shown(ByVal sender As Object, ByVal e As EventArgs)
@@ -123,9 +124,25 @@ Partial Public NotInheritable Class LoanMaintenanceForm
     End Sub
 
     Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and SYSAVIA_RRHH takes them in RunWorkerCompleted.
+        Dim Datos As New DataSet()
+        Using Conexion As New SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+            For Each Tabla In {"Areas", "Sucursales"}
+                Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM " & Tabla, Conexion)
+                    Adaptador.Fill(Datos, Tabla)
+                End Using
+            Next
+        End Using
+        e.Result = Datos
     End Sub
 
     Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA_RRHH.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
 End Class

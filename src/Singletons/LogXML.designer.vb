@@ -71,7 +71,23 @@ Partial Public NotInheritable Class Logger
         End Set
     End Property
 
+    ''' <summary>
+    ''' Whether this log is switched on for its process.
+    ''' </summary>
+    Public Property Habilitado As Boolean
+
+    ''' <summary>
+    ''' Appends one line to ArchivoLog: the time, the text and its three data, tab separated.
+    ''' </summary>
+    Public Sub WriteToLog(ByVal Texto As String, ByVal Dato1 As String, ByVal Dato2 As String, ByVal Dato3 As String)
+        IO.File.AppendAllText(ArchivoLog, String.Join(vbTab, Date.Now.ToString("s"), Texto, Dato1, Dato2, Dato3) & Environment.NewLine)
+    End Sub
+
 #Region " IDisposable Support "
+    Private Sub Dispose(ByVal disposing As Boolean)
+        disposedValue = True
+    End Sub
+
     ' Este código se agregó para implementar correctamente el modelo descartable.
     Public Sub Dispose() Implements IDisposable.Dispose
         ' No cambie este código. Coloque el código de limpieza en Dispose(ByVal disposing As Boolean).

@@ -138,7 +138,7 @@ Public Property CuentaBancaria As String = SecondaryResource.GetString2(412952)
 Private _Historial As HistoryTracker
 Friend Property POS_Complementos As DataSetHolder
 
-Public Property Localizer As Translator2 = New Translator2(Me)
+Public Property Localizer As Localizer = New Localizer(Me)
 Public Property CurrentGrupo() As String = ""
 Public Property CurrentCategoria() As String = ""
 Private _Bandera2 As Boolean = (PrimaryResource.GetConstant(1129796) <> 0)
@@ -162,10 +162,20 @@ End Enum
 
 ''' <summary>
 ''' Field initializers run before InitializeComponent, so controls such as LastIDLbl are still
-''' Nothing while they run. Translator2 receives the form before its controls exist.
+''' Nothing while they run. Localizer receives the form before its controls exist.
 ''' </summary>
 Public Sub New()
     InitializeComponent()
+End Sub
+
+''' <summary>
+''' The store the branch settings are written to: the program's settings.
+''' </summary>
+Private Function GetSettingsStore() As Object
+    Return My.Settings
+End Function
+
+Private Sub RefreshSucursal()
 End Sub
 
 End Class

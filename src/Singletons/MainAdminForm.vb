@@ -9,5 +9,8 @@ Public NotInheritable Class MainAdminForm
         ' Load handler is attached by hand, after designer controls are built.
         AddHandler Load, AddressOf MainAdminForm_Load
     End Sub
+    Private Sub MainAdminForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

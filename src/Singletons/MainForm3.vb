@@ -141,5 +141,68 @@ Public NotInheritable Class MainForm3
     End Sub
 
 #End Region
+    Private Sub MainForm3_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub MainForm3_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub RibbonControl1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub ViewDetalleCompras_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub ViewCuentas_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ViewCuentas_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub GridViewGrupos_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs)
+    End Sub
+
+    Private Sub GridViewCatagorias_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs)
+    End Sub
+
+    Private Sub GridViewProductos_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RadioGroup1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub RadioGroup1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub ImprimirBtn_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

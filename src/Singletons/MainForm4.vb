@@ -13,7 +13,7 @@ Public NotInheritable Class MainForm4
 
 #Region "HERENCIA"
     Private WithEvents MoverArchivoTask As TaskWorker
-    Public Property Localizer As ResourceLocalizer
+    Public Property Localizer As Localizer
 #End Region
 
     Dim ds As New DataSet
@@ -56,6 +56,48 @@ Public NotInheritable Class MainForm4
         AddHandler Me.HyperlinkLabelControl1.Click, AddressOf Me.HyperlinkLabelControl1_Click
         AddHandler Me.SimpleButton7.Click, AddressOf Me.SimpleButton7_Click
         AddHandler Me.MoverArchivoTask.DoWork, AddressOf Me.CopyWorker_DoWork
+    End Sub
+
+    Private Sub MainForm4_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TextEdit1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton6_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub LookUpEdit1_ProcessNewValue(sender As Object, e As DevExpress.XtraEditors.Controls.ProcessNewValueEventArgs)
+    End Sub
+
+    Private Sub HyperlinkLabelControl1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton7_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub CopyWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub inicia()
+    End Sub
+
+    Private Sub LlenarAnioSesion()
     End Sub
 
 End Class

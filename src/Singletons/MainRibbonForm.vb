@@ -11,5 +11,8 @@ Public Class MainRibbonForm
         AddHandler Me.Load, AddressOf MainRibbonForm_Load
     End Sub
 
+    Private Sub MainRibbonForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -17,5 +17,11 @@ Public NotInheritable Class MainRibbonForm3
         AddHandler TileNavPane1.ElementClick, AddressOf TileNavPane1_ElementClick
     End Sub
 
+    Private Sub MainRibbonForm3_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub TileNavPane1_ElementClick(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -10,5 +10,11 @@ Public NotInheritable Class MemoDialog
         AddHandler SimpleButton2.Click, AddressOf SimpleButton2_Click
     End Sub
 
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -128,6 +128,16 @@ Public NotInheritable Class NotificationsForm
         LastCount = Cantidad
     End Sub
 
+    ''' <summary>
+    ''' Reloads the notifications.
+    ''' </summary>
+    Private Sub ActualizarDatos()
+        CargaDatos()
+    End Sub
+
+    Private Sub Notificar(Valor1 As Integer, Valor2 As Object, Valor3 As Integer, Valor4 As Object)
+    End Sub
+
     Public Function GetLastCount() As Integer
         Return LastCount
     End Function

@@ -38,6 +38,20 @@ Public NotInheritable Class OfflineSyncSettings
             _ErroresLog = value
         End Set
     End Property
+
+    ''' <summary>
+    ''' While active, the sync job runs on the shared scheduler every SincronizarCadaSegunos
+    ''' seconds, once at a time, and SyncJobListener hears each run.
+    ''' </summary>
+    Public Sub Iniciar()
+        If Not IsActivo Then Return
+        Dim job As IJobDetail = JobBuilder.Create(Of OfflineSyncJob)().WithIdentity("OfflineSyncJob").Build()
+        If SchedulerHost.Scheduler.CheckExists(job.Key).Result Then Return
+        Dim trigger As ITrigger = TriggerBuilder.Create().StartNow().WithSimpleSchedule(Function(x) x.WithIntervalInSeconds(SincronizarCadaSegunos).RepeatForever()).Build()
+        SchedulerHost.Scheduler.ListenerManager.AddJobListener(New SyncJobListener(), Impl.Matchers.KeyMatcher(Of JobKey).KeyEquals(job.Key))
+        SchedulerHost.Scheduler.ScheduleJob(job, trigger).Wait()
+        SchedulerHost.Scheduler.Start().Wait()
+    End Sub
     ''' <summary>
     ''' Quartz never runs two instances of this job under the same job key at once. A long sync
     ''' delays the next trigger instead of overlapping it.
@@ -59,9 +73,39 @@ Public NotInheritable Class OfflineSyncSettings
 
         Property Log() As New Logger("")
 
-        Sub Execute(ByVal context As IJobExecutionContext) _
+        Function Execute(ByVal context As IJobExecutionContext) As Task _
                     Implements IJob.Execute
             LogSucces(context, sendListener(context))
+            Return Task.CompletedTask
+        End Function
+
+        ''' <summary>
+        ''' Reads each file waiting in the offline folder into one DataSet and moves it to the
+        ''' synchronized folder. A file that can't be read is named in Errores and, with MoveOnError,
+        ''' moved to the error folder. The DataSet is the run's result, which the listeners take.
+        ''' </summary>
+        Private Function sendListener(ByVal context As IJobExecutionContext) As DataSet
+            Dim ds As New DataSet
+            If IO.Directory.Exists(CarpetaOffline) Then
+                For Each archivo As String In IO.Directory.GetFiles(CarpetaOffline)
+                    Dim destino As String = CarpetaOfflineSincronizada
+                    Try
+                        ds.ReadXml(archivo)
+                    Catch ex As Exception
+                        Errores &= archivo & ": " & ex.Message & vbCrLf
+                        If Not MoveOnError Then Continue For
+                        destino = CarpetaOfflineErrores
+                    End Try
+                    IO.Directory.CreateDirectory(destino)
+                    IO.File.Move(archivo, IO.Path.Combine(destino, IO.Path.GetFileName(archivo)))
+                Next
+            End If
+            context.Result = ds
+            Return ds
+        End Function
+
+        Private Sub LogSucces(ByVal context As IJobExecutionContext, ByVal ds As DataSet)
+            Log.WriteToLog(context.JobDetail.Key.Name, CStr(ds.Tables.Count), Errores, "")
         End Sub
 
 

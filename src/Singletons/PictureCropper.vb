@@ -23,7 +23,7 @@ Partial Friend NotInheritable Class PictureCropper
 
     Public Sub New(PictureEdit1 As DevExpress.XtraEditors.PictureEdit)
         Me.PictureBox = PictureEdit1
-        EstablecerCaptura(False)
+        ToggleMouseEvents(False)
     End Sub
 
     Property PictureBox() As DevExpress.XtraEditors.PictureEdit
@@ -55,6 +55,14 @@ Partial Friend NotInheritable Class PictureCropper
     Public Function IsMouseEnabled() As Boolean
         Return _TomandoFoto
     End Function
+
+    ''' <summary>
+    ''' Marks where the click that starts a crop fell.
+    ''' </summary>
+    Private Sub PictureBox_MouseDown(sender As Object, e As MouseEventArgs)
+        _MouseDown = True
+        _PuntoClick = e.Location
+    End Sub
 
     Property CuadroFoto() As Rectangle
         Get

@@ -17,5 +17,34 @@ Public NotInheritable Class PurchaseDetailsForm2
         AddHandler SimpleButton5.Click, AddressOf SimpleButton5_Click
     End Sub
 
+    Private Sub PurchaseDetailsForm2_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub PurchaseDetailsForm2_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton4_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub SimpleButton5_Click(sender As Object, e As EventArgs)
+    End Sub
 End Class
 End Namespace

@@ -16,5 +16,8 @@ Partial Public Class QueryParameters
         Recompone_Variables_Original()
     End Sub
 
+    Private Sub Recompone_Variables_Original()
+    End Sub
+
 End Class
 End Namespace

@@ -160,5 +160,77 @@ Public NotInheritable Class ReceivablesForm
     Private Sub BarButtonItem35_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem35.ItemClick
         Pasar_Pago()
     End Sub
+
+    Private Sub Cargar()
+        ' The table the grid shows is read again; a missing server shows its error in the caption.
+        Try
+            Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM Documentos", My.Settings.ValleNexConnectionString)
+                SYSAVIA.Documentos.Clear()
+                Adaptador.Fill(SYSAVIA.Documentos)
+            End Using
+        Catch ex As SqlClient.SqlException
+            Me.Text = ex.Message
+        End Try
+    End Sub
+
+    Private Sub Seleccionar_Cierre_Provisional(ByVal IDDocumento As Integer)
+    End Sub
+
+    Private Sub Facturar()
+    End Sub
+
+    Private Sub Cobrar_Cuenta()
+    End Sub
+
+    Private Sub Cancelar_Documento()
+    End Sub
+
+    Private Sub Actualizar_Cancelar()
+    End Sub
+
+    Private Sub Ver_Solicitud_Factura()
+    End Sub
+
+    Private Sub ImprimirReceiving()
+    End Sub
+
+    Private Sub Detalle_Documento()
+    End Sub
+
+    Private Sub Traspasar_Documento()
+    End Sub
+
+    Private Sub ImprimirRecivingNoChina()
+    End Sub
+
+    Private Sub Facturar_Efectivo()
+    End Sub
+
+    Private Sub ImprimirRecivingCocina(ByVal Copias As Integer)
+    End Sub
+
+    Private Sub Imprimir()
+    End Sub
+
+    Private Sub Cobrar_Efectivo()
+    End Sub
+
+    Private Sub Facturar_CincoPorciento()
+    End Sub
+
+    Private Sub Imprimir_Factura_PDF()
+    End Sub
+
+    Private Sub Devolver()
+    End Sub
+
+    Private Sub Pasar_Habitacion()
+    End Sub
+
+    Private Sub Liberar_Factura()
+    End Sub
+
+    Private Sub Pasar_Pago()
+    End Sub
 End Class
 End Namespace

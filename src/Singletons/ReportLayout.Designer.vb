@@ -23,5 +23,31 @@ Partial Class ReportLayout
     Friend WithEvents Detail As DevExpress.XtraReports.UI.DetailBand
     Friend WithEvents TopMargin As DevExpress.XtraReports.UI.TopMarginBand
     Friend WithEvents BottomMargin As DevExpress.XtraReports.UI.BottomMarginBand
+
+    'NOTE: The following procedure is required by the Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        '
+        'TopMargin
+        '
+        Me.TopMargin.Name = "TopMargin"
+        '
+        'Detail
+        '
+        Me.Detail.Name = "Detail"
+        '
+        'BottomMargin
+        '
+        Me.BottomMargin.Name = "BottomMargin"
+        '
+        'ReportLayout
+        '
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.Detail, Me.BottomMargin})
+        Me.Name = "ReportLayout"
+    End Sub
+
 End Class
 End Namespace

@@ -250,5 +250,29 @@ Namespace Singletons
 
         Private m_ForzaActualizar As Boolean = PrimaryResource.GetConstant(1642620) <> 0
 
+        ''' <summary>
+        ''' The value an edit item holds.
+        ''' </summary>
+        Public Function Parse(ByVal editItem As Object) As Object
+            If editItem Is Nothing Then Return Nothing
+            Return editItem.EditValue
+        End Function
+
+        ''' <summary>
+        ''' The value as a number; zero when it is none.
+        ''' </summary>
+        Public Function ToNumber(ByVal value As Object) As Double
+            If IsNumeric(value) Then Return CDbl(value)
+            Return 0
+        End Function
+
+        Public Function ToText(ByVal value As Object) As String
+            Return Convert.ToString(value)
+        End Function
+
+        Public Function ToCaption(ByVal value As Object) As String
+            Return Convert.ToString(value)
+        End Function
+
     End Class
 End Namespace

@@ -26,5 +26,12 @@ Partial Public Class ReportPrinter
         ' The handler keeps this instance referenced while the report's PrintingSystem lives.
         AddHandler Reporte.PrintingSystem.StartPrint, AddressOf SetCopies
     End Sub
+
+    ''' <summary>
+    ''' Gives the document about to print the number of copies asked for.
+    ''' </summary>
+    Private Sub SetCopies(sender As Object, e As PrintDocumentEventArgs)
+        e.PrintDocument.PrinterSettings.Copies = CShort(_NumeroCopias)
+    End Sub
 End Class
 End Namespace

@@ -8,5 +8,11 @@ Public NotInheritable Class RibbonFlyoutForm
         AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
     End Sub
 
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

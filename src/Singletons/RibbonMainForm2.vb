@@ -26,12 +26,11 @@ Public NotInheritable Class RibbonMainForm2
     Private Sub RibbonMainForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Principal = Me
         Text = Area
-        EJECUVITO_DS.ReadXml(IO.Path.Combine(Application.StartupPath, "SystemMenu.xml"))
+        EJECUVITO_DS.ReadXml(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "SystemMenu.xml"))
         MenuData = EJECUVITO_DS
         SystemMenuBindingSource.Filter = String.Format("{0} = '{1}' OR {0} = 'General'", EJECUVITO_DS._SystemMenu.SYSM_LOOKANDFEELColumn.ColumnName, Area.Replace("'", "''"))
-        SystemMenu.DataSource = SystemMenuBindingSource
-        MenuForm.SystemMenuBindingSource.DataMember = ""
-        MenuForm.SystemMenuBindingSource.DataSource = SystemMenu
+        MenuForm.EJECUVITO_DS.Merge(EJECUVITO_DS._SystemMenu)
+        MenuForm.SystemMenuBindingSource.Filter = SystemMenuBindingSource.Filter
         MenuForm.MdiParent = Me
         MenuForm.Show()
     End Sub

@@ -13,5 +13,8 @@ Public NotInheritable Class SplashForm
         AddHandler Me.Load, AddressOf SplashForm_Load
 
     End Sub
+    Private Sub SplashForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -19,5 +19,12 @@ Public Module StandardModuleOne
         Closed = 3
     End Enum
 
+    ''' <summary>
+    ''' Whether the checked texts are applied; nothing in the program turns them off.
+    ''' </summary>
+    Public Function IsActive() As Boolean
+        Return True
+    End Function
+
 End Module
 End Namespace

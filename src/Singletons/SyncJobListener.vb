@@ -15,19 +15,19 @@ Friend NotInheritable Class SyncJobListener
         End Get
     End Property
 
-    Public Sub JobExecutionVetoed(ByVal context As IJobExecutionContext) Implements IJobListener.JobExecutionVetoed
+    Public Function JobExecutionVetoed(ByVal context As IJobExecutionContext, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobExecutionVetoed
+        Return Task.CompletedTask
+    End Function
 
-    End Sub
-
-    Public Sub JobToBeExecuted(ByVal context As IJobExecutionContext) Implements IJobListener.JobToBeExecuted
-
-    End Sub
+    Public Function JobToBeExecuted(ByVal context As IJobExecutionContext, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobToBeExecuted
+        Return Task.CompletedTask
+    End Function
 
     ''' <summary>
     ''' Runs after each job it is registered for, even when jobException is set. It does nothing
     ''' without a user session or when the result yields no DataSet.
     ''' </summary>
-    Public Sub JobWasExecuted(ByVal context As IJobExecutionContext, ByVal jobException As JobExecutionException) Implements IJobListener.JobWasExecuted
+    Public Function JobWasExecuted(ByVal context As IJobExecutionContext, ByVal jobException As JobExecutionException, Optional ByVal cancellationToken As Threading.CancellationToken = Nothing) As Task Implements IJobListener.JobWasExecuted
         If AppGlobals.UserSession IsNot Nothing Then
             ' para recuperar los datos deserealizados del job 
             Dim ds As DataSet = Job_Helper.getDataSet(context.Result)
@@ -40,7 +40,10 @@ Friend NotInheritable Class SyncJobListener
             End If
 
         End If
+        Return Task.CompletedTask
+    End Function
 
+    Private Sub ActualizarListaConfig(ByVal lista As Object)
     End Sub
 End Class
 End Namespace

@@ -13,5 +13,11 @@ Public NotInheritable Class TabbedDocumentForm
         AddHandler TabbedView1.DocumentClosed, AddressOf OnTabbedDocumentChanged
     End Sub
 
+    Private Sub OnDocumentEvent(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub OnTabbedDocumentChanged(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -28,6 +28,32 @@ Partial Friend NotInheritable Class TextEvaluator
                 ProcesarFuncion()
             End If
         End Sub
+
+        ''' <summary>
+        ''' The text is valid when it holds the function's name.
+        ''' </summary>
+        Private Function EsFuncionValida() As Boolean
+            IsValid = TextoFuncion <> "" AndAlso TextoEvaluar.Contains(TextoFuncion)
+            If Not IsValid Then LastError = TextoFuncion
+            Return IsValid
+        End Function
+
+        ''' <summary>
+        ''' Takes the function's full text, from its name to FinFuncionChar, and reads its
+        ''' parameters as name/value pairs.
+        ''' </summary>
+        Private Sub ProcesarFuncion()
+            Dim inicio As Integer = TextoEvaluar.IndexOf(TextoFuncion)
+            Dim fin As Integer = If(FinFuncionChar = "", -1, TextoEvaluar.IndexOf(FinFuncionChar, inicio + TextoFuncion.Length))
+            If fin < 0 Then fin = TextoEvaluar.Length - FinFuncionChar.Length
+            FullFunctionText = TextoEvaluar.Substring(inicio, fin + FinFuncionChar.Length - inicio)
+            Dim cuerpo As String = TextoEvaluar.Substring(inicio + TextoFuncion.Length, fin - inicio - TextoFuncion.Length)
+            Parametros.Clear()
+            For Each parametro As String In cuerpo.Split({SeparadorParametros}, StringSplitOptions.RemoveEmptyEntries)
+                Dim datos As String() = parametro.Split({SeparadorDatosParametro}, 2, StringSplitOptions.None)
+                Parametros(datos(0)) = If(datos.Length > 1, datos(1), "")
+            Next
+        End Sub
     End Class
 
 End Class

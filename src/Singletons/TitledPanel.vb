@@ -52,6 +52,13 @@ Namespace Singletons
             End Set
         End Property
 
+        ''' <summary>
+        ''' The panel's frame shows the control's text as its title only while ShowTitle is set.
+        ''' </summary>
+        Private Sub ColocarBordes()
+            RestaurantPanel.Text = If(bShowTitle, Me.Text, "")
+        End Sub
+
         Public Delegate Sub SelectionHandler(ByVal sender As Object, ByVal e As EventArgs)
         Public Delegate Sub ChangeHandler(ByVal sender As Object, ByVal e As EventArgs)
         Public Delegate Sub ConfirmHandler(ByVal sender As Object, ByVal e As EventArgs)

@@ -50,5 +50,88 @@ Partial Public NotInheritable Class TriggerMaintenanceForm
     Friend WithEvents colOrdenEjecucion As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents colRequisitoEjecucionSQL As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
     Friend WithEvents colQueryExpresionEjecucion As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+
+    'Required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.RibbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
+        Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.RibbonStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.BandedGrid.AdvBandedGridView()
+        Me.SYSAVIA_Administracion = New ElraDor.SYSAVIA_Administracion()
+        Me.SystemTriggersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.SuspendLayout()
+        '
+        'RibbonControl
+        '
+        Me.RibbonControl.ExpandCollapseItem.Id = 0
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.RibbonControl.ExpandCollapseItem, Me.BarButtonItem1})
+        Me.RibbonControl.MaxItemId = 2
+        Me.RibbonControl.Name = "RibbonControl"
+        Me.RibbonControl.Pages.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPage() {Me.RibbonPage1})
+        Me.RibbonControl.StatusBar = Me.RibbonStatusBar
+        '
+        'BarButtonItem1
+        '
+        Me.BarButtonItem1.Caption = "BarButtonItem1"
+        Me.BarButtonItem1.Id = 1
+        Me.BarButtonItem1.Name = "BarButtonItem1"
+        '
+        'RibbonPage1
+        '
+        Me.RibbonPage1.Groups.AddRange(New DevExpress.XtraBars.Ribbon.RibbonPageGroup() {Me.RibbonPageGroup1})
+        Me.RibbonPage1.Name = "RibbonPage1"
+        Me.RibbonPage1.Text = "RibbonPage1"
+        '
+        'RibbonPageGroup1
+        '
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem1)
+        Me.RibbonPageGroup1.Name = "RibbonPageGroup1"
+        Me.RibbonPageGroup1.Text = "RibbonPageGroup1"
+        '
+        'RibbonStatusBar
+        '
+        Me.RibbonStatusBar.Name = "RibbonStatusBar"
+        Me.RibbonStatusBar.Ribbon = Me.RibbonControl
+        '
+        'GridControl1
+        '
+        Me.GridControl1.DataSource = Me.SystemTriggersBindingSource
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.Name = "GridControl1"
+        Me.GridControl1.ViewCollection.AddRange(New DevExpress.XtraGrid.Views.Base.BaseView() {Me.GridView1})
+        '
+        'GridView1
+        '
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridView1.Name = "GridView1"
+        '
+        'SystemTriggersBindingSource
+        '
+        Me.SystemTriggersBindingSource.DataMember = "_SystemTriggers"
+        Me.SystemTriggersBindingSource.DataSource = Me.SYSAVIA_Administracion
+        '
+        'SYSAVIA_Administracion
+        '
+        Me.SYSAVIA_Administracion.DataSetName = "SYSAVIA_Administracion"
+        '
+        'TriggerMaintenanceForm
+        '
+        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.Controls.Add(Me.GridControl1)
+        Me.Controls.Add(Me.RibbonStatusBar)
+        Me.Controls.Add(Me.RibbonControl)
+        Me.Name = "TriggerMaintenanceForm"
+        Me.Ribbon = Me.RibbonControl
+        Me.StatusBar = Me.RibbonStatusBar
+        Me.Text = "TriggerMaintenanceForm"
+        Me.ResumeLayout(False)
+    End Sub
+
 End Class
 End Namespace

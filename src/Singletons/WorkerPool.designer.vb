@@ -49,6 +49,9 @@ Partial Public NotInheritable Class WorkerPool
         Initialize()
     End Sub
     Public Event DatosRecibidos As DataEventHandler
+
+    Private Sub Initialize()
+    End Sub
     Property DataStore() As DataSet
         Get
             Return ds_

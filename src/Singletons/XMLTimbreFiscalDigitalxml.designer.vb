@@ -48,7 +48,16 @@ Partial Public NotInheritable Class FormAlerter
     End Sub
 #End Region
 
+    ' An alert that is clicked or closed closes its owner form when AutoCloseOwnerForm is set.
     Private Sub AltertaControl_Alert(ByVal sender As Object, ByVal e As EventArgs)
+        If CloseOwnerForm AndAlso formOwner IsNot Nothing Then formOwner.Close()
+    End Sub
+
+    Private Sub Dispose(ByVal disposing As Boolean)
+        If Not disposedValue Then
+            If disposing Then AltertaControl.Dispose()
+            disposedValue = True
+        End If
     End Sub
 
 End Class

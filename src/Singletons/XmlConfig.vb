@@ -13,5 +13,8 @@ Partial Public Class XmlConfig
     Sub New()
         LoadDocument()
     End Sub
+
+    Private Sub LoadDocument()
+    End Sub
 End Class
 End Namespace

@@ -16,5 +16,23 @@ Partial Public NotInheritable Class XmlConfiguration
         InitializeNamespaceManager()
         ReadVersion()
     End Sub
+
+    ''' <summary>
+    ''' NSM knows the prefixes that the document's root declares.
+    ''' </summary>
+    Private Sub InitializeNamespaceManager()
+        NSM = New XmlNamespaceManager(Document.NameTable)
+        For Each Atributo As XmlAttribute In Document.DocumentElement.Attributes
+            If Atributo.Prefix = "xmlns" Then NSM.AddNamespace(Atributo.LocalName, Atributo.Value)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The root's Version attribute, where it has one, replaces the default version.
+    ''' </summary>
+    Private Sub ReadVersion()
+        Dim Version As String = Document.DocumentElement.GetAttribute("Version")
+        If Version <> "" Then VersionStr = Version
+    End Sub
 End Class
 End Namespace

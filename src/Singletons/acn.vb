@@ -223,6 +223,26 @@ Partial Public NotInheritable Class XmlElementRecord
         End Set
     End Property
 
+    ''' <summary>
+    ''' The text of the entry named key under node; empty when there is none.
+    ''' </summary>
+    Private Function ReadXMLNode(ByVal node As Xml.XmlNode, ByVal key As String) As String
+        Dim entry As Xml.XmlNode = node.SelectSingleNode(key)
+        If entry Is Nothing Then Return ""
+        Return entry.InnerText
+    End Function
+
+    ''' <summary>
+    ''' Writes value as the text of the entry named key under node, adding the entry when it is
+    ''' missing. Every caller passes the two trailing texts empty.
+    ''' </summary>
+    Private Sub SaveIniP(ByVal node As Xml.XmlNode, ByVal key As String, ByVal value As String, ByVal section As String, ByVal comment As String)
+        Dim entry As Xml.XmlNode = node.SelectSingleNode(key)
+        If entry Is Nothing Then entry = node.AppendChild(Doc.CreateElement(key))
+        entry.InnerText = value
+    End Sub
+
+
 #End Region
 End Class
 End Namespace

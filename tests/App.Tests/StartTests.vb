@@ -1,5 +1,8 @@
 Imports System.Reflection
 
+' WinForms under Mono runs on one thread at a time: the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' The start job: the application object makes MainMenuForm its main form, and the form loads.
 Public Class StartTests
 

@@ -1,3 +1,4 @@
+Imports ElraDor.IxvibexActivar
 Namespace ElraDor.IxvibexA
 ''' <summary>
 ''' The ConfigurationName must match the contract attribute of a client endpoint in the application

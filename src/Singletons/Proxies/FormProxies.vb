@@ -545,8 +545,8 @@ Namespace Singletons
     End Class
 
     Friend NotInheritable Class Sentinel1525
-        Friend Shared Function GetSource(ByVal form As Object) As Object
-            Return FormMember.Read(form, "StatusA")
+        Friend Shared Function GetSource(ByVal form As Object) As DevExpress.XtraBars.BarEditItem
+            Return CType(FormMember.Read(form, "StatusA"), DevExpress.XtraBars.BarEditItem)
         End Function
     End Class
 

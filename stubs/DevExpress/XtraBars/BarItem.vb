@@ -28,9 +28,7 @@ Namespace DevExpress.XtraBars
             End Get
             Set(value As String)
                 _caption = value
-                For Each b In _buttons
-                    b.Text = ButtonText()
-                Next
+                RefreshButtons()
             End Set
         End Property
 
@@ -66,9 +64,10 @@ Namespace DevExpress.XtraBars
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
-        Protected Overridable Function ButtonText() As String
-            Return _caption
-        End Function
+        ' Shows the item's caption, or value, on one of its buttons.
+        Protected Overridable Sub ShowOn(button As ToolStripItem)
+            button.Text = _caption
+        End Sub
 
         ' Makes the button a bar or ribbon shows for this item.
         Protected Overridable Function NewButton() As ToolStripItem
@@ -77,7 +76,7 @@ Namespace DevExpress.XtraBars
 
         Friend Function CreateButton(large As Boolean) As ToolStripItem
             Dim b = NewButton()
-            b.Text = ButtonText()
+            ShowOn(b)
             b.Image = If(large AndAlso LargeGlyph IsNot Nothing, LargeGlyph, Glyph)
             b.Enabled = _enabled
             If _visibility = BarItemVisibility.Never Then b.Visible = False
@@ -93,9 +92,9 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Protected Sub RefreshText()
+        Protected Sub RefreshButtons()
             For Each b In _buttons
-                b.Text = ButtonText()
+                ShowOn(b)
             Next
         End Sub
     End Class

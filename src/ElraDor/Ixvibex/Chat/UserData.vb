@@ -26,6 +26,13 @@ Public Class UserData
     Public Property email As String
     Public Property Status As Integer
     Public Property StatusMsg As String
+    ' The user's fields as the chat client stores them in Reportes.Usuarios.
+    Public Property UserID As String
+    Public Property Username As String
+    Public Property Nombres As String
+    Public Property Prefijo As String
+    Public Property Numero As String
+    Public Property Celular As String
 
 End Class
 End Namespace

@@ -5,5 +5,6 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property Ribbon As RibbonControl
         Public Property StatusBar As RibbonStatusBar
+        Public Property AllowFormSkin As Boolean
     End Class
 End Namespace
