@@ -30,5 +30,42 @@ Public NotInheritable Class AgencyPlansForm
     ''' Stays Nothing until assigned, so callers must check for Nothing before reading it.
     ''' </summary>
     Public Property drSelected As DataRow
+
+    Private Sub AgencyPlansForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub AgencyPlansForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemButtonEdit1_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView2_ValidateRow(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub RepositoryItemLookUpEdit2_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

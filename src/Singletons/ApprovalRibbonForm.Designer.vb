@@ -796,14 +796,14 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.DocumentosBindingSource
+        Me.GridControl1.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.InfoAdicionalBindingSource
+        Me.GridControl2.DataSource = Me.SucursalesBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -829,10 +829,48 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.ProductosBindingSource
         Me.GridControl3.MainView = Me.GridViewSeleccion
         Me.GridControl3.ViewCollection.Add(Me.GridViewSeleccion)
         Me.GridViewSeleccion.GridControl = Me.GridControl3
         Me.RibbonControl1.RepositoryItems.Add(Me.RepositoryItemProgressBar1)
+        Me.IDDocumentoSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDDocumento", True))
+        Me.NumSucLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "NumSuc", True))
+        Me.TipoMovimientoLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "TipoMovimiento", True))
+        Me.AreaLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Area", True))
+        Me.AlmacenLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Almacen", True))
+        Me.FechaDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "Fecha", True))
+        Me.IDClienteLookUpEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDCliente", True))
+        Me.EstadoRadioGroup.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "Estado", True))
+        Me.NValor1SpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "NValor1", True))
+        Me.NValor2SpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "NValor2", True))
+        Me.Fecha1DateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "Fecha1", True))
+        Me.Fecha2DateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "Fecha2", True))
+        Me.NombreProveedorTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.Catalogos1BindingSource, "NombreProveedor", True))
+        Me.IDObraSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDObra", True))
+        Me.IDCatalogo1TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDCatalogo1", True))
+        Me.IDCatalogo2TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDCatalogo2", True))
+        Me.Categoria1ComboBoxEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.ClientesBindingSource, "Categoria1", True))
+        Me.IDPersonalizadoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDPersonalizado", True))
+        Me.Encadenamiento2TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Encadenamiento2", True))
+        Me.Campo1TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Campo1", True))
+        Me.Campo2TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Campo2", True))
+        Me.IDMantenimientoSpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "IDMantenimiento", True))
+        Me.ImporteAdicional1SpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "ImporteAdicional1", True))
+        Me.ImporteAdicional2SpinEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "ImporteAdicional2", True))
+        Me.FechaAprobado1DateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "FechaAprobado1", True))
+        Me.FechaAprobado2DateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "FechaAprobado2", True))
+        Me.NoContabilizadoCheckEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "NoContabilizado", True))
+        Me.UserAprobado1TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "UserAprobado1", True))
+        Me.UserAprobado2TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "UserAprobado2", True))
+        Me.CreatedByTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "CreatedBy", True))
+        Me.CreatedTimeDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "CreatedTime", True))
+        Me.ImpresionesTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "Impresiones", True))
+        Me.FechaAprobado3DateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "FechaAprobado3", True))
+        Me.UserAprobado3TextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "UserAprobado3", True))
+        Me.FechaAprobadoDateEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "FechaAprobado", True))
+        Me.UserAprobadoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "UserAprobado", True))
+        Me.U_IDTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DocumentosBindingSource, "U_ID", True))
         Me.GridView2.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colIDCampo, Me.colValor111, Me.colIDInfo, Me.colValor1})
         Me.colIDCampo.FieldName = "IDCampo"
         Me.colIDCampo.Visible = True
@@ -1151,36 +1189,33 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         Me.ItemForU_ID.Control = Me.U_IDTextEdit
         Me.ItemForU_ID.Text = "ItemForU_ID"
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.DataLayoutControl1.Height = 200
-        Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.GridControl2.Height = 200
+        Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.NoContabilizadoCheckEdit.Text = "NoContabilizadoCheckEdit"
-        Me.DataLayoutControl2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.DataLayoutControl2.Height = 200
+        Me.DataLayoutControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StandaloneBarDockControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.ProductosPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.ProductosPanel.Width = 300
+        Me.ProductosPanel.Width = 100
         Me.ProductosPanel.Text = "ProductosPanel"
         Me.DockPanelThreeContainer.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panelContainer1.Text = "panelContainer1"
-        Me.PanelContainer2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PanelContainer2.Width = 300
+        Me.PanelContainer2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.PanelContainer2.Width = 100
         Me.PanelContainer2.Text = "PanelContainer2"
         Me.InformacionDocumentoPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.InformacionDocumentoPanel.Width = 300
+        Me.InformacionDocumentoPanel.Width = 100
         Me.InformacionDocumentoPanel.Text = "InformacionDocumentoPanel"
         Me.DockPanelOneContainer.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanelFour.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanelFour.Width = 300
+        Me.DockPanelFour.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanelFour.Width = 100
         Me.DockPanelFour.Text = "DockPanelFour"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.InfoAdicionalPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.InfoAdicionalPanel.Width = 300
+        Me.InfoAdicionalPanel.Width = 100
         Me.InfoAdicionalPanel.Text = "InfoAdicionalPanel"
         Me.DockPanelTwoContainer.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanelFive.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanelFive.Width = 300
+        Me.DockPanelFive.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanelFive.Width = 100
         Me.DockPanelFive.Text = "DockPanelFive"
         Me.DockPanel5_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl3.Dock = System.Windows.Forms.DockStyle.Fill
@@ -1189,11 +1224,11 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         Me.DockPanel3_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel4.Width = 300
+        Me.DockPanel4.Width = 100
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel5.Width = 300
+        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel5.Width = 100
         Me.DockPanel5.Text = "DockPanel5"
         Me.DataLayoutControl1.Controls.Add(Me.IDDocumentoSpinEdit)
         Me.DataLayoutControl1.Controls.Add(Me.NumSucLookUpEdit)
@@ -1255,14 +1290,14 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         Me.DockPanelFive.Controls.Add(Me.DockPanel3_Container)
         Me.DockPanelFour.Controls.Add(Me.DockPanel1_Container)
         Me.PanelContainer2.Controls.Add(Me.DockPanel2_Container)
+        Me.DockPanelThreeContainer.Controls.Add(Me.DataLayoutControl1)
+        Me.DockPanelOneContainer.Controls.Add(Me.GridControl2)
+        Me.DockPanel4_Container.Controls.Add(Me.DataLayoutControl2)
         '
         'ApprovalRibbonForm
         '
         Me.ClientSize = New System.Drawing.Size(900, 560)
         Me.Controls.Add(Me.GridControl1)
-        Me.Controls.Add(Me.DataLayoutControl1)
-        Me.Controls.Add(Me.GridControl2)
-        Me.Controls.Add(Me.DataLayoutControl2)
         Me.Controls.Add(Me.StandaloneBarDockControl1)
         Me.Controls.Add(Me.barDockControlTop)
         Me.Controls.Add(Me.barDockControlBottom7)

@@ -39,5 +39,33 @@ Public NotInheritable Class AttendanceMainForm
         ' before touching controls.
         AddHandler MyTimer.Elapsed, AddressOf MyTimer_Elapsed
     End Sub
+
+    Private Sub AttendanceMainForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub Inicio()
+    End Sub
+
+    Private Sub RibbonControl_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub DockPanel2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub MyTimer_Elapsed(ByVal sender As Object, ByVal e As System.Timers.ElapsedEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -86,7 +86,7 @@ Partial Public NotInheritable Class AuctionEditorForm
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F1
-                OpenHelp()
+                SingletonHolder0087.OpenHelp(Me)
         End Select
         ' The key still goes to the base class after help opens, so default dialog-key handling
         ' keeps working.
@@ -97,6 +97,146 @@ Partial Public NotInheritable Class AuctionEditorForm
     ''' ActualizarGridPedidos uses this signature, so subscribers receive no arguments.
     ''' </summary>
     Public Delegate Sub RefreshCallback()
+
+    Private Sub AuctionEditorForm_Load(sender As Object, e As EventArgs)
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub AuctionEditorForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub AuctionEditorForm_Shown(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub DockManager1_ClosingPanel(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub GridView1_CellValueChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs)
+    End Sub
+
+    Private Sub TextEdit2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub PrecioVentaTextEdit_EditValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem9_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem11_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem8_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem10_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub IDDocumentoTextEdit_TextChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem13_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DSFarm takes them in RunWorkerCompleted.
+        Dim Datos As New DataSet()
+        Using Conexion As New SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+            For Each Tabla In {"FARMSubastas", "FARMProveedoresAsignaciones", "Sucursales", "TiposPresentaciones"}
+                Using Adaptador As New SqlClient.SqlDataAdapter("SELECT * FROM " & Tabla, Conexion)
+                    Adaptador.Fill(Datos, Tabla)
+                End Using
+            Next
+        End Using
+        e.Result = Datos
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DSFarm.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
+    End Sub
+
+    Private Sub BarButtonItem16_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub IDPresentacionLookUpEdit_EditValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem17_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem18_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem19_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub LoadDataInfoGrupoWorker_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub LoadDataInfoGrupoWorker_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub LoadDataInfoGrupoWorker_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub PaquetesRequeridosTxt_EditValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub UnidadesPaqueteTxt_Leave(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub GridView4_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub PresentacionComboBoxEdit_TextChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub PresentacionComboBoxEdit_SelectedIndexChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub GridView2_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem20_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem21_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem22_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem14_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 
 End Class
 End Namespace

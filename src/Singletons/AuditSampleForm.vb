@@ -26,5 +26,12 @@ Public NotInheritable Class AuditSampleForm
 
 
     End Sub
+
+    Private Sub AuditSampleForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -17,6 +17,180 @@ Partial Class AuditoriaForm
     'Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
 
+
+    '''<summary>
+    '''Required method for Designer support - do not modify
+    '''the contents of this method with the code editor.
+    '''</summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.RibbonControl = New DevExpress.XtraBars.Ribbon.RibbonControl()
+        Me.RibbonPage1 = New DevExpress.XtraBars.Ribbon.RibbonPage()
+        Me.RibbonPageGroup1 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.RibbonStatusBar = New DevExpress.XtraBars.Ribbon.RibbonStatusBar()
+        Me.BarButtonItem1 = New DevExpress.XtraBars.BarButtonItem()
+        Me.SplitContainerControl1 = New DevExpress.XtraEditors.SplitContainerControl()
+        Me.DataLayoutControl1 = New DevExpress.XtraDataLayout.DataLayoutControl()
+        Me.LayoutControlGroup1 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.Auditoria_DS = New ElraDor.Auditoria_DS()
+        Me.AUDITORIAMuestrasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.IDAuditoriaSpinEdit = New DevExpress.XtraEditors.SpinEdit()
+        Me.FechaRevisadoDateEdit = New DevExpress.XtraEditors.DateEdit()
+        Me.LayoutControlGroup2 = New DevExpress.XtraLayout.LayoutControlGroup()
+        Me.ItemForIDAuditoria = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.ItemForFechaRevisado = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.GridControl1 = New DevExpress.XtraGrid.GridControl()
+        Me.GridView1 = New DevExpress.XtraGrid.Views.Grid.GridView()
+        Me.BarButtonItem2 = New DevExpress.XtraBars.BarButtonItem()
+        Me.AUDITORIAPruebasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.colIDAuditoriaPrueba = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colIDAuditoria = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNombrePrueba = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemMRUEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMRUEdit()
+        Me.colResultadoPrueba = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemMemoEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemMemoEdit()
+        Me.colFechaRegistro = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFechaPrueba = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colArchivoBytes = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colTipoPrueba = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemComboBox1 = New DevExpress.XtraEditors.Repository.RepositoryItemComboBox()
+        Me.colIDUser = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colIDUserValidado = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFechaProgramada = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFecha1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colFecha2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colValor1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colValor2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNValor1 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNValor2 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.RepositoryItemLookUpEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit()
+        Me.AUDITORIATiposPruebaBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.TextEdit1 = New DevExpress.XtraEditors.TextEdit()
+        Me.LayoutControlItem1 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.TextEdit2 = New DevExpress.XtraEditors.TextEdit()
+        Me.LayoutControlItem2 = New DevExpress.XtraLayout.LayoutControlItem()
+        Me.BarButtonItem3 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem4 = New DevExpress.XtraBars.BarButtonItem()
+        Me.RibbonPageGroup2 = New DevExpress.XtraBars.Ribbon.RibbonPageGroup()
+        Me.BarButtonItem5 = New DevExpress.XtraBars.BarButtonItem()
+        Me.BarButtonItem6 = New DevExpress.XtraBars.BarButtonItem()
+        Me.RepositoryItemRadioGroup1 = New DevExpress.XtraEditors.Repository.RepositoryItemRadioGroup()
+        Me.RepositoryItemSpinEdit1 = New DevExpress.XtraEditors.Repository.RepositoryItemSpinEdit()
+        Me.BarButtonItem7 = New DevExpress.XtraBars.BarButtonItem()
+        '
+        'RibbonControl
+        '
+        Me.RibbonControl.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.BarButtonItem1, Me.BarButtonItem2, Me.BarButtonItem3, Me.BarButtonItem4, Me.BarButtonItem5, Me.BarButtonItem6, Me.BarButtonItem7})
+        Me.RibbonControl.Pages.Add(Me.RibbonPage1)
+        Me.RibbonControl.StatusBar = Me.RibbonStatusBar
+        Me.RibbonPage1.Groups.Add(Me.RibbonPageGroup1)
+        Me.RibbonPage1.Groups.Add(Me.RibbonPageGroup2)
+        Me.RibbonPage1.Text = "RibbonPage1"
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem1)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem2)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem3)
+        Me.RibbonPageGroup1.ItemLinks.Add(Me.BarButtonItem4)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem5)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem6)
+        Me.RibbonPageGroup2.ItemLinks.Add(Me.BarButtonItem7)
+        Me.RibbonPageGroup1.Text = "RibbonPageGroup1"
+        Me.RibbonPageGroup2.Text = "RibbonPageGroup2"
+        Me.BarButtonItem1.Caption = "BarButtonItem1"
+        Me.BarButtonItem2.Caption = "BarButtonItem2"
+        Me.BarButtonItem3.Caption = "BarButtonItem3"
+        Me.BarButtonItem4.Caption = "BarButtonItem4"
+        Me.BarButtonItem5.Caption = "BarButtonItem5"
+        Me.BarButtonItem6.Caption = "BarButtonItem6"
+        Me.BarButtonItem7.Caption = "BarButtonItem7"
+        Me.RibbonStatusBar.Ribbon = Me.RibbonControl
+        Me.AUDITORIAMuestrasBindingSource.DataMember = "AUDITORIA_Muestras"
+        Me.AUDITORIAMuestrasBindingSource.DataSource = Me.Auditoria_DS
+        Me.AUDITORIAPruebasBindingSource.DataMember = "AUDITORIA_Pruebas"
+        Me.AUDITORIAPruebasBindingSource.DataSource = Me.Auditoria_DS
+        Me.AUDITORIATiposPruebaBindingSource.DataMember = "AUDITORIA_TiposPrueba"
+        Me.AUDITORIATiposPruebaBindingSource.DataSource = Me.Auditoria_DS
+        '
+        'GridControl1
+        '
+        Me.GridControl1.MainView = Me.GridView1
+        Me.GridControl1.ViewCollection.Add(Me.GridView1)
+        Me.GridView1.GridControl = Me.GridControl1
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemMRUEdit1)
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemMemoEdit1)
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemComboBox1)
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemLookUpEdit1)
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemRadioGroup1)
+        Me.GridControl1.RepositoryItems.Add(Me.RepositoryItemSpinEdit1)
+        Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colIDAuditoriaPrueba, Me.colIDAuditoria, Me.colNombrePrueba, Me.colResultadoPrueba, Me.colFechaRegistro, Me.colFechaPrueba, Me.colArchivoBytes, Me.colTipoPrueba, Me.colIDUser, Me.colIDUserValidado, Me.colFechaProgramada, Me.colFecha1, Me.colFecha2, Me.colValor1, Me.colValor2, Me.colNValor1, Me.colNValor2})
+        Me.colIDAuditoriaPrueba.FieldName = "IDAuditoriaPrueba"
+        Me.colIDAuditoriaPrueba.Visible = True
+        Me.colIDAuditoria.FieldName = "IDAuditoria"
+        Me.colIDAuditoria.Visible = True
+        Me.colNombrePrueba.FieldName = "NombrePrueba"
+        Me.colNombrePrueba.Visible = True
+        Me.colResultadoPrueba.FieldName = "ResultadoPrueba"
+        Me.colResultadoPrueba.Visible = True
+        Me.colFechaRegistro.FieldName = "FechaRegistro"
+        Me.colFechaRegistro.Visible = True
+        Me.colFechaPrueba.FieldName = "FechaPrueba"
+        Me.colFechaPrueba.Visible = True
+        Me.colArchivoBytes.FieldName = "ArchivoBytes"
+        Me.colArchivoBytes.Visible = True
+        Me.colTipoPrueba.FieldName = "TipoPrueba"
+        Me.colTipoPrueba.Visible = True
+        Me.colIDUser.FieldName = "IDUser"
+        Me.colIDUser.Visible = True
+        Me.colIDUserValidado.FieldName = "IDUserValidado"
+        Me.colIDUserValidado.Visible = True
+        Me.colFechaProgramada.FieldName = "FechaProgramada"
+        Me.colFechaProgramada.Visible = True
+        Me.colFecha1.FieldName = "Fecha1"
+        Me.colFecha1.Visible = True
+        Me.colFecha2.FieldName = "Fecha2"
+        Me.colFecha2.Visible = True
+        Me.colValor1.FieldName = "Valor1"
+        Me.colValor1.Visible = True
+        Me.colValor2.FieldName = "Valor2"
+        Me.colValor2.Visible = True
+        Me.colNValor1.FieldName = "NValor1"
+        Me.colNValor1.Visible = True
+        Me.colNValor2.FieldName = "NValor2"
+        Me.colNValor2.Visible = True
+        Me.DataLayoutControl1.Root = Me.LayoutControlGroup1
+        Me.LayoutControlGroup1.Items.Add(Me.ItemForIDAuditoria)
+        Me.ItemForIDAuditoria.Control = Me.IDAuditoriaSpinEdit
+        Me.ItemForIDAuditoria.Text = "ItemForIDAuditoria"
+        Me.LayoutControlGroup1.Items.Add(Me.ItemForFechaRevisado)
+        Me.ItemForFechaRevisado.Control = Me.FechaRevisadoDateEdit
+        Me.ItemForFechaRevisado.Text = "ItemForFechaRevisado"
+        Me.LayoutControlGroup1.Items.Add(Me.LayoutControlItem1)
+        Me.LayoutControlItem1.Control = Me.TextEdit1
+        Me.LayoutControlItem1.Text = "LayoutControlItem1"
+        Me.LayoutControlGroup1.Items.Add(Me.LayoutControlItem2)
+        Me.LayoutControlItem2.Control = Me.TextEdit2
+        Me.LayoutControlItem2.Text = "LayoutControlItem2"
+        Me.SplitContainerControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.DataLayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.SplitContainerControl1.Panel1.Controls.Add(Me.DataLayoutControl1)
+        Me.DataLayoutControl1.Controls.Add(Me.IDAuditoriaSpinEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.FechaRevisadoDateEdit)
+        Me.DataLayoutControl1.Controls.Add(Me.TextEdit1)
+        Me.DataLayoutControl1.Controls.Add(Me.TextEdit2)
+        Me.SplitContainerControl1.Panel2.Controls.Add(Me.GridControl1)
+        '
+        'AuditoriaForm
+        '
+        Me.ClientSize = New System.Drawing.Size(900, 560)
+        Me.Controls.Add(Me.SplitContainerControl1)
+        Me.Controls.Add(Me.RibbonStatusBar)
+        Me.Controls.Add(Me.RibbonControl)
+        Me.Ribbon = Me.RibbonControl
+        Me.StatusBar = Me.RibbonStatusBar
+        Me.Name = "AuditoriaForm"
+        Me.Text = "AuditoriaForm"
+    End Sub
     Friend WithEvents RibbonControl As DevExpress.XtraBars.Ribbon.RibbonControl
     Friend WithEvents RibbonPage1 As DevExpress.XtraBars.Ribbon.RibbonPage
     Friend WithEvents RibbonPageGroup1 As DevExpress.XtraBars.Ribbon.RibbonPageGroup

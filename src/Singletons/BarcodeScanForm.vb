@@ -73,5 +73,58 @@ Public NotInheritable Class BarcodeScanForm
     Public Property CodigoBarraTerminar As String = "999"
     Public Property CodigoBarraCancelar As String = "000"
 
+    Private Sub BarcodeScanForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarcodeScanForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub CodigoBarraEdit_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    End Sub
+
+    Private Sub CantidadEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton4_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton5_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton6_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton7_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton8_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub LabelControl3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub LabelControl1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarCodeControl2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarCodeControl1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class
 End Namespace

@@ -165,5 +165,14 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
         End Select
         Return SingletonHolder15337.RouteKey(Me, keyData)
     End Function
+
+    ''' <summary>
+    ''' The total is the subtotal less the discount.
+    ''' </summary>
+    Private Sub RecalculateTotals()
+        _grandTotal = _subtotal - _discount
+        DescuentoLbl.Caption = _discount.ToString()
+        TotalLbl.Caption = _grandTotal.ToString()
+    End Sub
 End Class
 End Namespace

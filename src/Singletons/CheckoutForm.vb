@@ -50,8 +50,20 @@ Partial Public NotInheritable Class CheckoutForm
     Public Property _IDDocumento As String = TidalVessel.GetString(PrimaryResource.GetConstant(312612))
     Public Property ImprimirPolizaCobro As Boolean = PrimaryResource.GetConstant(312616) <> 0
     Friend Property ResultadoCobro As New CashPayment
-    Public Property Localizer As LocalizableControl
+    Public Property Localizer As Localizer
     Private _historyTracker As HistoryTracker
+
+    Private Sub CheckoutForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub GuardarBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub CxCBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BackBtn_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 
 End Class
 End Namespace

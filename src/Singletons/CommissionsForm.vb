@@ -32,8 +32,8 @@ Public NotInheritable Class CommissionsForm
 
         Try
             ' Schemes are written before detail rows, which refer to them by IDComision.
-            Me.ComisionesTableAdapter1.Update(Me.SYSAVIA.Comisiones)
-            Me.ComisionesDetalleTableAdapter1.Update(Me.SYSAVIA.ComisionesDetalle)
+            Me.ComisionesTableAdapter1.Update(Me.Reportes.Comisiones)
+            Me.ComisionesDetalleTableAdapter1.Update(Me.Reportes.Comisiones_Detalle)
             ' Reloading resets the grid position, so focus moves to the last row.
             bindComisiones()
             GridView1.MoveLastVisible()
@@ -51,6 +51,15 @@ Public NotInheritable Class CommissionsForm
 #Region "Métodos"
 
 #Region "Bindings"
+    ''' <summary>
+    ''' Reloads the commission schemes and their detail rows through the form's adapters.
+    ''' </summary>
+    Private Sub bindComisiones()
+        Me.Reportes.Comisiones_Detalle.Clear()
+        Me.Reportes.Comisiones.Clear()
+        Me.ComisionesTableAdapter1.Adapter.Fill(Me.Reportes.Comisiones)
+        Me.ComisionesDetalleTableAdapter1.Adapter.Fill(Me.Reportes.Comisiones_Detalle)
+    End Sub
 #End Region
 
 #End Region

@@ -7,5 +7,8 @@ Partial Public Class ContractStagesForm
         AddHandler Me.Load, AddressOf ContractStagesForm_Load
     End Sub
 
+    Private Sub ContractStagesForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

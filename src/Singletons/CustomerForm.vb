@@ -172,5 +172,28 @@ Public NotInheritable Class CustomerForm
         End Sub
     End Class
 
+    Private Sub CustomerForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub CustomerForm_FormClosing(sender As Object, e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RFCTextEdit_EditValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub PF_NombreTextEdit_EditValueChanged(sender As Object, e As EventArgs)
+        ' A person's name parts make up the partner's full name.
+        NombreClienteTextEdit.EditValue = Trim(PF_NombreTextEdit.Text & " " & PF_ApellidoPaternoTextEdit.Text & " " & PF_ApellidoMaternoTextEdit.Text)
+    End Sub
+
+    Private Sub PrecioListaComboBoxEdit_Properties_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

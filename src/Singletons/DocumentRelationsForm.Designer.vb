@@ -190,7 +190,7 @@ Partial Class DocumentRelationsForm
         '
         'GridControl4
         '
-        Me.GridControl4.DataSource = Me.RelacionesBindingSource
+        Me.GridControl4.DataSource = Me.DocumentosRelacionadosBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4

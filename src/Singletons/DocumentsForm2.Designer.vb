@@ -518,7 +518,7 @@ Partial Class DocumentsForm2
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.DocumentosAdeudadosBindingSource
+        Me.GridControl2.DataSource = Me.ClientesBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -650,7 +650,7 @@ Partial Class DocumentsForm2
         Me.XtraTabPage5.Text = "XtraTabPage5"
         Me.LayoutControl3.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SimpleButton5.Text = "SimpleButton5"
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel2.Width = 300
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill

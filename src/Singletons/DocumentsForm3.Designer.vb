@@ -675,7 +675,7 @@ Partial Class DocumentsForm3
         Me.NavBarControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StandaloneBarDockControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.StandaloneBarDockControl2.Dock = System.Windows.Forms.DockStyle.Top
-        Me.DockPanel1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel1.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel1.Width = 300
         Me.DockPanel1.Text = "DockPanel1"
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill

@@ -289,7 +289,7 @@ Partial Class DocumentsForm5
         Me.DockPanel1.Width = 300
         Me.DockPanel1.Text = "DockPanel1"
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel2.Width = 300
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill

@@ -22,5 +22,14 @@ Public Class EvaluationsForm
         AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
     End Sub
 
+    Private Sub EvaluationsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -18,5 +18,23 @@ Public NotInheritable Class EventScheduleForm
         AddHandler BarButtonItem2.ItemClick, AddressOf BarButtonItem2_ItemClick
     End Sub
 
+    Private Sub EventScheduleForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SchedulerControl1_EditAppointmentFormShowing(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub DS_Eventos_Initialized(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView1_DoubleClick(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -126,6 +126,31 @@ Partial Public NotInheritable Class TablePanel
             txt.Focus()
         End If
     End Sub
+
+    ''' <summary>
+    ''' Leaving the editor keeps its text as the panel's caption and closes it.
+    ''' </summary>
+    Private Sub TextBox_LostFocus(sender As Object, e As EventArgs)
+        Dim txt = CType(sender, TextBox)
+        Me.Text = txt.Text
+        Me.Controls.Remove(txt)
+        txt.Dispose()
+        Invalidate()
+    End Sub
+
+    ''' <summary>
+    ''' Enter keeps the text (Shift+Enter starts a new line); Escape closes the editor without it.
+    ''' </summary>
+    Private Sub TextBox_KeyDown(sender As Object, e As KeyEventArgs)
+        Dim txt = CType(sender, TextBox)
+        If e.KeyCode = Keys.Escape Then
+            txt.Text = Me.Text
+            Me.Focus()
+        ElseIf e.KeyCode = Keys.Enter AndAlso Not e.Shift Then
+            e.SuppressKeyPress = True
+            Me.Focus()
+        End If
+    End Sub
 End Class
 
 Public NotInheritable Class DraggableBox

@@ -21,5 +21,14 @@ Public NotInheritable Class GasPricesForm
         AddHandler GridView1.ValidateRow, AddressOf GridView1_ValidateRow
 
     End Sub
+    Private Sub GasPricesForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView1_ValidateRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.ValidateRowEventArgs)
+    End Sub
+
 End Class
 End Namespace

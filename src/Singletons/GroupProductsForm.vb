@@ -106,6 +106,23 @@ Cancelar:
 
     End Sub
 
+    Private Sub ActualizarGrid()
+        CargarTablas(Me, DSFarm.FARM_Grupos_Productos)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the group and returns the number of rows deleted.
+    ''' </summary>
+    Private Function borrarGrupo(ByVal IDGrupo As String) As Integer
+        Using Conexion As New SqlConnection(My.Settings.ValleNexConnectionString)
+            Using Comando As New SqlCommand("DELETE FROM FARM_Grupos_Productos WHERE Id_grupo_mp = @IDGrupo", Conexion)
+                Comando.Parameters.AddWithValue("@IDGrupo", IDGrupo)
+                Conexion.Open()
+                Return Comando.ExecuteNonQuery()
+            End Using
+        End Using
+    End Function
+
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
 
     End Sub

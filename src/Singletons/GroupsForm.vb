@@ -41,5 +41,55 @@ Public NotInheritable Class GroupsForm
 
     Private WithEvents BackgroundWorker1 As New BackgroundWorker With {.WorkerReportsProgress = PrimaryResource.GetConstant(122748) <> 0, .WorkerSupportsCancellation = PrimaryResource.GetConstant(122752) <> 0}
 
+    Private Sub GroupsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub GroupsForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub GroupsForm_Shown(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DSFarm takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("FARM_Grupos")
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DSFarm.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
+    End Sub
+
+    Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView2_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView3_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub DockManager1_StartDocking(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class
 End Namespace

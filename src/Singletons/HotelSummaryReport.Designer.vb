@@ -6,6 +6,31 @@ Partial Class HotelSummaryReport
     'Requerido por el Diseñador de informes
     Private components As System.ComponentModel.IContainer
 
+
+    '''<summary>
+    '''Required method for Designer support - do not modify
+    '''the contents of this method with the code editor.
+    '''</summary>
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
+        Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
+        Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
+        Me.PageHeader = New DevExpress.XtraReports.UI.PageHeaderBand()
+        Me.Encabezado = New DevExpress.XtraReports.UI.XRSubreport()
+        Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
+        Me.ReportHabitaciones = New DevExpress.XtraReports.UI.XRSubreport()
+        Me.ReportIngresos = New DevExpress.XtraReports.UI.XRSubreport()
+        Me.ReportCorteCaja = New DevExpress.XtraReports.UI.XRSubreport()
+        Me.XrLabel2 = New DevExpress.XtraReports.UI.XRLabel()
+        '
+        'HotelSummaryReport
+        '
+        Me.ClientSize = New System.Drawing.Size(900, 560)
+        Me.Name = "HotelSummaryReport"
+        Me.Text = "HotelSummaryReport"
+    End Sub
     'NOTA: el Diseñador de informes requiere el siguiente procedimiento
     'Se puede modificar usando el Diseñador de informes.  
     'No lo modifique con el editor de código.

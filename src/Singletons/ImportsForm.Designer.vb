@@ -209,7 +209,6 @@ Partial Class ImportsForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ImportacionesBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -410,7 +409,7 @@ Partial Class ImportsForm
         Me.DockPanel1.Width = 300
         Me.DockPanel1.Text = "DockPanel1"
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel3.Width = 300
         Me.DockPanel3.Text = "DockPanel3"
         Me.DockPanel3_Container.Dock = System.Windows.Forms.DockStyle.Fill

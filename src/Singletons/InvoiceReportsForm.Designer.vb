@@ -400,7 +400,6 @@ Partial Class InvoiceReportsForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ListadoComprobantesBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -409,6 +408,7 @@ Partial Class InvoiceReportsForm
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.SATCFDIBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -421,7 +421,6 @@ Partial Class InvoiceReportsForm
         '
         'GridControl4
         '
-        Me.GridControl4.DataSource = Me.SATCFDIBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4

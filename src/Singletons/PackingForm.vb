@@ -26,6 +26,18 @@ Namespace Singletons
 ''' </summary>
 Public NotInheritable Class PackingForm
 
+    Private Gestor As Form
+    Private Modulo As String
+    Private MantenimientoCaption As String
+    Private MantenimientoDoc As String
+    Private AUTODetalle_Requisicion As String
+
+    ''' <summary>
+    ''' The first commit does not show what the edit mode change does.
+    ''' </summary>
+    Private Sub MDIChangeUltraEdit(ByVal Modo As Integer)
+    End Sub
+
     Sub New()
         MyBase.New()
 
@@ -37,7 +49,7 @@ Public NotInheritable Class PackingForm
         AUTODetalle_Requisicion = "Estado = 1"
         ' Must stay after InitializeComponent: the binding source is created there, so assigning
         ' it earlier would hit a null reference.
-        DetalleCompras_RequisicionBinding.DataSource = K02DS.Documentos
+        DetalleCompras_RequisicionBinding.DataSource = SYSAVIA.Documentos
         Me.MDIChangeUltraEdit(0)
 
         ' Handlers are attached here, after InitializeComponent has created the controls, rather
@@ -81,5 +93,48 @@ Public NotInheritable Class PackingForm
     Public Property ModalidadAutoEmpacar As String = "0"
 
     Public Property RequerirPackingCompleto As Integer = 0
+
+    Private Sub PackingForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem6_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem8_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub GridView2_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem10_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem11_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem12_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -50,5 +50,29 @@ Public NotInheritable Class PlateCaptureForm
         AddHandler SimpleButton1.Click, AddressOf Me.SimpleButton1_Click
     End Sub
 
+    Private Sub PlateCaptureForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub PlateCaptureForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+    End Sub
+
+    Private Sub StopBtn_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub StartBtn_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ClearBtn_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SaveConfigBtn_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

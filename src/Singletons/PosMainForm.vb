@@ -47,5 +47,26 @@ Partial Public NotInheritable Class PosMainForm
         AddHandler BarButtonItem6.ItemClick, AddressOf RibbonControl1_Click
         AddHandler SimpleButton3.Click, AddressOf SimpleButton3_Click
     End Sub
+    Private Sub TextEdit2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub RibbonControl1_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton44_Click(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub PosMainForm_Load(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton3_Click(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

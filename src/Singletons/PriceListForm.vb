@@ -13,5 +13,9 @@ Public NotInheritable Class PriceListForm
 
     Public Property IDCliente As Integer = PrimaryResource.GetConstant(247068)
     Public Property IDProducto As String = ""
+
+    Private Sub PriceListForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

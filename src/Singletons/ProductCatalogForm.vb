@@ -22,5 +22,16 @@ Friend NotInheritable Class ProductCatalogForm
         AddHandler Ropa_TipoProd.EditValueChanged, AddressOf Ropa_EditValueChanged
     End Sub
 
+    Private Sub ProductCatalogForm_Activated(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub Filtros_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub Ropa_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class
 End Namespace

@@ -52,5 +52,7 @@ Public Class ProductCodesForm
     End Function
 
 
+    Private Sub ProductCodesForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class
 End Namespace

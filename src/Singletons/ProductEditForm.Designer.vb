@@ -249,6 +249,15 @@ Partial Class ProductEditForm
         Me.IDFormaLookUpEdit.Name = "IDFormaLookUpEdit"
         Me.IDGramajeLookUpEdit.Name = "IDGramajeLookUpEdit"
         Me.GrupoEdit.Name = "GrupoEdit"
+        Me.IDFormaLookUpEdit.Properties.DataSource = Me.FARMFormasFarmaceuticasBindingSource
+        Me.IDFormaLookUpEdit.Properties.DisplayMember = "FORMFARM_Descripcion"
+        Me.IDFormaLookUpEdit.Properties.ValueMember = "FORMFARM_Codigo"
+        Me.IDGramajeLookUpEdit.Properties.DataSource = Me.FARMGramajesBindingSource
+        Me.IDGramajeLookUpEdit.Properties.DisplayMember = "GRMJ_Descripcion"
+        Me.IDGramajeLookUpEdit.Properties.ValueMember = "GRMJ_Codigo"
+        Me.GrupoEdit.Properties.DataSource = Me.FARMGruposBindingSource
+        Me.GrupoEdit.Properties.DisplayMember = "GRP_Grupo"
+        Me.GrupoEdit.Properties.ValueMember = "GRP_Codigo"
         Me.IDProductoEdit.Name = "IDProductoEdit"
         Me.NombreProductoEdit.Name = "NombreProductoEdit"
         Me.PrecioEdit.Name = "PrecioEdit"

@@ -23,5 +23,45 @@ Public NotInheritable Class ProductEditForm
 		AddHandler MarcaEdit.Properties.ButtonClick, AddressOf MarcaEdit_ButtonClick
 		AddHandler IDSalLookUpEdit.EditValueChanged, AddressOf GrupoEdit_EditValueChanged
 	End Sub
+
+    Private Sub ProductEditForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub IDLineaLookUpEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub IDFormaLookUpEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub IDGramajeLookUpEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub GrupoEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DSFarm takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("FARM_Grupos", "FARM_FormasFarmaceuticas", "FARM_Gramajes")
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DSFarm.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
+    End Sub
+
+    Private Sub MarcaEdit_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
 End Class
 End Namespace

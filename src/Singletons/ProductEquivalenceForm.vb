@@ -57,12 +57,39 @@ Partial Public NotInheritable Class ProductEquivalenceForm
 
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(81164), Keys)
-                OpenHelp(Me)
+                SingletonHolder0087.OpenHelp(Me)
         End Select
         ' The help key still reaches the base handler after OpenHelp returns.
         Return MyBase.ProcessDialogKey(keyData)
 
     End Function
 
+    ''' <summary>
+    ''' The first commit does not show which customer data the screen reads.
+    ''' </summary>
+    Private Sub CargarCliente()
+    End Sub
+
+    Private Sub CargarInventario()
+        CargarTablas(Me, DraneLix.Productos_Equivalencias)
+    End Sub
+
+    Private Sub ProductEquivalenceForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemButtonEdit1_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
+
+    Private Sub RepositoryItemButtonEdit2_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)
+    End Sub
 End Class
 End Namespace

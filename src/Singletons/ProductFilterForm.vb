@@ -44,5 +44,10 @@ Friend NotInheritable Class ProductFilterForm
 
     End Sub
 
+    Private Sub ProductFilterForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
 End Class
 End Namespace

@@ -68,5 +68,11 @@ Public NotInheritable Class ProductForm
     '***********************************************************************************************************************
     Public Property DataOnAdd As ProductDraft
 
+    Private Sub ProductForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ProductForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -30,5 +30,14 @@ Partial Public Class ProductImageLoader
         GC.SuppressFinalize(Me)
     End Sub
 
+    Protected Overridable Sub Dispose(ByVal disposing As Boolean)
+        If disposing Then CargaAsync.Dispose()
+    End Sub
+
+    Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    End Sub
+
+    Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    End Sub
 End Class
 End Namespace

@@ -306,7 +306,6 @@ Partial Class ProductOrderForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ProductosPedidosBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -520,7 +519,7 @@ Partial Class ProductOrderForm
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StandaloneBarDockControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.panelContainer1.Text = "panelContainer1"
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel2.Width = 300
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill

@@ -26,5 +26,18 @@ Public NotInheritable Class ProductTileSelectorForm
     Private btn_Remove_Name As String = Chr(PrimaryResource.GetConstant(979080))
     Private btn_Select_Name As String = Chr(PrimaryResource.GetConstant(979084))
 #End Region
+
+    Private Sub ProductTileSelectorForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub ProductTileSelectorForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub TileView1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -202,7 +202,7 @@ Partial Class PurchaseDetailForm2
         Me.LayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SimpleButton1.Text = "SimpleButton1"
         Me.StandaloneBarDockControl1.Dock = System.Windows.Forms.DockStyle.Top
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel2.Width = 300
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill

@@ -324,6 +324,7 @@ Partial Class PurchaseDocumentsForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.DocumentosBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -633,7 +634,7 @@ Partial Class PurchaseDocumentsForm
         Me.DetalleOCPanel.Text = "DetalleOCPanel"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panelContainer1.Text = "panelContainer1"
-        Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel4.Width = 300
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill

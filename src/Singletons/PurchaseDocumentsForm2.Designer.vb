@@ -232,6 +232,7 @@ Partial Class PurchaseDocumentsForm2
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2

@@ -274,11 +274,14 @@ Partial Class PurchaseInvoiceForm
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.DetalleComprasRecepcionFacturaBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
         Me.RibbonControl.RepositoryItems.Add(Me.RepositoryItemProgressBar1)
+        Me.IDProductoTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "IDProducto", True))
+        Me.NombreProductoMemoEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "NombreProducto", True))
+        Me.IDTextEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "ID", True))
+        Me.CantidadFacturaEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "CantidadFactura", True))
         Me.GridView1.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colID, Me.colIDProducto, Me.colNombreProducto, Me.colTasaIVA, Me.colIDDocumento, Me.colTIEPS, Me.colTipoCambio, Me.colConceptoAdic, Me.colFecha1, Me.colCantidad, Me.colPrecioCosto, Me.colDescuento, Me.colImporteCostoTotal, Me.colMoneda, Me.colPrecioFactura, Me.colEstadoRecepcion, Me.colEstado, Me.colCantidadFactura, Me.colDiferenciaCantidad, Me.colDiferenciaPrecio, Me.colCantidadRecepcionada, Me.colFecha21, Me.colFecha3, Me.colFecha4, Me.colFecha5})
         Me.colID.FieldName = "ID"
         Me.colID.Visible = True
@@ -434,21 +437,21 @@ Partial Class PurchaseInvoiceForm
         Me.StandaloneBarDockControl2.Dock = System.Windows.Forms.DockStyle.Top
         Me.panelContainer1.Text = "panelContainer1"
         Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel4.Width = 300
+        Me.DockPanel4.Width = 140
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel2.Width = 300
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel2.Width = 140
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panelContainer2.Text = "panelContainer2"
         Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel3.Width = 300
+        Me.DockPanel3.Width = 140
         Me.DockPanel3.Text = "DockPanel3"
         Me.DockPanel3_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl5.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel5.Width = 300
+        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel5.Width = 140
         Me.DockPanel5.Text = "DockPanel5"
         Me.DockPanel5_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.StandaloneBarDockControl3.Dock = System.Windows.Forms.DockStyle.Top

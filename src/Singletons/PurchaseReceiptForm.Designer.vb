@@ -344,14 +344,14 @@ Partial Class PurchaseReceiptForm
         '
         'GridControl3
         '
-        Me.GridControl3.DataSource = Me.DocumentosBindingSource
+        Me.GridControl3.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
         '
         'GridControl4
         '
-        Me.GridControl4.DataSource = Me.DetalleComprasBindingSource
+        Me.GridControl4.DataSource = Me.DocumentosDetalleBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4
@@ -366,6 +366,8 @@ Partial Class PurchaseReceiptForm
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
         Me.RibbonControl.RepositoryItems.Add(Me.RepositoryItemProgressBar1)
+        Me.NombreProductoEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "NombreProducto", True))
+        Me.IDProductoEdit.DataBindings.Add(New System.Windows.Forms.Binding("EditValue", Me.DetalleComprasBindingSource, "IDProducto", True))
         Me.GridView3.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colID1, Me.colCantidad1, Me.colNumeroSerie, Me.colLote, Me.colNombreProducto1, Me.colFechaCaducidad, Me.colIDDocumento2, Me.colIDRecepcion2, Me.colLoteExistencia})
         Me.colID1.FieldName = "ID"
         Me.colID1.Visible = True
@@ -512,7 +514,7 @@ Partial Class PurchaseReceiptForm
         Me.LayoutControlItem4.Control = Me.UbicacionEdit
         Me.LayoutControlItem4.Text = "LayoutControlItem4"
         Me.DockPanel1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel1.Width = 300
+        Me.DockPanel1.Width = 140
         Me.DockPanel1.Text = "DockPanel1"
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.RecepcionPanel.Text = "RecepcionPanel"
@@ -525,22 +527,22 @@ Partial Class PurchaseReceiptForm
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl3.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GridControl3.Height = 200
-        Me.panelContainer2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.panelContainer2.Width = 300
+        Me.panelContainer2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.panelContainer2.Width = 140
         Me.panelContainer2.Text = "panelContainer2"
         Me.LabelControl1.Text = "LabelControl1"
         Me.LabelControl2.Text = "LabelControl2"
         Me.LabelControl3.Text = "LabelControl3"
         Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel3.Width = 300
+        Me.DockPanel3.Width = 140
         Me.DockPanel3.Text = "DockPanel3"
         Me.ControlContainer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LabelControl4.Text = "LabelControl4"
         Me.GridControl4.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SimpleButton1.Text = "SimpleButton1"
         Me.panelContainer1.Text = "panelContainer1"
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel2.Width = 300
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel2.Width = 140
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill

@@ -187,14 +187,13 @@ Partial Class PurchaseReceiptForm2
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.DocumentosBindingSource
+        Me.GridControl1.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.DocumentosBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -302,7 +301,7 @@ Partial Class PurchaseReceiptForm2
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GridControl2.Height = 200
         Me.panelContainer1.Text = "panelContainer1"
-        Me.IncidenciasPanel.Dock = System.Windows.Forms.DockStyle.Left
+        Me.IncidenciasPanel.Dock = System.Windows.Forms.DockStyle.Right
         Me.IncidenciasPanel.Width = 300
         Me.IncidenciasPanel.Text = "IncidenciasPanel"
         Me.DockPanel3_Container.Dock = System.Windows.Forms.DockStyle.Fill

@@ -269,28 +269,26 @@ Partial Class RequisitionDetailForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.SucursalesBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
         '
         'GridControl3
         '
-        Me.GridControl3.DataSource = Me.SucursalesBindingSource
+        Me.GridControl3.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.SucursalesBindingSource
+        Me.GridControl2.DataSource = Me.DocumentosBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
         '
         'GridControl4
         '
-        Me.GridControl4.DataSource = Me.DocumentosBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4
@@ -303,7 +301,6 @@ Partial Class RequisitionDetailForm
         '
         'GridControl6
         '
-        Me.GridControl6.DataSource = Me.DocumentosIncidenciasBindingSource
         Me.GridControl6.MainView = Me.GridView6
         Me.GridControl6.ViewCollection.Add(Me.GridView6)
         Me.GridView6.GridControl = Me.GridControl6
@@ -463,11 +460,11 @@ Partial Class RequisitionDetailForm
         Me.LayoutControlItem7.Control = Me.InfoAdicionalLbl
         Me.LayoutControlItem7.Text = "LayoutControlItem7"
         Me.DockPanel1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel1.Width = 300
+        Me.DockPanel1.Width = 100
         Me.DockPanel1.Text = "DockPanel1"
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel2.Width = 300
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel2.Width = 100
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Fill
@@ -478,12 +475,12 @@ Partial Class RequisitionDetailForm
         Me.GridControl3.Height = 200
         Me.panelContainer2.Text = "panelContainer2"
         Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel4.Width = 300
+        Me.DockPanel4.Width = 100
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel5.Width = 300
+        Me.DockPanel5.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel5.Width = 100
         Me.DockPanel5.Text = "DockPanel5"
         Me.DockPanel5_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl4.Dock = System.Windows.Forms.DockStyle.Fill
@@ -496,11 +493,11 @@ Partial Class RequisitionDetailForm
         Me.GridControl6.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SimpleButton1.Text = "SimpleButton1"
         Me.panelContainer1.Dock = System.Windows.Forms.DockStyle.Left
-        Me.panelContainer1.Width = 300
+        Me.panelContainer1.Width = 100
         Me.panelContainer1.Text = "panelContainer1"
         Me.SimpleButton3.Text = "SimpleButton3"
-        Me.DockPanel6.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel6.Width = 300
+        Me.DockPanel6.Dock = System.Windows.Forms.DockStyle.Right
+        Me.DockPanel6.Width = 100
         Me.DockPanel6.Text = "DockPanel6"
         Me.ControlContainer1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LabelControl2.Text = "LabelControl2"

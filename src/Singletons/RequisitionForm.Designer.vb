@@ -132,7 +132,7 @@ Partial Class RequisitionForm
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.DocumentosBindingSource
+        Me.GridControl2.DataSource = Me.DetalleComprasBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -145,6 +145,7 @@ Partial Class RequisitionForm
         '
         'GridControl5
         '
+        Me.GridControl5.DataSource = Me.DocumentosBindingSource
         Me.GridControl5.MainView = Me.GridView5
         Me.GridControl5.ViewCollection.Add(Me.GridView5)
         Me.GridView5.GridControl = Me.GridControl5
@@ -201,7 +202,7 @@ Partial Class RequisitionForm
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.panelContainer1.Text = "panelContainer1"
-        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.DockPanel2.Dock = System.Windows.Forms.DockStyle.Right
         Me.DockPanel2.Width = 300
         Me.DockPanel2.Text = "DockPanel2"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill

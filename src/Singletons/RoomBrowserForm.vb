@@ -61,5 +61,8 @@ Public NotInheritable Class RoomBrowserForm
     ''' </summary>
     Public Property TipoVista As ViewMode = CType(PrimaryResource.GetConstant(822544), ViewMode)
 
+    Private Sub RoomBrowserForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -56,5 +56,11 @@ Public NotInheritable Class SalesReportForm
     End Sub
 
 
+    Private Sub SalesReportForm_FormClosing(sender As Object, e As EventArgs)
+    End Sub
+
+    Private Sub SalesReportForm_Load(sender As Object, e As EventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -30,7 +30,7 @@ Public NotInheritable Class ScaleReader
 
     Public Property RecibirRawData As Boolean = False
 
-    Public Property TipoRead As SerialDevice.ReadMode = SerialDevice.ReadMode.Automatico
+    Public Property TipoRead As SerialDevice.ReadMode = SerialDevice.ReadMode.ReadModeThree
 
     Public Property StringInicializacion As String = ""
 

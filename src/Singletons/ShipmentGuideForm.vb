@@ -22,5 +22,15 @@ Public NotInheritable Class ShipmentGuideForm
         ' The base call still runs after opening help, so the key keeps its default handling.
         Return MyBase.ProcessDialogKey(keyData)
     End Function
+
+    Private Sub ShipmentGuideForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub ShipmentGuideForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

@@ -8,5 +8,12 @@ Public NotInheritable Class VacanciesForm
         ' Handlers are wired after InitializeComponent, which is what creates BarButtonItem1.
         AddHandler Me.BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
     End Sub
+
+    Private Sub VacanciesForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
 End Class
 End Namespace

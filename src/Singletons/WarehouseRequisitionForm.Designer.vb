@@ -192,6 +192,7 @@ Partial Class WarehouseRequisitionForm
         '
         'GridControl5
         '
+        Me.GridControl5.DataSource = Me.DocumentosBindingSource
         Me.GridControl5.MainView = Me.GridView5
         Me.GridControl5.ViewCollection.Add(Me.GridView5)
         Me.GridView5.GridControl = Me.GridControl5
@@ -301,7 +302,7 @@ Partial Class WarehouseRequisitionForm
         Me.DockPanel1_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl2.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel3.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel3.Width = 300
+        Me.DockPanel3.Width = 186
         Me.DockPanel3.Text = "DockPanel3"
         Me.DockPanel3_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.GridControl5.Dock = System.Windows.Forms.DockStyle.Fill
@@ -310,12 +311,12 @@ Partial Class WarehouseRequisitionForm
         Me.PanelControl2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.PanelControl2.Height = 200
         Me.panelContainer1.Text = "panelContainer1"
-        Me.PickerPanel.Dock = System.Windows.Forms.DockStyle.Left
-        Me.PickerPanel.Width = 300
+        Me.PickerPanel.Dock = System.Windows.Forms.DockStyle.Right
+        Me.PickerPanel.Width = 186
         Me.PickerPanel.Text = "PickerPanel"
         Me.DockPanel2_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel4.Dock = System.Windows.Forms.DockStyle.Left
-        Me.DockPanel4.Width = 300
+        Me.DockPanel4.Width = 186
         Me.DockPanel4.Text = "DockPanel4"
         Me.DockPanel4_Container.Dock = System.Windows.Forms.DockStyle.Fill
         Me.LayoutControl1.Dock = System.Windows.Forms.DockStyle.Fill

@@ -28,5 +28,19 @@ Public NotInheritable Class WeightForm
         AddHandler SimpleButton1.Click, AddressOf SimpleButton1_Click
     End Sub
 
+    Private Sub WeightForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub WeightForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)
+    End Sub
+
+    Private Sub WeightForm_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    End Sub
+
+    Private Sub SimpleButton2_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
+
+    Private Sub SimpleButton1_Click(ByVal sender As Object, ByVal e As EventArgs)
+    End Sub
 End Class
 End Namespace

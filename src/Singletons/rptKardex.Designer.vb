@@ -118,6 +118,20 @@ Partial Friend NotInheritable Class SettingsTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace
 Namespace Singletons
@@ -240,6 +254,20 @@ Partial Friend NotInheritable Class ProfileTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace
 Namespace Singletons
@@ -362,6 +390,20 @@ Partial Friend NotInheritable Class ItemTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace
 Namespace Singletons
@@ -484,6 +526,20 @@ Partial Friend NotInheritable Class OrderTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace
 Namespace Singletons
@@ -606,6 +662,20 @@ Partial Friend NotInheritable Class InvoiceTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace
 Namespace Singletons
@@ -728,5 +798,19 @@ Partial Friend NotInheritable Class CustomerTableAdapter
         End Set
     End Property
     
+    ' The connection is the program's database; the tables and commands this adapter was
+    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    Private Sub InitConnection()
+        Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
+    End Sub
+
+    Private Sub InitAdapter()
+        Me._adapter = New System.Data.SqlClient.SqlDataAdapter()
+    End Sub
+
+    Private Sub InitCommandCollection()
+        Me._commandCollection = New System.Data.SqlClient.SqlCommand() {}
+    End Sub
+
 End Class
 End Namespace

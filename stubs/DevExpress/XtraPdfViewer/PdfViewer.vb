@@ -1,4 +1,4 @@
-' Plain stand-in for DevExpress.XtraPdfViewer.PdfViewer: an empty Panel, PDF rendering is not rebuilt.
+' Plain stand-in for DevExpress.XtraPdfViewer.PdfViewer: a Panel that names the document it is given, PDF rendering is not rebuilt.
 Namespace DevExpress.XtraPdfViewer
     Public Class PdfViewer
         Inherits Panel
