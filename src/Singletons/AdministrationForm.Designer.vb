@@ -494,20 +494,21 @@ Partial Class AdministrationForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.USUARIOSBindingSource
         Me.GridControl1.MainView = Me.AdvBandedGridView1
         Me.GridControl1.ViewCollection.Add(Me.AdvBandedGridView1)
         Me.AdvBandedGridView1.GridControl = Me.GridControl1
         '
         'GridControl3
         '
-        Me.GridControl3.DataSource = Me.USUARIOSBindingSource
+        Me.GridControl3.DataSource = Me.PERMISOSBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
         '
         'GridControl2
         '
-        Me.GridControl2.DataSource = Me.TiposMovimientoBindingSource
+        Me.GridControl2.DataSource = Me.USUARIOSPERMISOSBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -516,12 +517,14 @@ Partial Class AdministrationForm
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.USUARIOSFILTROSBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4
         '
         'GridControl7
         '
+        Me.GridControl7.DataSource = Me.USUARIOSCONFIGURACIONESBindingSource
         Me.GridControl7.MainView = Me.GridView6
         Me.GridControl7.ViewCollection.Add(Me.GridView6)
         Me.GridView6.GridControl = Me.GridControl7
@@ -536,6 +539,7 @@ Partial Class AdministrationForm
         '
         'GridControl5
         '
+        Me.GridControl5.DataSource = Me.RRHHEMPLEADOSBindingSource
         Me.GridControl5.MainView = Me.AdvBandedGridView2
         Me.GridControl5.ViewCollection.Add(Me.AdvBandedGridView2)
         Me.AdvBandedGridView2.GridControl = Me.GridControl5

@@ -52,7 +52,7 @@ Partial Public NotInheritable Class AdministrationForm2
     Private _extraFlag As Boolean = PrimaryResource.GetConstant(1357820) <> 0
     Public Property _ColumnaEditableFieldName As String = SecondaryResource.GetString2(54840)
     Public Property _ColumnaEditableDatatype As ColumnDataType = CType(PrimaryResource.GetConstant(1357824), ColumnDataType)
-    Public Property Localizer As TextLocalizer2
+    Public Property Localizer As Localizer
 
 #Region "Enums"
     Public Enum AccessMode
@@ -529,6 +529,9 @@ Partial Public NotInheritable Class AdministrationForm2
     End Sub
 
     Private Sub BarButtonItem33_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    End Sub
+
+    Private Sub CargarForma()
     End Sub
 
     Private Sub AdministrationForm2_Load(ByVal sender As Object, ByVal e As EventArgs)

@@ -139,6 +139,7 @@ Partial Class AgencyPlansForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.HOTAgenciasBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -147,6 +148,7 @@ Partial Class AgencyPlansForm
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.HOTAgenciasPlanesBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -156,6 +158,7 @@ Partial Class AgencyPlansForm
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.HOTPlanesBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3

@@ -35,12 +35,14 @@ Public NotInheritable Class AgencyPlansForm
     End Sub
 
     Private Sub AgencyPlansForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_Agencias, DS_HOTEL.HOT_Agencias_Planes, DS_HOTEL.HOT_Planes)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+        drSelected = GridView1.GetFocusedDataRow()
     End Sub
 
     Private Sub RepositoryItemButtonEdit1_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)

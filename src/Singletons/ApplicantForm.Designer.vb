@@ -452,7 +452,7 @@ Partial Public NotInheritable Class ApplicantForm
         '
         'RRHHEMPLEADOSBindingSource
         '
-        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHHEmpleados"
+        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHH_EMPLEADOS"
         Me.RRHHEMPLEADOSBindingSource.DataSource = Me.DsRrhh
         '
         'EmpleadosEnPlantillaBindingSource
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class ApplicantForm
         '
         'RRHHPuestosBindingSource
         '
-        Me.RRHHPuestosBindingSource.DataMember = "Puestos"
+        Me.RRHHPuestosBindingSource.DataMember = "RRHH_Puestos"
         Me.RRHHPuestosBindingSource.DataSource = Me.DsRrhh
         '
         'SucursalesBindingSource
@@ -1004,10 +1004,7 @@ Partial Public NotInheritable Class ApplicantForm
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(1000, 600)
         Me.Controls.Add(Me.ClientPanel)
-        Me.Controls.Add(Me.DockPanel1)
         Me.Controls.Add(Me.DockPanel2)
-        Me.Controls.Add(Me.panelContainer1)
-        Me.Controls.Add(Me.DockPanel3)
         Me.Controls.Add(Me.DockPanel4)
         Me.Controls.Add(Me.RibbonStatusBar)
         Me.Controls.Add(Me.RibbonControl)

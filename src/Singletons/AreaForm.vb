@@ -80,6 +80,7 @@ Public NotInheritable Class AreaForm
     End Sub
 
     Private Sub PresupuestoControlCat_Load(ByVal sender As Object, ByVal e As EventArgs)
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -101,9 +102,16 @@ Public NotInheritable Class AreaForm
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Off the UI thread: the tables the binding sources show, into a DataSet of their own.
+        e.Result = LeerTablas("Areas")
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
 End Class

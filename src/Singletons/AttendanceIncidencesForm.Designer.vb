@@ -159,7 +159,7 @@ Partial Public NotInheritable Class AttendanceIncidencesForm
         '
         'RRHHEMPLEADOSBindingSource
         '
-        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHHEmpleados"
+        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHH_EMPLEADOS"
         Me.RRHHEMPLEADOSBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

@@ -30,6 +30,7 @@ Partial Public Class AttendanceIncidencesForm
     End Sub
 
     Private Sub AttendanceIncidencesForm_Load(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+        CargarTablas(Me, RH_DS.RRHH_Empleados_Incidencias, RH_DS.RRHH_Incidencias, SYSAVIA_RRHH.RRHHEmpleados)
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

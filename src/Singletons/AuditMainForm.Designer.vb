@@ -321,6 +321,7 @@ Partial Class AuditMainForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.UniversoBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -328,25 +329,28 @@ Partial Class AuditMainForm
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.AUDITORIAProyectosBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.ResumenProyectoBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
         '
         'GridControl4
         '
-        Me.GridControl4.DataSource = Me.DetalleComprobantesBindingSource
+        Me.GridControl4.DataSource = Me.DetalleCuentaBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4
         '
         'GridControl5
         '
+        Me.GridControl5.DataSource = Me.DetalleComprobantesBindingSource
         Me.GridControl5.MainView = Me.GridView5
         Me.GridControl5.ViewCollection.Add(Me.GridView5)
         Me.GridView5.GridControl = Me.GridControl5

@@ -83,6 +83,7 @@ Public NotInheritable Class AuditMainForm
     End Sub
 
     Private Sub AuditMainForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaDS.RunWorkerAsync()
     End Sub
 
     Private Sub XtraTabControl1_SelectedPageChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -137,12 +138,20 @@ Public NotInheritable Class AuditMainForm
     End Sub
 
     Private Sub CargaDS_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and Auditoria_DS takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("Universo", "AUDITORIA_Proyectos", "ResumenProyecto", "DetalleCuenta", "DetalleComprobantes")
     End Sub
 
     Private Sub CargaDS_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaDS_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        Auditoria_DS.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BarButtonItem17_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

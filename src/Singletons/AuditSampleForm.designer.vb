@@ -59,6 +59,7 @@ Partial Class AuditSampleForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.AUDITORIAMuestrasUUIDBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

@@ -113,6 +113,7 @@ Partial Class AuditoriaForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.AUDITORIAPruebasBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

@@ -72,6 +72,7 @@ Public NotInheritable Class AuditoriaForm
     End Function
 
     Private Sub AuditoriaForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, Auditoria_DS.AUDITORIA_Muestras, Auditoria_DS.AUDITORIA_Pruebas, Auditoria_DS.AUDITORIA_TiposPrueba)
     End Sub
 
     Private Sub AuditoriaForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)

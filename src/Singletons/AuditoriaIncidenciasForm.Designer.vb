@@ -191,6 +191,7 @@ Partial Class AuditoriaIncidenciasForm
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.AlmacenesTodos
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
@@ -211,6 +212,7 @@ Partial Class AuditoriaIncidenciasForm
         '
         'GridControl6
         '
+        Me.GridControl6.DataSource = Me.DocumentosIncidenciasBindingSource
         Me.GridControl6.MainView = Me.GridView6
         Me.GridControl6.ViewCollection.Add(Me.GridView6)
         Me.GridView6.GridControl = Me.GridControl6

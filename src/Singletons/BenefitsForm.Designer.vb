@@ -88,7 +88,7 @@ Partial Class BenefitsForm
         '
         'RRHHPrestacionesBindingSource
         '
-        Me.RRHHPrestacionesBindingSource.DataMember = "Prestaciones"
+        Me.RRHHPrestacionesBindingSource.DataMember = "RRHH_Prestaciones"
         Me.RRHHPrestacionesBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

@@ -47,7 +47,7 @@ Public NotInheritable Class BranchInfo
         Else
             ' Construction continues after the message whatever the user answers, leaving the name
             ' empty.
-            Dim dlgRes As DialogResult = AppSettings.MostrarMensaje("Imposible obtener el nombre de la sucursal, por favor avisar al soporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Dim dlgRes As DialogResult = AppSettings.ShowMessage("Imposible obtener el nombre de la sucursal, por favor avisar al soporte", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
     End Sub

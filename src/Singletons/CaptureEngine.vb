@@ -12,4 +12,7 @@ End Class
 Public NotInheritable Class ConfigStore
 End Class
 
+Public NotInheritable Class ResultStore
+End Class
+
 End Namespace

@@ -102,7 +102,7 @@ Partial Class CheckInChargesForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ProductosBindingSource
+        Me.GridControl1.DataSource = Me.HOTCheckInInfoMovimientosBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

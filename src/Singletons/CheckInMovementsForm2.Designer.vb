@@ -284,6 +284,7 @@ Partial Class CheckInMovementsForm2
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.HOTCheckInInfoBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4

@@ -69,6 +69,7 @@ Partial Public NotInheritable Class CheckInMovementsForm2
     End Function
 
     Private Sub CheckInMovementsForm2_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_CheckInInfoMovimientos, DS_HOTEL.Relaciones, DS_HOTEL.HOT_CheckInInfo)
     End Sub
 
     Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As EventArgs)

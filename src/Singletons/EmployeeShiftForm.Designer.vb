@@ -111,7 +111,7 @@ Partial Class EmployeeShiftForm
         '
         'RRHHEMPLEADOSBindingSource
         '
-        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHHEmpleados"
+        Me.RRHHEMPLEADOSBindingSource.DataMember = "RRHH_EMPLEADOS"
         Me.RRHHEMPLEADOSBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

@@ -23,6 +23,7 @@ Public Class EvaluationsForm
     End Sub
 
     Private Sub EvaluationsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, Compras_ReportesDS.Clientes_Evaluaciones)
     End Sub
 
     Private Sub BarButtonItem2_ItemClick(ByVal sender As Object, ByVal e As EventArgs)

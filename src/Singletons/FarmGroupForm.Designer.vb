@@ -264,6 +264,7 @@ Partial Class FarmGroupForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.FARMGruposBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

@@ -97,6 +97,10 @@ Public NotInheritable Class FarmGroupForm
 
     End Function
 
+    Private Sub bbiSearch_ItemClick()
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
+    End Sub
+
     Private Sub IDLineaLookUpEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
     End Sub
 
@@ -122,6 +126,11 @@ Public NotInheritable Class FarmGroupForm
     End Sub
 
     Private Sub GridView1_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)
+        ' As a dialog the screen hands the focused group back to its caller.
+        If IsDialog AndAlso GridView1.GetFocusedDataRow() IsNot Nothing Then
+            drSelected = GridView1.GetFocusedDataRow()
+            Me.DialogResult = DialogResult.OK
+        End If
     End Sub
 
     Private Sub GridLookUpEdit2_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -143,12 +152,20 @@ Public NotInheritable Class FarmGroupForm
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DSFarm takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("FARM_Grupos", "FARM_FormasFarmaceuticas", "FARM_Gramajes")
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DSFarm.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

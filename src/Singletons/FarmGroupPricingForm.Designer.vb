@@ -148,12 +148,14 @@ Partial Class FarmGroupPricingForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.FARMGruposBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.FARMGruposProgramacionPreciosBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2

@@ -20,6 +20,7 @@ Public NotInheritable Class FarmGroupPricingForm
     Public Property Origen As String = SecondaryResource.GetString2(1916196)
 
     Private Sub FarmGroupPricingForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DSFarm.FARM_Grupos)
     End Sub
 
     Private Sub RibbonControl_Click(ByVal sender As Object, ByVal e As EventArgs)

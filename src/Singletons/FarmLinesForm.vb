@@ -39,6 +39,8 @@ Public Class FarmLinesForm
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+        Dim Fila As DataRow = GridView1.GetFocusedDataRow()
+        If Fila IsNot Nothing Then IDLineaSelected = Fila("IDLinea")
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -109,6 +109,7 @@ Partial Class FleetMapForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.LogGeoBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -161,6 +162,7 @@ Partial Class FleetMapForm
         Me.GridControl1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DockPanel1.Controls.Add(Me.DockPanel1_Container)
         Me.DockPanel1_Container.Controls.Add(Me.GridControl1)
+        Me.VectorLayer1.Data = Me.MapItemStorage1
         '
         'FleetMapForm
         '

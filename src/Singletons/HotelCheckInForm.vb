@@ -115,6 +115,7 @@ Public Class HotelCheckInForm
     End Sub
 
     Private Sub HotelCheckInForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaAsync.RunWorkerAsync()
     End Sub
 
     Private Sub FechaCheckInDateEdit_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -136,12 +137,20 @@ Public Class HotelCheckInForm
     End Sub
 
     Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DS_HOTEL takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("HOT_CheckInInfo", "HOT_CheckInInfo_Rooms", "HOT_CheckInInfo_Rooms_Detalle", "HOT_Planes", "Catalogos1", "HOT_Agencias")
     End Sub
 
     Private Sub CargaAsync_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaAsync_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DS_HOTEL.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)

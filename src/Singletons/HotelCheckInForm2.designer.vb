@@ -394,6 +394,7 @@ Partial Class HotelCheckInForm2
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.HOTCheckInInfoBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

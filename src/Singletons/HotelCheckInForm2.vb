@@ -73,6 +73,7 @@ Public Class HotelCheckInForm2
     Public Property IDProducto_IMP_Hospedaje As String
 
     Private Sub HotelCheckInForm2_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargaDS.RunWorkerAsync()
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -88,12 +89,20 @@ Public Class HotelCheckInForm2
     End Sub
 
     Private Sub CargaDS_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Runs off the UI thread: the tables the binding sources show are read into a DataSet of
+        ' their own, and DS_HOTEL takes them in RunWorkerCompleted.
+        e.Result = LeerTablas("HOT_CheckInInfo", "HOT_Rooms")
     End Sub
 
     Private Sub CargaDS_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub CargaDS_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        DS_HOTEL.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub SchedulerStorage1_AppointmentChanging(ByVal sender As Object, ByVal e As EventArgs)

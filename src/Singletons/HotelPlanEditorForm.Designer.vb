@@ -154,7 +154,7 @@ Partial NotInheritable Class HotelPlanEditorForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ProductosBindingSource
+        Me.GridControl1.DataSource = Me.HOTPlanesBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -168,6 +168,7 @@ Partial NotInheritable Class HotelPlanEditorForm
         '
         'GridControl3
         '
+        Me.GridControl3.DataSource = Me.HOTPlanesComplementosBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
@@ -176,6 +177,7 @@ Partial NotInheritable Class HotelPlanEditorForm
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.HOTTarifasBindingSource
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4

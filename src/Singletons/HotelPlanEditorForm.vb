@@ -44,9 +44,11 @@ Partial Public NotInheritable Class HotelPlanEditorForm
     End Sub
 
     Private Sub TarifasXPlanes_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_Planes, DS_HOTEL.HOT_Tarifas, DS_HOTEL.HOT_Planes_Tarifas, DS_HOTEL.HOT_Planes_Complementos, DS_HOTEL.Productos)
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+        drSelected = GridView1.GetFocusedDataRow()
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

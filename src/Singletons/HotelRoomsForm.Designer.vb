@@ -81,12 +81,14 @@ Partial Class HotelRoomsForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.HOTRoomsBindingSource
         Me.GridControl1.MainView = Me.AdvBandedGridView1
         Me.GridControl1.ViewCollection.Add(Me.AdvBandedGridView1)
         Me.AdvBandedGridView1.GridControl = Me.GridControl1
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.HOTRoomsTiposBindingSource
         Me.GridControl2.MainView = Me.GridView1
         Me.GridControl2.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl2

@@ -13,7 +13,6 @@ Partial Class HotelSummaryReport
     '''</summary>
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.components = New System.ComponentModel.Container()
         Me.Detail = New DevExpress.XtraReports.UI.DetailBand()
         Me.TopMargin = New DevExpress.XtraReports.UI.TopMarginBand()
         Me.BottomMargin = New DevExpress.XtraReports.UI.BottomMarginBand()
@@ -27,9 +26,9 @@ Partial Class HotelSummaryReport
         '
         'HotelSummaryReport
         '
-        Me.ClientSize = New System.Drawing.Size(900, 560)
-        Me.Name = "HotelSummaryReport"
-        Me.Text = "HotelSummaryReport"
+        Me.PageHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Encabezado, Me.XrLabel1})
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.ReportHabitaciones, Me.ReportIngresos, Me.ReportCorteCaja, Me.XrLabel2})
+        Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.PageHeader, Me.Detail, Me.BottomMargin})
     End Sub
     'NOTA: el Diseñador de informes requiere el siguiente procedimiento
     'Se puede modificar usando el Diseñador de informes.  

@@ -9,6 +9,31 @@ Module HrHelpers
 
     Public ReadOnly cConexion As New ConexionBaseDatos
 
+    ''' <summary>
+    ''' The database the employees' documents are registered in: the program's own.
+    ''' </summary>
+    Public ReadOnly Property DataBaseName As String
+        Get
+            Return My.Settings.ValleNexConnectionString
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The text after the first Separador in Texto, "" when Texto holds none.
+    ''' </summary>
+    Public Function ObtenerTextoDespues(ByVal Texto As String, ByVal Separador As String) As String
+        Dim Posicion = Texto.IndexOf(Separador)
+        Return If(Posicion < 0, "", Texto.Substring(Posicion + Separador.Length))
+    End Function
+
+    ''' <summary>
+    ''' The branch the program runs at, as "number-name" (BranchInfo reads it); no file of the
+    ''' first commit sets it, so it starts empty.
+    ''' </summary>
+    Public NotInheritable Class Sistema
+        Public Shared Property Suc As String = ""
+    End Class
+
     Public NotInheritable Class ConexionBaseDatos
         ''' <summary>
         ''' Runs one statement on the program's database; a missing server throws its SqlException.

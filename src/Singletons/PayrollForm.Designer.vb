@@ -232,17 +232,17 @@ Partial Class PayrollForm
         '
         'RRHHNominaInfoBindingSource
         '
-        Me.RRHHNominaInfoBindingSource.DataMember = "NominaInfo"
+        Me.RRHHNominaInfoBindingSource.DataMember = "RRHH_NominaInfo"
         Me.RRHHNominaInfoBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'RRHHNominaPrestacionesBindingSource
         '
-        Me.RRHHNominaPrestacionesBindingSource.DataMember = "NominaPrestaciones"
+        Me.RRHHNominaPrestacionesBindingSource.DataMember = "RRHH_NominaPrestaciones"
         Me.RRHHNominaPrestacionesBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'RRHHRegistrosPatronalesBindingSource
         '
-        Me.RRHHRegistrosPatronalesBindingSource.DataMember = "RegistrosPatronales"
+        Me.RRHHRegistrosPatronalesBindingSource.DataMember = "RRHH_RegistrosPatronales"
         Me.RRHHRegistrosPatronalesBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'SucursalesBindingSource
@@ -257,17 +257,17 @@ Partial Class PayrollForm
         '
         'RRHHSalariosMinimosBindingSource
         '
-        Me.RRHHSalariosMinimosBindingSource.DataMember = "SalariosMinimos"
+        Me.RRHHSalariosMinimosBindingSource.DataMember = "RRHH_SalariosMinimos"
         Me.RRHHSalariosMinimosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'RRHHPuestosBindingSource
         '
-        Me.RRHHPuestosBindingSource.DataMember = "Puestos"
+        Me.RRHHPuestosBindingSource.DataMember = "RRHH_Puestos"
         Me.RRHHPuestosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'RRHHPrestacionesBindingSource
         '
-        Me.RRHHPrestacionesBindingSource.DataMember = "Prestaciones"
+        Me.RRHHPrestacionesBindingSource.DataMember = "RRHH_Prestaciones"
         Me.RRHHPrestacionesBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BancosBindingSource

@@ -152,6 +152,7 @@ Public Class PayrollForm
     End Sub
 
     Private Sub PayrollForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        If Not CargaAsync.IsBusy Then CargaAsync.RunWorkerAsync()
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
@@ -185,12 +186,19 @@ Public Class PayrollForm
     End Sub
 
     Private Sub CargaAsync_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Off the UI thread: the tables the binding sources show, into a DataSet of their own.
+        e.Result = LeerTablas("RRHH_NominaInfo", "RRHH_NominaPrestaciones", "RRHH_RegistrosPatronales", "Sucursales", "Areas", "RRHH_SalariosMinimos", "RRHH_Puestos", "RRHH_Prestaciones", "Bancos")
     End Sub
 
     Private Sub FormCargaDatos_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
     End Sub
 
     Private Sub FormCargaDatos_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA_RRHH.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub BancoPagoLookUpEdit_ButtonPressed(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs)

@@ -306,7 +306,7 @@ Partial Class PlanningRibbonForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ClientesBindingSource
+        Me.GridControl1.DataSource = Me.CRMProyectoBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1
@@ -317,13 +317,14 @@ Partial Class PlanningRibbonForm
         '
         'GridControl3
         '
-        Me.GridControl3.DataSource = Me.ProductosBindingSource
+        Me.GridControl3.DataSource = Me.ClientesBindingSource
         Me.GridControl3.MainView = Me.GridView3
         Me.GridControl3.ViewCollection.Add(Me.GridView3)
         Me.GridView3.GridControl = Me.GridControl3
         '
         'GridControl2
         '
+        Me.GridControl2.DataSource = Me.CRMTareasBindingSource
         Me.GridControl2.MainView = Me.GridView2
         Me.GridControl2.ViewCollection.Add(Me.GridView2)
         Me.GridView2.GridControl = Me.GridControl2
@@ -331,6 +332,7 @@ Partial Class PlanningRibbonForm
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.CRMStatsBindingSource
         Me.GridControl4.MainView = Me.AdvBandedGridView2
         Me.GridControl4.ViewCollection.Add(Me.AdvBandedGridView2)
         Me.AdvBandedGridView2.GridControl = Me.GridControl4

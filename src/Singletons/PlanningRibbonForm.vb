@@ -13,5 +13,8 @@ Partial Public NotInheritable Class PlanningRibbonForm
         GetControles()
     End Sub
 
+    Private Sub GetControles()
+    End Sub
+
 End Class
 End Namespace

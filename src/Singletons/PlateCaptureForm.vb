@@ -25,7 +25,7 @@ Public NotInheritable Class PlateCaptureForm
     Public Event onPlaca As FrameHandler
     Public Property Records As DataSet
     Public Property CapturarVideoFile As String
-    Public Property Localizer As TextLocalizer
+    Public Property Localizer As Localizer
 
     Public Delegate Sub FrameHandler(Placa As PlateInfo)
 
@@ -35,7 +35,7 @@ Public NotInheritable Class PlateCaptureForm
         Placa = ""
         Records = New DataSet
         CapturarVideoFile = ""
-        Localizer = New TextLocalizer(Me)
+        Localizer = New Localizer(Me)
         ' Controls are created here, so every AddHandler below must come after it; before this
         ' call GridView1 and the buttons are still Nothing.
         Me.InitializeComponent()
@@ -48,6 +48,9 @@ Public NotInheritable Class PlateCaptureForm
         AddHandler ClearBtn.Click, AddressOf Me.ClearBtn_Click
         AddHandler SaveConfigBtn.Click, AddressOf Me.SaveConfigBtn_Click
         AddHandler SimpleButton1.Click, AddressOf Me.SimpleButton1_Click
+    End Sub
+
+    Private Sub InitializeComboBoxes()
     End Sub
 
     Private Sub PlateCaptureForm_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs)

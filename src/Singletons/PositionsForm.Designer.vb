@@ -83,7 +83,7 @@ Partial Class PositionsForm
         '
         'RRHHPuestosBindingSource
         '
-        Me.RRHHPuestosBindingSource.DataMember = "Puestos"
+        Me.RRHHPuestosBindingSource.DataMember = "RRHH_Puestos"
         Me.RRHHPuestosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

@@ -59,6 +59,7 @@ Public NotInheritable Class PositionsForm
     End Sub
 
     Private Sub PositionsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub PositionsForm_Shown(ByVal sender As Object, ByVal e As EventArgs)
@@ -92,9 +93,16 @@ Public NotInheritable Class PositionsForm
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+        ' Off the UI thread: the tables the binding sources show, into a DataSet of their own.
+        e.Result = LeerTablas("RRHH_Puestos")
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            Me.Text = e.Error.Message
+            Exit Sub
+        End If
+        SYSAVIA_RRHH.Merge(CType(e.Result, DataSet), False, MissingSchemaAction.Ignore)
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As EventArgs)

@@ -43,6 +43,7 @@ Public NotInheritable Class PrescriptionForm
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs)
+        MedicoSelected = GridView1.GetFocusedDataRow()
     End Sub
 
     Private Sub BarButtonItem3_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

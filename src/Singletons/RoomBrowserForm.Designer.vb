@@ -64,6 +64,7 @@ Partial Class RoomBrowserForm
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.HOTRoomsBindingSource
         Me.GridControl1.MainView = Me.TileView1
         Me.GridControl1.ViewCollection.Add(Me.TileView1)
         Me.TileView1.GridControl = Me.GridControl1

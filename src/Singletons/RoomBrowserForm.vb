@@ -62,6 +62,7 @@ Public NotInheritable Class RoomBrowserForm
     Public Property TipoVista As ViewMode = CType(PrimaryResource.GetConstant(822544), ViewMode)
 
     Private Sub RoomBrowserForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_Rooms)
     End Sub
 
 End Class

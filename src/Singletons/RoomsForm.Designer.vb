@@ -106,18 +106,21 @@ Partial Class RoomsForm
         Me.BarButtonItem9.Caption = "BarButtonItem9"
         Me.BarButtonItem10.Caption = "BarButtonItem10"
         Me.RibbonStatusBar.Ribbon = Me.RibbonControl
+        Me.HOTRoomsBindingSource1.DataMember = "HOT_Rooms"
         Me.HOTRoomsBindingSource1.DataSource = Me.DS_HOTEL
         Me.HOTRoomsAuditBindingSource.DataMember = "HOT_RoomsAudit"
         Me.HOTRoomsAuditBindingSource.DataSource = Me.DS_HOTEL
         '
         'GridControl4
         '
+        Me.GridControl4.DataSource = Me.HOTRoomsBindingSource1
         Me.GridControl4.MainView = Me.GridView4
         Me.GridControl4.ViewCollection.Add(Me.GridView4)
         Me.GridView4.GridControl = Me.GridControl4
         '
         'GridControl1
         '
+        Me.GridControl1.DataSource = Me.HOTRoomsAuditBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

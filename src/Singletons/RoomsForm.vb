@@ -16,6 +16,7 @@ Partial Public NotInheritable Class RoomsForm
     End Sub
 
     Private Sub RoomsForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_Rooms, DS_HOTEL.HOT_RoomsAudit)
     End Sub
 
     Private Sub GridView4_DoubleClick(ByVal sender As Object, ByVal e As EventArgs)

@@ -55,7 +55,7 @@ Partial Class SalaryMinimumForm
         '
         'RRHHSalariosMinimosBindingSource
         '
-        Me.RRHHSalariosMinimosBindingSource.DataMember = "SalariosMinimos"
+        Me.RRHHSalariosMinimosBindingSource.DataMember = "RRHH_SalariosMinimos"
         Me.RRHHSalariosMinimosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

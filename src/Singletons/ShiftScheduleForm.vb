@@ -29,6 +29,7 @@ Public Class ShiftScheduleForm
     End Sub
 
     Private Sub ShiftScheduleForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, RH_DS.RRHH_Turnos)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

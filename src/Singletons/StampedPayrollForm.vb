@@ -45,6 +45,7 @@ Public NotInheritable Class StampedPayrollForm
     End Sub
 
     Private Sub StampedPayrollForm_Shown(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, SYSAVIA_RRHH2.TimbradoX)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

@@ -133,7 +133,7 @@ Partial Class TariffForm
         '
         'GridControl1
         '
-        Me.GridControl1.DataSource = Me.ProductosBindingSource
+        Me.GridControl1.DataSource = Me.HOTTarifasBindingSource
         Me.GridControl1.MainView = Me.GridView1
         Me.GridControl1.ViewCollection.Add(Me.GridView1)
         Me.GridView1.GridControl = Me.GridControl1

@@ -44,6 +44,7 @@ Public NotInheritable Class TariffForm
     End Sub
 
     Private Sub TariffForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, DS_HOTEL.HOT_Tarifas, DS_HOTEL.HOT_Rooms_Tipos)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

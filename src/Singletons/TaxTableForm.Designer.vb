@@ -60,12 +60,12 @@ Partial Class TaxTableForm
         '
         'RRHHTablasImpuestosBindingSource
         '
-        Me.RRHHTablasImpuestosBindingSource.DataMember = "RRHHTablasImpuestos"
+        Me.RRHHTablasImpuestosBindingSource.DataMember = "RRHH_TablasImpuestos"
         Me.RRHHTablasImpuestosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'RRHHJornadasBindingSource
         '
-        Me.RRHHJornadasBindingSource.DataMember = "Jornadas"
+        Me.RRHHJornadasBindingSource.DataMember = "RRHH_Jornadas"
         Me.RRHHJornadasBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

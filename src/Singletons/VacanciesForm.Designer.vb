@@ -73,7 +73,7 @@ Partial Class VacanciesForm
         '
         'RRHHPuestosBindingSource
         '
-        Me.RRHHPuestosBindingSource.DataMember = "Puestos"
+        Me.RRHHPuestosBindingSource.DataMember = "RRHH_Puestos"
         Me.RRHHPuestosBindingSource.DataSource = Me.SYSAVIA_RRHH
         '
         'BarButtonItem1

@@ -10,6 +10,7 @@ Public NotInheritable Class VacanciesForm
     End Sub
 
     Private Sub VacanciesForm_Load(ByVal sender As Object, ByVal e As EventArgs)
+        CargarTablas(Me, RH_DS.RRHH_Vacantes, SYSAVIA_RRHH.Puestos)
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
