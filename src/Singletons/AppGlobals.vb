@@ -11,7 +11,7 @@ Namespace Singletons
 ''' Every member is shared across the whole application, so each field holds at most one instance
 ''' per window type; assigning a new form replaces the earlier reference.
 ''' </summary>
-Module AppGlobals
+Public Module AppGlobals
     Public Catalog As MainMenuForm
     ''' <summary>
     ''' The members carry their own numbers, so numeric comparisons rank Level1000 lowest and

@@ -173,5 +173,60 @@ Public Module AppSettings
         Return DevExpress.XtraEditors.XtraMessageBox.Show(msg, My.Application.Info.Title, buttons, icon)
     End Function
 
+    Public Function IfNull(ByVal value As Object, ByVal defaultValue As String) As String
+        Return eeoo(value, defaultValue)
+    End Function
+
+    ''' <summary>
+    ''' Joins two values as text (a DBNull joins as an empty text).
+    ''' </summary>
+    Public Function Concat(ByVal first As Object, ByVal second As Object) As String
+        Return eeoo(first, "") & eeoo(second, "")
+    End Function
+
+    Public Function FormatText(ByVal format As String, ByVal args As Object()) As String
+        Return String.Format(format, args)
+    End Function
+
+    Public Function MostrarMensaje(ByVal msg As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return ShowMessage(msg, buttons, icon)
+    End Function
+
+    ''' <summary>
+    ''' The number that a document's text holds (invariant culture); an empty text is 0.
+    ''' </summary>
+    Public Function ValorConFormato(ByVal texto As Object, ByVal decimales As Object, ByVal formato As String) As Double
+        Dim Valor As String = eeoo(texto, "")
+        If Valor = "" Then Return 0
+        Return Double.Parse(Valor, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
+    ''' The date that a document's text holds (invariant culture).
+    ''' </summary>
+    Public Function ConvertirFecha(ByVal texto As String, ByVal opcion1 As Boolean, ByVal opcion2 As Boolean, ByVal formato As String) As Date
+        Return Date.Parse(texto, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function Evaluate(ByVal msg As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return ShowMessage(msg, buttons, icon)
+    End Function
+
+    Public Function Evaluate(ByVal texto As Object, ByVal decimales As Object, ByVal formato As String) As Double
+        Return ValorConFormato(texto, decimales, formato)
+    End Function
+
+    Public Function Evaluate(ByVal texto As String, ByVal opcion1 As Boolean, ByVal opcion2 As Boolean, ByVal formato As String) As Date
+        Return ConvertirFecha(texto, opcion1, opcion2, formato)
+    End Function
+
+    Public Function Execute(ByVal msg As String, ByVal buttons As MessageBoxButtons, ByVal icon As MessageBoxIcon) As DialogResult
+        Return ShowMessage(msg, buttons, icon)
+    End Function
+
+    Public Function Execute(ByVal texto As Object, ByVal decimales As Object, ByVal formato As String) As Double
+        Return ValorConFormato(texto, decimales, formato)
+    End Function
+
 End Module
 End Namespace

@@ -48,6 +48,18 @@ Partial Public Class ConfigLoader
     End Sub
 #End Region
 
+#Region "Lectura"
+    ''' <summary>
+    ''' The text of a key in a section of the configuration document, or an empty string where
+    ''' either is missing.
+    ''' </summary>
+    Public Function GetValue(ByVal seccion As String, ByVal clave As String) As String
+        Dim Seccion_ As XmlElement = _primaryDocument.DocumentElement(seccion)
+        If Seccion_ Is Nothing OrElse Seccion_(clave) Is Nothing Then Return ""
+        Return Seccion_(clave).InnerText
+    End Function
+#End Region
+
 #Region "Helpers"
     ''' <summary>
     ''' Writes an empty configuration document at the path, creating its folder.
@@ -62,6 +74,10 @@ Partial Public Class ConfigLoader
 
     Private Function GetComputerName() As String
         Return Environment.MachineName
+    End Function
+
+    Private Function GetUserName() As String
+        Return Environment.UserName
     End Function
 
     ''' <summary>
