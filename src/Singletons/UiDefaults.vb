@@ -9,5 +9,6 @@ Public Module UiDefaults
     Public WithEvents MySkin As DefaultLookAndFeel = New DefaultLookAndFeel()
     Public WithEvents MyToolTip As DefaultToolTipController = New DefaultToolTipController()
     Public InitControles As XmlConfig = New XmlConfig()
+    Public Settings As ConfigLoader = New ConfigLoader()
 End Module
 End Namespace
