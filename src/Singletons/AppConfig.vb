@@ -189,3 +189,21 @@ Namespace Singletons
 
     End Module
 End Namespace
+
+' One-line helpers of AppConfig: each forwards one plain operation.
+Namespace Singletons
+    Friend NotInheritable Class SingletonHolder22612
+        Friend Shared Function jlgf() As ElraDor.MbDataSet
+            Return New ElraDor.MbDataSet
+        End Function
+    End Class
+
+    Partial Friend NotInheritable Class SingletonHolder00234
+        ''' <summary>
+        ''' The general data that AppConfig holds, whose servers ApplyServerName looks up.
+        ''' </summary>
+        Friend Shared Function gtrs() As ElraDor.MbDataSet
+            Return AppConfig.DSGeneral
+        End Function
+    End Class
+End Namespace

@@ -224,3 +224,49 @@ Public Module AppGlobals
     End Sub
 End Module
 End Namespace
+
+' One-line helpers of AppGlobals' start: each sets the AppGlobals member of its value's type.
+Namespace Singletons
+    Friend NotInheritable Class SingletonHolder17915
+        Friend Shared Sub jvfg(ByVal value As String)
+            AppGlobals._DirectorioTrabajo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder0896
+        Friend Shared Sub mwml(ByVal value As CurrencyInfo)
+            AppGlobals.MultiMonedaInfo = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class bfvs
+        Friend Shared Sub jwtd(ByVal value As FileDownloader)
+            AppGlobals.DownloaderManager = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class Holder074
+        Friend Shared Sub kgfj(ByVal value As Date)
+            AppGlobals.HoraServidor = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class GarnetTundraHolder
+        Friend Shared Sub jsll(ByVal value As WorkerPool)
+            AppGlobals.OffLineDS = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class SingletonHolder21514
+        Friend Shared Sub jvfy(ByVal value As String)
+            AppGlobals.IdiomaGeneral = value
+        End Sub
+    End Class
+
+    Friend NotInheritable Class bghp
+        Friend Shared Sub jxre(ByVal value As Localizer)
+            AppGlobals.LocalizerGlobal = value
+        End Sub
+    End Class
+
+End Namespace
