@@ -99,7 +99,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
             ' during the changes below already sees the new type.
             _documentService = value
             Select Case value
-                Case StandardModuleTwo.ModeFlagsThree.Nuevo
+                Case StandardModuleTwo.ModeFlagsThree.Initial
                     ' A new document empties both the documents and details tables of the form's
                     ' data set, discarding any rows still held there.
                     InstanceHolder513.Clear(TableAccessor.GetDocumentsTable(Sentinel0452.GetDataSet(Me)))

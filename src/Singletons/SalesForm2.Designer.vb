@@ -13,6 +13,38 @@ End Sub
 
 Private components As System.ComponentModel.IContainer
 
+<System.Diagnostics.DebuggerStepThrough()>
+Private Sub InitializeComponent()
+    Me.components = New System.ComponentModel.Container()
+    Me.RibbonControl1 = New DevExpress.XtraBars.Ribbon.RibbonControl()
+    Me.RibbonStatusBar1 = New DevExpress.XtraBars.Ribbon.RibbonStatusBar()
+    Me.LastIDLbl = New DevExpress.XtraBars.BarStaticItem()
+    '
+    'RibbonControl1
+    '
+    Me.RibbonControl1.Items.AddRange(New DevExpress.XtraBars.BarItem() {Me.LastIDLbl})
+    Me.RibbonControl1.StatusBar = Me.RibbonStatusBar1
+    '
+    'LastIDLbl
+    '
+    Me.LastIDLbl.Caption = "LastIDLbl"
+    '
+    'RibbonStatusBar1
+    '
+    Me.RibbonStatusBar1.ItemLinks.Add(Me.LastIDLbl)
+    Me.RibbonStatusBar1.Ribbon = Me.RibbonControl1
+    '
+    'SalesForm2
+    '
+    Me.ClientSize = New System.Drawing.Size(900, 560)
+    Me.Controls.Add(Me.RibbonStatusBar1)
+    Me.Controls.Add(Me.RibbonControl1)
+    Me.Ribbon = Me.RibbonControl1
+    Me.StatusBar = Me.RibbonStatusBar1
+    Me.Name = "SalesForm2"
+    Me.Text = "SalesForm2"
+End Sub
+
 #Region "Variables"
 Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
 Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
