@@ -1,0 +1,36 @@
+Imports System.Reflection
+
+' The menu job: a module tile of MainMenuForm opens RibbonMainForm2 with its Area; its SystemMenuForm
+' shows that Area's rows of SystemMenu.xml as tiles, and a tile opens the screen its FormName names.
+Public Class MenuTests
+
+    Private Shared Sub Invoke(target As Object, name As String, ParamArray args As Object())
+        target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    Private Shared Function ClickTile(menu As Singletons.SystemMenuForm, formName As String) As Form()
+        Dim view = menu.TileView1
+        Dim handle = Enumerable.Range(0, view.RowCount).First(Function(i) CType(view.GetDataRow(i), ElraDor.EJECUVITO_DS.SystemMenuRow).FormName = formName)
+        Invoke(menu, "TileView1_ItemClick", view, New DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs(New DevExpress.XtraGrid.Views.Tile.TileViewItem(handle)))
+        Return menu.MdiParent.MdiChildren
+    End Function
+
+    <Fact>
+    Public Sub ModuleTileOpensItsMenuAndATileOpensItsScreen()
+        Dim start As New Singletons.MainMenuForm()
+        Invoke(start, "ContabilidadBtn_ItemClick", start.ContabilidadBtn, Nothing)
+        Dim modulo = Application.OpenForms.OfType(Of Singletons.RibbonMainForm2)().Single()
+        Try
+            Assert.Same(modulo, Singletons.Principal)
+            Assert.Equal("Contabilidad", modulo.Area)
+            Dim menu = modulo.MdiChildren.OfType(Of Singletons.SystemMenuForm)().Single()
+            Dim rows = Enumerable.Range(0, menu.TileView1.RowCount).Select(Function(i) CType(menu.TileView1.GetDataRow(i), ElraDor.EJECUVITO_DS.SystemMenuRow)).ToList()
+            Assert.Equal({"Contabilidad", "General"}, rows.Select(Function(r) r.ModuleName).Distinct().OrderBy(Function(a) a).ToArray())
+            Assert.Contains(ClickTile(menu, "AboutForm2"), Function(f) TypeOf f Is Singletons.AboutForm2)
+        Finally
+            modulo.Close()
+            start.Close()
+        End Try
+    End Sub
+
+End Class
