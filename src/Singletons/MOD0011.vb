@@ -166,6 +166,8 @@ End Enum
 ''' </summary>
 Public Sub New()
     InitializeComponent()
+    _SincronizacionProgramada.Iniciar()
+    _SincronizacionOffline.Iniciar()
 End Sub
 
 ''' <summary>

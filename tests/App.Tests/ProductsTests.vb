@@ -41,4 +41,18 @@ Public Class ProductsTests
         End Using
     End Sub
 
+
+    ' The complements screen: the ribbon shows and the complements grid shows the SATComplementos
+    ' table of the form's DataSet.
+    <Fact>
+    Public Sub ComplementosFormShowsComplementsGrid()
+        Dim form As New Singletons.ComplementosForm()
+        form.Show()
+        Application.DoEvents()
+        Assert.True(form.RibbonControl.Visible)
+        Assert.Same(form.SATComplementosBindingSource, form.GridControl1.DataSource)
+        Assert.Same(form.DSComplementos.SATComplementos, DirectCast(form.SATComplementosBindingSource.List, DataView).Table)
+        form.Close()
+    End Sub
+
 End Class

@@ -76,4 +76,26 @@ Public Class ToolsTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub OfflineSyncJobRunsOnTheSchedulerAndMovesWhatItRead()
+        Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        GetCarpetas.Concar_Carpeta_Offline = Path.Combine(folder, "Offline")
+        GetCarpetas.Concar_Carpeta_Offline_Errores = Path.Combine(folder, "Errores")
+        GetCarpetas.Concar_Carpeta_Offline_Sincronizada = Path.Combine(folder, "{0:yyyyMMdd}")
+        Directory.CreateDirectory(GetCarpetas.Concar_Carpeta_Offline)
+        Dim ds As New DataSet("Config")
+        ds.Tables.Add("Valores").Columns.Add("Clave")
+        ds.WriteXml(Path.Combine(GetCarpetas.Concar_Carpeta_Offline, "good.xml"))
+        File.WriteAllText(Path.Combine(GetCarpetas.Concar_Carpeta_Offline, "bad.xml"), "not xml")
+        Dim settings As New OfflineSyncSettings() With {.IsActivo = True, .SincronizarCadaSegunos = 1}
+        settings.Iniciar()
+        Dim synced = Path.Combine(folder, Date.Today.ToString("yyyyMMdd"), "good.xml")
+        Dim waited = Stopwatch.StartNew()
+        While Not File.Exists(synced) AndAlso waited.Elapsed.TotalSeconds < 10
+            Threading.Thread.Sleep(100)
+        End While
+        Assert.True(File.Exists(synced))
+        Assert.True(File.Exists(Path.Combine(GetCarpetas.Concar_Carpeta_Offline, "bad.xml")))
+    End Sub
+
 End Class
