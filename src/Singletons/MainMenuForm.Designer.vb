@@ -389,68 +389,68 @@ Partial Class MainMenuForm
         '
         'CheckEdit1
         '
-        Me.CheckEdit1.Location = New System.Drawing.Point(10, 8)
+        Me.CheckEdit1.Location = New System.Drawing.Point(4, 2)
         Me.CheckEdit1.Name = "CheckEdit1"
         Me.CheckEdit1.Text = "CheckEdit1"
         '
         'UsuarioLbl
         '
-        Me.UsuarioLbl.Location = New System.Drawing.Point(150, 10)
+        Me.UsuarioLbl.Location = New System.Drawing.Point(110, 4)
         Me.UsuarioLbl.Name = "UsuarioLbl"
         Me.UsuarioLbl.Text = "UsuarioLbl"
         '
         'ServerLbl
         '
-        Me.ServerLbl.Location = New System.Drawing.Point(350, 10)
+        Me.ServerLbl.Location = New System.Drawing.Point(4, 22)
         Me.ServerLbl.Name = "ServerLbl"
         Me.ServerLbl.Text = "ServerLbl"
         '
         'VersionLbl
         '
-        Me.VersionLbl.Location = New System.Drawing.Point(550, 10)
+        Me.VersionLbl.Location = New System.Drawing.Point(260, 4)
         Me.VersionLbl.Name = "VersionLbl"
         Me.VersionLbl.Text = "VersionLbl"
         '
         'SimpleButton1
         '
-        Me.SimpleButton1.Location = New System.Drawing.Point(10, 36)
+        Me.SimpleButton1.Location = New System.Drawing.Point(4, 40)
         Me.SimpleButton1.Name = "SimpleButton1"
-        Me.SimpleButton1.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton1.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton1.Text = "SimpleButton1"
         '
         'SimpleButton2
         '
-        Me.SimpleButton2.Location = New System.Drawing.Point(120, 36)
+        Me.SimpleButton2.Location = New System.Drawing.Point(73, 40)
         Me.SimpleButton2.Name = "SimpleButton2"
-        Me.SimpleButton2.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton2.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton2.Text = "SimpleButton2"
         '
         'SimpleButton3
         '
-        Me.SimpleButton3.Location = New System.Drawing.Point(230, 36)
+        Me.SimpleButton3.Location = New System.Drawing.Point(142, 40)
         Me.SimpleButton3.Name = "SimpleButton3"
-        Me.SimpleButton3.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton3.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton3.Text = "SimpleButton3"
         '
         'SimpleButton4
         '
-        Me.SimpleButton4.Location = New System.Drawing.Point(340, 36)
+        Me.SimpleButton4.Location = New System.Drawing.Point(211, 40)
         Me.SimpleButton4.Name = "SimpleButton4"
-        Me.SimpleButton4.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton4.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton4.Text = "SimpleButton4"
         '
         'SimpleButton5
         '
-        Me.SimpleButton5.Location = New System.Drawing.Point(450, 36)
+        Me.SimpleButton5.Location = New System.Drawing.Point(280, 40)
         Me.SimpleButton5.Name = "SimpleButton5"
-        Me.SimpleButton5.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton5.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton5.Text = "SimpleButton5"
         '
         'SimpleButton11
         '
-        Me.SimpleButton11.Location = New System.Drawing.Point(560, 36)
+        Me.SimpleButton11.Location = New System.Drawing.Point(349, 40)
         Me.SimpleButton11.Name = "SimpleButton11"
-        Me.SimpleButton11.Size = New System.Drawing.Size(105, 24)
+        Me.SimpleButton11.Size = New System.Drawing.Size(64, 18)
         Me.SimpleButton11.Text = "SimpleButton11"
         '
         'LayoutControl1
@@ -603,8 +603,6 @@ Partial Class MainMenuForm
         'MainMenuForm
         '
         Me.ClientSize = New System.Drawing.Size(1024, 700)
-        Me.Controls.Add(Me.PanelControl1)
-        Me.Controls.Add(Me.panelContainer1)
         Me.Controls.Add(Me.CheckEdit1)
         Me.Controls.Add(Me.UsuarioLbl)
         Me.Controls.Add(Me.ServerLbl)
@@ -615,6 +613,8 @@ Partial Class MainMenuForm
         Me.Controls.Add(Me.SimpleButton4)
         Me.Controls.Add(Me.SimpleButton5)
         Me.Controls.Add(Me.SimpleButton11)
+        Me.Controls.Add(Me.PanelControl1)
+        Me.Controls.Add(Me.panelContainer1)
         Me.Controls.Add(Me.barDockControlLeft)
         Me.Controls.Add(Me.barDockControlRight)
         Me.Controls.Add(Me.barDockControlBottom)
