@@ -9,7 +9,8 @@ Public NotInheritable Class SystemMenuForm
 
     ''' <summary>
     ''' A tile opens the screen that its row's FormName names (a class of namespace Singletons) in
-    ''' this menu's window. A screen whose class is not part of the program yet gives a message.
+    ''' this menu's window, or the preview of the report it names. A screen whose class is not part
+    ''' of the program yet gives a message.
     ''' </summary>
     Private Sub TileView1_ItemClick(sender As Object, e As DevExpress.XtraGrid.Views.Tile.TileViewItemClickEventArgs) Handles TileView1.ItemClick
         Dim Fila = CType(TileView1.GetDataRow(e.Item.RowHandle), ElraDor.EJECUVITO_DS.SystemMenuRow)
@@ -19,7 +20,13 @@ Public NotInheritable Class SystemMenuForm
             Exit Sub
         End If
         Try
-            Dim Pantalla = CType(Activator.CreateInstance(Tipo), Form)
+            Dim Objeto = Activator.CreateInstance(Tipo)
+            ' A report row shows the report's preview; any other row is a screen.
+            If TypeOf Objeto Is DevExpress.XtraReports.UI.XtraReport Then
+                CType(Objeto, DevExpress.XtraReports.UI.XtraReport).ShowPreview()
+                Exit Sub
+            End If
+            Dim Pantalla = CType(Objeto, Form)
             If Not Pantalla.IsMdiContainer Then Pantalla.MdiParent = MdiParent
             Pantalla.Show()
         Catch ex As Exception

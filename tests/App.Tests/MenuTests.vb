@@ -33,4 +33,23 @@ Public Class MenuTests
         End Try
     End Sub
 
+    ' A report's row shows the report's preview window instead of an MDI screen.
+    <Fact>
+    Public Sub ReportRowShowsItsPreview()
+        Dim start As New Singletons.MainMenuForm()
+        Invoke(start, "ContabilidadBtn_ItemClick", start.ContabilidadBtn, Nothing)
+        Dim modulo = Application.OpenForms.OfType(Of Singletons.RibbonMainForm2)().Single()
+        Try
+            Dim menu = modulo.MdiChildren.OfType(Of Singletons.SystemMenuForm)().Single()
+            Dim before = Application.OpenForms.Cast(Of Form)().ToList()
+            ClickTile(menu, "ListingReport")
+            Dim preview = Application.OpenForms.Cast(Of Form)().Except(before).Single()
+            Assert.IsType(Of DataGridView)(preview.Controls(0))
+            preview.Close()
+        Finally
+            modulo.Close()
+            start.Close()
+        End Try
+    End Sub
+
 End Class
