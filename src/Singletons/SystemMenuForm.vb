@@ -20,7 +20,8 @@ Public NotInheritable Class SystemMenuForm
             Exit Sub
         End If
         Try
-            Dim Objeto = Activator.CreateInstance(Tipo)
+            ' A screen whose constructor takes only optional parameters is built with their defaults.
+            Dim Objeto = Activator.CreateInstance(Tipo, Reflection.BindingFlags.OptionalParamBinding Or Reflection.BindingFlags.CreateInstance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance, Nothing, Nothing, Nothing)
             ' A report row shows the report's preview; any other row is a screen.
             If TypeOf Objeto Is DevExpress.XtraReports.UI.XtraReport Then
                 CType(Objeto, DevExpress.XtraReports.UI.XtraReport).ShowPreview()

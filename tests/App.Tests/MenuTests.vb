@@ -52,4 +52,47 @@ Public Class MenuTests
         End Try
     End Sub
 
+    ' The fixed-assets tile lists CustodyForm, the screen of the fixed-assets DataSet.
+    <Fact>
+    Public Sub FixedAssetsTileListsCustodyForm()
+        Dim start As New Singletons.MainMenuForm()
+        Invoke(start, "ActivosFijosBtn_ItemClick", start.ActivosFijosBtn, Nothing)
+        Dim modulo = Application.OpenForms.OfType(Of Singletons.RibbonMainForm2)().Single()
+        Try
+            Dim menu = modulo.MdiChildren.OfType(Of Singletons.SystemMenuForm)().Single()
+            Assert.Contains(Enumerable.Range(0, menu.TileView1.RowCount), Function(i) CType(menu.TileView1.GetDataRow(i), ElraDor.EJECUVITO_DS.SystemMenuRow).FormName = "CustodyForm")
+        Finally
+            modulo.Close()
+            start.Close()
+        End Try
+    End Sub
+
+    ' A screen whose constructor takes only optional parameters (AdministrationForm2) is built: what stops
+    ' it is its own code, not a missing default constructor.
+    <Fact>
+    Public Sub RowBuildsScreenWithOptionalConstructorParameters()
+        Dim start As New Singletons.MainMenuForm()
+        Invoke(start, "RoomSoftItem_ItemClick", start.RoomSoftItem, Nothing)
+        Dim modulo = Application.OpenForms.OfType(Of Singletons.RibbonMainForm2)().Single()
+        Dim fallo As Exception = Nothing
+        Dim closer As New Timer With {.Interval = 200}
+        AddHandler closer.Tick, Sub()
+                                    Dim dialogo = Application.OpenForms.OfType(Of Singletons.ErrorDialog)().FirstOrDefault()
+                                    If dialogo Is Nothing Then Exit Sub
+                                    closer.Stop()
+                                    fallo = dialogo._exception
+                                    dialogo.Close()
+                                End Sub
+        Try
+            closer.Start()
+            Dim pantallas = ClickTile(modulo.MdiChildren.OfType(Of Singletons.SystemMenuForm)().Single(), "AdministrationForm2")
+            Assert.False(TypeOf fallo Is MissingMethodException, fallo?.ToString())
+            Assert.True(fallo IsNot Nothing OrElse pantallas.OfType(Of Singletons.AdministrationForm2)().Any())
+        Finally
+            closer.Stop()
+            modulo.Close()
+            start.Close()
+        End Try
+    End Sub
+
 End Class
