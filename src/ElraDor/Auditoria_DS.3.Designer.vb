@@ -153,7 +153,7 @@ Partial Public Class Auditoria_DS
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Sub RemoveRow(ByVal row As ComprobantesDiarioRow)
-            Me.Rows.Add(row)
+            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
