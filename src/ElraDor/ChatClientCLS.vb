@@ -56,9 +56,9 @@ Public Class ChatClientCLS
 	Public Event OnConStateChangedEvent(obj As StateChange)
 	Public Sub Desconectar()
 		If connection IsNot Nothing Then
-			' Only a Connected connection is stopped; a connection that is still connecting or
-			' reconnecting is left running.
-			If connection.State = ConnectionState.Connected Then
+			' Any connection that is not already disconnected is stopped, including one that is
+			' still connecting or reconnecting.
+			If connection.State <> ConnectionState.Disconnected Then
 				connection.Stop()
 			End If
 		End If
@@ -68,16 +68,20 @@ Public Class ChatClientCLS
 	Public Sub Conectar()
 		Try
 			RaiseEvent OnConConnecting()
-			' Start returns a Task that is not waited on. OnConConnected therefore fires once the
-			' start begins, and handshake failures arrive through the Error and StateChanged
-			' handlers instead of this Catch.
-			connection.Start()
-			RaiseEvent OnConConnected()
+			' Start returns a Task that is not waited on. OnConConnected fires on the UI thread
+			' once the start completes, and handshake failures arrive through the Error and
+			' StateChanged handlers instead of this Catch.
+			connection.Start().ContinueWith(AddressOf OnStartCompleted)
 		Catch ex As Exception
 			DPCatchEXC(ex)
 			RaiseEvent OnErrorEvent("Conectar", ex)
 			DPit()
 		End Try
+	End Sub
+	Private Sub OnStartCompleted(t As Task)
+		If t.Status = TaskStatus.RanToCompletion Then
+			FormHandler.BeginInvoke(New Action(Sub() RaiseEvent OnConConnected()))
+		End If
 	End Sub
 
 	Public Enum PrioridadMensajeEnum
@@ -157,8 +161,8 @@ Public Class ChatClientCLS
 	Sub RecibeUsuarios_End(Usuarios As ConcurrentDictionary(Of String, UserData))
 		Dim R As Reportes = ReportesBlock.GetInstance
 
-		' Rows are appended on every list received; nothing here clears the rows from earlier
-		' lists.
+		' Each list received replaces the rows from earlier lists.
+		R.Usuarios.Clear()
 		For Each UserID As String In Usuarios.Keys
 			Dim selUser As UserData = Usuarios.Item(UserID)
 			Dim DBRow As DataRow = R.Usuarios.NewRow
