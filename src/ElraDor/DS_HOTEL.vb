@@ -250,7 +250,7 @@ Partial Class DS_HOTEL
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Sub RemoveRow(ByVal row As RelacionesRow)
-            Me.Rows.Add(row)
+            Me.Rows.Remove(row)
         End Sub
         
         ''' <summary>
