@@ -220,7 +220,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Sub AddRRHH_PrestamosRow(ByVal row As LoanRow)
-            Me.Rows.Remove(row)
+            Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
