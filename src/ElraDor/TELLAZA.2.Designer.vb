@@ -325,7 +325,7 @@ Partial Friend NotInheritable Class TELLAZA
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overloads Sub RemoveRow(ByVal row As ChequeRow)
-            Me.Rows.Add(row)
+            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
