@@ -32,9 +32,9 @@ Partial Public Class ChequeRegisterForm
         Dim dt As DataTable = cda
         Dim dv As DataView = dt.DefaultView
         ' The filter is set on the table's shared DefaultView and stays applied afterwards. Only
-        ' the month and year of Desde are used; Hasta is ignored, and an empty Desde fails on
-        ' .Year.
-        dv.RowFilter = $"Tipo = '03' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Desde.EditValue.Year & ""
+        ' the month and year of Desde are used; Hasta is ignored, and an empty Desde is read as
+        ' the default date.
+        dv.RowFilter = $"Tipo = '03' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Year(Desde.EditValue) & ""
 
         Dim dtM As DataTable = dv.ToTable()
 
@@ -50,7 +50,7 @@ Partial Public Class ChequeRegisterForm
         Dim dt As DataTable = cda
         Dim dv As DataView = dt.DefaultView
         ' This uses the same month filter as the expense count, but with Tipo '01'.
-        dv.RowFilter = $"Tipo = '01' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Desde.EditValue.Year & ""
+        dv.RowFilter = $"Tipo = '01' and Mes = '" & Month(Desde.EditValue) & "' And Ano = " & Year(Desde.EditValue) & ""
 
         Dim dtM As DataTable = dv.ToTable()
 
