@@ -27,7 +27,8 @@ Public NotInheritable Class CommissionsForm
             Exit Sub
         End If
 
-        ' Commits the detail row still being edited so the adapter writes it.
+        ' Commits the scheme and detail rows still being edited so the adapters write them.
+        Me.ComisionesBindingSource.EndEdit()
         Me.ComisionesDetalleBindingSource.EndEdit()
 
         Try
