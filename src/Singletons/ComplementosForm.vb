@@ -37,7 +37,7 @@ Public Class ComplementosForm
         Try
             ' A fresh dataset on each focus change keeps the single merged row at index 0.
             Dim ds As New DSComplementos
-            Dim row As DataRowView = e.OldNode.TreeList.GetDataRecordByNode(e.OldNode)
+            Dim row As DataRowView = e.Node.TreeList.GetDataRecordByNode(e.Node)
             ds.SATComplementos.Merge(row.Row)
 
             ActiveComplemento = Complementos.GetComplemento(ds.SATComplementos.Items(0))
@@ -47,9 +47,8 @@ Public Class ComplementosForm
     End Sub
 
     Private Sub BarButtonItem6_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem6.ItemClick
-        Dim ds As New DSComplementos
-
         For Each node As DevExpress.XtraTreeList.Nodes.TreeListNode In TreeList1.GetNodeList
+            Dim ds As New DSComplementos
             Dim row As DataRowView = TreeList1.GetDataRecordByNode(node)
             ds.SATComplementos.Merge(row.Row)
             Dim it = ds.SATComplementos.Items(0)
