@@ -34,8 +34,16 @@ Partial Public Class ConfigLoader
             _primaryDocument.Load(_primaryPath)
             _backupDocument.Load(_backupPath)
         Catch ex As Exception
-            ' If either file fails to load, both are deleted and the process ends; the next start
-            ' recreates them.
+            ' If the primary file fails to load but the backup loads, the primary is restored from
+            ' the backup.
+            Try
+                _backupDocument.Load(_backupPath)
+                File.Copy(_backupPath, _primaryPath, True)
+                _primaryDocument.Load(_primaryPath)
+                Return
+            Catch
+            End Try
+            ' Otherwise both are deleted and the process ends; the next start recreates them.
             If File.Exists(_primaryPath) Then
                 Kill(_primaryPath)
             End If
