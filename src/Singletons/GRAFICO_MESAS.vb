@@ -57,7 +57,10 @@ Partial Public NotInheritable Class TablePanel
         .Alignment = StringAlignment.Center,
         .LineAlignment = StringAlignment.Center
     }
-        g.DrawString(Text, Font, New SolidBrush(ForeColor), ClientRectangle, sf)
+        Using textBrush As New SolidBrush(ForeColor)
+            g.DrawString(Text, Font, textBrush, ClientRectangle, sf)
+        End Using
+        sf.Dispose()
     End Sub
     Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
         MyBase.OnMouseDown(e)
@@ -171,7 +174,9 @@ Public NotInheritable Class DraggableBox
 
         Dim g = e.Graphics
 
-        g.FillRectangle(New SolidBrush(BackColor), ClientRectangle)
+        Using backBrush As New SolidBrush(BackColor)
+            g.FillRectangle(backBrush, ClientRectangle)
+        End Using
         ' Width - 1 and Height - 1 keep the border inside the client area.
         g.DrawRectangle(Pens.DarkGray, 0, 0, Width - 1, Height - 1)
 
