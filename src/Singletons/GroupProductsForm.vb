@@ -55,6 +55,7 @@ Public NotInheritable Class GroupProductsForm
             If II.DialogResult = Windows.Forms.DialogResult.OK Then
                 ActualizarGrid()
             End If
+            II.Dispose()
 
         End If
 
@@ -75,8 +76,8 @@ Public NotInheritable Class GroupProductsForm
         If Usuario <> "ADMIN" Then
             GoTo Cancelar
         End If
-        ' ClaveGrupo must be set before this runs, or ToString throws. Both No and Cancel go to
-        ' Cancelar.
+        ' ClaveGrupo must be set before this runs, or ToString throws. Both No and Cancel leave
+        ' without deleting.
         If MessageBox.Show("Esta a punto de borrar el Grupo # " + ClaveGrupo.ToString + " de los productos, Desea continuar?",
                        "Borrar Grupo " + ClaveGrupo.ToString + " de productos", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question,
                        MessageBoxDefaultButton.Button1) = System.Windows.Forms.DialogResult.Yes Then
@@ -93,7 +94,7 @@ Public NotInheritable Class GroupProductsForm
             End If
 
         Else
-            GoTo Cancelar
+            Exit Sub
         End If
 
         MessageBox.Show(Mensaje, "Grupo Borrado", MessageBoxButtons.OK, MessageBoxIcon.Information)
