@@ -1173,9 +1173,9 @@ Namespace Singletons
                 End Get
                 Set(value As String)
                     ' An empty unit raises an error before the node is touched. The message is
-                    ' formatted with the value, which is empty at this point.
+                    ' formatted with the attribute name.
                     If value = "" Then
-                        Throw New Exception(String.Format(SecondaryResource.GetString2(4624372), value))
+                        Throw New Exception(String.Format(SecondaryResource.GetString2(4624372), SecondaryResource.GetString2(288372)))
                     End If
                     Dim atributo As String = SecondaryResource.GetString2(288372)
                     ValorAtributo(NodoConcepto, atributo, value, "", "")
@@ -1245,6 +1245,7 @@ Namespace Singletons
                 ''' one first.
                 ''' </summary>
                 Public Sub New(padre As XmlNode)
+                    Documento = padre.OwnerDocument
                     _nodo = padre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
                 End Sub
 
@@ -1787,7 +1788,7 @@ Namespace Singletons
 
             ''' <summary>
             ''' When no detail node exists and EsModelo is False, one empty detail element is
-            ''' appended to the transfers container and the constructor returns early. Otherwise the
+            ''' appended to the transfers container and bound, and the constructor returns early. Otherwise the
             ''' accessors work on the nodo argument, which defaults to Nothing, so callers reading
             ''' an existing detail must pass its node.
             ''' </summary>
@@ -1802,7 +1803,7 @@ Namespace Singletons
                 ' because the check looks for any node at _ruta.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(_rutaTraslados, _nsm)
-                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                    NodoPadre = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
                     Exit Sub
                 End If
                 NodoPadre = nodo
@@ -1823,7 +1824,9 @@ Namespace Singletons
                 End Get
                 Set(value As Double)
                     Dim atributo As String = SecondaryResource.GetString2(67510)
-                    NodoPadre = Documento.SelectSingleNode(_ruta, _nsm)
+                    If NodoPadre Is Nothing Then
+                        NodoPadre = Documento.SelectSingleNode(_ruta, _nsm)
+                    End If
                     ValorAtributo(NodoPadre, atributo, CStr(value), "", "")
                 End Set
             End Property
@@ -1946,6 +1949,7 @@ Namespace Singletons
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaRetenciones, _nsm)
                         Dim nodoRetencion As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        NodoPadre = nodoRetencion
                         Exit Sub
                     End If
                 End If
