@@ -1061,10 +1061,9 @@ Namespace Singletons
                     Return AttributeValue(Me.NodoConcepto, attributeName, PrimaryResource.GetConstant(1865056) <> 0, "", PrimaryResource.GetConstant(1865060))
                 End Get
                 Set(value As String)
-                    ' value is always empty when this line runs, so the message placeholder is
-                    ' filled with empty text.
+                    ' The message placeholder is filled with the attribute name.
                     If value = "" Then
-                        Throw New Exception(String.Format(SecondaryResource.GetString2(4624372), value))
+                        Throw New Exception(String.Format(SecondaryResource.GetString2(4624372), SecondaryResource.GetString2(288372)))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(288372)
                     AttributeValue(Me.NodoConcepto, attributeName, value, "", "")
@@ -1158,6 +1157,7 @@ Namespace Singletons
                 Private identityNode As XmlNode
 
                 Public Sub New(parentNode As XmlNode)
+                    Me.Document = parentNode.OwnerDocument
                     identityNode = parentNode.AppendChild(Me.Document.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), CfdiNamespace))
                 End Sub
 
@@ -1685,11 +1685,12 @@ Namespace Singletons
                 End Get
                 Set(value As Double)
                     Dim attributeName As String = SecondaryResource.GetString2(67510)
-                    ' Unlike the getter, the setter selects Me.Node again from entryPath.
-                    ' SelectSingleNode returns the first match in the document, so the write lands
-                    ' there, and later Rate and FactorType calls use that node instead of
-                    ' sourceNode.
-                    Me.Node = Me.Document.SelectSingleNode(entryPath, namespaceManager)
+                    ' Unlike the getter, the setter selects Me.Node from entryPath when no node
+                    ' was passed in. SelectSingleNode returns the first match in the document, so
+                    ' the write then lands there, and later Rate and FactorType calls use that node.
+                    If Me.Node Is Nothing Then
+                        Me.Node = Me.Document.SelectSingleNode(entryPath, namespaceManager)
+                    End If
                     AttributeValue(Me.Node, attributeName, CStr(value), "", "")
                 End Set
             End Property
