@@ -532,9 +532,9 @@ Namespace Singletons
 
             Public Property StampDate As Date
                 Get
-                    Dim attributeKey As Date = DateParser.Parse(SecondaryResource.GetString2(4623423))
+                    Dim attributeName As String = SecondaryResource.GetString2(4623423)
                     InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return DateParser.Parse(AttributeValue(Sentinel52.GetNode(Me), Holder32510.ToText(attributeKey), PrimaryResource.GetConstant(1868384) <> 0, "", ""))
+                    Return DateParser.Parse(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868384) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
@@ -1254,7 +1254,7 @@ Namespace Singletons
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868656) <> 0) = 0 Then
-                        Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4624372), value))
+                        Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4624372), SecondaryResource.GetString2(4629852)))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629852)
                     AttributeValue(ConceptNode, attributeName, value, "", "")
@@ -1327,6 +1327,7 @@ Namespace Singletons
                 Private _amountsNode As XmlNode
 
                 Public Sub New(ByVal parentNode As XmlNode)
+                    Singleton3163.SetDocument(Me, parentNode.OwnerDocument)
                     _amountsNode = InstanceHolder22823.AppendChild(parentNode, InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
                 End Sub
 
@@ -1490,7 +1491,7 @@ Namespace Singletons
         ''' <summary>
         ''' This is one transfer element. When a matching node exists, or exists is True, the node
         ''' passed in is bound. When none exists and exists is False, a new element is appended and
-        ''' the constructor returns without binding node.
+        ''' bound in its place.
         ''' </summary>
         Public NotInheritable Class TransferTax
             Inherits ReportXmlInfo
@@ -1508,6 +1509,7 @@ Namespace Singletons
                     If Not exists Then
                         InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
                         Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                        InstanceHolder23635.SetNode(Me, appended)
                         Return
                     End If
                 End If
@@ -1533,10 +1535,12 @@ Namespace Singletons
                 End Get
                 Set(ByVal value As Double)
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
-                    ' Setting the rate reselects from _path. This replaces the node bound in the
-                    ' constructor with the first node that matches _path, and later reads and
+                    ' Setting the rate reselects from _path only when no node is bound. In that
+                    ' case the first node that matches _path is bound, and later reads and
                     ' writes of TransferTaxCode and TransferBase then use that node.
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
+                    If Sentinel52.GetNode(Me) Is Nothing Then
+                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
+                    End If
                     AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -1656,6 +1660,7 @@ Namespace Singletons
                     If Not exists Then
                         InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
                         Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        InstanceHolder23635.SetNode(Me, appended)
                         Return
                     End If
                 End If
