@@ -29,7 +29,7 @@ Public NotInheritable Class ProductTileForm
             IDSubProductoClicked = Me.TileView1.GetRowCellValue(e.Item.RowHandle, Me.IDSubProducto)
             Me.Close()
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
 
