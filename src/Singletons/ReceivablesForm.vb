@@ -14,8 +14,8 @@ Public NotInheritable Class ReceivablesForm
     End Sub
 
     Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
-        ' Needs a focused row: the focused row is cast straight to DataRowView and its IDDocumento
-        ' read with no check.
+        ' Does nothing when no row is focused.
+        If GridView1.GetFocusedRow() Is Nothing Then Return
         Seleccionar_Cierre_Provisional(DirectCast(GridView1.GetFocusedRow(), DataRowView)("IDDocumento"))
 
     End Sub
@@ -26,7 +26,8 @@ Public NotInheritable Class ReceivablesForm
 
     Private Sub GridView1_FocusedRowChanged(sender As Object, e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' Fires on every focus change, so the detail shown always follows the focused bill. The
-        ' same focused-row requirement as BarButtonItem1 applies.
+        ' handler does nothing when no row is focused.
+        If GridView1.GetFocusedRow() Is Nothing Then Return
         Seleccionar_Cierre_Provisional(DirectCast(GridView1.GetFocusedRow(), DataRowView)("IDDocumento"))
 
     End Sub
