@@ -126,9 +126,13 @@ Namespace Singletons
             ' _serialPort must be assigned before this call. The open check is made once here, not
             ' on each pass.
             If _serialPort.IsOpen Then
-                Do
-                    Await LeerDatos()
-                Loop Until Finalizar
+                Try
+                    Do
+                        Await LeerDatos()
+                    Loop Until Finalizar
+                Catch ex As Exception
+                    RaiseEvent DebugData(ex.Message)
+                End Try
             End If
         End Sub
 
