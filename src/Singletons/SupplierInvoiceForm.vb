@@ -68,11 +68,10 @@ Public NotInheritable Class SupplierInvoiceForm
 
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
-            Case Keys.Enter
+            Case Keys.F1
                 SingletonHolder0087.OpenHelp(Me)
         End Select
-        ' Enter opens help, but the key still reaches the base handler, so the form's default
-        ' Enter handling also runs.
+        ' F1 opens help, and the key still reaches the base handler.
         Return MyBase.ProcessDialogKey(keyData)
     End Function
 End Class
