@@ -294,7 +294,11 @@ Namespace Singletons
                     Dim nTextY As Integer = nBordeInferior + nMargenInferior
                     Dim rectTextLeyenda As New RectangleF(rect.X, nTextY, rect.Width, fntTextLeyenda.Height)
                     g.DrawString(Caption, fntTextLeyenda, Brushes.DimGray, rectTextLeyenda, sf)
+                    fntTextLeyenda.Dispose()
                 End If
+                sf.Dispose()
+                fntTextForma.Dispose()
+                fntTextEtiqueta.Dispose()
                 ' The selection outline is 3 px yellow along the table edge. It is drawn last so
                 ' it sits over the fill and text.
                 If IsSelected Then
@@ -366,7 +370,11 @@ Namespace Singletons
                     Dim nTextY As Integer = nBordeInferior + nMargenInferior
                     Dim rectTextLeyenda As New RectangleF(rect.X, nTextY, rect.Width, fntTextLeyenda.Height)
                     g.DrawString(Caption, fntTextLeyenda, Brushes.DimGray, rectTextLeyenda, sf)
+                    fntTextLeyenda.Dispose()
                 End If
+                sf.Dispose()
+                fntTextForma.Dispose()
+                fntTextEtiqueta.Dispose()
                 If IsSelected Then
                     Using pSelection As New Pen(Color.Yellow, 3)
                         g.DrawEllipse(pSelection, rect)
