@@ -22,10 +22,11 @@ Public NotInheritable Class Terminal
         ''' </summary>
         Public Sub New()
             Usuario = UiDefaults.Settings.GetValue(SecondaryResource.GetString2(387979), SecondaryResource.GetString2(78413))
-            Dim buffer As New DisposableBuffer
-            ' The setting holds the encrypted form, and only the decrypted text is kept in
-            ' Contraseña.
-            Contraseña = buffer.Decrypt(UiDefaults.Settings.GetValue(SecondaryResource.GetString2(387979), SecondaryResource.GetString2(214345)))
+            Using buffer As New DisposableBuffer
+                ' The setting holds the encrypted form, and only the decrypted text is kept in
+                ' Contraseña.
+                Contraseña = buffer.Decrypt(UiDefaults.Settings.GetValue(SecondaryResource.GetString2(387979), SecondaryResource.GetString2(214345)))
+            End Using
             Dim f As String = UiDefaults.Settings.GetValue(SecondaryResource.GetString2(387979), SecondaryResource.GetString2(3395252))
             ' An empty timeout setting falls back to a default and skips parsing.
             If f = "" Then
