@@ -1,4 +1,5 @@
-' Rules the shell's jobs rest on: the configuration document that XmlConfiguration reads.
+' Rules the shell's jobs rest on: the configuration document that XmlConfiguration reads, and
+' ConfigLoader's settings file with its backup.
 Public Class ShellRulesTests
 
     <Fact>
@@ -13,6 +14,16 @@ Public Class ShellRulesTests
             IO.File.Delete(archivo)
         End Try
         Assert.ThrowsAny(Of Exception)(Function() New Singletons.XmlConfiguration(archivo))
+    End Sub
+
+    ' A settings file that no longer reads is restored from its backup instead of both being
+    ' deleted.
+    <Fact>
+    Public Sub ConfigLoaderRestoresAnUnreadableFileFromItsBackup()
+        Dim archivos As New Singletons.ConfigLoader()
+        IO.File.WriteAllText(archivos._backupPath, "<configuracion><banco><usuario>ana</usuario></banco></configuracion>")
+        IO.File.WriteAllText(archivos._primaryPath, "<configuracion>")
+        Assert.Equal("ana", New Singletons.ConfigLoader().GetValue("banco", "usuario"))
     End Sub
 
 End Class
