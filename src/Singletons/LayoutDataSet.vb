@@ -15,8 +15,8 @@ Namespace Singletons
             ' value every time.
             Dim dtAbonados As DataTable = Holder15110.AddTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))
             ' The first column holds integers and the second holds strings.
-            Dim dcHTCodigoPresupuesto As DataColumn = SingletonHolder02311.AddColumn(SingletonHolder1254.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(50194), Sentinel36911.GetTypeFromHandle(IntTypeProvider.GetIntegerType()))
-            SingletonHolder02311.AddColumn(SingletonHolder1254.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(52238), Sentinel36911.GetTypeFromHandle(StringTypeProvider.GetStringType()))
+            Dim dcHTCodigoPresupuesto As DataColumn = ColumnSetup.AddColumn(ColumnSetup.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(50194), ColumnSetup.GetTypeFromHandle(IntTypeProvider.GetIntegerType()))
+            ColumnSetup.AddColumn(ColumnSetup.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(52238), ColumnSetup.GetTypeFromHandle(StringTypeProvider.GetStringType()))
         End Sub
     End Class
 End Namespace

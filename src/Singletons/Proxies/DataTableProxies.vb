@@ -37,34 +37,56 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel36911
+    Friend NotInheritable Class ColumnSetup
         Friend Shared Function GetTypeFromHandle(ByVal handle As RuntimeTypeHandle) As Type
             Return Type.GetTypeFromHandle(handle)
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder29030
         Friend Shared Function CreateColumn(ByVal columnName As String, ByVal dataType As Type, ByVal expr As String, ByVal type As MappingType) As DataColumn
             Return New DataColumn(columnName, dataType, expr, type)
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder1254
         Friend Shared Function GetColumns(ByVal table As DataTable) As DataColumnCollection
             Return table.Columns
         End Function
+
+        Friend Shared Function AddColumn(ByVal columns As DataColumnCollection, ByVal columnName As String, ByVal type As Type) As DataColumn
+            Return columns.Add(columnName, type)
+        End Function
+
+        Friend Shared Sub SetAutoIncrement(ByVal column As DataColumn, ByVal value As Boolean)
+            column.AutoIncrement = value
+        End Sub
+
+        Friend Shared Sub SetAutoIncrementSeed(ByVal column As DataColumn, ByVal value As Long)
+            column.AutoIncrementSeed = value
+        End Sub
+
+        Friend Shared Sub SetAutoIncrementStep(ByVal column As DataColumn, ByVal value As Long)
+            column.AutoIncrementStep = value
+        End Sub
+
+        Friend Shared Sub SetReadOnly(ByVal column As DataColumn, ByVal value As Boolean)
+            column.ReadOnly = value
+        End Sub
+
+        Friend Shared Sub SetUnique(ByVal column As DataColumn, ByVal value As Boolean)
+            column.Unique = value
+        End Sub
+
+        Friend Shared Sub SetMaxLength(ByVal column As DataColumn, ByVal value As Integer)
+            column.MaxLength = value
+        End Sub
+
+        Friend Shared Sub SetDefaultValue(ByVal column As DataColumn, ByVal value As Object)
+            column.DefaultValue = value
+        End Sub
     End Class
 
     Friend NotInheritable Class ColumnAdder
         Friend Shared Sub AddColumn(ByVal columns As DataColumnCollection, ByVal column As DataColumn)
             columns.Add(column)
         End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder02311
-        Friend Shared Function AddColumn(ByVal columns As DataColumnCollection, ByVal columnName As String, ByVal type As Type) As DataColumn
-            Return columns.Add(columnName, type)
-        End Function
     End Class
 
     Friend NotInheritable Class ColumnArrayFactory
@@ -91,36 +113,6 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SelfHolder019
-        Friend Shared Sub SetAutoIncrement(ByVal column As DataColumn, ByVal value As Boolean)
-            column.AutoIncrement = value
-        End Sub
-
-        Friend Shared Sub SetFlag(ByVal column As DataColumn, ByVal value As Boolean)
-            column.AutoIncrement = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder06238
-        Friend Shared Sub SetAutoIncrementSeed(ByVal column As DataColumn, ByVal value As Long)
-            column.AutoIncrementSeed = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal column As DataColumn, ByVal value As Long)
-            column.AutoIncrementSeed = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder0457
-        Friend Shared Sub SetAutoIncrementStep(ByVal column As DataColumn, ByVal value As Long)
-            column.AutoIncrementStep = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal column As DataColumn, ByVal value As Long)
-            column.AutoIncrementStep = value
-        End Sub
-    End Class
-
     Friend NotInheritable Class ColumnReadOnlySetter
         Friend Shared Sub SetAllowDBNull(ByVal column As DataColumn, ByVal value As Boolean)
             column.AllowDBNull = value
@@ -128,38 +120,6 @@ Namespace Singletons
 
         Friend Shared Sub SetReadOnly(ByVal column As DataColumn, ByVal value As Boolean)
             column.AllowDBNull = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedHolder1996
-        Friend Shared Sub SetReadOnly(ByVal column As DataColumn, ByVal value As Boolean)
-            column.ReadOnly = value
-        End Sub
-
-        Friend Shared Sub SetFlag(ByVal column As DataColumn, ByVal value As Boolean)
-            column.ReadOnly = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel4007
-        Friend Shared Sub SetUnique(ByVal column As DataColumn, ByVal value As Boolean)
-            column.Unique = value
-        End Sub
-
-        Friend Shared Sub SetFlag(ByVal column As DataColumn, ByVal value As Boolean)
-            column.Unique = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class StaticHolder201
-        Friend Shared Sub SetMaxLength(ByVal column As DataColumn, ByVal value As Integer)
-            column.MaxLength = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder27227
-        Friend Shared Sub SetDefaultValue(ByVal column As DataColumn, ByVal value As Object)
-            column.DefaultValue = value
         End Sub
     End Class
 
