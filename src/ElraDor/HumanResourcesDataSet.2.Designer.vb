@@ -371,11 +371,11 @@ Partial Public Class HumanResourcesDataSet
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnFileCurriculum)
             Me.columnFileFoto = ColumnSetup.CreateColumn(SecondaryResource.GetString2(2475048), ColumnSetup.GetTypeFromHandle(StringTypeProvider.GetStringType()), Nothing, CType(PrimaryResource.GetConstant(1919876), Global.System.Data.MappingType))
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnFileFoto)
-            Dim constraints As Global.System.Data.ConstraintCollection = SingletonHolder24834.GetConstraints(Me)
+            Dim constraints As Global.System.Data.ConstraintCollection = TableSetup.GetConstraints(Me)
             Dim constraintName As String = SecondaryResource.GetString2(4577911)
             Dim keyColumns As Global.System.Data.DataColumn() = ColumnArrayFactory.CreateColumnArray(PrimaryResource.GetConstant(1919880))
             keyColumns(PrimaryResource.GetConstant(1919884)) = Me.columnIDAspirante
-            InstanceHolder1895.AddConstraint(constraints, Holder100.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1919888) <> 0))
+            TableSetup.AddConstraint(constraints, TableSetup.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1919888) <> 0))
             ColumnSetup.SetAutoIncrement(Me.columnIDAspirante, PrimaryResource.GetConstant(1919892) <> 0)
             ColumnSetup.SetAutoIncrementSeed(Me.columnIDAspirante, PrimaryResource.GetConstant(1919896))
             ColumnSetup.SetAutoIncrementStep(Me.columnIDAspirante, PrimaryResource.GetConstant(1919900))

@@ -505,11 +505,11 @@ Partial Friend NotInheritable Class MbDataSet
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnEspecial6CantidadPPrecioVenta9)
             Me.columnEspecial6CantidadPPrecioVenta10 = ColumnSetup.CreateColumn(SecondaryResource.GetString2(892205), ColumnSetup.GetTypeFromHandle(DecimalTypeProvider.GetDecimalType()), Nothing, PrimaryResource.GetConstant(1886348))
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnEspecial6CantidadPPrecioVenta10)
-            Dim constraints As Global.System.Data.ConstraintCollection = SingletonHolder24834.GetConstraints(Me)
+            Dim constraints As Global.System.Data.ConstraintCollection = TableSetup.GetConstraints(Me)
             Dim constraintName As String = SecondaryResource.GetString2(4577911)
             Dim keyColumns As Global.System.Data.DataColumn() = ColumnArrayFactory.CreateColumnArray(PrimaryResource.GetConstant(1886352))
             keyColumns(PrimaryResource.GetConstant(1886356)) = Me.columnIDProducto
-            InstanceHolder1895.AddConstraint(constraints, Holder100.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1886360) <> 0))
+            TableSetup.AddConstraint(constraints, TableSetup.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1886360) <> 0))
             ColumnReadOnlySetter.SetReadOnly(Me.columnIDProducto, PrimaryResource.GetConstant(1886364) <> 0)
             ColumnSetup.SetUnique(Me.columnIDProducto, PrimaryResource.GetConstant(1886368) <> 0)
             ColumnSetup.SetMaxLength(Me.columnIDProducto, PrimaryResource.GetConstant(1886372))

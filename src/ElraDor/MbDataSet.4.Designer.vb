@@ -200,11 +200,11 @@ Partial Friend NotInheritable Class MbDataSet
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnBanco_CIE_Referencia)
             Me.columnBanco_CIE_Concepto = ColumnSetup.CreateColumn(SecondaryResource.GetString2(217300), ColumnSetup.GetTypeFromHandle(StringTypeProvider.GetStringType()), Nothing, CType(PrimaryResource.GetConstant(1880788), Global.System.Data.MappingType))
             ColumnAdder.AddColumn(ColumnSetup.GetColumns(Me), Me.columnBanco_CIE_Concepto)
-            Dim constraints As Global.System.Data.ConstraintCollection = SingletonHolder24834.GetConstraints(Me)
+            Dim constraints As Global.System.Data.ConstraintCollection = TableSetup.GetConstraints(Me)
             Dim constraintName As String = SecondaryResource.GetString2(4577911)
             Dim keyColumns As Global.System.Data.DataColumn() = ColumnArrayFactory.CreateColumnArray(PrimaryResource.GetConstant(1880792))
             keyColumns(PrimaryResource.GetConstant(1880796)) = Me.columnIDCliente
-            InstanceHolder1895.AddConstraint(constraints, Holder100.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1880800) <> 0))
+            TableSetup.AddConstraint(constraints, TableSetup.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1880800) <> 0))
             ColumnSetup.SetAutoIncrement(Me.columnIDCliente, PrimaryResource.GetConstant(1880804) <> 0)
             ColumnSetup.SetAutoIncrementSeed(Me.columnIDCliente, PrimaryResource.GetConstant(1880808))
             ColumnSetup.SetAutoIncrementStep(Me.columnIDCliente, PrimaryResource.GetConstant(1880812))

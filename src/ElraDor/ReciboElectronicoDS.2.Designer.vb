@@ -262,7 +262,7 @@ Partial Public Class ReciboElectronicoDS
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub ApplyExtendedProperty()
-            Global.Singletons.SharedHolder309.SetExtendedProperty(Global.Singletons.ExtendedPropertyAccessor.GetExtendedProperties(Me), Global.Singletons.SecondaryResource.GetString2(1428408))
+            Global.Singletons.TableSetup.RemoveExtendedProperty(Global.Singletons.ExtendedPropertyAccessor.GetExtendedProperties(Me), Global.Singletons.SecondaryResource.GetString2(1428408))
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -118,7 +118,7 @@ Namespace Singletons
         ''' </summary>
         Public Sub ApplyServerName(ByVal value As String)
             serverName = value
-            Dim rows As DataRow() = InstanceHolder04024.gbid(SingletonHolder15412.jkuf(Holder0148.gltp(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
+            Dim rows As DataRow() = TableSetup.SelectRows(TableSetup.GetTable(TableSetup.GetTables(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
 
             ' No matching row means the server is unknown; the exception message carries the name.
             If RowCounter.luwg(rows) = 0 Then

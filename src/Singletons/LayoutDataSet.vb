@@ -13,10 +13,10 @@ Namespace Singletons
             ' Runs after both Assign calls. The table is created under one name and then looked up
             ' by that name for each column, so PropertyAccessor.GetValue must return the same
             ' value every time.
-            Dim dtAbonados As DataTable = Holder15110.AddTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))
+            Dim dtAbonados As DataTable = TableSetup.AddTable(TableSetup.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))
             ' The first column holds integers and the second holds strings.
-            Dim dcHTCodigoPresupuesto As DataColumn = ColumnSetup.AddColumn(ColumnSetup.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(50194), ColumnSetup.GetTypeFromHandle(IntTypeProvider.GetIntegerType()))
-            ColumnSetup.AddColumn(ColumnSetup.GetColumns(SingletonHolder15412.GetTable(ValueHolder345.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(52238), ColumnSetup.GetTypeFromHandle(StringTypeProvider.GetStringType()))
+            Dim dcHTCodigoPresupuesto As DataColumn = ColumnSetup.AddColumn(ColumnSetup.GetColumns(TableSetup.GetTable(TableSetup.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(50194), ColumnSetup.GetTypeFromHandle(IntTypeProvider.GetIntegerType()))
+            ColumnSetup.AddColumn(ColumnSetup.GetColumns(TableSetup.GetTable(TableSetup.GetTables(_TotalRegistros), PropertyAccessor.GetValue(Me))), SecondaryResource.GetString2(52238), ColumnSetup.GetTypeFromHandle(StringTypeProvider.GetStringType()))
         End Sub
     End Class
 End Namespace

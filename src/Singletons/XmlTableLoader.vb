@@ -9,7 +9,7 @@ Public NotInheritable Class XmlTableLoader
         ' The table is passed to the XML load only when this check on the built path passes;
         ' otherwise it stays untouched.
         If InstanceHolder17334.gplo(filePath) Then
-            Dim readMode As System.Data.XmlReadMode = InstanceHolder30511.kibo(table, filePath)
+            Dim readMode As System.Data.XmlReadMode = TableSetup.ReadXml(table, filePath)
 
         End If
     End Sub

@@ -95,22 +95,42 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder24834
+    Friend NotInheritable Class TableSetup
         Friend Shared Function GetConstraints(ByVal table As DataTable) As ConstraintCollection
             Return table.Constraints
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder100
         Friend Shared Function CreateUniqueConstraint(ByVal name As String, ByVal columns As DataColumn(), ByVal isPrimaryKey As Boolean) As UniqueConstraint
             Return New UniqueConstraint(name, columns, isPrimaryKey)
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder1895
         Friend Shared Sub AddConstraint(ByVal constraints As ConstraintCollection, ByVal constraint As Constraint)
             constraints.Add(constraint)
         End Sub
+
+        Friend Shared Sub RemoveExtendedProperty(ByVal properties As PropertyCollection, ByVal key As Object)
+            properties.Remove(key)
+        End Sub
+
+        Friend Shared Function GetTables(ByVal dataSet As DataSet) As DataTableCollection
+            Return dataSet.Tables
+        End Function
+
+        Friend Shared Function AddTable(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
+            Return tables.Add(name)
+        End Function
+
+        Friend Shared Function GetTable(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
+            Return tables(name)
+        End Function
+
+        Friend Shared Function SelectRows(ByVal table As DataTable, ByVal filterExpression As String) As DataRow()
+            Return table.Select(filterExpression)
+        End Function
+
+        Friend Shared Function ReadXml(ByVal table As DataTable, ByVal fileName As String) As XmlReadMode
+            Return table.ReadXml(fileName)
+        End Function
     End Class
 
     Friend NotInheritable Class ColumnReadOnlySetter
@@ -129,46 +149,6 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SharedHolder309
-        Friend Shared Sub SetExtendedProperty(ByVal properties As PropertyCollection, ByVal key As Object)
-            properties.Remove(key)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class ValueHolder345
-        Friend Shared Function GetTables(ByVal dataSet As DataSet) As DataTableCollection
-            Return dataSet.Tables
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder0148
-        Friend Shared Function gltp(ByVal dataSet As DataSet) As DataTableCollection
-            Return dataSet.Tables
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder15110
-        Friend Shared Function AddTable(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
-            Return tables.Add(name)
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder15412
-        Friend Shared Function GetTable(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
-            Return tables(name)
-        End Function
-
-        Friend Shared Function jkuf(ByVal tables As DataTableCollection, ByVal name As String) As DataTable
-            Return tables(name)
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder04024
-        Friend Shared Function gbid(ByVal table As DataTable, ByVal filterExpression As String) As DataRow()
-            Return table.Select(filterExpression)
-        End Function
-    End Class
-
     Friend NotInheritable Class RowCounter
         Friend Shared Function luwg(ByVal rows As DataRow()) As Integer
             Return rows.Length
@@ -182,12 +162,6 @@ Namespace Singletons
 
         Friend Shared Function iadl(ByVal row As DataRow, ByVal columnName As String) As Object
             Return row(columnName)
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder30511
-        Friend Shared Function kibo(ByVal table As DataTable, ByVal fileName As String) As XmlReadMode
-            Return table.ReadXml(fileName)
         End Function
     End Class
 End Namespace
