@@ -41,10 +41,10 @@ Partial Public NotInheritable Class SqlTableAdapterOne2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Returns whatever dtas leaves in the field. Each read runs it again for as long as
+            ' Returns whatever InitAdapter leaves in the field. Each read runs it again for as long as
             ' the field stays Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtas
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -54,10 +54,10 @@ Partial Public NotInheritable Class SqlTableAdapterOne2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Setting Connection to Nothing makes the next read run dtat again, because this check
+            ' Setting Connection to Nothing makes the next read run InitConnection again, because this check
             ' cannot tell a connection that was never set from one that was cleared.
             If (Me._connection Is Nothing) Then
-                Me.dtat
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class SqlTableAdapterOne2
             ' The Connection and Transaction setters both read this property, so either one builds
             ' the array when it does not exist yet.
             If (Me._commands Is Nothing) Then
-                Me.dtau
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
@@ -188,9 +188,9 @@ Partial Public NotInheritable Class SqlTableAdapterTwo2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Each read runs dtbc again while the field is Nothing.
+            ' Each read runs InitAdapter again while the field is Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtbc
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -200,9 +200,9 @@ Partial Public NotInheritable Class SqlTableAdapterTwo2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Assigning Nothing to Connection makes the next read run dtbd again.
+            ' Assigning Nothing to Connection makes the next read run InitConnection again.
             If (Me._connection Is Nothing) Then
-                Me.dtbd
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class SqlTableAdapterTwo2
         Get
             ' Both setters read this property, so either one builds the array on first use.
             If (Me._commands Is Nothing) Then
-                Me.dtbe
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
@@ -327,9 +327,9 @@ Partial Public NotInheritable Class SqlTableAdapterThree2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Each read runs dtbm again while the field is Nothing.
+            ' Each read runs InitAdapter again while the field is Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtbm
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -339,9 +339,9 @@ Partial Public NotInheritable Class SqlTableAdapterThree2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Assigning Nothing to Connection makes the next read run dtbn again.
+            ' Assigning Nothing to Connection makes the next read run InitConnection again.
             If (Me._connection Is Nothing) Then
-                Me.dtbn
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -410,7 +410,7 @@ Partial Public NotInheritable Class SqlTableAdapterThree2
         Get
             ' Both setters read this property, so either one builds the array on first use.
             If (Me._commands Is Nothing) Then
-                Me.dtbo
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
@@ -466,9 +466,9 @@ Partial Public NotInheritable Class SqlTableAdapterFour2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Each read runs dtbw again while the field is Nothing.
+            ' Each read runs InitAdapter again while the field is Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtbw
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -478,9 +478,9 @@ Partial Public NotInheritable Class SqlTableAdapterFour2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Assigning Nothing to Connection makes the next read run dtbx again.
+            ' Assigning Nothing to Connection makes the next read run InitConnection again.
             If (Me._connection Is Nothing) Then
-                Me.dtbx
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -549,7 +549,7 @@ Partial Public NotInheritable Class SqlTableAdapterFour2
         Get
             ' Both setters read this property, so either one builds the array on first use.
             If (Me._commands Is Nothing) Then
-                Me.dtby
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
@@ -605,9 +605,9 @@ Partial Public NotInheritable Class SqlTableAdapterFive2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Each read runs dtcg again while the field is Nothing.
+            ' Each read runs InitAdapter again while the field is Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtcg
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -617,9 +617,9 @@ Partial Public NotInheritable Class SqlTableAdapterFive2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Assigning Nothing to Connection makes the next read run dtch again.
+            ' Assigning Nothing to Connection makes the next read run InitConnection again.
             If (Me._connection Is Nothing) Then
-                Me.dtch
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -688,7 +688,7 @@ Partial Public NotInheritable Class SqlTableAdapterFive2
         Get
             ' Both setters read this property, so either one builds the array on first use.
             If (Me._commands Is Nothing) Then
-                Me.dtci
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
@@ -744,9 +744,9 @@ Partial Public NotInheritable Class SqlTableAdapterSix2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
         Get
-            ' Each read runs dtcq again while the field is Nothing.
+            ' Each read runs InitAdapter again while the field is Nothing.
             If (Me._adapter Is Nothing) Then
-                Me.dtcq
+                Me.InitAdapter
             End If
             Return Me._adapter
         End Get
@@ -756,9 +756,9 @@ Partial Public NotInheritable Class SqlTableAdapterSix2
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
         Get
-            ' Assigning Nothing to Connection makes the next read run dtcr again.
+            ' Assigning Nothing to Connection makes the next read run InitConnection again.
             If (Me._connection Is Nothing) Then
-                Me.dtcr
+                Me.InitConnection
             End If
             Return Me._connection
         End Get
@@ -827,7 +827,7 @@ Partial Public NotInheritable Class SqlTableAdapterSix2
         Get
             ' Both setters read this property, so either one builds the array on first use.
             If (Me._commands Is Nothing) Then
-                Me.dtcs
+                Me.InitCommandCollection
             End If
             Return Me._commands
         End Get
