@@ -36,7 +36,7 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
     Private _clearBeforeFill As Boolean
     
     ''' <summary>
-    ''' The adapter is looked up in InstanceHolder39011, keyed on this instance. This getter does
+    ''' The adapter is looked up in TableAdapterField, keyed on this instance. This getter does
     ''' not read the _adapter field.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -46,10 +46,10 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
             ' InitAdapter runs only when the holder has nothing for this instance, so repeated
             ' reads share one adapter. The holder is asked again after InitAdapter; if it still
             ' has nothing, this property returns Nothing.
-            If (Global.Singletons.InstanceHolder39011.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder39011.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -70,14 +70,14 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
             Me._connection = value
             ' Any of the adapter's three commands may be Nothing. Such a command is skipped, and
             ' only the existing ones get the connection.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start index and step of this loop both come from PrimaryResource.GetConstant.
             ' The loop stops once i reaches the length of Commands, and reading Commands builds
@@ -86,7 +86,7 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Empty slots in the array are skipped instead of being given the connection.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(824344))
             Loop
@@ -116,18 +116,18 @@ Partial Public NotInheritable Class PrimaryTableAdapter4
             ' so assigning a transaction also sets up the adapter. The adapter's commands are
             ' visited in a different order here than in the Connection setter.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
     
     ''' <summary>
     ''' SecondaryTableAdapter4 follows the same pattern of lazily built adapter, connection and
-    ''' commands. Its adapter comes from InstanceHolder09010 and its constants use different keys.
+    ''' commands. Its adapter comes from TableAdapterField and its constants use different keys.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -216,12 +216,12 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' InitAdapter runs only when InstanceHolder09010 has no adapter for this instance. The
+            ' InitAdapter runs only when TableAdapterField has no adapter for this instance. The
             ' second lookup returns whatever the holder has afterwards, which can be Nothing.
-            If (Global.Singletons.InstanceHolder09010.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder09010.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -240,14 +240,14 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
             Me._connection = value
             ' Reading DataAdapter may run InitAdapter. Any adapter command that is Nothing is left
             ' alone.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start and step come from GetConstant, and the bound is the current length of
             ' Commands, which builds the array on first use.
@@ -255,7 +255,7 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Slots that are Nothing do not receive the connection.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(826856))
             Loop
@@ -280,18 +280,18 @@ Partial Public NotInheritable Class SecondaryTableAdapter4
             ' Each of these checks reads DataAdapter again, so the adapter is set up when a
             ' transaction is assigned.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
     
     ''' <summary>
     ''' TertiaryTableAdapter2 follows the same pattern, with its adapter held by
-    ''' InstanceHolder32722.
+    ''' TableAdapterField.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -377,12 +377,12 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' InitAdapter runs only when InstanceHolder32722 returns Nothing for this instance. If
+            ' InitAdapter runs only when TableAdapterField returns Nothing for this instance. If
             ' the holder still returns Nothing afterwards, so does this property.
-            If (Global.Singletons.InstanceHolder32722.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder32722.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -401,14 +401,14 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
             Me._connection = value
             ' Reading DataAdapter here may build the adapter, and missing adapter commands are
             ' skipped.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The loop bounds come from GetConstant and the length of Commands. Reading Commands
             ' creates the array if needed.
@@ -416,7 +416,7 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Empty array slots keep no connection.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(833680))
             Loop
@@ -440,18 +440,18 @@ Partial Public NotInheritable Class TertiaryTableAdapter2
             ' Reading DataAdapter may run InitAdapter, so setting a transaction prepares the
             ' adapter too.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -513,7 +513,7 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
     
     ''' <summary>
     ''' QuaternaryTableAdapter2 follows the same pattern, with its adapter held by
-    ''' InstanceHolder33522.
+    ''' TableAdapterField.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -537,12 +537,12 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' One adapter per instance is kept in InstanceHolder33522, and InitAdapter runs only
+            ' One adapter per instance is kept in TableAdapterField, and InitAdapter runs only
             ' when none is there yet.
-            If (Global.Singletons.InstanceHolder33522.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder33522.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -561,14 +561,14 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
             Me._connection = value
             ' Each adapter command is updated only if present, and reading DataAdapter may build
             ' the adapter first.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start and step come from GetConstant, and reading Commands builds the array if
             ' it does not exist.
@@ -576,7 +576,7 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Empty slots are skipped.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(852216))
             Loop
@@ -599,18 +599,18 @@ Partial Public NotInheritable Class QuaternaryTableAdapter2
             Loop
             ' AndAlso skips the GetCommand call when DataAdapter is Nothing, which gives the same
             ' outcome as the nested Ifs that follow.
-            If ((Not (Me.DataAdapter Is Nothing)) AndAlso (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing))) Then
-                Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+            If ((Not (Me.DataAdapter Is Nothing)) AndAlso (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing))) Then
+                Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
             End If
             ' Each check reads DataAdapter again and may run InitAdapter.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -671,7 +671,7 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
     Inherits System.ComponentModel.Component
     
     ''' <summary>
-    ''' QuinaryTableAdapter2 follows the same pattern, with its adapter held by InstanceHolder32922.
+    ''' QuinaryTableAdapter2 follows the same pattern, with its adapter held by TableAdapterField.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -695,12 +695,12 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' InitAdapter runs only when InstanceHolder32922 has no adapter for this instance, and
+            ' InitAdapter runs only when TableAdapterField has no adapter for this instance, and
             ' the result of the second lookup may still be Nothing.
-            If (Global.Singletons.InstanceHolder32922.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder32922.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -719,14 +719,14 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
             Me._connection = value
             ' Reading DataAdapter may set up the adapter. Adapter commands that are Nothing are
             ' left alone.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start and step come from GetConstant, and the bound is the length of Commands,
             ' read lazily.
@@ -734,7 +734,7 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Slots that are Nothing are skipped.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(854032))
             Loop
@@ -757,19 +757,19 @@ Partial Public NotInheritable Class QuinaryTableAdapter2
             Loop
             ' Reading DataAdapter in each check may run InitAdapter.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             ' AndAlso avoids calling GetCommand when DataAdapter is Nothing, which matches the
             ' nested form above.
-            If ((Not (Me.DataAdapter Is Nothing)) AndAlso (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing))) Then
-                Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+            If ((Not (Me.DataAdapter Is Nothing)) AndAlso (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing))) Then
+                Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
             End If
         End Set
     End Property
@@ -829,7 +829,7 @@ Partial Public NotInheritable Class SenaryTableAdapter2
     Inherits System.ComponentModel.Component
     
     ''' <summary>
-    ''' SenaryTableAdapter2 follows the same pattern, with its adapter held by JadeRelay2.
+    ''' SenaryTableAdapter2 follows the same pattern, with its adapter held by TableAdapterField.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -853,12 +853,12 @@ Partial Public NotInheritable Class SenaryTableAdapter2
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' InitAdapter runs only when JadeRelay2 has no adapter for this instance. This
-            ' property returns whatever JadeRelay2 holds afterwards.
-            If (Global.Singletons.JadeRelay2.GetAdapter(Me) Is Nothing) Then
+            ' InitAdapter runs only when TableAdapterField has no adapter for this instance. This
+            ' property returns whatever TableAdapterField holds afterwards.
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.JadeRelay2.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -876,14 +876,14 @@ Partial Public NotInheritable Class SenaryTableAdapter2
             Me._connection = value
             ' Reading DataAdapter may build the adapter, and only existing adapter commands get
             ' the connection.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start and step come from GetConstant, and reading Commands builds the array if
             ' needed.
@@ -891,7 +891,7 @@ Partial Public NotInheritable Class SenaryTableAdapter2
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Empty slots are skipped.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(857472))
             Loop
@@ -915,18 +915,18 @@ Partial Public NotInheritable Class SenaryTableAdapter2
             Loop
             ' Each check reads DataAdapter again and may run InitAdapter.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -988,7 +988,7 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
     
     ''' <summary>
     ''' SeptenaryTableAdapter follows the same pattern, with its adapter held by
-    ''' InstanceHolder33822.
+    ''' TableAdapterField.
     ''' </summary>
     <System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
@@ -1012,12 +1012,12 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            ' InitAdapter runs only when InstanceHolder33822 has no adapter for this instance, and
+            ' InitAdapter runs only when TableAdapterField has no adapter for this instance, and
             ' the second lookup may still return Nothing.
-            If (Global.Singletons.InstanceHolder33822.GetAdapter(Me) Is Nothing) Then
+            If (Global.Singletons.TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Global.Singletons.InstanceHolder33822.GetAdapter(Me)
+            Return Global.Singletons.TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -1036,14 +1036,14 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
             Me._connection = value
             ' Reading DataAdapter may set up the adapter, and adapter commands that are Nothing
             ' are skipped.
-            If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                Global.Singletons.InstanceHolder07322.SetConnection(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), value)
+            If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                Global.Singletons.AdapterCommands.SetConnection(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             ' The start and step come from GetConstant, and the bound is the length of Commands,
             ' which is built on first use.
@@ -1051,7 +1051,7 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
             Do While (i < CInt(Global.Singletons.ArrayLengthHelper.GetLength(Me.Commands)))
                 ' Empty slots keep no connection.
                 If (Not (Me.Commands(i) Is Nothing)) Then
-                    Global.Singletons.InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    Global.Singletons.AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + Global.Singletons.PrimaryResource.GetConstant(861208))
             Loop
@@ -1075,18 +1075,18 @@ Partial Public NotInheritable Class SeptenaryTableAdapter
             ' Each check reads DataAdapter again, so assigning a transaction also sets up the
             ' adapter.
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.SingletonHolder0774.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Singleton1212.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter Is Nothing)) Then
-                If (Not (Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter) Is Nothing)) Then
-                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.Sentinel07111.GetCommand(Me.DataAdapter), Me._transaction)
+                If (Not (Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter) Is Nothing)) Then
+                    Global.Singletons.CommandTransactionSetter.SetTransaction(Global.Singletons.AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set

@@ -28,10 +28,10 @@ Partial Public NotInheritable Class CustomersTableAdapter2
      System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (Holder3535.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter()
             End If
-            Return Holder3535.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
 
@@ -46,19 +46,19 @@ Partial Public NotInheritable Class CustomersTableAdapter2
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(667384)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(667388))
             Loop
@@ -79,16 +79,16 @@ Partial Public NotInheritable Class CustomersTableAdapter2
                 i = (i + PrimaryResource.GetConstant(667396))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property
@@ -163,19 +163,19 @@ Partial Public NotInheritable Class OrdersTableAdapter2
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(668032)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(668036))
             Loop
@@ -196,16 +196,16 @@ Partial Public NotInheritable Class OrdersTableAdapter2
                 i = (i + PrimaryResource.GetConstant(668044))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property
@@ -262,10 +262,10 @@ Partial Public NotInheritable Class ProductsTableAdapter2
      System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (SingletonHolder0426.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter()
             End If
-            Return SingletonHolder0426.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
 
@@ -280,19 +280,19 @@ Partial Public NotInheritable Class ProductsTableAdapter2
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(668552)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(668556))
             Loop
@@ -313,16 +313,16 @@ Partial Public NotInheritable Class ProductsTableAdapter2
                 i = (i + PrimaryResource.GetConstant(668564))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property
@@ -397,19 +397,19 @@ Partial Public NotInheritable Class SuppliersTableAdapter
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(669200)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(669204))
             Loop
@@ -430,16 +430,16 @@ Partial Public NotInheritable Class SuppliersTableAdapter
                 i = (i + PrimaryResource.GetConstant(669212))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property
@@ -496,10 +496,10 @@ Partial Public NotInheritable Class CategoriesTableAdapter
      System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (Holder4048.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter()
             End If
-            Return Holder4048.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
 
@@ -514,19 +514,19 @@ Partial Public NotInheritable Class CategoriesTableAdapter
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(677284)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(677288))
             Loop
@@ -547,16 +547,16 @@ Partial Public NotInheritable Class CategoriesTableAdapter
                 i = (i + PrimaryResource.GetConstant(677296))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property
@@ -613,10 +613,10 @@ Partial Public NotInheritable Class ShippersTableAdapter
      System.CodeDom.Compiler.GeneratedCode("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property Adapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (Sentinel0382.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter()
             End If
-            Return Sentinel0382.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
 
@@ -631,19 +631,19 @@ Partial Public NotInheritable Class ShippersTableAdapter
         End Get
         Set(ByVal value As System.Data.SqlClient.SqlConnection)
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.Adapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.Adapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.Adapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.Adapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(677940)
             Do While (i < CInt(ArrayLengthHelper.GetLength(Me.CommandCollection)))
                 If (Not (Me.CommandCollection(i) Is Nothing)) Then
-                    InstanceHolder07322.SetConnection(Me.CommandCollection(i), value)
+                    AdapterCommands.SetConnection(Me.CommandCollection(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(677944))
             Loop
@@ -664,16 +664,16 @@ Partial Public NotInheritable Class ShippersTableAdapter
                 i = (i + PrimaryResource.GetConstant(677952))
             Loop
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (SingletonHolder0774.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetDeleteCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Singleton1212.GetInsertCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetInsertCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.Adapter), Me._transaction)
             End If
             If (Not (Me.Adapter Is Nothing)) _
-            AndAlso (Not (Sentinel07111.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
-                CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.Adapter), Me._transaction)
+            AndAlso (Not (AdapterCommands.GetUpdateCommand(Me.Adapter) Is Nothing)) Then
+                CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.Adapter), Me._transaction)
             End If
         End Set
     End Property

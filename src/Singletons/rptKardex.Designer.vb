@@ -28,10 +28,10 @@ Partial Friend NotInheritable Class SettingsTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (SentinelTwoHundredTwentyEight.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return SentinelTwoHundredTwentyEight.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -46,19 +46,19 @@ Partial Friend NotInheritable Class SettingsTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(499208)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(499212))
             Loop
@@ -79,18 +79,18 @@ Partial Friend NotInheritable Class SettingsTableAdapter
                 i = (i + PrimaryResource.GetConstant(499220))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -164,10 +164,10 @@ Partial Friend NotInheritable Class ProfileTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (InstanceHolder11616.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return InstanceHolder11616.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -182,19 +182,19 @@ Partial Friend NotInheritable Class ProfileTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(506160)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(506164))
             Loop
@@ -215,18 +215,18 @@ Partial Friend NotInheritable Class ProfileTableAdapter
                 i = (i + PrimaryResource.GetConstant(506172))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -300,10 +300,10 @@ Partial Friend NotInheritable Class ItemTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (Holder3233.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return Holder3233.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -318,19 +318,19 @@ Partial Friend NotInheritable Class ItemTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(515184)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(515188))
             Loop
@@ -351,18 +351,18 @@ Partial Friend NotInheritable Class ItemTableAdapter
                 i = (i + PrimaryResource.GetConstant(515196))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -436,10 +436,10 @@ Partial Friend NotInheritable Class OrderTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (SingletonHolder31216.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return SingletonHolder31216.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -454,19 +454,19 @@ Partial Friend NotInheritable Class OrderTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(517536)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(517540))
             Loop
@@ -487,18 +487,18 @@ Partial Friend NotInheritable Class OrderTableAdapter
                 i = (i + PrimaryResource.GetConstant(517548))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -572,10 +572,10 @@ Partial Friend NotInheritable Class InvoiceTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (InstanceHolder16616.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return InstanceHolder16616.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -590,19 +590,19 @@ Partial Friend NotInheritable Class InvoiceTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(522904)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(522908))
             Loop
@@ -623,18 +623,18 @@ Partial Friend NotInheritable Class InvoiceTableAdapter
                 i = (i + PrimaryResource.GetConstant(522916))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
@@ -708,10 +708,10 @@ Partial Friend NotInheritable Class CustomerTableAdapter
      System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
     Protected Friend ReadOnly Property DataAdapter() As System.Data.SqlClient.SqlDataAdapter
         Get
-            If (InstanceHolder11117.GetAdapter(Me) Is Nothing) Then
+            If (TableAdapterField.GetAdapter(Me) Is Nothing) Then
                 Me.InitAdapter
             End If
-            Return InstanceHolder11117.GetAdapter(Me)
+            Return TableAdapterField.GetAdapter(Me)
         End Get
     End Property
     
@@ -726,19 +726,19 @@ Partial Friend NotInheritable Class CustomerTableAdapter
         End Get
         Set
             Me._connection = value
-            If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Singleton1212.GetInsertCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetInsertCommand(Me.DataAdapter), value)
             End If
-            If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetDeleteCommand(Me.DataAdapter), value)
             End If
-            If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                InstanceHolder07322.SetConnection(Sentinel07111.GetUpdateCommand(Me.DataAdapter), value)
+            If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                AdapterCommands.SetConnection(AdapterCommands.GetUpdateCommand(Me.DataAdapter), value)
             End If
             Dim i As Integer = PrimaryResource.GetConstant(522956)
             Do While (i < ArrayLengthHelper.GetLength(Me.Commands))
                 If (Not (Me.Commands(i)) Is Nothing) Then
-                    InstanceHolder07322.SetConnection(Me.Commands(i), value)
+                    AdapterCommands.SetConnection(Me.Commands(i), value)
                 End If
                 i = (i + PrimaryResource.GetConstant(522960))
             Loop
@@ -759,18 +759,18 @@ Partial Friend NotInheritable Class CustomerTableAdapter
                 i = (i + PrimaryResource.GetConstant(522968))
             Loop
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (SingletonHolder0774.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(SingletonHolder0774.GetDeleteCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetDeleteCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetDeleteCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Singleton1212.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Singleton1212.GetInsertCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetInsertCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetInsertCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
             If (Not (Me.DataAdapter) Is Nothing) Then
-                If (Not (Sentinel07111.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
-                    CommandTransactionSetter.SetTransaction(Sentinel07111.GetUpdateCommand(Me.DataAdapter), Me._transaction)
+                If (Not (AdapterCommands.GetUpdateCommand(Me.DataAdapter)) Is Nothing) Then
+                    CommandTransactionSetter.SetTransaction(AdapterCommands.GetUpdateCommand(Me.DataAdapter), Me._transaction)
                 End If
             End If
         End Set
