@@ -2658,7 +2658,7 @@ Partial Public Class Compras_ReportesDS
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitTableNamespace()
-            'The first commit does not show which namespace the table takes; it keeps the DataSet's.
+            'Which namespace the table takes is unknown; it keeps the DataSet's.
         End Sub
     End Class
     

@@ -537,7 +537,7 @@ Partial Public Class EngineerDataSet
     End Function
     
     
-    'Called by the constructors after the tables are in place; the first commit shows no further setup for it.
+    'Called by the constructors after the tables are in place; no further setup for it is known.
     Private Sub InitClass()
     End Sub
     
@@ -602,7 +602,7 @@ Partial Public Class EngineerDataSet
             Me.TableName = table.TableName
         End Sub
         
-        'The first commit does not show what the flag selects.
+        'What the flag selects is unknown.
         Friend Sub New(ByVal initTable As Boolean)
             Me.New()
         End Sub

@@ -1728,7 +1728,7 @@ Partial Friend NotInheritable Class MbDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitExpressions()
-            ' The first commit does not show the expressions of this table's computed columns.
+            ' The expressions of this table's computed columns are unknown.
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3398,7 +3398,7 @@ Partial Friend NotInheritable Class MbDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitExpressions()
-            ' The first commit does not show the expressions of this table's computed columns.
+            ' The expressions of this table's computed columns are unknown.
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -8880,7 +8880,7 @@ Partial Friend NotInheritable Class MbDataSet
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Private Sub InitExpressions()
-            ' The first commit does not show the expressions of this table's computed columns.
+            ' The expressions of this table's computed columns are unknown.
         End Sub
     End Class
     

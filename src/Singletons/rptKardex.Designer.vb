@@ -119,7 +119,7 @@ Partial Friend NotInheritable Class SettingsTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
@@ -255,7 +255,7 @@ Partial Friend NotInheritable Class ProfileTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
@@ -391,7 +391,7 @@ Partial Friend NotInheritable Class ItemTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
@@ -527,7 +527,7 @@ Partial Friend NotInheritable Class OrderTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
@@ -663,7 +663,7 @@ Partial Friend NotInheritable Class InvoiceTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
@@ -799,7 +799,7 @@ Partial Friend NotInheritable Class CustomerTableAdapter
     End Property
     
     ' The connection is the program's database; the tables and commands this adapter was
-    ' generated for are not part of the first commit, so its adapter and command list start empty.
+    ' generated for are unknown, so its adapter and command list start empty.
     Private Sub InitConnection()
         Me._connection = New System.Data.SqlClient.SqlConnection(My.Settings.ValleNexConnectionString)
     End Sub
