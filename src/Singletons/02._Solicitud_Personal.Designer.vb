@@ -1,6 +1,0 @@
-Namespace Singletons
-Partial Class ApplicantsForm
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
-End Namespace
