@@ -51,7 +51,7 @@ Namespace Singletons
                 LoadDefaults()
             End If
             ' Every instance gets a fresh document, and nothing here reads content from FilePath.
-            Singleton3163.SetDocument(Me, New XmlDocument())
+            InvoiceSection.SetDocument(Me, New XmlDocument())
             ' An empty path keeps FilePath and _fixedPath at their field-initialiser values.
             If SentinelPC.Compare(path, "", PrimaryResource.GetConstant(178144) <> 0) <> 0 Then
                 FilePath = path
@@ -120,29 +120,29 @@ Namespace Singletons
             ''' Nothing.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
+                InvoiceSection.SetDocument(Me, document)
                 ' Each section builds its own manager over the document's name table, so prefixes
                 ' registered here are seen only by this instance's queries.
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 ' The prefix has to be registered before the first SelectNode below, because _path
                 ' is resolved through this manager.
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The declaration goes in before the new root element is appended, so it
                         ' comes before the root in the document.
-                        _declaration = Holder0499.CreateDeclaration(Holder2258.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
-                        Dim inserted As XmlNode = SingletonHolder33625.InsertBefore(Holder2258.GetDocument(Me), _declaration, RootLocator.GetRoot(Holder2258.GetDocument(Me)))
-                        InstanceHolder23635.SetNode(Me, InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02))
-                        InstanceHolder22823.AppendChild(Holder2258.GetDocument(Me), Sentinel52.GetNode(Me))
+                        _declaration = Holder0499.CreateDeclaration(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
+                        Dim inserted As XmlNode = SingletonHolder33625.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
+                        InvoiceSection.SetNode(Me, InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02))
+                        InstanceHolder22823.AppendChild(InvoiceSection.GetDocument(Me), InvoiceSection.GetNode(Me))
                         ' The attribute is set only after the root has been appended, because
                         ' RootLocator.GetRoot takes the root from the document, not from the held
                         ' node.
-                        Dim attribute As XmlAttribute = SharedRef149.CreateAttribute(Holder2258.GetDocument(Me), SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
+                        Dim attribute As XmlAttribute = SharedRef149.CreateAttribute(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
                         SharedInstanceHolder385.SetValue(attribute, Setting06)
                         ' This happens only on first creation. A document that already has the
                         ' node at _path keeps whatever attributes its root carries.
-                        Dim appended As XmlAttribute = SharedInstanceHolder82.SetAttributeNode(RootLocator.GetRoot(Holder2258.GetDocument(Me)), attribute)
+                        Dim appended As XmlAttribute = SharedInstanceHolder82.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
                     End If
                 End If
             End Sub
@@ -154,16 +154,16 @@ Namespace Singletons
             Public Property Series As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3257759)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868220) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868220) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     ' A non-zero result from Compare means the value differs from "". The
                     ' comparison mode comes from a stored flag.
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868224) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3257759)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -174,14 +174,14 @@ Namespace Singletons
             Public Property Folio As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629581)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868228) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868228) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868232) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629581)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -193,8 +193,8 @@ Namespace Singletons
             Public Property Place As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4622922)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868236) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868236) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     ' attributeName is set before the check because the exception message uses it.
@@ -202,8 +202,8 @@ Namespace Singletons
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868240) <> 0) = 0 Then
                         Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4622953), attributeName))
                     End If
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -214,16 +214,16 @@ Namespace Singletons
             Public Property DocumentType As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629592)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868244) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868244) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868248) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623077), CType(PrimaryResource.GetConstant(1868252), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629592)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -235,8 +235,8 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(2901567)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Dim text As String = AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868256) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868256) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868260) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868264)
                     Else
@@ -249,8 +249,8 @@ Namespace Singletons
                     ' attribute after every set.
                     _subtotalText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(2901567)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -262,8 +262,8 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4629627)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Dim text As String = AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868272) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868272) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868276) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868280)
                     Else
@@ -274,8 +274,8 @@ Namespace Singletons
                 Set(ByVal value As Double)
                     _amountText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(4629627)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -286,8 +286,8 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4629644)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Dim text As String = AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868288) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868288) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868292) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868296)
                     Else
@@ -298,8 +298,8 @@ Namespace Singletons
                 Set(ByVal value As Double)
                     _amountText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(4629644)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -310,14 +310,14 @@ Namespace Singletons
             Public Property Currency As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623156)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868304) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868304) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _amountText = value
                     Dim attributeName As String = SecondaryResource.GetString2(4623156)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -328,28 +328,28 @@ Namespace Singletons
             Public Property PaymentForm As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(2953766)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868308) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868308) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _paymentFormText = value
                     Dim attributeName As String = SecondaryResource.GetString2(2953766)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property PaymentMethod As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629663)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868312) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868312) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _paymentMethodText = value
                     Dim attributeName As String = SecondaryResource.GetString2(4629663)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -360,16 +360,16 @@ Namespace Singletons
             Public Property CfdiUse As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629690)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868316) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868316) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868320) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623187), CType(PrimaryResource.GetConstant(1868324), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629690)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -380,14 +380,14 @@ Namespace Singletons
             Public Property Condition As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629713)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868328) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868328) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868332) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629713)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -395,14 +395,14 @@ Namespace Singletons
             Public Property PostalCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629738)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868336) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868336) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868340) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629738)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -410,14 +410,14 @@ Namespace Singletons
             Public Property Notes As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(69340)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868344) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868344) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868348) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69340)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -425,14 +425,14 @@ Namespace Singletons
             Public Property TaxRegime As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(69388)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868352) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868352) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868356) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69388)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -445,13 +445,13 @@ Namespace Singletons
             Public Property IssueDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return OnyxMantle.ToDate(SingletonHolder07935.Replace(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868360) <> 0, "", ""), SecondaryResource.GetString2(386338), SecondaryResource.GetString2(59914)))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return OnyxMantle.ToDate(SingletonHolder07935.Replace(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868360) <> 0, "", ""), SecondaryResource.GetString2(386338), SecondaryResource.GetString2(59914)))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
 
@@ -462,28 +462,28 @@ Namespace Singletons
             Public Property SourceSeal As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868364) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868364) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _sealText = value
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property Stamp As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(391216)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868368) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868368) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _stampText = value
                     Dim attributeName As String = SecondaryResource.GetString2(391216)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -494,65 +494,65 @@ Namespace Singletons
             Public Property Certificate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623330)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868372) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868372) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623330)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property CertNumber As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623351)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868376) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868376) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623351)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property OriginalChain As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623382)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868380) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868380) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623382)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return DateParser.Parse(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868384) <> 0, "", ""))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868384) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, Holder32510.ToText(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, Holder32510.ToText(value), "", "")
                 End Set
             End Property
 
             Public Property Envelope As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623464)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868388) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868388) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623464)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -578,22 +578,22 @@ Namespace Singletons
             ''' selects, so reversing the order leaves them with no parent.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' If exists is True and the issuer element is missing, nothing is created,
                         ' and the child sections below then find no parent either.
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _rootPath, _nsManager))
-                        InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                        InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
                     End If
                 End If
                 ' The parent path given here is the same resource as _path, so each child is
                 ' looked up and created under this issuer element.
-                Entry = New TaxEntry(Holder2258.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(4623596), PrimaryResource.GetConstant(1868400) <> 0)
-                Detail = New TaxDetail(Holder2258.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(4623627), PrimaryResource.GetConstant(1868404) <> 0)
-                _extra = New ExtraInfo(Holder2258.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(3303274), PrimaryResource.GetConstant(1868408) <> 0)
+                Entry = New TaxEntry(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(4623596), PrimaryResource.GetConstant(1868400) <> 0)
+                Detail = New TaxDetail(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(4623627), PrimaryResource.GetConstant(1868404) <> 0)
+                _extra = New ExtraInfo(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623541), SecondaryResource.GetString2(3303274), PrimaryResource.GetConstant(1868408) <> 0)
                 ' Kind is set after the entry is built and overrides the field default in
                 ' TaxEntry. Rate, Base and TypeCode check Kind when they are assigned, so it has
                 ' to be set before any of them.
@@ -606,26 +606,26 @@ Namespace Singletons
             Public Property Rfc As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868392) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868392) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property Name As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868396) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868396) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -642,18 +642,18 @@ Namespace Singletons
             Friend Entry As TaxEntry
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _rootPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
                     End If
                 End If
                 ' The parent path equals _path, so the entry sits under the recipient element
                 ' created above.
-                Entry = New TaxEntry(Holder2258.GetDocument(Me), SecondaryResource.GetString2(4623717), SecondaryResource.GetString2(731845), PrimaryResource.GetConstant(1868436) <> 0)
+                Entry = New TaxEntry(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623717), SecondaryResource.GetString2(731845), PrimaryResource.GetConstant(1868436) <> 0)
                 ' The same rule as for the issuer entry applies: Kind has to be set before Rate,
                 ' Base or TypeCode is assigned.
                 Entry.Kind = CType(PrimaryResource.GetConstant(1868440), TaxEntry.TaxKind)
@@ -665,14 +665,14 @@ Namespace Singletons
             Public Property RecipientRfc As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868416) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868416) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868420) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -684,16 +684,16 @@ Namespace Singletons
             Public Property RecipientName As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868424) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868424) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868428) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623648), CType(PrimaryResource.GetConstant(1868432), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -719,17 +719,17 @@ Namespace Singletons
             ''' the new element is appended to the node it selects.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
+                InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The parent is selected with parentPath, not _path, so the new element
                         ' goes under the parent.
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                     End If
                 End If
             End Sub
@@ -740,16 +740,16 @@ Namespace Singletons
             Public Property Code As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868444) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868444) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868448) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623776), CType(PrimaryResource.GetConstant(1868452), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -759,14 +759,14 @@ Namespace Singletons
             Public Property Description As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868456) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868456) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868460) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -779,8 +779,8 @@ Namespace Singletons
             Public Property Rate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868464) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868464) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String
@@ -797,8 +797,8 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4629784)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -809,8 +809,8 @@ Namespace Singletons
             Public Property Base As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868480) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868480) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String
@@ -825,8 +825,8 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4629797)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -837,14 +837,14 @@ Namespace Singletons
             Public Property Amount As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868496) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868496) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868500) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -852,14 +852,14 @@ Namespace Singletons
             Public Property Factor As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868504) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868504) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868508) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -867,14 +867,14 @@ Namespace Singletons
             Public Property Percent As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868512) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868512) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868516) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -885,8 +885,8 @@ Namespace Singletons
             Public Property TypeCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868520) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868520) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String
@@ -901,22 +901,22 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4624183)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property Import As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868536) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868536) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868540) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -924,14 +924,14 @@ Namespace Singletons
             Public Property Total As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868544) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868544) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868548) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -960,15 +960,15 @@ Namespace Singletons
             Private _path As String = ""
 
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
+                InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                     End If
                 End If
             End Sub
@@ -976,8 +976,8 @@ Namespace Singletons
             Public Property DetailCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868556) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868556) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     ' DetailCode throws a plain exception here, not MessageBoxException as
@@ -986,22 +986,22 @@ Namespace Singletons
                         Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4623776))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property DetailName As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868564) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868564) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868568) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1013,40 +1013,40 @@ Namespace Singletons
             Public Property DetailUnit As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868572) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868572) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property DetailValue As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868576) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868576) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property DetailRate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868580) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868580) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868584) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1054,14 +1054,14 @@ Namespace Singletons
             Public Property DetailBase As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868588) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868588) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868592) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1069,14 +1069,14 @@ Namespace Singletons
             Public Property DetailTax As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868596) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868596) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868600) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1084,27 +1084,27 @@ Namespace Singletons
             Public Property DetailFactor As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868604) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868604) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property DetailAmount As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868608) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868608) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868612) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1112,14 +1112,14 @@ Namespace Singletons
             Public Property DetailKind As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868616) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868616) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868620) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                        AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
             End Property
@@ -1135,16 +1135,16 @@ Namespace Singletons
             Private _path As String = ""
 
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
+                InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
                 ' A missing element is created only when exists is False. Otherwise it stays
                 ' missing.
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                 End If
             End Sub
 
@@ -1154,16 +1154,16 @@ Namespace Singletons
             Public Property ExtraText As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624194)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868624) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868624) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868628) <> 0) = 0 Then
                         Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4624209))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624194)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -1228,8 +1228,8 @@ Namespace Singletons
             Friend ConceptNode As XmlNode
 
             Public Sub New(ByVal document As XmlDocument)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
             End Sub
 
@@ -1327,8 +1327,8 @@ Namespace Singletons
                 Private _amountsNode As XmlNode
 
                 Public Sub New(ByVal parentNode As XmlNode)
-                    Singleton3163.SetDocument(Me, parentNode.OwnerDocument)
-                    _amountsNode = InstanceHolder22823.AppendChild(parentNode, InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
+                    InvoiceSection.SetDocument(Me, parentNode.OwnerDocument)
+                    _amountsNode = InstanceHolder22823.AppendChild(parentNode, InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
                 End Sub
 
                 Public Property AmountText As String
@@ -1392,12 +1392,12 @@ Namespace Singletons
             ''' The child lists are not built here.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _rootPath, _nsManager))
-                    InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
                 End If
             End Sub
 
@@ -1409,7 +1409,7 @@ Namespace Singletons
             Public ReadOnly Property Transfers As TransferTaxes
                 Get
                     If _transfers Is Nothing Then
-                        _transfers = New TransferTaxes(Holder2258.GetDocument(Me), PrimaryResource.GetConstant(1868696) <> 0)
+                        _transfers = New TransferTaxes(InvoiceSection.GetDocument(Me), PrimaryResource.GetConstant(1868696) <> 0)
                     End If
                     Return _transfers
                 End Get
@@ -1422,7 +1422,7 @@ Namespace Singletons
             Public ReadOnly Property Withholdings As WithholdingTaxes
                 Get
                     If _withholdings Is Nothing Then
-                        _withholdings = New WithholdingTaxes(Holder2258.GetDocument(Me), PrimaryResource.GetConstant(1868700) <> 0)
+                        _withholdings = New WithholdingTaxes(InvoiceSection.GetDocument(Me), PrimaryResource.GetConstant(1868700) <> 0)
                     End If
                     Return _withholdings
                 End Get
@@ -1431,26 +1431,26 @@ Namespace Singletons
             Public Property TaxesLabel As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624526)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868704) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868704) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624526)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property TaxesCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624577)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868708) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868708) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624577)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -1471,15 +1471,15 @@ Namespace Singletons
                 ' The list is created before anything else, so Traslados is never Nothing, even
                 ' after the early return below.
                 ListInitializer.SetTraslados(Me, New List(Of TransferTax))
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 ' _path becomes the taxes path with the transfers segment appended, while
                 ' _parentPath stays the taxes path for creation.
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624685))
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
                     Return
                 End If
                 LoadTraslados()
@@ -1501,20 +1501,20 @@ Namespace Singletons
             Private _path As String = SecondaryResource.GetString2(4624735)
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624824))
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
-                        InstanceHolder23635.SetNode(Me, appended)
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                        InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
                 End If
                 ' node can be Nothing here if the caller did not pass one.
-                InstanceHolder23635.SetNode(Me, node)
+                InvoiceSection.SetNode(Me, node)
             End Sub
 
             ''' <summary>
@@ -1525,7 +1525,7 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
-                    Dim text As String = AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868720) <> 0, "", "")
+                    Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868720) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868724) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868728)
                     Else
@@ -1538,10 +1538,10 @@ Namespace Singletons
                     ' Setting the rate reselects from _path only when no node is bound. In that
                     ' case the first node that matches _path is bound, and later reads and
                     ' writes of TransferTaxCode and TransferBase then use that node.
-                    If Sentinel52.GetNode(Me) Is Nothing Then
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
+                    If InvoiceSection.GetNode(Me) Is Nothing Then
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     End If
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -1551,22 +1551,22 @@ Namespace Singletons
             Public Property TransferTaxCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629965)
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868736) <> 0, "", "")
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868736) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4629965)
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property TransferBase As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624944)
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868740) <> 0, "", "")
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868740) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624944)
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -1585,14 +1585,14 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 ' The list is created first, so Retenciones is never Nothing, even after the early
                 ' return below.
-                InstanceHolder1137.SetRetenciones(Me, New List(Of Withholding))
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                ListInitializer.SetRetenciones(Me, New List(Of Withholding))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624976))
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
                     Return
                 End If
                 LoadRetenciones()
@@ -1610,18 +1610,18 @@ Namespace Singletons
             ''' </summary>
             Public ReadOnly Property WithholdingTotal As Double
                 Get
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim result As Double
                     Dim sum As Double
                     Dim enumerator As IEnumerator = Nothing
-                    If Sentinel52.GetNode(Me) Is Nothing Then
+                    If InvoiceSection.GetNode(Me) Is Nothing Then
                         AppSettings.Execute(_path, CType(PrimaryResource.GetConstant(1868752), MessageBoxButtons), CType(PrimaryResource.GetConstant(1868756), MessageBoxIcon))
                         result = PrimaryResource.GetDouble(1868760)
                     Else
                         ' The sum starts from a stored constant, not a literal zero.
                         sum = PrimaryResource.GetDouble(1868768)
                         Try
-                            enumerator = SharedInstanceHolder289.GetEnumerator(InstanceHolder1826.GetChildNodes(Sentinel52.GetNode(Me)))
+                            enumerator = SharedInstanceHolder289.GetEnumerator(InstanceHolder1826.GetChildNodes(InvoiceSection.GetNode(Me)))
                             While SingletonHolder32112.MoveNext(enumerator)
                                 Dim child As XmlNode = XmlNodeCaster.Cast(SingletonHolder08631.GetCurrent(enumerator))
                                 If SentinelPC.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
@@ -1652,26 +1652,26 @@ Namespace Singletons
             Private _path As String = SecondaryResource.GetString2(4624851)
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4625009))
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
-                        InstanceHolder23635.SetNode(Me, appended)
+                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
                 End If
-                InstanceHolder23635.SetNode(Me, node)
+                InvoiceSection.SetNode(Me, node)
             End Sub
 
             Public Property WithholdingRate As Double
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
-                    Dim text As String = AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868792) <> 0, "", "")
+                    Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868792) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868796) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868800)
                     Else
@@ -1681,7 +1681,7 @@ Namespace Singletons
                 End Get
                 Set(ByVal value As Double)
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -1693,11 +1693,11 @@ Namespace Singletons
             Public Property WithholdingTax As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624944)
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868808) <> 0, "", "")
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868808) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624944)
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -1721,28 +1721,28 @@ Namespace Singletons
             ''' flag only stops the inner stamp element from being created.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal create As Boolean = True, Optional ByVal exists As Boolean = False)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 ' A second prefix is needed because _stampPath and the stamp element use the
                 ' Setting04 namespace.
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(386032), Setting04)
-                InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                If Sentinel52.GetNode(Me) Is Nothing Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
+                InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                If InvoiceSection.GetNode(Me) Is Nothing Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
                     ' The node is reselected after the append, so the held node is the element now
                     ' found at _path and not the root it was appended to.
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                 End If
                 ' StampNode is selected relative to the outer element, not the document.
-                StampNode = SharedInstanceHolder2123.SelectNode(Sentinel52.GetNode(Me), _stampPath, _nsManager)
+                StampNode = SharedInstanceHolder2123.SelectNode(InvoiceSection.GetNode(Me), _stampPath, _nsManager)
                 If StampNode Is Nothing AndAlso Not exists Then
-                    StampNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
+                    StampNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
                 End If
                 ' StampDetails is built last. It selects its parent at the same path as _path
                 ' here, so the outer element has to be in place first.
-                _stampDetails = New StampDetails(Holder2258.GetDocument(Me))
+                _stampDetails = New StampDetails(InvoiceSection.GetDocument(Me))
             End Sub
 
             ''' <summary>
@@ -1753,65 +1753,65 @@ Namespace Singletons
             Public Property StampVersion As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868812) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868812) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampSeal As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868816) <> 0, SecondaryResource.GetString2(4625038), "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868816) <> 0, SecondaryResource.GetString2(4625038), "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampCertificate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868820) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868820) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampSerial As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868824) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868824) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampUuid As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868828) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868828) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -1822,13 +1822,13 @@ Namespace Singletons
             Public Property StampTime As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    Return DateParser.Parse(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868832) <> 0, "", ""))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868832) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
         End Class
@@ -1848,38 +1848,38 @@ Namespace Singletons
             Private _path As String = SecondaryResource.GetString2(4625249)
 
             Public Sub New(ByVal document As XmlDocument)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager) Is Nothing Then
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(Sentinel52.GetNode(Me), InstanceHolder41.CreateElement(Holder2258.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
+                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
                 End If
             End Sub
 
             Public Property LocationCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868836) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868836) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property LocationState As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868840) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868840) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
@@ -1890,52 +1890,52 @@ Namespace Singletons
             Public Property LocationDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return DateParser.Parse(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868844) <> 0, "", ""))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868844) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
 
             Public Property LocationCity As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868848) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868848) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property LocationStreet As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868852) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868852) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property LocationZone As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868856) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868856) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
         End Class
@@ -1967,57 +1967,57 @@ Namespace Singletons
             ''' Nothing, and Totals and Taxes are not built here.
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument)
-                Singleton3163.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                InvoiceSection.SetDocument(Me, document)
+                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
-                InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _parentPath, _nsManager))
+                InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
                 ' DetailNode is selected relative to the parent element. The accessors below
                 ' select _path against the whole document instead.
-                DetailNode = SharedInstanceHolder2123.SelectNode(Sentinel52.GetNode(Me), _path, _nsManager)
+                DetailNode = SharedInstanceHolder2123.SelectNode(InvoiceSection.GetNode(Me), _path, _nsManager)
             End Sub
 
             Public Property StampSource As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868860) <> 0, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868860) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, value, "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
 
             Public Property StampRate As Double
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return SingletonHolder3346.ToDouble(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868864) <> 0, "", PrimaryResource.GetConstant(1868868)))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868864) <> 0, "", PrimaryResource.GetConstant(1868868)))
                 End Get
                 Set(ByVal value As Double)
                     ' The value is rounded before formatting, so the stored text carries the
                     ' rounded value. The number of digits comes from a stored constant.
                     value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868872))
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
             Public Property StampBase As Double
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    Return SingletonHolder3346.ToDouble(AttributeValue(Sentinel52.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868876) <> 0, "", PrimaryResource.GetConstant(1868880)))
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868876) <> 0, "", PrimaryResource.GetConstant(1868880)))
                 End Get
                 Set(ByVal value As Double)
                     ' StampBase is rounded the same way as StampRate before it is written.
                     value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868884))
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
-                    InstanceHolder23635.SetNode(Me, SharedInstanceHolder2123.SelectNode(Holder2258.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(Sentinel52.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
+                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
 
@@ -2033,8 +2033,8 @@ Namespace Singletons
                 Friend ValueNode As XmlNode
 
                 Public Sub New(ByVal document As XmlDocument)
-                    Singleton3163.SetDocument(Me, document)
-                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                    InvoiceSection.SetDocument(Me, document)
+                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                     SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                     SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                 End Sub
@@ -2090,8 +2090,8 @@ Namespace Singletons
                 ''' leaves its node to the owner.
                 ''' </summary>
                 Public Sub New(ByVal document As XmlDocument)
-                    Singleton3163.SetDocument(Me, document)
-                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(Holder2258.GetDocument(Me)))
+                    InvoiceSection.SetDocument(Me, document)
+                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
                     SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                     SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                     LoadTaxNode()

@@ -32,10 +32,10 @@ Namespace Singletons
 
         ''' <summary>
         ''' Field initializers run before this body, so every Setting field already holds its string
-        ''' when Initialize gets this instance.
+        ''' when SetHasInfo gets this instance.
         ''' </summary>
         Public Sub New()
-            ValueHolder173.Initialize(Me, PrimaryResource.GetConstant(178468) <> 0)
+            InvoiceSection.SetHasInfo(Me, PrimaryResource.GetConstant(178468) <> 0)
         End Sub
     End Class
 End Namespace

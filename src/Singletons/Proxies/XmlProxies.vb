@@ -4,32 +4,24 @@
 Imports System.Xml
 
 Namespace Singletons
-    Friend NotInheritable Class Holder2258
+    Friend NotInheritable Class InvoiceSection
         Friend Shared Function GetDocument(ByVal section As Object) As XmlDocument
             Return section.Document
         End Function
-    End Class
 
-    Friend NotInheritable Class Singleton3163
         Friend Shared Sub SetDocument(ByVal section As Object, ByVal document As XmlDocument)
             section.Document = document
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel52
         Friend Shared Function GetNode(ByVal section As Object) As XmlNode
             Return section.Nodo
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder23635
         Friend Shared Sub SetNode(ByVal section As Object, ByVal node As XmlNode)
             section.Nodo = node
         End Sub
-    End Class
 
-    Friend NotInheritable Class ValueHolder173
-        Friend Shared Sub Initialize(ByVal section As Object, ByVal value As Boolean)
+        Friend Shared Sub SetHasInfo(ByVal section As Object, ByVal value As Boolean)
             section.HasInfo = value
         End Sub
     End Class
@@ -158,9 +150,7 @@ Namespace Singletons
         Friend Shared Sub SetTraslados(ByVal section As Object, ByVal value As Object)
             section.Traslados = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder1137
         Friend Shared Sub SetRetenciones(ByVal section As Object, ByVal value As Object)
             section.Retenciones = value
         End Sub
