@@ -123,26 +123,26 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 ' Each section builds its own manager over the document's name table, so prefixes
                 ' registered here are seen only by this instance's queries.
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
                 ' The prefix has to be registered before the first SelectNode below, because _path
                 ' is resolved through this manager.
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The declaration goes in before the new root element is appended, so it
                         ' comes before the root in the document.
-                        _declaration = Holder0499.CreateDeclaration(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
-                        Dim inserted As XmlNode = SingletonHolder33625.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
-                        InvoiceSection.SetNode(Me, InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02))
-                        InstanceHolder22823.AppendChild(InvoiceSection.GetDocument(Me), InvoiceSection.GetNode(Me))
+                        _declaration = XmlDom.CreateDeclaration(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
+                        Dim inserted As XmlNode = XmlDom.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
+                        InvoiceSection.SetNode(Me, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02))
+                        XmlDom.AppendChild(InvoiceSection.GetDocument(Me), InvoiceSection.GetNode(Me))
                         ' The attribute is set only after the root has been appended, because
                         ' RootLocator.GetRoot takes the root from the document, not from the held
                         ' node.
-                        Dim attribute As XmlAttribute = SharedRef149.CreateAttribute(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
-                        SharedInstanceHolder385.SetValue(attribute, Setting06)
+                        Dim attribute As XmlAttribute = XmlDom.CreateAttribute(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
+                        XmlDom.SetValue(attribute, Setting06)
                         ' This happens only on first creation. A document that already has the
                         ' node at _path keeps whatever attributes its root carries.
-                        Dim appended As XmlAttribute = SharedInstanceHolder82.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
+                        Dim appended As XmlAttribute = XmlDom.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
                     End If
                 End If
             End Sub
@@ -154,7 +154,7 @@ Namespace Singletons
             Public Property Series As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3257759)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868220) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -162,7 +162,7 @@ Namespace Singletons
                     ' comparison mode comes from a stored flag.
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868224) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3257759)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -174,13 +174,13 @@ Namespace Singletons
             Public Property Folio As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629581)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868228) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868232) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629581)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -193,7 +193,7 @@ Namespace Singletons
             Public Property Place As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4622922)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868236) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -202,7 +202,7 @@ Namespace Singletons
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868240) <> 0) = 0 Then
                         Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4622953), attributeName))
                     End If
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -214,7 +214,7 @@ Namespace Singletons
             Public Property DocumentType As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629592)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868244) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -222,7 +222,7 @@ Namespace Singletons
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623077), CType(PrimaryResource.GetConstant(1868252), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629592)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -235,7 +235,7 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(2901567)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868256) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868260) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868264)
@@ -249,7 +249,7 @@ Namespace Singletons
                     ' attribute after every set.
                     _subtotalText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(2901567)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -262,7 +262,7 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4629627)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868272) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868276) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868280)
@@ -274,7 +274,7 @@ Namespace Singletons
                 Set(ByVal value As Double)
                     _amountText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(4629627)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -286,7 +286,7 @@ Namespace Singletons
                 Get
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4629644)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868288) <> 0, "", "")
                     If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868292) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868296)
@@ -298,7 +298,7 @@ Namespace Singletons
                 Set(ByVal value As Double)
                     _amountText = DecimalFormatter.Format(value)
                     Dim attributeName As String = SecondaryResource.GetString2(4629644)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -310,13 +310,13 @@ Namespace Singletons
             Public Property Currency As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623156)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868304) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _amountText = value
                     Dim attributeName As String = SecondaryResource.GetString2(4623156)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -328,13 +328,13 @@ Namespace Singletons
             Public Property PaymentForm As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(2953766)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868308) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _paymentFormText = value
                     Dim attributeName As String = SecondaryResource.GetString2(2953766)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -342,13 +342,13 @@ Namespace Singletons
             Public Property PaymentMethod As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629663)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868312) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _paymentMethodText = value
                     Dim attributeName As String = SecondaryResource.GetString2(4629663)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -360,7 +360,7 @@ Namespace Singletons
             Public Property CfdiUse As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629690)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868316) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -368,7 +368,7 @@ Namespace Singletons
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623187), CType(PrimaryResource.GetConstant(1868324), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629690)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -380,13 +380,13 @@ Namespace Singletons
             Public Property Condition As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629713)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868328) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868332) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629713)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -395,13 +395,13 @@ Namespace Singletons
             Public Property PostalCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629738)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868336) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868340) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629738)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -410,13 +410,13 @@ Namespace Singletons
             Public Property Notes As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(69340)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868344) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868348) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69340)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -425,13 +425,13 @@ Namespace Singletons
             Public Property TaxRegime As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(69388)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868352) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868356) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69388)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -445,12 +445,12 @@ Namespace Singletons
             Public Property IssueDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return OnyxMantle.ToDate(SingletonHolder07935.Replace(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868360) <> 0, "", ""), SecondaryResource.GetString2(386338), SecondaryResource.GetString2(59914)))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
@@ -462,13 +462,13 @@ Namespace Singletons
             Public Property SourceSeal As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868364) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _sealText = value
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -476,13 +476,13 @@ Namespace Singletons
             Public Property Stamp As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(391216)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868368) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     _stampText = value
                     Dim attributeName As String = SecondaryResource.GetString2(391216)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -494,12 +494,12 @@ Namespace Singletons
             Public Property Certificate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623330)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868372) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623330)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -507,12 +507,12 @@ Namespace Singletons
             Public Property CertNumber As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623351)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868376) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623351)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -520,12 +520,12 @@ Namespace Singletons
             Public Property OriginalChain As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623382)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868380) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623382)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -533,12 +533,12 @@ Namespace Singletons
             Public Property StampDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868384) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, Holder32510.ToText(value), "", "")
                 End Set
             End Property
@@ -546,12 +546,12 @@ Namespace Singletons
             Public Property Envelope As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4623464)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868388) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4623464)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -579,14 +579,14 @@ Namespace Singletons
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' If exists is True and the issuer element is missing, nothing is created,
                         ' and the child sections below then find no parent either.
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                        InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
                     End If
                 End If
                 ' The parent path given here is the same resource as _path, so each child is
@@ -606,12 +606,12 @@ Namespace Singletons
             Public Property Rfc As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868392) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -619,12 +619,12 @@ Namespace Singletons
             Public Property Name As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868396) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -643,12 +643,12 @@ Namespace Singletons
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
                     End If
                 End If
                 ' The parent path equals _path, so the entry sits under the recipient element
@@ -665,13 +665,13 @@ Namespace Singletons
             Public Property RecipientRfc As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868416) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868420) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3157693)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -684,7 +684,7 @@ Namespace Singletons
             Public Property RecipientName As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868424) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -692,7 +692,7 @@ Namespace Singletons
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623648), CType(PrimaryResource.GetConstant(1868432), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -721,15 +721,15 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The parent is selected with parentPath, not _path, so the new element
                         ' goes under the parent.
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                     End If
                 End If
             End Sub
@@ -740,7 +740,7 @@ Namespace Singletons
             Public Property Code As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868444) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -748,7 +748,7 @@ Namespace Singletons
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623776), CType(PrimaryResource.GetConstant(1868452), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -759,13 +759,13 @@ Namespace Singletons
             Public Property Description As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868456) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868460) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -779,7 +779,7 @@ Namespace Singletons
             Public Property Rate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868464) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -797,7 +797,7 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4629784)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -809,7 +809,7 @@ Namespace Singletons
             Public Property Base As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868480) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -825,7 +825,7 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4629797)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -837,13 +837,13 @@ Namespace Singletons
             Public Property Amount As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868496) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868500) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -852,13 +852,13 @@ Namespace Singletons
             Public Property Factor As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868504) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868508) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -867,13 +867,13 @@ Namespace Singletons
             Public Property Percent As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868512) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868516) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -885,7 +885,7 @@ Namespace Singletons
             Public Property TypeCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868520) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -901,7 +901,7 @@ Namespace Singletons
                             End If
                     End Select
                     attributeName = SecondaryResource.GetString2(4624183)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -909,13 +909,13 @@ Namespace Singletons
             Public Property Import As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868536) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868540) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -924,13 +924,13 @@ Namespace Singletons
             Public Property Total As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868544) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868548) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -962,13 +962,13 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                     End If
                 End If
             End Sub
@@ -976,7 +976,7 @@ Namespace Singletons
             Public Property DetailCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868556) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -986,7 +986,7 @@ Namespace Singletons
                         Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4623776))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -994,13 +994,13 @@ Namespace Singletons
             Public Property DetailName As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868564) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868568) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1013,12 +1013,12 @@ Namespace Singletons
             Public Property DetailUnit As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868572) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4629784)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1026,12 +1026,12 @@ Namespace Singletons
             Public Property DetailValue As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868576) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4629797)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1039,13 +1039,13 @@ Namespace Singletons
             Public Property DetailRate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868580) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868584) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1054,13 +1054,13 @@ Namespace Singletons
             Public Property DetailBase As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868588) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868592) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1069,13 +1069,13 @@ Namespace Singletons
             Public Property DetailTax As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868596) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868600) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1084,12 +1084,12 @@ Namespace Singletons
             Public Property DetailFactor As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868604) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624183)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1097,13 +1097,13 @@ Namespace Singletons
             Public Property DetailAmount As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868608) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868612) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1112,13 +1112,13 @@ Namespace Singletons
             Public Property DetailKind As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868616) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868620) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                     End If
                 End Set
@@ -1137,14 +1137,14 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, ByVal parentPath As String, ByVal elementName As String, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
                 ' A missing element is created only when exists is False. Otherwise it stays
                 ' missing.
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
                 End If
             End Sub
 
@@ -1154,7 +1154,7 @@ Namespace Singletons
             Public Property ExtraText As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624194)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868624) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
@@ -1162,7 +1162,7 @@ Namespace Singletons
                         Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4624209))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624194)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1193,13 +1193,13 @@ Namespace Singletons
                 ' The document is kept in a field of its own because this class derives from
                 ' CollectionBase rather than ReportXmlInfo.
                 _document = document
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(document))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), NamespaceUri)
-                If SharedInstanceHolder2123.SelectNode(_document, _path, _nsManager) Is Nothing AndAlso Not exists Then
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(document))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), NamespaceUri)
+                If XmlDom.SelectNode(_document, _path, _nsManager) Is Nothing AndAlso Not exists Then
                     ' The element is appended to the root at _rootPath, so the root has to exist
                     ' before this collection is built.
-                    _parentNode = SharedInstanceHolder2123.SelectNode(_document, _rootPath, _nsManager)
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(_parentNode, InstanceHolder41.CreateElement(_document, SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1519198), NamespaceUri))
+                    _parentNode = XmlDom.SelectNode(_document, _rootPath, _nsManager)
+                    Dim appended As XmlNode = XmlDom.AppendChild(_parentNode, XmlDom.CreateElement(_document, SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1519198), NamespaceUri))
                     Return
                 End If
                 LoadConcepts()
@@ -1229,8 +1229,8 @@ Namespace Singletons
 
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
             End Sub
 
             Public Property ConceptCode As String
@@ -1328,7 +1328,7 @@ Namespace Singletons
 
                 Public Sub New(ByVal parentNode As XmlNode)
                     InvoiceSection.SetDocument(Me, parentNode.OwnerDocument)
-                    _amountsNode = InstanceHolder22823.AppendChild(parentNode, InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
+                    _amountsNode = XmlDom.AppendChild(parentNode, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
                 End Sub
 
                 Public Property AmountText As String
@@ -1393,11 +1393,11 @@ Namespace Singletons
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
                 End If
             End Sub
 
@@ -1431,12 +1431,12 @@ Namespace Singletons
             Public Property TaxesLabel As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624526)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868704) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624526)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1444,12 +1444,12 @@ Namespace Singletons
             Public Property TaxesCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4624577)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868708) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(4624577)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1472,14 +1472,14 @@ Namespace Singletons
                 ' after the early return below.
                 ListInitializer.SetTraslados(Me, New List(Of TransferTax))
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 ' _path becomes the taxes path with the transfers segment appended, while
                 ' _parentPath stays the taxes path for creation.
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624685))
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
                     Return
                 End If
                 LoadTraslados()
@@ -1502,13 +1502,13 @@ Namespace Singletons
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624824))
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
                         InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
@@ -1539,7 +1539,7 @@ Namespace Singletons
                     ' case the first node that matches _path is bound, and later reads and
                     ' writes of TransferTaxCode and TransferBase then use that node.
                     If InvoiceSection.GetNode(Me) Is Nothing Then
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     End If
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
@@ -1587,12 +1587,12 @@ Namespace Singletons
                 ' return below.
                 ListInitializer.SetRetenciones(Me, New List(Of Withholding))
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624976))
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
                     Return
                 End If
                 LoadRetenciones()
@@ -1610,7 +1610,7 @@ Namespace Singletons
             ''' </summary>
             Public ReadOnly Property WithholdingTotal As Double
                 Get
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim result As Double
                     Dim sum As Double
                     Dim enumerator As IEnumerator = Nothing
@@ -1621,7 +1621,7 @@ Namespace Singletons
                         ' The sum starts from a stored constant, not a literal zero.
                         sum = PrimaryResource.GetDouble(1868768)
                         Try
-                            enumerator = SharedInstanceHolder289.GetEnumerator(InstanceHolder1826.GetChildNodes(InvoiceSection.GetNode(Me)))
+                            enumerator = SharedInstanceHolder289.GetEnumerator(XmlDom.GetChildNodes(InvoiceSection.GetNode(Me)))
                             While SingletonHolder32112.MoveNext(enumerator)
                                 Dim child As XmlNode = XmlNodeCaster.Cast(SingletonHolder08631.GetCurrent(enumerator))
                                 If SentinelPC.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
@@ -1653,13 +1653,13 @@ Namespace Singletons
 
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4625009))
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
-                        InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
                         InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
@@ -1722,23 +1722,23 @@ Namespace Singletons
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument, Optional ByVal create As Boolean = True, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
                 ' A second prefix is needed because _stampPath and the stamp element use the
                 ' Setting04 namespace.
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(386032), Setting04)
-                InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(386032), Setting04)
+                InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                 If InvoiceSection.GetNode(Me) Is Nothing Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
                     ' The node is reselected after the append, so the held node is the element now
                     ' found at _path and not the root it was appended to.
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                 End If
                 ' StampNode is selected relative to the outer element, not the document.
-                StampNode = SharedInstanceHolder2123.SelectNode(InvoiceSection.GetNode(Me), _stampPath, _nsManager)
+                StampNode = XmlDom.SelectNode(InvoiceSection.GetNode(Me), _stampPath, _nsManager)
                 If StampNode Is Nothing AndAlso Not exists Then
-                    StampNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
+                    StampNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
                 End If
                 ' StampDetails is built last. It selects its parent at the same path as _path
                 ' here, so the outer element has to be in place first.
@@ -1753,12 +1753,12 @@ Namespace Singletons
             Public Property StampVersion As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868812) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1766,12 +1766,12 @@ Namespace Singletons
             Public Property StampSeal As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868816) <> 0, SecondaryResource.GetString2(4625038), "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1779,12 +1779,12 @@ Namespace Singletons
             Public Property StampCertificate As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868820) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1792,12 +1792,12 @@ Namespace Singletons
             Public Property StampSerial As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868824) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1805,12 +1805,12 @@ Namespace Singletons
             Public Property StampUuid As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868828) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1822,12 +1822,12 @@ Namespace Singletons
             Public Property StampTime As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868832) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
@@ -1849,23 +1849,23 @@ Namespace Singletons
 
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                If SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = InstanceHolder22823.AppendChild(InvoiceSection.GetNode(Me), InstanceHolder41.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
                 End If
             End Sub
 
             Public Property LocationCode As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868836) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1873,12 +1873,12 @@ Namespace Singletons
             Public Property LocationState As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868840) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(70519)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1890,12 +1890,12 @@ Namespace Singletons
             Public Property LocationDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return DateParser.Parse(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868844) <> 0, "", ""))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
@@ -1903,12 +1903,12 @@ Namespace Singletons
             Public Property LocationCity As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868848) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386148)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1916,12 +1916,12 @@ Namespace Singletons
             Public Property LocationStreet As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868852) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386115)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1929,12 +1929,12 @@ Namespace Singletons
             Public Property LocationZone As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868856) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386165)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1968,24 +1968,24 @@ Namespace Singletons
             ''' </summary>
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
-                _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
-                InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
+                _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
+                InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
                 ' DetailNode is selected relative to the parent element. The accessors below
                 ' select _path against the whole document instead.
-                DetailNode = SharedInstanceHolder2123.SelectNode(InvoiceSection.GetNode(Me), _path, _nsManager)
+                DetailNode = XmlDom.SelectNode(InvoiceSection.GetNode(Me), _path, _nsManager)
             End Sub
 
             Public Property StampSource As String
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868860) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
                     Dim attributeName As String = SecondaryResource.GetString2(386182)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
                 End Set
             End Property
@@ -1993,7 +1993,7 @@ Namespace Singletons
             Public Property StampRate As Double
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868864) <> 0, "", PrimaryResource.GetConstant(1868868)))
                 End Get
                 Set(ByVal value As Double)
@@ -2001,7 +2001,7 @@ Namespace Singletons
                     ' rounded value. The number of digits comes from a stored constant.
                     value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868872))
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -2009,14 +2009,14 @@ Namespace Singletons
             Public Property StampBase As Double
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868876) <> 0, "", PrimaryResource.GetConstant(1868880)))
                 End Get
                 Set(ByVal value As Double)
                     ' StampBase is rounded the same way as StampRate before it is written.
                     value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868884))
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
-                    InvoiceSection.SetNode(Me, SharedInstanceHolder2123.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
+                    InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
                 End Set
             End Property
@@ -2034,9 +2034,9 @@ Namespace Singletons
 
                 Public Sub New(ByVal document As XmlDocument)
                     InvoiceSection.SetDocument(Me, document)
-                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                    SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                    SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
+                    _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                 End Sub
 
                 Public Property TotalText As String
@@ -2091,9 +2091,9 @@ Namespace Singletons
                 ''' </summary>
                 Public Sub New(ByVal document As XmlDocument)
                     InvoiceSection.SetDocument(Me, document)
-                    _nsManager = New XmlNamespaceManager(SingletonHolder15327.GetNameTable(InvoiceSection.GetDocument(Me)))
-                    SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
-                    SingletonHolder4084.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
+                    _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                     LoadTaxNode()
                 End Sub
 

@@ -26,75 +26,55 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SingletonHolder15327
+    Friend NotInheritable Class XmlDom
         Friend Shared Function GetNameTable(ByVal document As XmlDocument) As XmlNameTable
             Return document.NameTable
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder4084
         Friend Shared Sub AddNamespace(ByVal manager As XmlNamespaceManager, ByVal prefix As String, ByVal uri As String)
             manager.AddNamespace(prefix, uri)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SharedInstanceHolder2123
         Friend Shared Function SelectNode(ByVal node As XmlNode, ByVal xpath As String, ByVal manager As XmlNamespaceManager) As XmlNode
             Return node.SelectSingleNode(xpath, manager)
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder0499
         Friend Shared Function CreateDeclaration(ByVal document As XmlDocument, ByVal version As String, ByVal encoding As String, ByVal standalone As String) As XmlDeclaration
             Return document.CreateXmlDeclaration(version, encoding, standalone)
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder33625
         Friend Shared Function InsertBefore(ByVal parent As XmlNode, ByVal newChild As XmlNode, ByVal refChild As XmlNode) As XmlNode
             Return parent.InsertBefore(newChild, refChild)
+        End Function
+
+        Friend Shared Function CreateElement(ByVal document As XmlDocument, ByVal prefix As String, ByVal localName As String, ByVal namespaceURI As String) As XmlElement
+            Return document.CreateElement(prefix, localName, namespaceURI)
+        End Function
+
+        Friend Shared Function AppendChild(ByVal parent As XmlNode, ByVal newChild As XmlNode) As XmlNode
+            Return parent.AppendChild(newChild)
+        End Function
+
+        Friend Shared Function CreateAttribute(ByVal document As XmlDocument, ByVal prefix As String, ByVal localName As String, ByVal namespaceURI As String) As XmlAttribute
+            Return document.CreateAttribute(prefix, localName, namespaceURI)
+        End Function
+
+        Friend Shared Sub SetValue(ByVal node As XmlNode, ByVal value As String)
+            node.Value = value
+        End Sub
+
+        Friend Shared Function SetAttributeNode(ByVal element As XmlElement, ByVal attribute As XmlAttribute) As XmlAttribute
+            Return element.SetAttributeNode(attribute)
+        End Function
+
+        Friend Shared Function GetChildNodes(ByVal node As XmlNode) As XmlNodeList
+            Return node.ChildNodes
         End Function
     End Class
 
     Friend NotInheritable Class RootLocator
         Friend Shared Function GetRoot(ByVal document As XmlDocument) As XmlElement
             Return document.DocumentElement
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder41
-        Friend Shared Function CreateElement(ByVal document As XmlDocument, ByVal prefix As String, ByVal localName As String, ByVal namespaceURI As String) As XmlElement
-            Return document.CreateElement(prefix, localName, namespaceURI)
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder22823
-        Friend Shared Function AppendChild(ByVal parent As XmlNode, ByVal newChild As XmlNode) As XmlNode
-            Return parent.AppendChild(newChild)
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedRef149
-        Friend Shared Function CreateAttribute(ByVal document As XmlDocument, ByVal prefix As String, ByVal localName As String, ByVal namespaceURI As String) As XmlAttribute
-            Return document.CreateAttribute(prefix, localName, namespaceURI)
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedInstanceHolder385
-        Friend Shared Sub SetValue(ByVal node As XmlNode, ByVal value As String)
-            node.Value = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedInstanceHolder82
-        Friend Shared Function SetAttributeNode(ByVal element As XmlElement, ByVal attribute As XmlAttribute) As XmlAttribute
-            Return element.SetAttributeNode(attribute)
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder1826
-        Friend Shared Function GetChildNodes(ByVal node As XmlNode) As XmlNodeList
-            Return node.ChildNodes
         End Function
     End Class
 
