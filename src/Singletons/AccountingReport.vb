@@ -58,7 +58,7 @@ Public NotInheritable Partial Class AccountingReport
         ' Managed components are released only on an explicit Dispose call, and only if the
         ' container was created. On the finalizer path they are left alone.
         If disposing AndAlso Not components Is Nothing Then
-            BayInlet.DisposeContainer(components)
+            Disposer.DisposeContainer(components)
         End If
         ' Sits outside the check so it runs on both the Dispose and finalizer paths, and receives
         ' the disposing flag unchanged.

@@ -1211,7 +1211,7 @@ Namespace Singletons
             ''' </summary>
             Public ReadOnly Property ConceptAt(ByVal index As Integer) As Concept
                 Get
-                    Return CType(Singleton3534.GetItem(InstanceHolder12833.GetList(Me), index), Concept)
+                    Return CType(ListItems.GetItem(ListItems.GetList(Me), index), Concept)
                 End Get
             End Property
         End Class
@@ -1621,9 +1621,9 @@ Namespace Singletons
                         ' The sum starts from a stored constant, not a literal zero.
                         sum = PrimaryResource.GetDouble(1868768)
                         Try
-                            enumerator = SharedInstanceHolder289.GetEnumerator(XmlDom.GetChildNodes(InvoiceSection.GetNode(Me)))
-                            While SingletonHolder32112.MoveNext(enumerator)
-                                Dim child As XmlNode = XmlNodeCaster.Cast(SingletonHolder08631.GetCurrent(enumerator))
+                            enumerator = EnumeratorHolder.GetEnumerator(XmlDom.GetChildNodes(InvoiceSection.GetNode(Me)))
+                            While EnumeratorHolder.MoveNext(enumerator)
+                                Dim child As XmlNode = XmlNodeCaster.Cast(EnumeratorHolder.GetCurrent(enumerator))
                                 If SentinelPC.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
                                     ' The running sum and the converted value are combined as
                                     ' objects and turned back into a Double on every step.
@@ -1634,7 +1634,7 @@ Namespace Singletons
                             ' The enumerator is disposed when it is disposable, also when a
                             ' conversion inside the loop throws.
                             If EnumeratorHolder.AsDisposable(enumerator) IsNot Nothing Then
-                                BayInlet.DisposeContainer(EnumeratorHolder.AsDisposable(enumerator))
+                                Disposer.DisposeContainer(EnumeratorHolder.AsDisposable(enumerator))
                             End If
                         End Try
                         result = sum

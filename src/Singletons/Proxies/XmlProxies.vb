@@ -78,24 +78,6 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SharedInstanceHolder289
-        Friend Shared Function GetEnumerator(ByVal list As XmlNodeList) As IEnumerator
-            Return list.GetEnumerator()
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder32112
-        Friend Shared Function MoveNext(ByVal enumerator As IEnumerator) As Boolean
-            Return enumerator.MoveNext()
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder08631
-        Friend Shared Function GetCurrent(ByVal enumerator As IEnumerator) As Object
-            Return enumerator.Current
-        End Function
-    End Class
-
     Friend NotInheritable Class XmlNodeCaster
         Friend Shared Function Cast(ByVal value As Object) As XmlNode
             Return CType(value, XmlNode)
@@ -103,24 +85,34 @@ Namespace Singletons
     End Class
 
     Friend NotInheritable Class EnumeratorHolder
+        Friend Shared Function GetEnumerator(ByVal list As XmlNodeList) As IEnumerator
+            Return list.GetEnumerator()
+        End Function
+
+        Friend Shared Function MoveNext(ByVal enumerator As IEnumerator) As Boolean
+            Return enumerator.MoveNext()
+        End Function
+
+        Friend Shared Function GetCurrent(ByVal enumerator As IEnumerator) As Object
+            Return enumerator.Current
+        End Function
+
         Friend Shared Function AsDisposable(ByVal enumerator As IEnumerator) As IDisposable
             Return TryCast(enumerator, IDisposable)
         End Function
     End Class
 
-    Friend NotInheritable Class BayInlet
+    Friend NotInheritable Class Disposer
         Friend Shared Sub DisposeContainer(ByVal value As IDisposable)
             value.Dispose()
         End Sub
     End Class
 
-    Friend NotInheritable Class InstanceHolder12833
+    Friend NotInheritable Class ListItems
         Friend Shared Function GetList(ByVal collection As Object) As IList
             Return CType(collection, IList)
         End Function
-    End Class
 
-    Friend NotInheritable Class Singleton3534
         Friend Shared Function GetItem(ByVal list As IList, ByVal index As Integer) As Object
             Return list(index)
         End Function
