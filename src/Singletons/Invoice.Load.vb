@@ -18,7 +18,7 @@ Namespace Singletons
         ''' </summary>
         Private Function CrearNamespaceManager() As XmlNamespaceManager
             NamespaceManager = New XmlNamespaceManager(Documento.NameTable)
-            NamespaceManager.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+            NamespaceManager.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
             Return NamespaceManager
         End Function
 
@@ -43,9 +43,9 @@ Namespace Singletons
                     ''' Reads the transfers of the product node's taxes element.
                     ''' </summary>
                     Private Sub CargarTraslados()
-                        Dim nodoImpuestos As XmlNode = NodoProducto(SecondaryResource.GetString2(465426), Setting02)
+                        Dim nodoImpuestos As XmlNode = NodoProducto(SecondaryResource.GetString2(465426), CfdiNamespace)
                         If nodoImpuestos Is Nothing Then Exit Sub
-                        NodoCLS = nodoImpuestos(SecondaryResource.GetString2(2314142), Setting02)
+                        NodoCLS = nodoImpuestos(SecondaryResource.GetString2(2314142), CfdiNamespace)
                         If NodoCLS Is Nothing Then Exit Sub
                         For Each nodo As XmlNode In NodoCLS.ChildNodes
                             Dim traslado As New TransferItem(Documento)
@@ -61,9 +61,9 @@ Namespace Singletons
                     ''' Reads the withholdings of the product node's taxes element.
                     ''' </summary>
                     Private Sub CargarRetenciones()
-                        Dim nodoImpuestos As XmlNode = NodoProducto(SecondaryResource.GetString2(465426), Setting02)
+                        Dim nodoImpuestos As XmlNode = NodoProducto(SecondaryResource.GetString2(465426), CfdiNamespace)
                         If nodoImpuestos Is Nothing Then Exit Sub
-                        NodoCLS = nodoImpuestos(SecondaryResource.GetString2(1596850), Setting02)
+                        NodoCLS = nodoImpuestos(SecondaryResource.GetString2(1596850), CfdiNamespace)
                         If NodoCLS Is Nothing Then Exit Sub
                         For Each nodo As XmlNode In NodoCLS.ChildNodes
                             Dim retencion As New WithholdingItem(Documento)

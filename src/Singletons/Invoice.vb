@@ -98,7 +98,7 @@ Namespace Singletons
                 ' XPath 1.0 cannot match elements in a namespace by unprefixed names. The lookup
                 ' paths therefore use this prefix, bound here to the same URI the elements are
                 ' created with.
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' The existence check and the creation below use the same namespace URI. If they
                 ' differed, the root would never be found and every construction would try to add
                 ' another. The document must be empty or already hold this root. XmlDocument
@@ -110,10 +110,10 @@ Namespace Singletons
                     ' Nothing reference appends. The declaration therefore becomes the first node,
                     ' and the root appended next follows it.
                     Documento.InsertBefore(_declaracion, Documento.DocumentElement)
-                    NodoPadre = Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02)
+                    NodoPadre = Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), CfdiNamespace)
                     Dim raiz As XmlNode = Documento.AppendChild(NodoPadre)
                     Dim esquema As XmlAttribute = Documento.CreateAttribute(SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
-                    esquema.Value = Setting06
+                    esquema.Value = SchemaLocation
                     ' DocumentElement is the root appended just above, so the schema attribute
                     ' lands on it.
                     Documento.DocumentElement.Attributes.Append(esquema)
@@ -522,7 +522,7 @@ Namespace Singletons
                 _rutaEmisor = SecondaryResource.GetString2(4623541)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' The issuer element must exist before the FieldRule, ReferenceField and CodeField
                 ' constructors run. When they create their own element, they append it to the node
                 ' found at the issuer path, and that call fails on Nothing if the issuer is
@@ -530,7 +530,7 @@ Namespace Singletons
                 If Documento.SelectSingleNode(_rutaEmisor, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoEmisor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
+                        Dim nodoEmisor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), CfdiNamespace))
                     End If
                 End If
                 ' The model flag passed to each sub-field comes from a loaded constant, not from
@@ -591,11 +591,11 @@ Namespace Singletons
                 _rutaReceptor = SecondaryResource.GetString2(4623717)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If Documento.SelectSingleNode(_rutaReceptor, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoReceptor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
+                        Dim nodoReceptor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
                     End If
                 End If
                 Regla = New FieldRule(Documento, SecondaryResource.GetString2(4623717), SecondaryResource.GetString2(731845), PrimaryResource.GetConstant(1865532) <> 0)
@@ -657,14 +657,14 @@ Namespace Singletons
                 Documento = xml
                 _ruta = rutaPadre
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624138) & elemento
                 ' The element is created only when it is missing and EsModelo is False, so
                 ' constructing this twice over the same document adds no duplicate. The parent
                 ' path must already resolve, or AppendChild is called on Nothing.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(rutaPadre, _nsm)
-                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, Setting02))
+                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
                 End If
             End Sub
 
@@ -877,12 +877,12 @@ Namespace Singletons
                 Documento = xml
                 _ruta = rutaPadre
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624138) & elemento
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(rutaPadre, _nsm)
-                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, Setting02))
+                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -1051,11 +1051,11 @@ Namespace Singletons
                 Documento = xml
                 _ruta = rutaPadre
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624138) & elemento
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(rutaPadre, _nsm)
-                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, Setting02))
+                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
                 End If
             End Sub
 
@@ -1102,7 +1102,7 @@ Namespace Singletons
                 _documento = xml
                 _nsm = New XmlNamespaceManager(xml.NameTable)
                 ' Unlike the other sections, the prefix here is bound to EspacioNombres rather
-                ' than Setting02. The element created below uses the same URI, so the existence
+                ' than CfdiNamespace. The element created below uses the same URI, so the existence
                 ' check finds it on the next construction.
                 _nsm.AddNamespace(SecondaryResource.GetString2(2953602), EspacioNombres)
                 ' The existence check uses the concepts path, and the created element is appended
@@ -1142,7 +1142,7 @@ Namespace Singletons
                 _rutaConcepto = SecondaryResource.GetString2(4624278)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 NodoConcepto = nodo
                 ' Impuestos is built here, and its transfer and withholding lists are loaded at
                 ' that moment from the concept node.
@@ -1246,7 +1246,7 @@ Namespace Singletons
                 ''' </summary>
                 Public Sub New(padre As XmlNode)
                     Documento = padre.OwnerDocument
-                    _nodo = padre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
+                    _nodo = padre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), CfdiNamespace))
                 End Sub
 
                 Public Property InfoText As String
@@ -1299,7 +1299,7 @@ Namespace Singletons
                 Public Sub New(xml As XmlDocument, nodo As XmlNode)
                     Documento = xml
                     _nsm = New XmlNamespaceManager(Documento.NameTable)
-                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                     ' NodoProducto is set before the child objects are built, and the same node is
                     ' handed to both.
                     NodoProducto = nodo
@@ -1329,7 +1329,7 @@ Namespace Singletons
                         Traslados = New List(Of TransferItem)()
                         Documento = xml
                         _nsm = New XmlNamespaceManager(Documento.NameTable)
-                        _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                        _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                         NodoProducto = nodo
                         CargarTraslados()
                     End Sub
@@ -1353,7 +1353,7 @@ Namespace Singletons
                         Public Sub New(xml As XmlDocument)
                             Documento = xml
                             _nsm = New XmlNamespaceManager(Documento.NameTable)
-                            _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                            _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                         End Sub
 
                         Public Property NodoCLS As XmlNode
@@ -1506,7 +1506,7 @@ Namespace Singletons
                         Documento = xml
                         _nsm = New XmlNamespaceManager(Documento.NameTable)
                         NodoProducto = nodo
-                        _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                        _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                         CargarRetenciones()
                     End Sub
 
@@ -1528,7 +1528,7 @@ Namespace Singletons
                         Public Sub New(xml As XmlDocument)
                             Documento = xml
                             _nsm = New XmlNamespaceManager(Documento.NameTable)
-                            _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                            _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                         End Sub
 
                         Public Property NodoCLS As XmlNode
@@ -1681,13 +1681,13 @@ Namespace Singletons
                 _rutaImpuestos = SecondaryResource.GetString2(4624624)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' The taxes element is appended to the root, so the root must exist before this
                 ' constructor runs.
                 If Documento.SelectSingleNode(_rutaImpuestos, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoImpuestos As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
+                        Dim nodoImpuestos As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -1764,13 +1764,13 @@ Namespace Singletons
                 Traslados = New List(Of TransferDetail)()
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624685)
                 ' The transfers container is appended to the taxes element, so InvoiceTotals must
                 ' have created it first or the append is made on Nothing.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(_rutaImpuestos, _nsm)
-                    Dim nodoTraslados As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
+                    Dim nodoTraslados As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
                     Exit Sub
                 End If
                 CargarTrasladosTotales()
@@ -1797,13 +1797,13 @@ Namespace Singletons
                 _ruta = SecondaryResource.GetString2(4624735)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624824)
                 ' Constructing this repeatedly does not add more detail elements once one exists,
                 ' because the check looks for any node at _ruta.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(_rutaTraslados, _nsm)
-                    NodoPadre = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                    NodoPadre = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), CfdiNamespace))
                     Exit Sub
                 End If
                 NodoPadre = nodo
@@ -1872,14 +1872,14 @@ Namespace Singletons
                 Retenciones = New List(Of WithholdingDetail)()
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4624976)
                 ' The withholdings container is appended to the taxes element, which must already
                 ' exist.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaImpuestos, _nsm)
-                        Dim nodoRetenciones As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
+                        Dim nodoRetenciones As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
                         Exit Sub
                     End If
                 End If
@@ -1941,14 +1941,14 @@ Namespace Singletons
                 _ruta = SecondaryResource.GetString2(4624851)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _ruta &= SecondaryResource.GetString2(4625009)
                 ' As in TransferDetail, once any withholding detail exists no further element is
                 ' appended.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaRetenciones, _nsm)
-                        Dim nodoRetencion As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        Dim nodoRetencion As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), CfdiNamespace))
                         NodoPadre = nodoRetencion
                         Exit Sub
                     End If
@@ -2009,16 +2009,16 @@ Namespace Singletons
                 _rutaPago = SecondaryResource.GetString2(2954310)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
-                ' A second prefix is bound to Setting04. The payment element is created in that
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
+                ' A second prefix is bound to ComplementNamespace. The payment element is created in that
                 ' namespace, and the first prefix cannot match it.
-                _nsm.AddNamespace(SecondaryResource.GetString2(386032), Setting04)
+                _nsm.AddNamespace(SecondaryResource.GetString2(386032), ComplementNamespace)
                 NodoPadre = Documento.SelectSingleNode(_rutaComplemento, _nsm)
                 ' The complement is created even when EsModelo is True. Only the payment element
                 ' below honours the model flag.
                 If NodoPadre Is Nothing Then
                     NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                    Dim nodoComplemento As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
+                    Dim nodoComplemento As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
                     ' The new complement is re-selected through the same path the lookups use. If
                     ' the created element did not match _rutaComplemento, NodoPadre would be
                     ' Nothing and the next line would throw.
@@ -2027,7 +2027,7 @@ Namespace Singletons
                 NodoPago = NodoPadre.SelectSingleNode(_rutaPago, _nsm)
                 ' With EsModelo True and no payment element, NodoPago stays Nothing.
                 If NodoPago Is Nothing AndAlso Not EsModelo Then
-                    NodoPago = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
+                    NodoPago = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), ComplementNamespace))
                 End If
                 ' Voucher is built last because its constructor selects the complement and calls
                 ' SelectSingleNode on it. That needs the complement element ensured above.
@@ -2137,12 +2137,12 @@ Namespace Singletons
                 _rutaDomicilio = SecondaryResource.GetString2(4625249)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' Repeated construction adds no second address element once one matches
                 ' _rutaDomicilio.
                 If Documento.SelectSingleNode(_rutaDomicilio, _nsm) Is Nothing Then
                     NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
+                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), CfdiNamespace))
                 End If
             End Sub
 
@@ -2253,7 +2253,7 @@ Namespace Singletons
                 _rutaDocumento = SecondaryResource.GetString2(4625411)
                 Documento = xml
                 _nsm = New XmlNamespaceManager(Documento.NameTable)
-                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _nsm.AddNamespace(SecondaryResource.GetString2(4625528), Setting12)
                 ' Requires the complement element to exist; Payment ensures it before building
                 ' this object. Importes and Totales are not created by this constructor and stay
@@ -2325,7 +2325,7 @@ Namespace Singletons
                     _rutaDocumento = SecondaryResource.GetString2(4625411)
                     Documento = xml
                     _nsm = New XmlNamespaceManager(Documento.NameTable)
-                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                     _nsm.AddNamespace(SecondaryResource.GetString2(4625528), Setting12)
                 End Sub
 
@@ -2384,7 +2384,7 @@ Namespace Singletons
                     _rutaDocumento = SecondaryResource.GetString2(4625411)
                     Documento = xml
                     _nsm = New XmlNamespaceManager(Documento.NameTable)
-                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), Setting02)
+                    _nsm.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
                     _nsm.AddNamespace(SecondaryResource.GetString2(4625528), Setting12)
                     ' Loading happens during construction, so the totals reflect the document at
                     ' that moment.

@@ -1821,7 +1821,7 @@ Namespace Singletons
         End Class
 
         ''' <summary>
-        ''' Complement section. A second prefix is bound to Setting04 for the detail path, and
+        ''' Complement section. A second prefix is bound to ComplementNamespace for the detail path, and
         ''' Export is built whether or not the complement exists.
         ''' </summary>
         Public NotInheritable Class InvoiceComplement
@@ -1838,7 +1838,7 @@ Namespace Singletons
                 Me.Document = sourceDocument
                 namespaceManager = New XmlNamespaceManager(Me.Document.NameTable)
                 namespaceManager.AddNamespace(SecondaryResource.GetString2(2953602), CfdiNamespace)
-                namespaceManager.AddNamespace(SecondaryResource.GetString2(386032), Setting04)
+                namespaceManager.AddNamespace(SecondaryResource.GetString2(386032), ComplementNamespace)
                 Me.Node = Me.Document.SelectSingleNode(complementPath, namespaceManager)
                 ' Exists is set only when the complement element is absent.
                 If Me.Node Is Nothing Then

@@ -126,20 +126,20 @@ Namespace Singletons
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
                 ' The prefix has to be registered before the first SelectNode below, because _path
                 ' is resolved through this manager.
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The declaration goes in before the new root element is appended, so it
                         ' comes before the root in the document.
                         _declaration = XmlDom.CreateDeclaration(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
                         Dim inserted As XmlNode = XmlDom.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
-                        InvoiceSection.SetNode(Me, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), Setting02))
+                        InvoiceSection.SetNode(Me, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), CfdiNamespace))
                         XmlDom.AppendChild(InvoiceSection.GetDocument(Me), InvoiceSection.GetNode(Me))
                         ' The attribute is set only after the root has been appended, because
                         ' RootLocator.GetRoot takes the root from the document, not from the held
                         ' node.
                         Dim attribute As XmlAttribute = XmlDom.CreateAttribute(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
-                        XmlDom.SetValue(attribute, Setting06)
+                        XmlDom.SetValue(attribute, SchemaLocation)
                         ' This happens only on first creation. A document that already has the
                         ' node at _path keeps whatever attributes its root carries.
                         Dim appended As XmlAttribute = XmlDom.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
@@ -580,13 +580,13 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' If exists is True and the issuer element is missing, nothing is created,
                         ' and the child sections below then find no parent either.
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), Setting02))
+                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), CfdiNamespace))
                     End If
                 End If
                 ' The parent path given here is the same resource as _path, so each child is
@@ -644,11 +644,11 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), Setting02))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
                     End If
                 End If
                 ' The parent path equals _path, so the entry sits under the recipient element
@@ -722,14 +722,14 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         ' The parent is selected with parentPath, not _path, so the new element
                         ' goes under the parent.
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -963,12 +963,12 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -1138,13 +1138,13 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _path = parentPath
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = PathJoiner.Join(_path, SecondaryResource.GetString2(4624138), elementName)
                 ' A missing element is created only when exists is False. Otherwise it stays
                 ' missing.
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, Setting02))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                 End If
             End Sub
 
@@ -1178,7 +1178,7 @@ Namespace Singletons
             Private _document As XmlDocument
             ''' <summary>
             ''' NamespaceUri is used for both the prefix mapping and the created element, instead of
-            ''' the Setting02 value used by the other sections.
+            ''' the CfdiNamespace value used by the other sections.
             ''' </summary>
             Friend NamespaceUri As String = SecondaryResource.GetString2(461297)
             Friend StartIndex As Integer = PrimaryResource.GetConstant(1868636)
@@ -1230,7 +1230,7 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
             End Sub
 
             Public Property ConceptCode As String
@@ -1328,7 +1328,7 @@ Namespace Singletons
 
                 Public Sub New(ByVal parentNode As XmlNode)
                     InvoiceSection.SetDocument(Me, parentNode.OwnerDocument)
-                    _amountsNode = XmlDom.AppendChild(parentNode, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), Setting02))
+                    _amountsNode = XmlDom.AppendChild(parentNode, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(5297042), CfdiNamespace))
                 End Sub
 
                 Public Property AmountText As String
@@ -1394,10 +1394,10 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), Setting02))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), CfdiNamespace))
                 End If
             End Sub
 
@@ -1473,13 +1473,13 @@ Namespace Singletons
                 ListInitializer.SetTraslados(Me, New List(Of TransferTax))
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' _path becomes the taxes path with the transfers segment appended, while
                 ' _parentPath stays the taxes path for creation.
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624685))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), Setting02))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
                     Return
                 End If
                 LoadTraslados()
@@ -1503,12 +1503,12 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624824))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), Setting02))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625545), CfdiNamespace))
                         InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
@@ -1588,11 +1588,11 @@ Namespace Singletons
                 ListInitializer.SetRetenciones(Me, New List(Of Withholding))
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4624976))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), Setting02))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
                     Return
                 End If
                 LoadRetenciones()
@@ -1654,12 +1654,12 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal exists As Boolean = False, Optional ByVal node As XmlNode = Nothing)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 _path = Marker386.Append(_path, SecondaryResource.GetString2(4625009))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), Setting02))
+                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(4625562), CfdiNamespace))
                         InvoiceSection.SetNode(Me, appended)
                         Return
                     End If
@@ -1723,14 +1723,14 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument, Optional ByVal create As Boolean = True, Optional ByVal exists As Boolean = False)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' A second prefix is needed because _stampPath and the stamp element use the
-                ' Setting04 namespace.
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(386032), Setting04)
+                ' ComplementNamespace.
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(386032), ComplementNamespace)
                 InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                 If InvoiceSection.GetNode(Me) Is Nothing Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), Setting02))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
                     ' The node is reselected after the append, so the held node is the element now
                     ' found at _path and not the root it was appended to.
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
@@ -1738,7 +1738,7 @@ Namespace Singletons
                 ' StampNode is selected relative to the outer element, not the document.
                 StampNode = XmlDom.SelectNode(InvoiceSection.GetNode(Me), _stampPath, _nsManager)
                 If StampNode Is Nothing AndAlso Not exists Then
-                    StampNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), Setting04))
+                    StampNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625581), ComplementNamespace))
                 End If
                 ' StampDetails is built last. It selects its parent at the same path as _path
                 ' here, so the outer element has to be in place first.
@@ -1850,10 +1850,10 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), Setting02))
+                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), CfdiNamespace))
                 End If
             End Sub
 
@@ -1969,7 +1969,7 @@ Namespace Singletons
             Public Sub New(ByVal document As XmlDocument)
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                 InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
                 ' DetailNode is selected relative to the parent element. The accessors below
@@ -2035,7 +2035,7 @@ Namespace Singletons
                 Public Sub New(ByVal document As XmlDocument)
                     InvoiceSection.SetDocument(Me, document)
                     _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                     XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                 End Sub
 
@@ -2092,7 +2092,7 @@ Namespace Singletons
                 Public Sub New(ByVal document As XmlDocument)
                     InvoiceSection.SetDocument(Me, document)
                     _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
-                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), Setting02)
+                    XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                     XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(4625528), Setting12)
                     LoadTaxNode()
                 End Sub

@@ -3,8 +3,8 @@ Imports System.Xml
 Namespace Singletons
     ''' <summary>
     ''' The names under which the CFDI invoice sections (Invoice, InvoiceDocument, InvoiceDocument2)
-    ''' reach ReportXmlInfo's document, current node and flag, its namespace and schema texts, and
-    ''' the attribute reader and writer they all call.
+    ''' reach ReportXmlInfo's document, current node and flag, and the attribute reader and writer
+    ''' they all call.
     ''' </summary>
     Partial Public Class ReportXmlInfo
 
@@ -42,24 +42,6 @@ Namespace Singletons
             Set(value As Boolean)
                 HasInfo = value
             End Set
-        End Property
-
-        ''' <summary>
-        ''' The namespace of the voucher elements (the Invoice sections read it as Setting02).
-        ''' </summary>
-        Friend ReadOnly Property CfdiNamespace As String
-            Get
-                Return Setting02
-            End Get
-        End Property
-
-        ''' <summary>
-        ''' The schema location written on the root (the Invoice sections read it as Setting06).
-        ''' </summary>
-        Friend ReadOnly Property SchemaLocation As String
-            Get
-                Return Setting06
-            End Get
         End Property
 
         ''' <summary>

@@ -10,11 +10,11 @@ Namespace Singletons
         ''' Each instance reads these strings again when it is created.
         ''' </summary>
         Friend Setting01 As String = SecondaryResource.GetString2(461242)
-        Friend Setting02 As String = SecondaryResource.GetString2(461297)
+        Friend CfdiNamespace As String = SecondaryResource.GetString2(461297)
         Friend Setting03 As String = SecondaryResource.GetString2(461352)
-        Friend Setting04 As String = SecondaryResource.GetString2(385949)
+        Friend ComplementNamespace As String = SecondaryResource.GetString2(385949)
         Friend Setting05 As String = SecondaryResource.GetString2(461407)
-        Friend Setting06 As String = SecondaryResource.GetString2(461539)
+        Friend SchemaLocation As String = SecondaryResource.GetString2(461539)
         Friend Setting07 As String = SecondaryResource.GetString2(461703)
         Friend Setting08 As String = SecondaryResource.GetString2(461867)
         Friend Setting09 As String = SecondaryResource.GetString2(461922)
