@@ -32,7 +32,7 @@ Namespace Singletons
         ''' <summary>
         ''' One binding is built when the module initializes and is kept for its whole lifetime.
         ''' </summary>
-        Private basicAuthBinding As System.ServiceModel.BasicHttpBinding = Sentinel1807.lgvb(PrimaryResource.GetConstant(1641548))
+        Private basicAuthBinding As System.ServiceModel.BasicHttpBinding = ServiceBindings.CreateBasicHttp(PrimaryResource.GetConstant(1641548))
 
         ''' <summary>
         ''' The login values start as empty strings, not Nothing.
@@ -54,9 +54,9 @@ Namespace Singletons
         ''' Sizes and timeouts are stored as strings; callers must convert them before handing them
         ''' to a binding.
         ''' </summary>
-        Public Property MaxReceivedMessageSize As String = TidalVessel.mlbn(PrimaryResource.GetConstant(1641560))
-        Public Property ReceiveTimeout As String = TidalVessel.mlbn(PrimaryResource.GetConstant(1641564))
-        Public Property SendTimeout As String = TidalVessel.mlbn(PrimaryResource.GetConstant(1641568))
+        Public Property MaxReceivedMessageSize As String = NumberText.FromInteger(PrimaryResource.GetConstant(1641560))
+        Public Property ReceiveTimeout As String = NumberText.FromInteger(PrimaryResource.GetConstant(1641564))
+        Public Property SendTimeout As String = NumberText.FromInteger(PrimaryResource.GetConstant(1641568))
 
         Public Property DefaultServers As String()
 
@@ -118,30 +118,30 @@ Namespace Singletons
         ''' </summary>
         Public Sub ApplyServerName(ByVal value As String)
             serverName = value
-            Dim rows As DataRow() = TableSetup.SelectRows(TableSetup.GetTable(TableSetup.GetTables(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
+            Dim rows As DataRow() = TableSetup.SelectRows(TableSetup.GetTable(TableSetup.GetTables(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), TextJoin.Concat(SecondaryResource.GetString2(3937144), GetServerName()))
 
             ' No matching row means the server is unknown; the exception message carries the name.
             If RowCounter.luwg(rows) = 0 Then
-                Throw InstanceHolder00610.kgft(Marker386.hwne(SecondaryResource.GetString2(3937179), GetServerName()))
+                Throw ExceptionFactory.CreateException(TextJoin.Concat(SecondaryResource.GetString2(3937179), GetServerName()))
             End If
 
             ' User name and database are set before the connection string is rebuilt from the same
             ' rows.
-            SetUserName(AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
-            SetDatabaseName(AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
+            SetUserName(AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
+            SetDatabaseName(AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
 
             Dim format As String = SecondaryResource.GetString2(3937272)
             ' The size must cover the seven positions filled below and every placeholder in the
             ' format.
             Dim args As Object() = ArrayFactory.gdcv(PrimaryResource.GetConstant(1641204))
-            args(PrimaryResource.GetConstant(1641208)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
-            args(PrimaryResource.GetConstant(1641216)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
-            args(PrimaryResource.GetConstant(1641224)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
-            args(PrimaryResource.GetConstant(1641232)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
-            args(PrimaryResource.GetConstant(1641240)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
-            args(PrimaryResource.GetConstant(1641248)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
-            args(PrimaryResource.GetConstant(1641256)) = AppSettings.eeoo(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
-            SetConnectionString(SingletonHolder32718.kfsu(format, args))
+            args(PrimaryResource.GetConstant(1641208)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
+            args(PrimaryResource.GetConstant(1641216)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
+            args(PrimaryResource.GetConstant(1641224)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
+            args(PrimaryResource.GetConstant(1641232)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
+            args(PrimaryResource.GetConstant(1641240)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
+            args(PrimaryResource.GetConstant(1641248)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
+            args(PrimaryResource.GetConstant(1641256)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
+            SetConnectionString(TextFormat.Format(format, args))
         End Sub
 
         Public Function GetDatabaseName() As String
@@ -172,8 +172,8 @@ Namespace Singletons
             Dim address As String = serverOriginal
             ' Only a nonzero comparison result rebuilds the address; otherwise serverOriginal is
             ' returned as it is.
-            If SentinelPC.hbnq(serverOriginal, SecondaryResource.GetString2(3937337), PrimaryResource.GetConstant(1641264) <> 0) <> 0 Then
-                address = SelfHolder193.jnrh(SecondaryResource.GetString2(3937374), serverOriginal, SingletonHolder18122.lgjv())
+            If TextComparison.Compare(serverOriginal, SecondaryResource.GetString2(3937337), PrimaryResource.GetConstant(1641264) <> 0) <> 0 Then
+                address = TextFormat.Format(SecondaryResource.GetString2(3937374), serverOriginal, SingletonHolder18122.lgjv())
             End If
             Return address
         End Function
@@ -181,8 +181,8 @@ Namespace Singletons
         Public Sub SetEndpointAddress(ByVal address As String)
             ' The suffix is appended only when the check against it fails. The result replaces
             ' serverOriginal, which GetEndpointAddress reads.
-            If Not SingletonHolder36430.fstg(address, SecondaryResource.GetString2(387880)) Then
-                address = Marker386.hwne(address, SecondaryResource.GetString2(387880))
+            If Not TextEdits.EndsWith(address, SecondaryResource.GetString2(387880)) Then
+                address = TextJoin.Concat(address, SecondaryResource.GetString2(387880))
             End If
             serverOriginal = address
         End Sub

@@ -210,14 +210,14 @@ Public Module AppGlobals
         ' If any step here throws, the module's type initialization fails and every later access
         ' to any AppGlobals member raises TypeInitializationException, so the steps after the
         ' failing one never run.
-        SingletonHolder17915.jvfg(InstanceHolder21634.gpsp())
+        SingletonHolder17915.jvfg(StartupFolder.GetPath())
         ' ErrorLogger is assigned directly, so it is never Nothing once any member of this module
         ' has been reached.
         ErrorLogger = New FormAlerter()
         Holder0896.mwml(New CurrencyInfo())
         AppVersion = AppSettings.eeor()
         bfvs.jwtd(New FileDownloader())
-        Holder074.kgfj(SingletonHolder18837.hcxd())
+        Holder074.kgfj(Clock.GetNow())
         GarnetTundraHolder.jsll(New WorkerPool())
         SingletonHolder21514.jvfy(SecondaryResource.GetString2(1811))
         bghp.jxre(New Localizer())

@@ -17,9 +17,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As String)
             _documentNumber = value
-            SingletonHolder3216.iohf(SingletonHolder07623.lkvy(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613710), _documentNumber))
+            SingletonHolder3216.iohf(SingletonHolder07623.lkvy(Me), TextJoin.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
             If value <> "" Then
-                SingletonHolder32031.fslz(InstanceHolder14414.kqem(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(2865802), _documentNumber))
+                SingletonHolder32031.fslz(InstanceHolder14414.kqem(Me), TextJoin.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                     InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
-                    If AppSettings.eeoo(StandardModuleOne.eepf(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
+                    If AppSettings.eeoo(StandardModuleOne.eepf(PrimaryResource.GetConstant(1445068), NumberText.FromInteger(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
                         SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
                     End If
             End Select
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
             _price = value
             ' The label is written before eifk, so the label already shows the new price when eifk
             ' runs.
-            SingletonHolder3216.iohf(SingletonHolder06525.lufn(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
+            SingletonHolder3216.iohf(SingletonHolder06525.lufn(Me), TextJoin.Concat(SecondaryResource.GetString2(3613769), _price))
             eifk()
         End Set
     End Property
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _discount = value
-            SingletonHolder3216.iohf(SingletonHolder05325.ludr(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
+            SingletonHolder3216.iohf(SingletonHolder05325.ludr(Me), TextJoin.Concat(SecondaryResource.GetString2(3613822), _discount))
             eifk()
         End Set
     End Property

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
     ''' Stays Nothing until something assigns it.
     ''' </summary>
     Private _selectedRow As Object = Nothing
-    Private _resourcePath As Object = Sentinel0239.Combine(SecondaryResource.GetString2(3625956), InstanceHolder21634.GetBaseValue())
+    Private _resourcePath As Object = TextJoin.Concat(SecondaryResource.GetString2(3625956), StartupFolder.GetPath())
     ''' <summary>
     ''' Hashtable.Add throws on a duplicate key, while assigning through the indexer replaces the
     ''' existing entry.

@@ -81,11 +81,11 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
         Set(value As String)
             _documentNumber = value
             ' The number control always shows the new value, even when it is empty.
-            SingletonHolder3216.SetText(Sentinel1817.GetNumberControl(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
+            SingletonHolder3216.SetText(Sentinel1817.GetNumberControl(Me), TextJoin.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
             ' The caption changes only when the new number differs from the empty string, so an
             ' empty number keeps the previous caption.
-            If SentinelPC.CompareText(value, "", PrimaryResource.GetConstant(1827292) <> 0) <> 0 Then
-                SingletonHolder32031.SetCaption(Sentinel055.GetCaptionTarget(Me), Sentinel0239.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
+            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1827292) <> 0) <> 0 Then
+                SingletonHolder32031.SetCaption(Sentinel055.GetCaptionTarget(Me), TextJoin.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
                     SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827332) <> 0)
                     ' IfNull turns a missing setting into an empty string, so an absent setting
                     ' leaves the second column's flag as set just above.
-                    If SentinelPC.CompareText(AppSettings.IfNull(Sentinel0536.GetValue(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1827336), TidalVessel.GetKey(PrimaryResource.GetConstant(1827340)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1827344) <> 0)), ""), "", PrimaryResource.GetConstant(1827348) <> 0) <> 0 Then
+                    If TextComparison.Compare(AppSettings.IfNull(BoxedValue.GetObjectValue(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1827336), NumberText.FromInteger(PrimaryResource.GetConstant(1827340)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1827344) <> 0)), ""), "", PrimaryResource.GetConstant(1827348) <> 0) <> 0 Then
                         SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827352) <> 0)
                     End If
             End Select
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
             _subtotal = value
             ' The label shows the subtotal as passed in, before any discount is applied by the
             ' recalculation.
-            SingletonHolder3216.SetText(Holder0136.GetSubtotalLabel(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613822), _subtotal))
+            SingletonHolder3216.SetText(Holder0136.GetSubtotalLabel(Me), TextJoin.Concat(SecondaryResource.GetString2(3613822), _subtotal))
             RecalculateTotals()
         End Set
     End Property

@@ -97,7 +97,7 @@ Public NotInheritable Class ChartOfAccountsForm
             ' check, so setting the same year repeats both.
             EjercicioActual = value
             SingletonHolder05812.jkel(SingletonHolder30019.kybf(Me), EjercicioActual)
-            SingletonHolder32031.fslz(SingletonHolder26821.lcsu(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3660971), EjercicioActual))
+            SingletonHolder32031.fslz(SingletonHolder26821.lcsu(Me), TextJoin.Concat(SecondaryResource.GetString2(3660971), EjercicioActual))
         End Set
     End Property
 

@@ -47,7 +47,7 @@ Partial Public NotInheritable Class CheckoutForm
     Public Property NumeroCobro As Integer = PrimaryResource.GetConstant(312604)
     Private _walletRecord As New WalletRecord
     Public Property AllowCancelar As Boolean = PrimaryResource.GetConstant(312608) <> 0
-    Public Property _IDDocumento As String = TidalVessel.GetString(PrimaryResource.GetConstant(312612))
+    Public Property _IDDocumento As String = NumberText.FromInteger(PrimaryResource.GetConstant(312612))
     Public Property ImprimirPolizaCobro As Boolean = PrimaryResource.GetConstant(312616) <> 0
     Friend Property ResultadoCobro As New CashPayment
     Public Property Localizer As Localizer

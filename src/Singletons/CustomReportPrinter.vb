@@ -18,16 +18,16 @@ Namespace Singletons
             Me.ps = Sentinel11514.GetPrintingSystem(Me)
             ' Each setting is read and checked on its own, so any mix of the four options can end
             ' up applied, including none.
-            If CobaltPillar.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460850), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178372), PrimaryResource.GetConstant(178380) <> 0), PrimaryResource.GetConstant(178384) <> 0, PrimaryResource.GetConstant(178388) <> 0) Then
+            If TextComparison.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460850), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178372), PrimaryResource.GetConstant(178380) <> 0), PrimaryResource.GetConstant(178384) <> 0, PrimaryResource.GetConstant(178388) <> 0) Then
                 Me.ApplyOption2()
             End If
-            If CobaltPillar.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460911), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178392), PrimaryResource.GetConstant(178400) <> 0), PrimaryResource.GetConstant(178404) <> 0, PrimaryResource.GetConstant(178408) <> 0) Then
+            If TextComparison.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460911), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178392), PrimaryResource.GetConstant(178400) <> 0), PrimaryResource.GetConstant(178404) <> 0, PrimaryResource.GetConstant(178408) <> 0) Then
                 Me.ApplyOption1()
             End If
-            If CobaltPillar.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460968), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178412), PrimaryResource.GetConstant(178420) <> 0), PrimaryResource.GetConstant(178424) <> 0, PrimaryResource.GetConstant(178428) <> 0) Then
+            If TextComparison.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460968), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178412), PrimaryResource.GetConstant(178420) <> 0), PrimaryResource.GetConstant(178424) <> 0, PrimaryResource.GetConstant(178428) <> 0) Then
                 Me.ApplyOption3()
             End If
-            If CobaltPillar.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(461025), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178432), PrimaryResource.GetConstant(178440) <> 0), PrimaryResource.GetConstant(178444) <> 0, PrimaryResource.GetConstant(178448) <> 0) Then
+            If TextComparison.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(461025), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178432), PrimaryResource.GetConstant(178440) <> 0), PrimaryResource.GetConstant(178444) <> 0, PrimaryResource.GetConstant(178448) <> 0) Then
                 Me.ApplyOption4()
             End If
         End Sub

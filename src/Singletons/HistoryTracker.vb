@@ -60,11 +60,11 @@ Namespace Singletons
         ''' <summary>
         ''' Applies the text only while StandardModuleOne.IsActive() returns True. Otherwise the
         ''' stored value and the display keep their previous text. When applied, the stored value is
-        ''' the result of Marker386.Apply, not the caller's original string.
+        ''' the result of TextJoin.Concat, not the caller's original string.
         ''' </summary>
         Public Sub SetTextChecked(ByVal e As String)
             If StandardModuleOne.IsActive() Then
-                e = Marker386.Apply(SecondaryResource.GetString2(745416), e)
+                e = TextJoin.Concat(SecondaryResource.GetString2(745416), e)
                 Me.textValue = e
                 UpdateDisplay(e)
             End If

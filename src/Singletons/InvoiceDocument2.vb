@@ -20,7 +20,7 @@ Namespace Singletons
         ''' FilePath is built once from the empty folder and the initial base name. After that it
         ''' changes only through a non-empty path in New or through the BaseName setter.
         ''' </summary>
-        Friend FilePath As String = SelfHolder193.FormatPath(SecondaryResource.GetString2(385355), _folder, BaseName)
+        Friend FilePath As String = TextFormat.Format(SecondaryResource.GetString2(385355), _folder, BaseName)
         ''' <summary>
         ''' The section objects are not assigned by the constructor, so they stay Nothing until they
         ''' are set from outside.
@@ -34,7 +34,7 @@ Namespace Singletons
         ''' <summary>
         ''' CreatedAt is taken once when the instance is created, and nothing here refreshes it.
         ''' </summary>
-        Friend CreatedAt As Date = SingletonHolder18837.GetNow()
+        Friend CreatedAt As Date = Clock.GetNow()
         ''' <summary>
         ''' Only whether WorkFolder is empty matters, because the BaseName setter tests it.
         ''' </summary>
@@ -53,7 +53,7 @@ Namespace Singletons
             ' Every instance gets a fresh document, and nothing here reads content from FilePath.
             InvoiceSection.SetDocument(Me, New XmlDocument())
             ' An empty path keeps FilePath and _fixedPath at their field-initialiser values.
-            If SentinelPC.Compare(path, "", PrimaryResource.GetConstant(178144) <> 0) <> 0 Then
+            If TextComparison.Compare(path, "", PrimaryResource.GetConstant(178144) <> 0) <> 0 Then
                 FilePath = path
                 ' An explicit path also resets _fixedPath from a stored constant.
                 _fixedPath = PrimaryResource.GetConstant(178148) <> 0
@@ -70,18 +70,18 @@ Namespace Singletons
             End Get
             Set(ByVal value As String)
                 _baseName = value
-                If SentinelPC.Compare(WorkFolder, "", PrimaryResource.GetConstant(178104) <> 0) <> 0 Then
+                If TextComparison.Compare(WorkFolder, "", PrimaryResource.GetConstant(178104) <> 0) <> 0 Then
                     ' WorkFolder only acts as a switch here. The folder is a fixed prefix joined
                     ' to the base path from GetBasePath.
-                    _folder = Sentinel0239.Concat(SecondaryResource.GetString2(385799), InstanceHolder21634.GetBasePath())
+                    _folder = TextJoin.Concat(SecondaryResource.GetString2(385799), StartupFolder.GetPath())
                     ' The folder is created when missing, so FilePath points into a folder that
                     ' exists. An existing folder is left as it is.
-                    If Not Sentinel0513.Exists(_folder) Then
-                        Holder19410.CreateFolder(_folder)
+                    If Not PathChecks.FolderExists(_folder) Then
+                        PathChecks.CreateFolder(_folder)
                     End If
                     ' This uses the same format and arguments as the field initialiser, now with
                     ' the computed folder.
-                    FilePath = SelfHolder193.FormatPath(SecondaryResource.GetString2(385355), _folder, BaseName)
+                    FilePath = TextFormat.Format(SecondaryResource.GetString2(385355), _folder, BaseName)
                 End If
             End Set
         End Property
@@ -160,7 +160,7 @@ Namespace Singletons
                 Set(ByVal value As String)
                     ' A non-zero result from Compare means the value differs from "". The
                     ' comparison mode comes from a stored flag.
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868224) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868224) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3257759)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -178,7 +178,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868228) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868232) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868232) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629581)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -199,8 +199,8 @@ Namespace Singletons
                 Set(ByVal value As String)
                     ' attributeName is set before the check because the exception message uses it.
                     Dim attributeName As String = SecondaryResource.GetString2(4622922)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868240) <> 0) = 0 Then
-                        Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4622953), attributeName))
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868240) <> 0) = 0 Then
+                        Throw ExceptionFactory.CreateException(TextJoin.Concat(SecondaryResource.GetString2(4622953), attributeName))
                     End If
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -218,7 +218,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868244) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868248) <> 0) = 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868248) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623077), CType(PrimaryResource.GetConstant(1868252), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629592)
@@ -237,10 +237,10 @@ Namespace Singletons
                     Dim attributeName As String = SecondaryResource.GetString2(2901567)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868256) <> 0, "", "")
-                    If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868260) <> 0) = 0 Then
+                    If TextComparison.Compare(text, "", PrimaryResource.GetConstant(1868260) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868264)
                     Else
-                        result = SingletonHolder3346.ToDouble(text)
+                        result = NumberParser.ToDouble(text)
                     End If
                     Return result
                 End Get
@@ -264,10 +264,10 @@ Namespace Singletons
                     Dim attributeName As String = SecondaryResource.GetString2(4629627)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868272) <> 0, "", "")
-                    If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868276) <> 0) = 0 Then
+                    If TextComparison.Compare(text, "", PrimaryResource.GetConstant(1868276) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868280)
                     Else
-                        result = SingletonHolder3346.ToDouble(text)
+                        result = NumberParser.ToDouble(text)
                     End If
                     Return result
                 End Get
@@ -288,10 +288,10 @@ Namespace Singletons
                     Dim attributeName As String = SecondaryResource.GetString2(4629644)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868288) <> 0, "", "")
-                    If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868292) <> 0) = 0 Then
+                    If TextComparison.Compare(text, "", PrimaryResource.GetConstant(1868292) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868296)
                     Else
-                        result = SingletonHolder3346.ToDouble(text)
+                        result = NumberParser.ToDouble(text)
                     End If
                     Return result
                 End Get
@@ -364,7 +364,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868316) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868320) <> 0) = 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868320) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623187), CType(PrimaryResource.GetConstant(1868324), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629690)
@@ -384,7 +384,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868328) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868332) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868332) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629713)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -399,7 +399,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868336) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868340) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868340) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629738)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -414,7 +414,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868344) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868348) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868348) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69340)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -429,7 +429,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868352) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868356) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868356) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(69388)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -439,19 +439,19 @@ Namespace Singletons
 
             ''' <summary>
             ''' IssueDate is written with a fixed date pattern. On read, one substring of the stored
-            ''' text is replaced before OnyxMantle.ToDate converts it, so a change to the write
+            ''' text is replaced before DateParser.Parse converts it, so a change to the write
             ''' pattern has to be matched by this replacement.
             ''' </summary>
             Public Property IssueDate As Date
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    Return OnyxMantle.ToDate(SingletonHolder07935.Replace(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868360) <> 0, "", ""), SecondaryResource.GetString2(386338), SecondaryResource.GetString2(59914)))
+                    Return DateParser.Parse(TextEdits.Replace(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868360) <> 0, "", ""), SecondaryResource.GetString2(386338), SecondaryResource.GetString2(59914)))
                 End Get
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4629773)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DateText.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
 
@@ -539,7 +539,7 @@ Namespace Singletons
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(4623423)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, Holder32510.ToText(value), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DateText.ToText(value), "", "")
                 End Set
             End Property
 
@@ -669,7 +669,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868416) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868420) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868420) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(3157693)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -688,7 +688,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868424) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868428) <> 0) = 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868428) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623648), CType(PrimaryResource.GetConstant(1868432), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(3384740)
@@ -744,7 +744,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868444) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868448) <> 0) = 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868448) <> 0) = 0 Then
                         Throw New MessageBoxException(SecondaryResource.GetString2(4623776), CType(PrimaryResource.GetConstant(1868452), MessageBoxIcon))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
@@ -763,7 +763,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868456) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868460) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868460) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -788,11 +788,11 @@ Namespace Singletons
                     ' recheck values already written.
                     Select Case Kind
                         Case TaxKind.Transfer
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868472) <> 0) = 0 Then
-                                Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4623825))
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868472) <> 0) = 0 Then
+                                Throw ExceptionFactory.CreateException(SecondaryResource.GetString2(4623825))
                             End If
                         Case CType(PrimaryResource.GetConstant(1868468), TaxKind)
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868476) <> 0) = 0 Then
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868476) <> 0) = 0 Then
                                 Return
                             End If
                     End Select
@@ -816,11 +816,11 @@ Namespace Singletons
                     Dim attributeName As String
                     Select Case Kind
                         Case TaxKind.Transfer
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868488) <> 0) = 0 Then
-                                Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4623900))
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868488) <> 0) = 0 Then
+                                Throw ExceptionFactory.CreateException(SecondaryResource.GetString2(4623900))
                             End If
                         Case CType(PrimaryResource.GetConstant(1868484), TaxKind)
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868492) <> 0) = 0 Then
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868492) <> 0) = 0 Then
                                 Return
                             End If
                     End Select
@@ -841,7 +841,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868496) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868500) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868500) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -856,7 +856,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868504) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868508) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868508) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -871,7 +871,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868512) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868516) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868516) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -892,11 +892,11 @@ Namespace Singletons
                     Dim attributeName As String
                     Select Case Kind
                         Case TaxKind.Transfer
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868528) <> 0) = 0 Then
-                                Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4624023))
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868528) <> 0) = 0 Then
+                                Throw ExceptionFactory.CreateException(SecondaryResource.GetString2(4624023))
                             End If
                         Case CType(PrimaryResource.GetConstant(1868524), TaxKind)
-                            If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868532) <> 0) = 0 Then
+                            If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868532) <> 0) = 0 Then
                                 Return
                             End If
                     End Select
@@ -913,7 +913,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868536) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868540) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868540) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -928,7 +928,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868544) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868548) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868548) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -982,8 +982,8 @@ Namespace Singletons
                 Set(ByVal value As String)
                     ' DetailCode throws a plain exception here, not MessageBoxException as
                     ' TaxEntry.Code does, although the message resource is the same.
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868560) <> 0) = 0 Then
-                        Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4623776))
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868560) <> 0) = 0 Then
+                        Throw ExceptionFactory.CreateException(SecondaryResource.GetString2(4623776))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624149)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
@@ -998,7 +998,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868564) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868568) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868568) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624158)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1043,7 +1043,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868580) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868584) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868584) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629816)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1058,7 +1058,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868588) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868592) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868592) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629831)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1073,7 +1073,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868596) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868600) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868600) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624002)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1101,7 +1101,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868608) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868612) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868612) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624098)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1116,7 +1116,7 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868616) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868620) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868620) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4624117)
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                         AttributeValue(InvoiceSection.GetNode(Me), attributeName, value, "", "")
@@ -1158,8 +1158,8 @@ Namespace Singletons
                     Return AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868624) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868628) <> 0) = 0 Then
-                        Throw InstanceHolder00610.CreateException(SecondaryResource.GetString2(4624209))
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868628) <> 0) = 0 Then
+                        Throw ExceptionFactory.CreateException(SecondaryResource.GetString2(4624209))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4624194)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
@@ -1253,8 +1253,8 @@ Namespace Singletons
                     Return AttributeValue(ConceptNode, attributeName, PrimaryResource.GetConstant(1868648) <> 0, "", PrimaryResource.GetConstant(1868652))
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868656) <> 0) = 0 Then
-                        Throw InstanceHolder00610.CreateException(Sentinel0239.Concat(SecondaryResource.GetString2(4624372), SecondaryResource.GetString2(4629852)))
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868656) <> 0) = 0 Then
+                        Throw ExceptionFactory.CreateException(TextJoin.Concat(SecondaryResource.GetString2(4624372), SecondaryResource.GetString2(4629852)))
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629852)
                     AttributeValue(ConceptNode, attributeName, value, "", "")
@@ -1271,7 +1271,7 @@ Namespace Singletons
                     Return AttributeValue(ConceptNode, attributeName, PrimaryResource.GetConstant(1868660) <> 0, "", PrimaryResource.GetConstant(1868664))
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868668) <> 0) = 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868668) <> 0) = 0 Then
                         value = SecondaryResource.GetString2(182154)
                     End If
                     Dim attributeName As String = SecondaryResource.GetString2(4629875)
@@ -1310,7 +1310,7 @@ Namespace Singletons
                     Return AttributeValue(ConceptNode, attributeName, PrimaryResource.GetConstant(1868688) <> 0, "", "")
                 End Get
                 Set(ByVal value As String)
-                    If SentinelPC.Compare(value, "", PrimaryResource.GetConstant(1868692) <> 0) <> 0 Then
+                    If TextComparison.Compare(value, "", PrimaryResource.GetConstant(1868692) <> 0) <> 0 Then
                         Dim attributeName As String = SecondaryResource.GetString2(4629932)
                         AttributeValue(ConceptNode, attributeName, value, "", "")
                     End If
@@ -1345,14 +1345,14 @@ Namespace Singletons
                 Public Property AmountDate As Date
                     Get
                         Dim attributeName As String = SecondaryResource.GetString2(4629773)
-                        Return OnyxMantle.ToDate(AttributeValue(_amountsNode, attributeName, PrimaryResource.GetConstant(1962252) <> 0, "", ""))
+                        Return DateParser.Parse(AttributeValue(_amountsNode, attributeName, PrimaryResource.GetConstant(1962252) <> 0, "", ""))
                     End Get
                     Set(ByVal value As Date)
                         Dim attributeName As String = SecondaryResource.GetString2(4629773)
                         ' The date is written with its own stored pattern and read back through
-                        ' OnyxMantle.ToDate without the replacement used by
+                        ' DateParser.Parse without the replacement used by
                         ' InvoiceHeader.IssueDate.
-                        AttributeValue(_amountsNode, attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(391141)), "", "")
+                        AttributeValue(_amountsNode, attributeName, DateText.FormatDate(value, SecondaryResource.GetString2(391141)), "", "")
                     End Set
                 End Property
 
@@ -1476,7 +1476,7 @@ Namespace Singletons
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 ' _path becomes the taxes path with the transfers segment appended, while
                 ' _parentPath stays the taxes path for creation.
-                _path = Marker386.Append(_path, SecondaryResource.GetString2(4624685))
+                _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4624685))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
                     Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
@@ -1504,7 +1504,7 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
-                _path = Marker386.Append(_path, SecondaryResource.GetString2(4624824))
+                _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4624824))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
@@ -1526,10 +1526,10 @@ Namespace Singletons
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868720) <> 0, "", "")
-                    If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868724) <> 0) = 0 Then
+                    If TextComparison.Compare(text, "", PrimaryResource.GetConstant(1868724) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868728)
                     Else
-                        result = SingletonHolder3346.ToDouble(text)
+                        result = NumberParser.ToDouble(text)
                     End If
                     Return result
                 End Get
@@ -1589,7 +1589,7 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
-                _path = Marker386.Append(_path, SecondaryResource.GetString2(4624976))
+                _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4624976))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
                     Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
@@ -1624,10 +1624,10 @@ Namespace Singletons
                             enumerator = EnumeratorHolder.GetEnumerator(XmlDom.GetChildNodes(InvoiceSection.GetNode(Me)))
                             While EnumeratorHolder.MoveNext(enumerator)
                                 Dim child As XmlNode = XmlNodeCaster.Cast(EnumeratorHolder.GetCurrent(enumerator))
-                                If SentinelPC.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
+                                If TextComparison.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
                                     ' The running sum and the converted value are combined as
                                     ' objects and turned back into a Double on every step.
-                                    sum = Sentinel20912.ToDouble(LumenQuarry.Add(CObj(sum), AppSettings.Execute(CObj(AttributeValue(child, SecondaryResource.GetString2(4624961), PrimaryResource.GetConstant(1868784) <> 0, "", "")), CObj(PrimaryResource.GetConstant(1868788)), SecondaryResource.GetString2(363259))))
+                                    sum = NumberParser.ToDouble(ObjectMath.Add(CObj(sum), AppSettings.Execute(CObj(AttributeValue(child, SecondaryResource.GetString2(4624961), PrimaryResource.GetConstant(1868784) <> 0, "", "")), CObj(PrimaryResource.GetConstant(1868788)), SecondaryResource.GetString2(363259))))
                                 End If
                             End While
                         Finally
@@ -1655,7 +1655,7 @@ Namespace Singletons
                 InvoiceSection.SetDocument(Me, document)
                 _nsManager = New XmlNamespaceManager(XmlDom.GetNameTable(InvoiceSection.GetDocument(Me)))
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
-                _path = Marker386.Append(_path, SecondaryResource.GetString2(4625009))
+                _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4625009))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
@@ -1672,10 +1672,10 @@ Namespace Singletons
                     Dim result As Double
                     Dim attributeName As String = SecondaryResource.GetString2(4624961)
                     Dim text As String = AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868792) <> 0, "", "")
-                    If SentinelPC.Compare(text, "", PrimaryResource.GetConstant(1868796) <> 0) = 0 Then
+                    If TextComparison.Compare(text, "", PrimaryResource.GetConstant(1868796) <> 0) = 0 Then
                         result = PrimaryResource.GetDouble(1868800)
                     Else
-                        result = SingletonHolder3346.ToDouble(text)
+                        result = NumberParser.ToDouble(text)
                     End If
                     Return result
                 End Get
@@ -1828,7 +1828,7 @@ Namespace Singletons
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _stampPath, _nsManager))
-                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DateText.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
         End Class
@@ -1896,7 +1896,7 @@ Namespace Singletons
                 Set(ByVal value As Date)
                     Dim attributeName As String = SecondaryResource.GetString2(386088)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, SingletonHolder0596.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
+                    AttributeValue(InvoiceSection.GetNode(Me), attributeName, DateText.FormatDate(value, SecondaryResource.GetString2(4623291)), "", "")
                 End Set
             End Property
 
@@ -1994,12 +1994,12 @@ Namespace Singletons
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868864) <> 0, "", PrimaryResource.GetConstant(1868868)))
+                    Return NumberParser.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868864) <> 0, "", PrimaryResource.GetConstant(1868868)))
                 End Get
                 Set(ByVal value As Double)
                     ' The value is rounded before formatting, so the stored text carries the
                     ' rounded value. The number of digits comes from a stored constant.
-                    value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868872))
+                    value = NumberRounding.Round(value, PrimaryResource.GetConstant(1868872))
                     Dim attributeName As String = SecondaryResource.GetString2(4625341)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
@@ -2010,11 +2010,11 @@ Namespace Singletons
                 Get
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
-                    Return SingletonHolder3346.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868876) <> 0, "", PrimaryResource.GetConstant(1868880)))
+                    Return NumberParser.ToDouble(AttributeValue(InvoiceSection.GetNode(Me), attributeName, PrimaryResource.GetConstant(1868876) <> 0, "", PrimaryResource.GetConstant(1868880)))
                 End Get
                 Set(ByVal value As Double)
                     ' StampBase is rounded the same way as StampRate before it is written.
-                    value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1868884))
+                    value = NumberRounding.Round(value, PrimaryResource.GetConstant(1868884))
                     Dim attributeName As String = SecondaryResource.GetString2(4625378)
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                     AttributeValue(InvoiceSection.GetNode(Me), attributeName, DecimalFormatter.Format(value), "", "")
@@ -2053,10 +2053,10 @@ Namespace Singletons
                 Public Property TotalAmount As Double
                     Get
                         Dim attributeName As String = SecondaryResource.GetString2(5297110)
-                        Return SingletonHolder3346.ToDouble(AttributeValue(ValueNode, attributeName, PrimaryResource.GetConstant(1962264) <> 0, "", ""))
+                        Return NumberParser.ToDouble(AttributeValue(ValueNode, attributeName, PrimaryResource.GetConstant(1962264) <> 0, "", ""))
                     End Get
                     Set(ByVal value As Double)
-                        value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1962268))
+                        value = NumberRounding.Round(value, PrimaryResource.GetConstant(1962268))
                         Dim attributeName As String = SecondaryResource.GetString2(5297110)
                         AttributeValue(ValueNode, attributeName, DecimalFormatter.Format(value), "", "")
                     End Set
@@ -2068,10 +2068,10 @@ Namespace Singletons
                 Public Property TotalTax As Double
                     Get
                         Dim attributeName As String = SecondaryResource.GetString2(67510)
-                        Return SingletonHolder3346.ToDouble(AttributeValue(ValueNode, attributeName, PrimaryResource.GetConstant(1962272) <> 0, "", ""))
+                        Return NumberParser.ToDouble(AttributeValue(ValueNode, attributeName, PrimaryResource.GetConstant(1962272) <> 0, "", ""))
                     End Get
                     Set(ByVal value As Double)
-                        value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1962276))
+                        value = NumberRounding.Round(value, PrimaryResource.GetConstant(1962276))
                         Dim attributeName As String = SecondaryResource.GetString2(67510)
                         AttributeValue(ValueNode, attributeName, DecimalFormatter.Format(value), "", "")
                     End Set
@@ -2115,10 +2115,10 @@ Namespace Singletons
                 Public Property TaxAmount As Double
                     Get
                         Dim attributeName As String = SecondaryResource.GetString2(5297348)
-                        Return SingletonHolder3346.ToDouble(AttributeValue(TaxNode, attributeName, PrimaryResource.GetConstant(1962284) <> 0, "", ""))
+                        Return NumberParser.ToDouble(AttributeValue(TaxNode, attributeName, PrimaryResource.GetConstant(1962284) <> 0, "", ""))
                     End Get
                     Set(ByVal value As Double)
-                        value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1962288))
+                        value = NumberRounding.Round(value, PrimaryResource.GetConstant(1962288))
                         Dim attributeName As String = SecondaryResource.GetString2(5297348)
                         AttributeValue(TaxNode, attributeName, DecimalFormatter.Format(value), "", "")
                     End Set
@@ -2127,10 +2127,10 @@ Namespace Singletons
                 Public Property TaxRate As Double
                     Get
                         Dim attributeName As String = SecondaryResource.GetString2(67510)
-                        Return SingletonHolder3346.ToDouble(AttributeValue(TaxNode, attributeName, PrimaryResource.GetConstant(1962292) <> 0, "", ""))
+                        Return NumberParser.ToDouble(AttributeValue(TaxNode, attributeName, PrimaryResource.GetConstant(1962292) <> 0, "", ""))
                     End Get
                     Set(ByVal value As Double)
-                        value = SingletonHolder3824.Round(value, PrimaryResource.GetConstant(1962296))
+                        value = NumberRounding.Round(value, PrimaryResource.GetConstant(1962296))
                         Dim attributeName As String = SecondaryResource.GetString2(67510)
                         AttributeValue(TaxNode, attributeName, DecimalFormatter.Format(value), "", "")
                     End Set

@@ -15,7 +15,7 @@ Partial Public NotInheritable Class MainForm2
         AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
     End Sub
 
-    Private m_Archivo As String = Sentinel0239.Combine("", InstanceHolder21634.GetValue())
+    Private m_Archivo As String = TextJoin.Concat("", StartupFolder.GetPath())
     Public Property Archivo() As String
         Get
             Return Me.m_Archivo

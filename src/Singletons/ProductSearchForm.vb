@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ProductSearchForm
             _searchMode = value
             ' The field initializer bypasses this setter, so the status caption is only written
             ' once SearchMode is assigned.
-            SingletonHolder3216.SetItemCaption(SharedHolder1465.GetStatusItem(Me), Sentinel0239.Combine(SecondaryResource.GetString2(209691), value))
+            SingletonHolder3216.SetItemCaption(SharedHolder1465.GetStatusItem(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 

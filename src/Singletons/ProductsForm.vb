@@ -158,7 +158,7 @@ Partial Class ProductsForm
         End Get
         Set(value As Integer)
             _maxRows = value
-            SingletonHolder3216.SetCaption(StaticHolder313.GetTarget(Me), Sentinel0239.Format(SecondaryResource.GetString2(209691), value))
+            SingletonHolder3216.SetCaption(StaticHolder313.GetTarget(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 

@@ -5,10 +5,10 @@ Public NotInheritable Class XmlTableLoader
     Public Sub New(ByRef table As Data.DataTable)
         dataTable = table
 
-        Dim filePath As String = SelfHolder193.jnrh(SecondaryResource.GetString2(1603489), InstanceHolder21634.gpsp(), SecondaryResource.GetString2(1603522))
+        Dim filePath As String = TextFormat.Format(SecondaryResource.GetString2(1603489), StartupFolder.GetPath(), SecondaryResource.GetString2(1603522))
         ' The table is passed to the XML load only when this check on the built path passes;
         ' otherwise it stays untouched.
-        If InstanceHolder17334.gplo(filePath) Then
+        If PathChecks.FileExists(filePath) Then
             Dim readMode As System.Data.XmlReadMode = TableSetup.ReadXml(table, filePath)
 
         End If

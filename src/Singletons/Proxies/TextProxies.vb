@@ -3,50 +3,8 @@
 Imports Microsoft.VisualBasic.CompilerServices
 
 Namespace Singletons
-    Friend NotInheritable Class Sentinel0239
+    Friend NotInheritable Class TextJoin
         Friend Shared Function Concat(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function ConcatText(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function Combine(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function Join(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function Format(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function DecryptV2(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function ftgt(ByVal first As Object, ByVal second As Object) As String
-            Return String.Concat(first, second)
-        End Function
-    End Class
-
-    Friend NotInheritable Class Marker386
-        Friend Shared Function Append(ByVal first As String, ByVal second As String) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function Apply(ByVal first As String, ByVal second As String) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function Combine(ByVal first As String, ByVal second As String) As String
-            Return String.Concat(first, second)
-        End Function
-
-        Friend Shared Function hwne(ByVal first As String, ByVal second As String) As String
             Return String.Concat(first, second)
         End Function
     End Class
@@ -57,101 +15,65 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SelfHolder193
-        Friend Shared Function FormatPath(ByVal format As String, ByVal arg0 As Object, ByVal arg1 As Object) As String
-            Return String.Format(format, arg0, arg1)
+    Friend NotInheritable Class TextFormat
+        Friend Shared Function Format(ByVal pattern As String, ByVal arg0 As Object, ByVal arg1 As Object) As String
+            Return String.Format(pattern, arg0, arg1)
         End Function
 
-        Friend Shared Function jnrh(ByVal format As String, ByVal arg0 As Object, ByVal arg1 As Object) As String
-            Return String.Format(format, arg0, arg1)
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder32718
-        Friend Shared Function kfsu(ByVal format As String, ByVal args As Object()) As String
-            Return String.Format(format, args)
+        Friend Shared Function Format(ByVal pattern As String, ByVal args As Object()) As String
+            Return String.Format(pattern, args)
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder07935
+    Friend NotInheritable Class TextEdits
         Friend Shared Function Replace(ByVal text As String, ByVal oldValue As String, ByVal newValue As String) As String
             Return text.Replace(oldValue, newValue)
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder36430
-        Friend Shared Function fstg(ByVal text As String, ByVal value As String) As Boolean
+        Friend Shared Function EndsWith(ByVal text As String, ByVal value As String) As Boolean
             Return text.EndsWith(value)
         End Function
     End Class
 
-    Friend NotInheritable Class SentinelPC
+    Friend NotInheritable Class TextComparison
         Friend Shared Function Compare(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
             Return Operators.CompareString(left, right, textCompare)
         End Function
 
-        Friend Shared Function CompareText(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
-            Return Operators.CompareString(left, right, textCompare)
-        End Function
-
-        Friend Shared Function hbnq(ByVal left As String, ByVal right As String, ByVal textCompare As Boolean) As Integer
-            Return Operators.CompareString(left, right, textCompare)
-        End Function
-    End Class
-
-    Friend NotInheritable Class CobaltPillar
         Friend Shared Function CompareValues(ByVal left As Object, ByVal right As Object, ByVal textCompare As Boolean) As Boolean
             Return Operators.ConditionalCompareObjectEqual(left, right, textCompare)
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel0536
-        Friend Shared Function GetValue(ByVal value As Object) As Object
-            Return System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(value)
-        End Function
-
-        Friend Shared Function Unwrap(ByVal value As Object) As Object
-            Return System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(value)
-        End Function
-
-        Friend Shared Function lhsh(ByVal value As Object) As Object
+    Friend NotInheritable Class BoxedValue
+        Friend Shared Function GetObjectValue(ByVal value As Object) As Object
             Return System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(value)
         End Function
     End Class
 
-    Friend NotInheritable Class TidalVessel
-        Friend Shared Function mlbn(ByVal value As Integer) As String
-            Return CStr(value)
-        End Function
-
-        Friend Shared Function GetKey(ByVal value As Integer) As String
-            Return CStr(value)
-        End Function
-
-        Friend Shared Function GetString(ByVal value As Integer) As String
+    Friend NotInheritable Class NumberText
+        Friend Shared Function FromInteger(ByVal value As Integer) As String
             Return CStr(value)
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder3346
+    Friend NotInheritable Class NumberParser
         Friend Shared Function ToDouble(ByVal text As String) As Double
             Return CDbl(text)
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel20912
         Friend Shared Function ToDouble(ByVal value As Object) As Double
             Return CDbl(value)
         End Function
     End Class
 
-    Friend NotInheritable Class LumenQuarry
+    Friend NotInheritable Class ObjectMath
         Friend Shared Function Add(ByVal left As Object, ByVal right As Object) As Object
             Return Operators.AddObject(left, right)
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder3824
+    Friend NotInheritable Class NumberRounding
         Friend Shared Function Round(ByVal value As Double, ByVal digits As Integer) As Double
             Return Math.Round(value, digits)
         End Function
@@ -163,21 +85,13 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class Holder32510
+    Friend NotInheritable Class DateText
         Friend Shared Function ToText(ByVal value As Date) As String
             Return CStr(value)
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder0596
         Friend Shared Function FormatDate(ByVal value As Date, ByVal format As String) As String
             Return value.ToString(format)
-        End Function
-    End Class
-
-    Friend NotInheritable Class OnyxMantle
-        Friend Shared Function ToDate(ByVal text As String) As Date
-            Return CDate(text)
         End Function
     End Class
 
@@ -187,61 +101,39 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder18837
+    Friend NotInheritable Class Clock
         Friend Shared Function GetNow() As Date
             Return Date.Now
         End Function
-
-        Friend Shared Function hcxd() As Date
-            Return Date.Now
-        End Function
     End Class
 
-    Friend NotInheritable Class InstanceHolder00610
+    Friend NotInheritable Class ExceptionFactory
         Friend Shared Function CreateException(ByVal message As String) As Exception
             Return New Exception(message)
         End Function
-
-        Friend Shared Function kgft(ByVal message As String) As Exception
-            Return New Exception(message)
-        End Function
     End Class
 
-    Friend NotInheritable Class Sentinel0513
-        Friend Shared Function Exists(ByVal path As String) As Boolean
+    Friend NotInheritable Class PathChecks
+        Friend Shared Function FolderExists(ByVal path As String) As Boolean
             Return System.IO.Directory.Exists(path)
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder19410
         Friend Shared Sub CreateFolder(ByVal path As String)
             System.IO.Directory.CreateDirectory(path)
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder17334
-        Friend Shared Function gplo(ByVal path As String) As Boolean
+        Friend Shared Function FileExists(ByVal path As String) As Boolean
             Return System.IO.File.Exists(path)
         End Function
     End Class
 
+    Friend NotInheritable Class StartupFolder
+        Friend Shared Function GetPath() As String
+            Return Application.StartupPath
+        End Function
+    End Class
+
     Friend NotInheritable Class InstanceHolder21634
-        Friend Shared Function GetValue() As String
-            Return Application.StartupPath
-        End Function
-
-        Friend Shared Function gpsp() As String
-            Return Application.StartupPath
-        End Function
-
-        Friend Shared Function GetBasePath() As String
-            Return Application.StartupPath
-        End Function
-
-        Friend Shared Function GetBaseValue() As String
-            Return Application.StartupPath
-        End Function
-
         Friend Shared Function GetTitleSuffix() As String
             Return Application.StartupPath
         End Function
@@ -255,8 +147,8 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel1807
-        Friend Shared Function lgvb(ByVal securityMode As Integer) As System.ServiceModel.BasicHttpBinding
+    Friend NotInheritable Class ServiceBindings
+        Friend Shared Function CreateBasicHttp(ByVal securityMode As Integer) As System.ServiceModel.BasicHttpBinding
             Return New System.ServiceModel.BasicHttpBinding(CType(securityMode, System.ServiceModel.BasicHttpSecurityMode))
         End Function
     End Class
