@@ -388,9 +388,9 @@ Partial Public Class EngineerDataSet
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
     Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
         Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, SingletonHolder37729.TextEncoding))
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
         stream.Position = PrimaryResource.GetConstant(931584)
-        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), SchemaNamespace.ValidationHandler)
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
     End Function
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

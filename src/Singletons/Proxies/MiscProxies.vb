@@ -81,13 +81,4 @@ Namespace Singletons
             Return String.Empty
         End Function
     End Class
-
-    Friend NotInheritable Class SchemaNamespace
-        ' The typed DataSet's schema is read without a validation callback.
-        Friend Shared ReadOnly Property ValidationHandler As Global.System.Xml.Schema.ValidationEventHandler
-            Get
-                Return Nothing
-            End Get
-        End Property
-    End Class
 End Namespace

@@ -153,14 +153,6 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder37729
-        Friend Shared ReadOnly Property TextEncoding As System.Text.Encoding
-            Get
-                Return System.Text.Encoding.UTF8
-            End Get
-        End Property
-    End Class
-
     Friend NotInheritable Class SingletonHolder14435
         Friend Shared Function GetColor() As Color
             Return Color.Empty
