@@ -35,7 +35,7 @@ Namespace Singletons
                 cargaCFDi()
             End If
             Documento = New XmlDocument()
-            Dim manager As XmlNamespaceManager = CrearNamespaceManager()
+            CrearNamespaceManager()
             If Not (cfdiXMLDir = "") Then
                 cfdiXML = cfdiXMLDir
                 IDCFDi = False
@@ -56,7 +56,7 @@ Namespace Singletons
                     ' Directory.CreateDirectory also succeeds when the folder already exists. This
                     ' check only avoids the call.
                     If Not Directory.Exists(DirectorioCFDi) Then
-                        Dim carpeta As DirectoryInfo = Directory.CreateDirectory(DirectorioCFDi)
+                        Directory.CreateDirectory(DirectorioCFDi)
                     End If
                     ' FileName here returns the value just stored in ArchivoCFDi, so the path is
                     ' built from the new name.
@@ -111,7 +111,7 @@ Namespace Singletons
                     ' and the root appended next follows it.
                     Documento.InsertBefore(_declaracion, Documento.DocumentElement)
                     NodoPadre = Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), CfdiNamespace)
-                    Dim raiz As XmlNode = Documento.AppendChild(NodoPadre)
+                    Documento.AppendChild(NodoPadre)
                     Dim esquema As XmlAttribute = Documento.CreateAttribute(SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
                     esquema.Value = SchemaLocation
                     ' DocumentElement is the root appended just above, so the schema attribute
@@ -530,7 +530,7 @@ Namespace Singletons
                 If Documento.SelectSingleNode(_rutaEmisor, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoEmisor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), CfdiNamespace))
+                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517345), CfdiNamespace))
                     End If
                 End If
                 ' The model flag passed to each sub-field comes from a loaded constant, not from
@@ -595,7 +595,7 @@ Namespace Singletons
                 If Documento.SelectSingleNode(_rutaReceptor, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoReceptor As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
+                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
                     End If
                 End If
                 Regla = New FieldRule(Documento, SecondaryResource.GetString2(4623717), SecondaryResource.GetString2(731845), PrimaryResource.GetConstant(1865532) <> 0)
@@ -664,7 +664,7 @@ Namespace Singletons
                 ' path must already resolve, or AppendChild is called on Nothing.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(rutaPadre, _nsm)
-                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
+                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
                 End If
             End Sub
 
@@ -1055,7 +1055,7 @@ Namespace Singletons
                 _ruta &= SecondaryResource.GetString2(4624138) & elemento
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(rutaPadre, _nsm)
-                    Dim nodo As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
+                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), elemento, CfdiNamespace))
                 End If
             End Sub
 
@@ -1687,7 +1687,7 @@ Namespace Singletons
                 If Documento.SelectSingleNode(_rutaImpuestos, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                        Dim nodoImpuestos As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), CfdiNamespace))
+                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(465426), CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -1770,7 +1770,7 @@ Namespace Singletons
                 ' have created it first or the append is made on Nothing.
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing AndAlso Not EsModelo Then
                     NodoPadre = Documento.SelectSingleNode(_rutaImpuestos, _nsm)
-                    Dim nodoTraslados As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
+                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
                     Exit Sub
                 End If
                 CargarTrasladosTotales()
@@ -1879,7 +1879,7 @@ Namespace Singletons
                 If Documento.SelectSingleNode(_ruta, _nsm) Is Nothing Then
                     If Not EsModelo Then
                         NodoPadre = Documento.SelectSingleNode(_rutaImpuestos, _nsm)
-                        Dim nodoRetenciones As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
+                        NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
                         Exit Sub
                     End If
                 End If
@@ -2018,7 +2018,7 @@ Namespace Singletons
                 ' below honours the model flag.
                 If NodoPadre Is Nothing Then
                     NodoPadre = Documento.SelectSingleNode(_rutaComprobante, _nsm)
-                    Dim nodoComplemento As XmlNode = NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
+                    NodoPadre.AppendChild(Documento.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
                     ' The new complement is re-selected through the same path the lookups use. If
                     ' the created element did not match _rutaComplemento, NodoPadre would be
                     ' Nothing and the next line would throw.

@@ -42,12 +42,12 @@ Namespace Singletons
                         ' Prefix, local name and namespace are passed separately so that the root
                         ' serializes with its prefix bound to CfdiNamespace.
                         Me.Node = Me.Document.CreateElement(SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), CfdiNamespace)
-                        Dim appendedNode As XmlNode = Me.Document.AppendChild(Me.Node)
+                        Me.Document.AppendChild(Me.Node)
                         Dim schemaAttribute As XmlAttribute = Me.Document.CreateAttribute(SecondaryResource.GetString2(4623505), SecondaryResource.GetString2(4623512), SecondaryResource.GetString2(4622709))
                         schemaAttribute.Value = SchemaLocation
                         ' SetAttributeNode replaces an attribute with the same name and namespace
                         ' instead of adding a second one.
-                        Dim previousAttribute As XmlAttribute = Me.Document.DocumentElement.SetAttributeNode(schemaAttribute)
+                        Me.Document.DocumentElement.SetAttributeNode(schemaAttribute)
                     End If
                 End If
             End Sub
@@ -1748,7 +1748,7 @@ Namespace Singletons
                     ' With no withholdings node, AppSettings.Evaluate is called with message-box
                     ' buttons and an icon, and the fallback number is returned.
                     If Me.Node Is Nothing Then
-                        Dim answer As DialogResult = AppSettings.Evaluate(withholdingsPath, CType(PrimaryResource.GetConstant(1865156), MessageBoxButtons), CType(PrimaryResource.GetConstant(1865160), MessageBoxIcon))
+                        AppSettings.Evaluate(withholdingsPath, CType(PrimaryResource.GetConstant(1865156), MessageBoxButtons), CType(PrimaryResource.GetConstant(1865160), MessageBoxIcon))
                         result = PrimaryResource.GetNumber(1865164)
                     Else
                         total = PrimaryResource.GetNumber(1865172)

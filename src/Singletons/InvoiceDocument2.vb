@@ -132,7 +132,7 @@ Namespace Singletons
                         ' The declaration goes in before the new root element is appended, so it
                         ' comes before the root in the document.
                         _declaration = XmlDom.CreateDeclaration(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(230782), SecondaryResource.GetString2(3403825), SharedHolder2183.SharedText218)
-                        Dim inserted As XmlNode = XmlDom.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
+                        XmlDom.InsertBefore(InvoiceSection.GetDocument(Me), _declaration, RootLocator.GetRoot(InvoiceSection.GetDocument(Me)))
                         InvoiceSection.SetNode(Me, XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1512038), CfdiNamespace))
                         XmlDom.AppendChild(InvoiceSection.GetDocument(Me), InvoiceSection.GetNode(Me))
                         ' The attribute is set only after the root has been appended, because
@@ -142,7 +142,7 @@ Namespace Singletons
                         XmlDom.SetValue(attribute, SchemaLocation)
                         ' This happens only on first creation. A document that already has the
                         ' node at _path keeps whatever attributes its root carries.
-                        Dim appended As XmlAttribute = XmlDom.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
+                        XmlDom.SetAttributeNode(RootLocator.GetRoot(InvoiceSection.GetDocument(Me)), attribute)
                     End If
                 End If
             End Sub
@@ -648,7 +648,7 @@ Namespace Singletons
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
+                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1517674), CfdiNamespace))
                     End If
                 End If
                 ' The parent path equals _path, so the entry sits under the recipient element
@@ -729,7 +729,7 @@ Namespace Singletons
                         ' The parent is selected with parentPath, not _path, so the new element
                         ' goes under the parent.
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
+                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -968,7 +968,7 @@ Namespace Singletons
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     If Not exists Then
                         InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                        Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
+                        XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                     End If
                 End If
             End Sub
@@ -1144,7 +1144,7 @@ Namespace Singletons
                 ' missing.
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), elementName, CfdiNamespace))
                 End If
             End Sub
 
@@ -1199,7 +1199,7 @@ Namespace Singletons
                     ' The element is appended to the root at _rootPath, so the root has to exist
                     ' before this collection is built.
                     _parentNode = XmlDom.SelectNode(_document, _rootPath, _nsManager)
-                    Dim appended As XmlNode = XmlDom.AppendChild(_parentNode, XmlDom.CreateElement(_document, SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1519198), NamespaceUri))
+                    XmlDom.AppendChild(_parentNode, XmlDom.CreateElement(_document, SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1519198), NamespaceUri))
                     Return
                 End If
                 LoadConcepts()
@@ -1479,7 +1479,7 @@ Namespace Singletons
                 _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4624685))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2314142), CfdiNamespace))
                     Return
                 End If
                 LoadTraslados()
@@ -1592,7 +1592,7 @@ Namespace Singletons
                 _path = TextJoin.Concat(_path, SecondaryResource.GetString2(4624976))
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing AndAlso Not exists Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _parentPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(1596850), CfdiNamespace))
                     Return
                 End If
                 LoadRetenciones()
@@ -1730,7 +1730,7 @@ Namespace Singletons
                 InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
                 If InvoiceSection.GetNode(Me) Is Nothing Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386329), SecondaryResource.GetString2(2901049), CfdiNamespace))
                     ' The node is reselected after the append, so the held node is the element now
                     ' found at _path and not the root it was appended to.
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager))
@@ -1853,7 +1853,7 @@ Namespace Singletons
                 XmlDom.AddNamespace(_nsManager, SecondaryResource.GetString2(2953602), CfdiNamespace)
                 If XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _path, _nsManager) Is Nothing Then
                     InvoiceSection.SetNode(Me, XmlDom.SelectNode(InvoiceSection.GetDocument(Me), _rootPath, _nsManager))
-                    Dim appended As XmlNode = XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), CfdiNamespace))
+                    XmlDom.AppendChild(InvoiceSection.GetNode(Me), XmlDom.CreateElement(InvoiceSection.GetDocument(Me), SecondaryResource.GetString2(386032), SecondaryResource.GetString2(4625316), CfdiNamespace))
                 End If
             End Sub
 
