@@ -1627,7 +1627,7 @@ Namespace Singletons
                                 If TextComparison.Compare(AttributeValue(child, SecondaryResource.GetString2(4624944), PrimaryResource.GetConstant(1868776) <> 0, "", ""), SecondaryResource.GetString2(68380), PrimaryResource.GetConstant(1868780) <> 0) = 0 Then
                                     ' The running sum and the converted value are combined as
                                     ' objects and turned back into a Double on every step.
-                                    sum = NumberParser.ToDouble(ObjectMath.Add(CObj(sum), AppSettings.Execute(CObj(AttributeValue(child, SecondaryResource.GetString2(4624961), PrimaryResource.GetConstant(1868784) <> 0, "", "")), CObj(PrimaryResource.GetConstant(1868788)), SecondaryResource.GetString2(363259))))
+                                    sum = NumberParser.ToDouble(ObjectMath.Add(sum, AppSettings.Execute(CObj(AttributeValue(child, SecondaryResource.GetString2(4624961), PrimaryResource.GetConstant(1868784) <> 0, "", "")), CObj(PrimaryResource.GetConstant(1868788)), SecondaryResource.GetString2(363259))))
                                 End If
                             End While
                         Finally
