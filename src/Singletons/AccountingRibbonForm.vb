@@ -24,7 +24,7 @@ Public NotInheritable Class AccountingRibbonForm
     Public Sub New()
 
         ' Runs before InitializeComponent, so none of the form's controls exist yet here.
-        vis(Me, PrimaryResource.GetConstant(1625736))
+        SetTabIndex(Me, PrimaryResource.GetConstant(1625736))
         InitializeComponent()
 
         ' Handlers attach only after InitializeComponent has created these controls.

@@ -215,7 +215,7 @@ Public Module AppGlobals
         ' has been reached.
         ErrorLogger = New FormAlerter()
         Holder0896.mwml(New CurrencyInfo())
-        AppVersion = AppSettings.eeor()
+        AppVersion = AppSettings.GetVersion()
         bfvs.jwtd(New FileDownloader())
         Holder074.kgfj(SingletonHolder18837.hcxd())
         GarnetTundraHolder.jsll(New WorkerPool())

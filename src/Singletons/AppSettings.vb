@@ -157,7 +157,7 @@ Public Module AppSettings
     ''' <summary>
     ''' The value as text, or the default text when it is Nothing or DBNull.
     ''' </summary>
-    Public Function eeoo(ByVal value As Object, ByVal defaultValue As String) As String
+    Public Function IfNull(ByVal value As Object, ByVal defaultValue As String) As String
         If value Is Nothing OrElse IsDBNull(value) Then Return defaultValue
         Return value.ToString()
     End Function
@@ -165,7 +165,7 @@ Public Module AppSettings
     ''' <summary>
     ''' The program's version.
     ''' </summary>
-    Public Function eeor() As String
+    Public Function GetVersion() As String
         Return My.Application.Info.Version.ToString()
     End Function
 
@@ -173,15 +173,11 @@ Public Module AppSettings
         Return DevExpress.XtraEditors.XtraMessageBox.Show(msg, My.Application.Info.Title, buttons, icon)
     End Function
 
-    Public Function IfNull(ByVal value As Object, ByVal defaultValue As String) As String
-        Return eeoo(value, defaultValue)
-    End Function
-
     ''' <summary>
     ''' Joins two values as text (a DBNull joins as an empty text).
     ''' </summary>
     Public Function Concat(ByVal first As Object, ByVal second As Object) As String
-        Return eeoo(first, "") & eeoo(second, "")
+        Return IfNull(first, "") & IfNull(second, "")
     End Function
 
     Public Function FormatText(ByVal format As String, ByVal args As Object()) As String
@@ -196,7 +192,7 @@ Public Module AppSettings
     ''' The number that a document's text holds (invariant culture); an empty text is 0.
     ''' </summary>
     Public Function ValorConFormato(ByVal texto As Object, ByVal decimales As Object, ByVal formato As String) As Double
-        Dim Valor As String = eeoo(texto, "")
+        Dim Valor As String = IfNull(texto, "")
         If Valor = "" Then Return 0
         Return Double.Parse(Valor, Globalization.CultureInfo.InvariantCulture)
     End Function

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                     InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
-                    If AppSettings.eeoo(StandardModuleOne.eepf(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
+                    If AppSettings.IfNull(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
                         SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
                     End If
             End Select
@@ -64,9 +64,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _subtotalAmount = value
-            ' The field is stored before eifk runs, so eifk sees the new amount. Unlike Price and
-            ' Discount, Total updates no label here.
-            eifk()
+            ' The field is stored before RecalculateTotals runs, so RecalculateTotals sees the new
+            ' amount. Unlike Price and Discount, Total updates no label here.
+            RecalculateTotals()
         End Set
     End Property
 
@@ -76,10 +76,10 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _price = value
-            ' The label is written before eifk, so the label already shows the new price when eifk
-            ' runs.
+            ' The label is written before RecalculateTotals, so the label already shows the new price
+            ' when RecalculateTotals runs.
             SingletonHolder3216.iohf(SingletonHolder06525.lufn(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
-            eifk()
+            RecalculateTotals()
         End Set
     End Property
 
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         Set(value As Double)
             _discount = value
             SingletonHolder3216.iohf(SingletonHolder05325.ludr(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
-            eifk()
+            RecalculateTotals()
         End Set
     End Property
 
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
     ''' </summary>
     Public Delegate Sub AuditInfo(HasChanges As Boolean, TipoMovimiento As Integer)
 
-    Private Sub eifk()
+    Private Sub RecalculateTotals()
     End Sub
 
 End Class

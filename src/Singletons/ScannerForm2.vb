@@ -44,7 +44,7 @@ Public NotInheritable Class ScannerForm2
     ''' Field initializers run before InitializeComponent in the constructor, so they cannot use the
     ''' form's controls.
     ''' </summary>
-    Dim sGUID As String = Zoom.clases.FRecursos.RecibeGUIDForm(ResourceKeys.mixx)
+    Dim sGUID As String = Zoom.clases.FRecursos.RecibeGUIDForm(ResourceKeys.FormGuidKey)
 
     ''' <summary>
     ''' Stays empty until set, so empty means no saved file.

@@ -17,12 +17,5 @@ Partial Module StandardModuleOne
         Return Nothing
     End Function
 
-    ''' <summary>
-    ''' The same reading as ReadSetting under another name.
-    ''' </summary>
-    Public Function eepf(ByVal id As Integer, ByVal key As String, ByVal column As String, ByVal flag As Boolean) As Object
-        Return ReadSetting(id, key, column, flag)
-    End Function
-
 End Module
 End Namespace

@@ -6,7 +6,7 @@ Namespace Singletons
         ''' <summary>
         ''' Sets the tab index that AccountingRibbonForm opens on.
         ''' </summary>
-        Friend Sub vis(ByVal form As AccountingRibbonForm, ByVal value As Integer)
+        Friend Sub SetTabIndex(ByVal form As AccountingRibbonForm, ByVal value As Integer)
             form._TABIndex = value
         End Sub
     End Module

@@ -4,10 +4,6 @@ Friend NotInheritable Class ArrayFactory
         Return New String(length - 1) {}
     End Function
 
-    Friend Shared Function gdcv(ByVal length As Integer) As Object()
-        Return New Object(length - 1) {}
-    End Function
-
     Friend Shared Function Create(ByVal length As Integer) As Object()
         Return New Object(length - 1) {}
     End Function

@@ -300,7 +300,7 @@ Namespace Singletons
         ''' <summary>
         ''' One value for the whole process, Nothing until something assigns it.
         ''' </summary>
-        Friend Shared mixx As String
+        Friend Shared FormGuidKey As String
     End Class
 
     Friend NotInheritable Class ZephyrVault
