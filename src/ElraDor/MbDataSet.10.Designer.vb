@@ -510,7 +510,7 @@ Partial Friend NotInheritable Class MbDataSet
             Dim keyColumns As Global.System.Data.DataColumn() = ColumnArrayFactory.CreateColumnArray(PrimaryResource.GetConstant(1886352))
             keyColumns(PrimaryResource.GetConstant(1886356)) = Me.columnIDProducto
             InstanceHolder1895.AddConstraint(constraints, Holder100.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1886360) <> 0))
-            ColumnReadOnlySetter.SetReadOnly(Me.columnIDProducto, PrimaryResource.GetConstant(1886364) <> 0)
+            ColumnReadOnlySetter.SetAllowDBNull(Me.columnIDProducto, PrimaryResource.GetConstant(1886364) <> 0)
             Sentinel4007.SetFlag(Me.columnIDProducto, PrimaryResource.GetConstant(1886368) <> 0)
             StaticHolder201.SetMaxLength(Me.columnIDProducto, PrimaryResource.GetConstant(1886372))
             StaticHolder201.SetMaxLength(Me.columnNombreProducto, PrimaryResource.GetConstant(1886376))
@@ -557,7 +557,7 @@ Partial Friend NotInheritable Class MbDataSet
             SelfHolder019.SetFlag(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886552) <> 0)
             SingletonHolder06238.SetValue(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886556))
             InstanceHolder0457.SetValue(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886560))
-            ColumnReadOnlySetter.SetReadOnly(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886564) <> 0)
+            ColumnReadOnlySetter.SetAllowDBNull(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886564) <> 0)
             SharedHolder1996.SetFlag(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886568) <> 0)
             StaticHolder201.SetMaxLength(Me.columnEstadoProducto, PrimaryResource.GetConstant(1886572))
             StaticHolder201.SetMaxLength(Me.columnMonedaBase, PrimaryResource.GetConstant(1886576))

@@ -121,26 +121,26 @@ Namespace Singletons
             Dim rows As DataRow() = InstanceHolder04024.gbid(SingletonHolder15412.jkuf(Holder0148.gltp(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
 
             ' No matching row means the server is unknown; the exception message carries the name.
-            If RowCounter.luwg(rows) = 0 Then
+            If RowCounter.Count(rows) = 0 Then
                 Throw InstanceHolder00610.kgft(Marker386.hwne(SecondaryResource.GetString2(3937179), GetServerName()))
             End If
 
             ' User name and database are set before the connection string is rebuilt from the same
             ' rows.
-            SetUserName(AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
-            SetDatabaseName(AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
+            SetUserName(AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
+            SetDatabaseName(AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
 
             Dim format As String = SecondaryResource.GetString2(3937272)
             ' The size must cover the seven positions filled below and every placeholder in the
             ' format.
             Dim args As Object() = ArrayFactory.Create(PrimaryResource.GetConstant(1641204))
-            args(PrimaryResource.GetConstant(1641208)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
-            args(PrimaryResource.GetConstant(1641216)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
-            args(PrimaryResource.GetConstant(1641224)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
-            args(PrimaryResource.GetConstant(1641232)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
-            args(PrimaryResource.GetConstant(1641240)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
-            args(PrimaryResource.GetConstant(1641248)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
-            args(PrimaryResource.GetConstant(1641256)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
+            args(PrimaryResource.GetConstant(1641208)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
+            args(PrimaryResource.GetConstant(1641216)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
+            args(PrimaryResource.GetConstant(1641224)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
+            args(PrimaryResource.GetConstant(1641232)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
+            args(PrimaryResource.GetConstant(1641240)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
+            args(PrimaryResource.GetConstant(1641248)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
+            args(PrimaryResource.GetConstant(1641256)) = AppSettings.IfNull(Sentinel0536.lhsh(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
             SetConnectionString(SingletonHolder32718.kfsu(format, args))
         End Sub
 

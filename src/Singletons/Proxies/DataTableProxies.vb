@@ -125,10 +125,6 @@ Namespace Singletons
         Friend Shared Sub SetAllowDBNull(ByVal column As DataColumn, ByVal value As Boolean)
             column.AllowDBNull = value
         End Sub
-
-        Friend Shared Sub SetReadOnly(ByVal column As DataColumn, ByVal value As Boolean)
-            column.AllowDBNull = value
-        End Sub
     End Class
 
     Friend NotInheritable Class SharedHolder1996
@@ -210,17 +206,13 @@ Namespace Singletons
     End Class
 
     Friend NotInheritable Class RowCounter
-        Friend Shared Function luwg(ByVal rows As DataRow()) As Integer
+        Friend Shared Function Count(ByVal rows As DataRow()) As Integer
             Return rows.Length
         End Function
     End Class
 
     Friend NotInheritable Class RowFieldReader
         Friend Shared Function Read(ByVal row As DataRow, ByVal columnName As String) As Object
-            Return row(columnName)
-        End Function
-
-        Friend Shared Function iadl(ByVal row As DataRow, ByVal columnName As String) As Object
             Return row(columnName)
         End Function
     End Class

@@ -107,10 +107,6 @@ Namespace Singletons
         Friend Shared Sub SetEnabled(ByVal control As Object, ByVal value As Boolean)
             control.Enabled = value
         End Sub
-
-        Friend Shared Sub jclg(ByVal control As Object, ByVal value As Boolean)
-            control.Enabled = value
-        End Sub
     End Class
 
     Friend NotInheritable Class InstanceHolder14321
