@@ -235,9 +235,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetAccessMode(ByVal value As AccessMode)
         _accessMode = value
         If value = PrimaryResource.GetConstant(1356432) Then
-            InstanceHolder39920.Apply(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3407360))
+            Captions.SetCaption(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3407360))
         Else
-            InstanceHolder39920.Apply(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3404724))
+            Captions.SetCaption(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3404724))
         End If
     End Sub
 
@@ -252,9 +252,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetViewState(ByVal value As ViewState)
         _viewState = value
         If value = ViewState.Default Then
-            InstanceHolder39920.Apply(Holder3699.Resolve(Me), SecondaryResource.GetString2(3418544))
+            Captions.SetCaption(Holder3699.Resolve(Me), SecondaryResource.GetString2(3418544))
         Else
-            InstanceHolder39920.Apply(Holder3699.Resolve(Me), SecondaryResource.GetString2(3411939))
+            Captions.SetCaption(Holder3699.Resolve(Me), SecondaryResource.GetString2(3411939))
         End If
     End Sub
 
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetBarsVisible(ByVal value As Boolean)
         _barsVisible = value
         If _barsVisible Then
-            SingletonHolder0918.Apply(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
-            SingletonHolder0918.Apply(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
         Else
-            SingletonHolder0918.Apply(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
-            SingletonHolder0918.Apply(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
         End If
     End Sub
 

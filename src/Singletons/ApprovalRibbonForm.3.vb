@@ -17,9 +17,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As String)
             _documentNumber = value
-            SingletonHolder3216.iohf(SingletonHolder07623.lkvy(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613710), _documentNumber))
+            Captions.SetCaption(SingletonHolder07623.lkvy(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613710), _documentNumber))
             If value <> "" Then
-                SingletonHolder32031.fslz(InstanceHolder14414.kqem(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(2865802), _documentNumber))
+                Captions.SetText(InstanceHolder14414.kqem(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -41,14 +41,14 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                     EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445020) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445024) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445028) <> 0)
-                    InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445032) <> 0)
+                    EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445032) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445036) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445040) <> 0)
                 Case Else
                     EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445044) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445048) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445052) <> 0)
-                    InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
+                    EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
                     SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
                     If AppSettings.IfNull(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
             _price = value
             ' The label is written before RecalculateTotals, so the label already shows the new price
             ' when RecalculateTotals runs.
-            SingletonHolder3216.iohf(SingletonHolder06525.lufn(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
+            Captions.SetCaption(SingletonHolder06525.lufn(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
             RecalculateTotals()
         End Set
     End Property
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _discount = value
-            SingletonHolder3216.iohf(SingletonHolder05325.ludr(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
+            Captions.SetCaption(SingletonHolder05325.ludr(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
             RecalculateTotals()
         End Set
     End Property

@@ -56,9 +56,9 @@ Public NotInheritable Class AreaForm
             ' that call throws.
             _editMode = value
             If value Then
-                ValueHolder266.Assign(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244124) <> 0)
+                VisibilitySetter.SetVisible(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244124) <> 0)
             Else
-                ValueHolder266.Assign(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244128) <> 0)
+                VisibilitySetter.SetVisible(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244128) <> 0)
             End If
         End Set
     End Property
@@ -69,7 +69,7 @@ Public NotInheritable Class AreaForm
         End Get
         Set(value As String)
             _searchText = value
-            SingletonHolder32031.Assign(SlateDynamo.GetTarget(Me), value)
+            Captions.SetText(SlateDynamo.GetTarget(Me), value)
         End Set
     End Property
 

@@ -81,11 +81,11 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
         Set(value As String)
             _documentNumber = value
             ' The number control always shows the new value, even when it is empty.
-            SingletonHolder3216.SetText(Sentinel1817.GetNumberControl(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
+            Captions.SetCaption(Sentinel1817.GetNumberControl(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
             ' The caption changes only when the new number differs from the empty string, so an
             ' empty number keeps the previous caption.
             If SentinelPC.CompareText(value, "", PrimaryResource.GetConstant(1827292) <> 0) <> 0 Then
-                SingletonHolder32031.SetCaption(Sentinel055.GetCaptionTarget(Me), Sentinel0239.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
+                Captions.SetText(Sentinel055.GetCaptionTarget(Me), Sentinel0239.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
             _subtotal = value
             ' The label shows the subtotal as passed in, before any discount is applied by the
             ' recalculation.
-            SingletonHolder3216.SetText(Holder0136.GetSubtotalLabel(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613822), _subtotal))
+            Captions.SetCaption(Holder0136.GetSubtotalLabel(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613822), _subtotal))
             RecalculateTotals()
         End Set
     End Property

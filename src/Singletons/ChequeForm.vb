@@ -65,7 +65,7 @@ Public NotInheritable Class ChequeForm
 
     Public Sub SetDocumentKey(value As String)
         documentKey = value
-        SingletonHolder3216.Apply(Holder3784.GetTarget(Me), Sentinel0239.Join(SecondaryResource.GetString2(3655199), documentKey))
+        Captions.SetCaption(Holder3784.GetTarget(Me), Sentinel0239.Join(SecondaryResource.GetString2(3655199), documentKey))
     End Sub
 
     Public Property _NumSuc As String

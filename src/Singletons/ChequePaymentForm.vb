@@ -63,7 +63,7 @@ Public Class ChequePaymentForm
     ''' </summary>
     Public Sub ApplyChequeId(ByVal value As Integer)
         _IDCheque = value
-        SingletonHolder3216.Assign(SentinelHolder332.Fetch(Me), Sentinel0239.Format(SecondaryResource.GetString2(1513243), value))
+        Captions.SetCaption(SentinelHolder332.Fetch(Me), Sentinel0239.Format(SecondaryResource.GetString2(1513243), value))
     End Sub
 
     Public Function ReadChequeId() As Integer

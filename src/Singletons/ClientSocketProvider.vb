@@ -72,7 +72,7 @@ Friend NotInheritable Class DeviceInitializer
 
     Public Sub New()
         ' _logger already exists here because field initializers run before the constructor body.
-        SharedInstanceHolder0093.SetEnabled(_logger, PrimaryResource.GetConstant(177680) <> 0)
+        LoggerOptions.SetLogOnlyIfAdmin(_logger, PrimaryResource.GetConstant(177680) <> 0)
     End Sub
 
 End Class

@@ -40,7 +40,7 @@ Public NotInheritable Class MainForm4
         ' any web request made from here on uses it.
         LlenarAnioSesion()
 
-        ValueHolder371.Apply(Me, SecondaryResource.GetString2(3157466))
+        Captions.SetText(Me, SecondaryResource.GetString2(3157466))
 
         ' Handlers are attached only after InitializeComponent, because the controls are Nothing
         ' before it and AddHandler on them would throw.

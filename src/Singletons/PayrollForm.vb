@@ -113,7 +113,7 @@ Public Class PayrollForm
     ''' </summary>
     Public Sub SetTextoNota(ByVal value As String)
         _Nota = value
-        InstanceHolder20829.SetEditValue(InstanceHolder29627.GetNotaEditor(Me), _Nota)
+        EditValues.SetEditValue(InstanceHolder29627.GetNotaEditor(Me), _Nota)
     End Sub
 
     Public Function GetEstadoNomina() As StandardModuleTwo.ModeFlagsThree

@@ -36,7 +36,7 @@ Public NotInheritable Class ProductRelationsForm
         ' keeps its previous content.
         Dim row As DataRow = data.FindRow(_selectedCode)
         If row IsNot Nothing Then
-            SingletonHolder3216.SetValue(InstanceHolder25229.GetTarget(Me), AppSettings.Concat(Sentinel0536.Unwrap(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
+            Captions.SetCaption(InstanceHolder25229.GetTarget(Me), AppSettings.Concat(Sentinel0536.Unwrap(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
         End If
     End Sub
 

@@ -111,9 +111,9 @@ Partial Class ProductsForm
         Set(value As Boolean)
             _filtersVisible = value
             If value Then
-                ValueHolder266.SetValue(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434244) <> 0)
+                VisibilitySetter.SetVisible(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434244) <> 0)
             Else
-                ValueHolder266.SetValue(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434248) <> 0)
+                VisibilitySetter.SetVisible(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434248) <> 0)
             End If
         End Set
     End Property
@@ -129,7 +129,7 @@ Partial Class ProductsForm
         End Get
         Set(value As String)
             _caption = value
-            SingletonHolder32427.SetText(Me, value)
+            Captions.SetText(Me, value)
         End Set
     End Property
 
@@ -143,7 +143,7 @@ Partial Class ProductsForm
         End Get
         Set(value As String)
             _statusText = value
-            SingletonHolder32031.SetCaption(SingletonHolder28925.GetTarget(Me), value)
+            Captions.SetText(SingletonHolder28925.GetTarget(Me), value)
         End Set
     End Property
 
@@ -158,7 +158,7 @@ Partial Class ProductsForm
         End Get
         Set(value As Integer)
             _maxRows = value
-            SingletonHolder3216.SetCaption(StaticHolder313.GetTarget(Me), Sentinel0239.Format(SecondaryResource.GetString2(209691), value))
+            Captions.SetCaption(StaticHolder313.GetTarget(Me), Sentinel0239.Format(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 

@@ -34,11 +34,11 @@ Partial Public NotInheritable Class StockLookupForm
     End Sub
 
     Public Sub SetTitle(value As String)
-        InstanceHolder20829.SetCaption(InstanceHolder07118.GetCaptionTarget(Me), value)
+        EditValues.SetEditValue(InstanceHolder07118.GetCaptionTarget(Me), value)
     End Sub
 
     Public Function GetTitle() As String
-        Return InstanceHolder20334.ToText(Marker334.GetCaption(InstanceHolder07118.GetCaptionTarget(Me)))
+        Return InstanceHolder20334.ToText(EditValues.GetEditValue(InstanceHolder07118.GetCaptionTarget(Me)))
     End Function
 
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean

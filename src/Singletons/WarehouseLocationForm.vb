@@ -26,9 +26,9 @@ Public NotInheritable Class WarehouseLocationForm
         If Value Then
             ' Both branches pass the same form argument; only the second argument differs between
             ' editing and not editing.
-            ValueHolder266.SolicitarAcceso(FormAccess.DesbloquearForms(Me), PrimaryResource.GetConstant(243076) <> 0)
+            VisibilitySetter.SetVisible(FormAccess.DesbloquearForms(Me), PrimaryResource.GetConstant(243076) <> 0)
         Else
-            ValueHolder266.SolicitarAcceso(FormAccess.DesbloquearForms(Me), PrimaryResource.GetConstant(243080) <> 0)
+            VisibilitySetter.SetVisible(FormAccess.DesbloquearForms(Me), PrimaryResource.GetConstant(243080) <> 0)
         End If
     End Sub
 
@@ -42,7 +42,7 @@ Public NotInheritable Class WarehouseLocationForm
         _parent = Value
         ' Every call also writes the text to the destination resolved for this form, even when the
         ' text is unchanged.
-        SingletonHolder32031.AsignarValor(SharedRef290.ObtenerDestino(Me), Value)
+        Captions.SetText(SharedRef290.ObtenerDestino(Me), Value)
     End Sub
 
     Public Sub New()

@@ -7,86 +7,22 @@ Imports System.Reflection
 
 Namespace Singletons
     ' --- setters on a control, an item or an options object -------------------------------------
-    Friend NotInheritable Class SingletonHolder3216
-        Friend Shared Sub iohf(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub Assign(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
+    Friend NotInheritable Class Captions
         Friend Shared Sub SetCaption(ByVal item As Object, ByVal value As String)
             item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetItemCaption(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetText(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder39920
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder32031
-        Friend Shared Sub fslz(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
-
-        Friend Shared Sub SetCaption(ByVal control As Object, ByVal value As String)
-            control.Text = value
         End Sub
 
         Friend Shared Sub SetText(ByVal control As Object, ByVal value As String)
             control.Text = value
         End Sub
-
-        Friend Shared Sub Assign(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
-
-        Friend Shared Sub AsignarValor(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
     End Class
 
-    Friend NotInheritable Class SingletonHolder32427
-        Friend Shared Sub SetText(ByVal form As Control, ByVal value As String)
-            form.Text = value
-        End Sub
-
-        Friend Shared Sub SetCaption(ByVal form As Control, ByVal value As String)
-            form.Text = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder20829
-        Friend Shared Sub SetCaption(ByVal editor As Object, ByVal value As Object)
-            editor.EditValue = value
-        End Sub
-
+    Friend NotInheritable Class EditValues
         Friend Shared Sub SetEditValue(ByVal editor As Object, ByVal value As Object)
             editor.EditValue = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Marker334
-        Friend Shared Function GetCaption(ByVal editor As Object) As Object
+        Friend Shared Function GetEditValue(ByVal editor As Object) As Object
             Return editor.EditValue
         End Function
     End Class
@@ -97,20 +33,8 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder05812
-        Friend Shared Sub jkel(ByVal item As Object, ByVal value As Object)
-            item.EditValue = value
-        End Sub
-    End Class
-
     Friend NotInheritable Class EnabledStateSetter
         Friend Shared Sub SetEnabled(ByVal control As Object, ByVal value As Boolean)
-            control.Enabled = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder14321
-        Friend Shared Sub lqaq(ByVal control As Object, ByVal value As Boolean)
             control.Enabled = value
         End Sub
     End Class
@@ -121,31 +45,19 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SharedInstanceHolder0093
-        Friend Shared Sub SetEnabled(ByVal logger As Object, ByVal value As Boolean)
+    Friend NotInheritable Class LoggerOptions
+        Friend Shared Sub SetLogOnlyIfAdmin(ByVal logger As Object, ByVal value As Boolean)
             logger.LogOnlyIFAdmin = value
         End Sub
     End Class
 
-    Friend NotInheritable Class ValueHolder266
-        Friend Shared Sub Assign(ByVal target As Object, ByVal value As Boolean)
+    Friend NotInheritable Class VisibilitySetter
+        Friend Shared Sub SetVisible(ByVal target As Object, ByVal value As Boolean)
             target.Visible = value
         End Sub
 
-        Friend Shared Sub SetFlag(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub SolicitarAcceso(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub jgir(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
+        Friend Shared Sub SetVisibility(ByVal item As Object, ByVal value As Object)
+            item.Visibility = value
         End Sub
     End Class
 
@@ -202,12 +114,6 @@ Namespace Singletons
 
         Friend Shared Sub hecw(ByVal options As Object, ByVal value As Boolean)
             options.AllowEdit = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder0918
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As Object)
-            item.Visibility = value
         End Sub
     End Class
 
@@ -796,12 +702,6 @@ Namespace Singletons
     Friend NotInheritable Class SharedHolder0572
         Friend Shared Sub ApplyOption(ByVal form As Object, ByVal value As Integer)
             form.TipoMovimientoNuevo = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class ValueHolder371
-        Friend Shared Sub Apply(ByVal form As Control, ByVal value As String)
-            form.Text = value
         End Sub
     End Class
 
