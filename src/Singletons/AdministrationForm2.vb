@@ -288,13 +288,13 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetNewRowVisible(ByVal value As Boolean)
         _newRowVisible = value
         If _newRowVisible Then
-            Sentinel3423.Apply(Sentinel2448.Resolve(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356452) <> 0)
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356452) <> 0)
             GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356456) <> 0)
-            Holder3603.Apply(Holder2952.Resolve(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
         Else
-            Sentinel3423.Apply(Sentinel2448.Resolve(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356464) <> 0)
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356464) <> 0)
             GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356468) <> 0)
-            Holder3603.Apply(Holder2952.Resolve(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
         End If
     End Sub
 

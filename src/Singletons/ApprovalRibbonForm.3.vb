@@ -42,17 +42,17 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                     EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445024) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445028) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445032) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445036) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445040) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445036) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445040) <> 0)
                 Case Else
                     EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445044) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445048) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445052) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
                     If AppSettings.IfNull(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
-                        SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
+                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
                     End If
             End Select
         End Set

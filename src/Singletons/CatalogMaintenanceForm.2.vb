@@ -106,20 +106,20 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
                     InstanceHolder513.Clear(IrisRouter.GetDetailsTable(Sentinel0452.GetDataSet(Me)))
                     EnabledStateSetter.SetEnabled(ControlAccessor.GetFirstControl(Me), PrimaryResource.GetConstant(1827296) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder1785.GetSecondControl(Me), PrimaryResource.GetConstant(1827300) <> 0)
-                    SaddleVault.SetState(Holder2737.GetOptions(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827304) <> 0)
-                    SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827308) <> 0)
-                    SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827312) <> 0)
+                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827304) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827308) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827312) <> 0)
                 ' No tables are cleared for the other types, so their loaded rows stay in place.
                 Case Else
                     EnabledStateSetter.SetEnabled(ControlAccessor.GetFirstControl(Me), PrimaryResource.GetConstant(1827316) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder1785.GetSecondControl(Me), PrimaryResource.GetConstant(1827320) <> 0)
-                    SaddleVault.SetState(Holder2737.GetOptions(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827324) <> 0)
-                    SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827328) <> 0)
-                    SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827332) <> 0)
+                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827324) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827328) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827332) <> 0)
                     ' IfNull turns a missing setting into an empty string, so an absent setting
                     ' leaves the second column's flag as set just above.
                     If SentinelPC.CompareText(AppSettings.IfNull(Sentinel0536.GetValue(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1827336), TidalVessel.GetKey(PrimaryResource.GetConstant(1827340)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1827344) <> 0)), ""), "", PrimaryResource.GetConstant(1827348) <> 0) <> 0 Then
-                        SingletonHolder38036.SetFlag(Sentinel0202.GetColumnOptions(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827352) <> 0)
+                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827352) <> 0)
                     End If
             End Select
         End Set

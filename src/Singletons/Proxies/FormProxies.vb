@@ -61,58 +61,28 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class Holder2737
-        Friend Shared Function GetOptions(ByVal view As Object) As Object
+    Friend NotInheritable Class GridOptions
+        Friend Shared Function GetOptionsBehavior(ByVal view As Object) As Object
             Return view.OptionsBehavior
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel2448
-        Friend Shared Function Resolve(ByVal view As Object) As Object
-            Return view.OptionsBehavior
-        End Function
-    End Class
-
-    Friend NotInheritable Class SaddleVault
-        Friend Shared Sub SetState(ByVal options As Object, ByVal value As Boolean)
+        Friend Shared Sub SetEditable(ByVal options As Object, ByVal value As Boolean)
             options.Editable = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel3423
-        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Boolean)
-            options.Editable = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder2952
-        Friend Shared Function Resolve(ByVal view As Object) As Object
+        Friend Shared Function GetOptionsView(ByVal view As Object) As Object
             Return view.OptionsView
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder3603
-        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Object)
+        Friend Shared Sub SetNewItemRowPosition(ByVal options As Object, ByVal value As Object)
             options.NewItemRowPosition = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel0202
-        Friend Shared Function GetColumnOptions(ByVal column As Object) As Object
+        Friend Shared Function GetOptionsColumn(ByVal column As Object) As Object
             Return column.OptionsColumn
         End Function
 
-        Friend Shared Function iemh(ByVal column As Object) As Object
-            Return column.OptionsColumn
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder38036
-        Friend Shared Sub SetFlag(ByVal options As Object, ByVal value As Boolean)
-            options.AllowEdit = value
-        End Sub
-
-        Friend Shared Sub hecw(ByVal options As Object, ByVal value As Boolean)
+        Friend Shared Sub SetAllowEdit(ByVal options As Object, ByVal value As Boolean)
             options.AllowEdit = value
         End Sub
     End Class
