@@ -36,8 +36,8 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                 Case 0
                     ' These two calls run only for value zero, before the enabled states are set.
                     ' The other branch has no matching calls.
-                    InstanceHolder513.mgnq(hyn.gakq(Sentinel3538.ljpq(Me)))
-                    InstanceHolder513.mgnq(IrisRouter.mdbv(Sentinel3538.ljpq(Me)))
+                    InstanceHolder513.mgnq(TableAccessor.GetDocumentsTable(Sentinel3538.ljpq(Me)))
+                    InstanceHolder513.mgnq(TableAccessor.GetDetailsTable(Sentinel3538.ljpq(Me)))
                     EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445020) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445024) <> 0)
                     EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445028) <> 0)

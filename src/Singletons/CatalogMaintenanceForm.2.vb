@@ -103,7 +103,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
                     ' A new document empties both the documents and details tables of the form's
                     ' data set, discarding any rows still held there.
                     InstanceHolder513.Clear(TableAccessor.GetDocumentsTable(Sentinel0452.GetDataSet(Me)))
-                    InstanceHolder513.Clear(IrisRouter.GetDetailsTable(Sentinel0452.GetDataSet(Me)))
+                    InstanceHolder513.Clear(TableAccessor.GetDetailsTable(Sentinel0452.GetDataSet(Me)))
                     EnabledStateSetter.SetEnabled(ControlAccessor.GetFirstControl(Me), PrimaryResource.GetConstant(1827296) <> 0)
                     EnabledStateSetter.SetEnabled(InstanceHolder1785.GetSecondControl(Me), PrimaryResource.GetConstant(1827300) <> 0)
                     GridOptions.SetEditable(GridOptions.GetOptionsBehavior(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827304) <> 0)

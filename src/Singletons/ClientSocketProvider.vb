@@ -6,15 +6,15 @@ Public NotInheritable Class ClientSession
     Public Table As DataTable
 
     ''' <summary>
-    ''' A passed table is kept as that same object; otherwise one is loaded via OnyxParser. The
-    ''' caller's variable is never reassigned despite ByRef.
+    ''' A passed table is kept as that same object; otherwise one is loaded via
+    ''' TableAccessor.GetClientesTable. The caller's variable is never reassigned despite ByRef.
     ''' </summary>
     Public Sub New(Optional ByRef table As DataTable = Nothing)
         If table IsNot Nothing Then
             Me.Table = table
         End If
         If Me.Table Is Nothing Then
-            Me.Table = OnyxParser.GetTable(SingletonHolder00234.GetInstance())
+            Me.Table = TableAccessor.GetClientesTable(SingletonHolder00234.GetInstance())
         End If
     End Sub
 

@@ -129,8 +129,8 @@ Public Class PayrollForm
         ' Only Initial (none) clears the two lists; every other state takes the same Else branch.
         Select Case value
             Case StandardModuleTwo.ModeFlagsThree.Initial
-                InstanceHolder513.Clear(SingletonHolder10638.GetFirst(InstanceHolder17631.GetSource(Me)))
-                InstanceHolder513.Clear(InstanceHolder03421.GetSecond(InstanceHolder17631.GetSource(Me)))
+                InstanceHolder513.Clear(TableAccessor.GetNominaInfoTable(InstanceHolder17631.GetSource(Me)))
+                InstanceHolder513.Clear(TableAccessor.GetNominaPrestacionesTable(InstanceHolder17631.GetSource(Me)))
                 EnabledStateSetter.SetEnabled(SharedHolder3125.GetTarget(Me), PrimaryResource.GetConstant(1284456) <> 0)
             Case Else
                 EnabledStateSetter.SetEnabled(SharedHolder3125.GetTarget(Me), PrimaryResource.GetConstant(1284460) <> 0)

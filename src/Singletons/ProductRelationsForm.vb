@@ -31,7 +31,7 @@ Public NotInheritable Class ProductRelationsForm
 
     Public Sub SetSelectedCode(ByVal value As String)
         _selectedCode = value
-        Dim data As New InvoiceData() With {._invoiceTable = Holder2497.GetTable(Sentinel1910.GetDataSource(Me))}
+        Dim data As New InvoiceData() With {._invoiceTable = TableAccessor.GetProductosTable(Sentinel1910.GetDataSource(Me))}
         ' The code is stored even when no row matches; in that case the linked value on the form
         ' keeps its previous content.
         Dim row As DataRow = data.FindRow(_selectedCode)

@@ -102,44 +102,24 @@ Namespace Singletons
         Friend Shared Function GetDocumentsTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Documentos
         End Function
-    End Class
 
-    Friend NotInheritable Class hyn
-        Friend Shared Function gakq(ByVal dataSet As Object) As DataTable
-            Return dataSet.Documentos
-        End Function
-    End Class
-
-    Friend NotInheritable Class IrisRouter
         Friend Shared Function GetDetailsTable(ByVal dataSet As Object) As DataTable
             Return dataSet.DetalleCompras
         End Function
 
-        Friend Shared Function mdbv(ByVal dataSet As Object) As DataTable
-            Return dataSet.DetalleCompras
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder10638
-        Friend Shared Function GetFirst(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetNominaInfoTable(ByVal dataSet As Object) As DataTable
             Return dataSet.RRHH_NominaInfo
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder03421
-        Friend Shared Function GetSecond(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetNominaPrestacionesTable(ByVal dataSet As Object) As DataTable
             Return dataSet.RRHH_NominaPrestaciones
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder2497
-        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetProductosTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Productos
         End Function
-    End Class
 
-    Friend NotInheritable Class OnyxParser
-        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetClientesTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Clientes
         End Function
     End Class
