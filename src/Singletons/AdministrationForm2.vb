@@ -204,7 +204,7 @@ Partial Public NotInheritable Class AdministrationForm2
     ''' </summary>
     Public Function GetOptionValue() As Double
         Dim options As New ReportOptions
-        Return options.ToNumber(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Return options.ToNumber(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
     End Function
 
     Public Sub SetFallbackText(ByVal value As String)
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class AdministrationForm2
 
     Public Function GetDisplayText() As String
         Dim options As New ReportOptions
-        Dim caption As String = options.ToText(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Dim caption As String = options.ToText(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
         ' The fallback text is used only when the parsed caption is empty. IIf evaluates both
         ' arguments and returns Object, so CStr converts the result back to String.
         Return CStr(IIf(caption = "", _fallbackText, caption))
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class AdministrationForm2
 
     Public Function GetOptionText() As String
         Dim options As New ReportOptions
-        Return options.ToCaption(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Return options.ToCaption(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
     End Function
 
     Public Function GetAccessMode() As AccessMode
@@ -235,9 +235,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetAccessMode(ByVal value As AccessMode)
         _accessMode = value
         If value = PrimaryResource.GetConstant(1356432) Then
-            Captions.SetCaption(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3407360))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3407360))
         Else
-            Captions.SetCaption(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3404724))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3404724))
         End If
     End Sub
 
@@ -252,9 +252,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetViewState(ByVal value As ViewState)
         _viewState = value
         If value = ViewState.Default Then
-            Captions.SetCaption(Holder3699.Resolve(Me), SecondaryResource.GetString2(3418544))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem2(Me), SecondaryResource.GetString2(3418544))
         Else
-            Captions.SetCaption(Holder3699.Resolve(Me), SecondaryResource.GetString2(3411939))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem2(Me), SecondaryResource.GetString2(3411939))
         End If
     End Sub
 
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetBarsVisible(ByVal value As Boolean)
         _barsVisible = value
         If _barsVisible Then
-            VisibilitySetter.SetVisibility(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
-            VisibilitySetter.SetVisibility(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem1(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem2(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
         Else
-            VisibilitySetter.SetVisibility(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
-            VisibilitySetter.SetVisibility(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem1(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem2(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
         End If
     End Sub
 
@@ -288,13 +288,13 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetNewRowVisible(ByVal value As Boolean)
         _newRowVisible = value
         If _newRowVisible Then
-            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356452) <> 0)
-            GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356456) <> 0)
-            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1356452) <> 0)
+            GridFlagSetter.Apply(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1356456) <> 0)
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(ScreenMembers.GetGridView1(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
         Else
-            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356464) <> 0)
-            GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356468) <> 0)
-            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1356464) <> 0)
+            GridFlagSetter.Apply(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1356468) <> 0)
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(ScreenMembers.GetGridView1(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
         End If
     End Sub
 

@@ -17,9 +17,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As String)
             _documentNumber = value
-            Captions.SetCaption(SingletonHolder07623.lkvy(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613710), _documentNumber))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613710), _documentNumber))
             If value <> "" Then
-                Captions.SetText(InstanceHolder14414.kqem(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(2865802), _documentNumber))
+                Captions.SetText(ScreenMembers.GetInformacionDocumentoPanel(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -36,23 +36,23 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                 Case 0
                     ' These two calls run only for value zero, before the enabled states are set.
                     ' The other branch has no matching calls.
-                    InstanceHolder513.mgnq(TableAccessor.GetDocumentsTable(Sentinel3538.ljpq(Me)))
-                    InstanceHolder513.mgnq(TableAccessor.GetDetailsTable(Sentinel3538.ljpq(Me)))
-                    EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445020) <> 0)
-                    EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445024) <> 0)
-                    EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445028) <> 0)
-                    EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445032) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445036) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445040) <> 0)
+                    InstanceHolder513.mgnq(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    InstanceHolder513.mgnq(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1445020) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1445024) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetAlmacenLookUpEdit(Me), PrimaryResource.GetConstant(1445028) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1445032) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1445036) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445040) <> 0)
                 Case Else
-                    EnabledStateSetter.SetEnabled(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445044) <> 0)
-                    EnabledStateSetter.SetEnabled(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445048) <> 0)
-                    EnabledStateSetter.SetEnabled(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445052) <> 0)
-                    EnabledStateSetter.SetEnabled(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1445044) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1445048) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetAlmacenLookUpEdit(Me), PrimaryResource.GetConstant(1445052) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1445056) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1445060) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445064) <> 0)
                     If AppSettings.IfNull(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1445068), TidalVessel.mlbn(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
-                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
+                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445084) <> 0)
                     End If
             End Select
         End Set
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
             _price = value
             ' The label is written before RecalculateTotals, so the label already shows the new price
             ' when RecalculateTotals runs.
-            Captions.SetCaption(SingletonHolder06525.lufn(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
+            Captions.SetCaption(ScreenMembers.GetImporteLbl(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613769), _price))
             RecalculateTotals()
         End Set
     End Property
@@ -89,7 +89,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _discount = value
-            Captions.SetCaption(SingletonHolder05325.ludr(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
+            Captions.SetCaption(ScreenMembers.GetDescuentoLbl(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3613822), _discount))
             RecalculateTotals()
         End Set
     End Property

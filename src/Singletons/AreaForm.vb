@@ -56,9 +56,9 @@ Public NotInheritable Class AreaForm
             ' that call throws.
             _editMode = value
             If value Then
-                VisibilitySetter.SetVisible(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244124) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(244124) <> 0)
             Else
-                VisibilitySetter.SetVisible(SingletonHolder2476.GetTarget(Me), PrimaryResource.GetConstant(244128) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(244128) <> 0)
             End If
         End Set
     End Property
@@ -69,7 +69,7 @@ Public NotInheritable Class AreaForm
         End Get
         Set(value As String)
             _searchText = value
-            Captions.SetText(SlateDynamo.GetTarget(Me), value)
+            Captions.SetText(ScreenMembers.GetTextEdit1(Me), value)
         End Set
     End Property
 

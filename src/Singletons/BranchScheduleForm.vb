@@ -20,9 +20,9 @@ Public NotInheritable Class BranchScheduleForm
             ' Stored first, so the getter already returns the new value while jgir runs.
             readOnlyValue = value
             If value Then
-                VisibilitySetter.SetVisible(InstanceHolder39518.mouy(Me), PrimaryResource.GetConstant(1305064) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1305064) <> 0)
             Else
-                VisibilitySetter.SetVisible(InstanceHolder39518.mouy(Me), PrimaryResource.GetConstant(1305068) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1305068) <> 0)
             End If
         End Set
     End Property

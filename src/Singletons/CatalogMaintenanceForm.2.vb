@@ -81,11 +81,11 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
         Set(value As String)
             _documentNumber = value
             ' The number control always shows the new value, even when it is empty.
-            Captions.SetCaption(Sentinel1817.GetNumberControl(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
             ' The caption changes only when the new number differs from the empty string, so an
             ' empty number keeps the previous caption.
             If SentinelPC.CompareText(value, "", PrimaryResource.GetConstant(1827292) <> 0) <> 0 Then
-                Captions.SetText(Sentinel055.GetCaptionTarget(Me), Sentinel0239.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
+                Captions.SetText(ScreenMembers.GetDocumentTypeLabel(Me), Sentinel0239.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -102,24 +102,24 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
                 Case StandardModuleTwo.ModeFlagsThree.Initial
                     ' A new document empties both the documents and details tables of the form's
                     ' data set, discarding any rows still held there.
-                    InstanceHolder513.Clear(TableAccessor.GetDocumentsTable(Sentinel0452.GetDataSet(Me)))
-                    InstanceHolder513.Clear(TableAccessor.GetDetailsTable(Sentinel0452.GetDataSet(Me)))
-                    EnabledStateSetter.SetEnabled(ControlAccessor.GetFirstControl(Me), PrimaryResource.GetConstant(1827296) <> 0)
-                    EnabledStateSetter.SetEnabled(InstanceHolder1785.GetSecondControl(Me), PrimaryResource.GetConstant(1827300) <> 0)
-                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827304) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827308) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827312) <> 0)
+                    InstanceHolder513.Clear(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    InstanceHolder513.Clear(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1827296) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1827300) <> 0)
+                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1827304) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1827308) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioVenta(Me)), PrimaryResource.GetConstant(1827312) <> 0)
                 ' No tables are cleared for the other types, so their loaded rows stay in place.
                 Case Else
-                    EnabledStateSetter.SetEnabled(ControlAccessor.GetFirstControl(Me), PrimaryResource.GetConstant(1827316) <> 0)
-                    EnabledStateSetter.SetEnabled(InstanceHolder1785.GetSecondControl(Me), PrimaryResource.GetConstant(1827320) <> 0)
-                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(SingletonHolder13410.GetView(Me)), PrimaryResource.GetConstant(1827324) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(StateHolder395.GetFirstColumn(Me)), PrimaryResource.GetConstant(1827328) <> 0)
-                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827332) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1827316) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1827320) <> 0)
+                    GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1827324) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1827328) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioVenta(Me)), PrimaryResource.GetConstant(1827332) <> 0)
                     ' IfNull turns a missing setting into an empty string, so an absent setting
                     ' leaves the second column's flag as set just above.
                     If SentinelPC.CompareText(AppSettings.IfNull(Sentinel0536.GetValue(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1827336), TidalVessel.GetKey(PrimaryResource.GetConstant(1827340)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1827344) <> 0)), ""), "", PrimaryResource.GetConstant(1827348) <> 0) <> 0 Then
-                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(SharedHolder416.GetSecondColumn(Me)), PrimaryResource.GetConstant(1827352) <> 0)
+                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioVenta(Me)), PrimaryResource.GetConstant(1827352) <> 0)
                     End If
             End Select
         End Set
@@ -145,7 +145,7 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
             _subtotal = value
             ' The label shows the subtotal as passed in, before any discount is applied by the
             ' recalculation.
-            Captions.SetCaption(Holder0136.GetSubtotalLabel(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613822), _subtotal))
+            Captions.SetCaption(ScreenMembers.GetSubTotalLbl(Me), Sentinel0239.Concat(SecondaryResource.GetString2(3613822), _subtotal))
             RecalculateTotals()
         End Set
     End Property

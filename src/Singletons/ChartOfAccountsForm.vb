@@ -81,9 +81,9 @@ Public NotInheritable Class ChartOfAccountsForm
             ' the call below throws.
             MostrarEstadoFinanciero = value
             If value Then
-                VisibilitySetter.SetVisible(SingletonHolder38021.ldjy(Me), PrimaryResource.GetConstant(1483284) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetColMostrarEstadoFinanciero(Me), PrimaryResource.GetConstant(1483284) <> 0)
             Else
-                VisibilitySetter.SetVisible(SingletonHolder38021.ldjy(Me), PrimaryResource.GetConstant(1483288) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetColMostrarEstadoFinanciero(Me), PrimaryResource.GetConstant(1483288) <> 0)
             End If
         End Set
     End Property
@@ -96,8 +96,8 @@ Public NotInheritable Class ChartOfAccountsForm
             ' The year is assigned before the two calls so they see it; there is no equality
             ' check, so setting the same year repeats both.
             EjercicioActual = value
-            EditValues.SetEditValue(SingletonHolder30019.kybf(Me), EjercicioActual)
-            Captions.SetText(SingletonHolder26821.lcsu(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3660971), EjercicioActual))
+            EditValues.SetEditValue(ScreenMembers.GetEjercicioEdit(Me), EjercicioActual)
+            Captions.SetText(ScreenMembers.GetLabelControl1(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3660971), EjercicioActual))
         End Set
     End Property
 

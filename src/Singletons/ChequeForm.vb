@@ -65,7 +65,7 @@ Public NotInheritable Class ChequeForm
 
     Public Sub SetDocumentKey(value As String)
         documentKey = value
-        Captions.SetCaption(Holder3784.GetTarget(Me), Sentinel0239.Join(SecondaryResource.GetString2(3655199), documentKey))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), Sentinel0239.Join(SecondaryResource.GetString2(3655199), documentKey))
     End Sub
 
     Public Property _NumSuc As String

@@ -53,7 +53,7 @@ Partial Public Class ChequeForm3
     ''' </summary>
     Public Sub SetReference(ByVal value As String)
         _reference = value
-        Captions.SetCaption(EngineGate.GetCaptionTarget(Me), Sentinel0239.ConcatText(SecondaryResource.GetString2(3655199), _reference))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), Sentinel0239.ConcatText(SecondaryResource.GetString2(3655199), _reference))
     End Sub
 
     ''' <summary>

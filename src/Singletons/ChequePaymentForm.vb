@@ -63,11 +63,11 @@ Public Class ChequePaymentForm
     ''' </summary>
     Public Sub ApplyChequeId(ByVal value As Integer)
         _IDCheque = value
-        Captions.SetCaption(SentinelHolder332.Fetch(Me), Sentinel0239.Format(SecondaryResource.GetString2(1513243), value))
+        Captions.SetCaption(ScreenMembers.GetStatus(Me), Sentinel0239.Format(SecondaryResource.GetString2(1513243), value))
     End Sub
 
     Public Function ReadChequeId() As Integer
-        Return SingletonHolder05219.Fetch(Me)
+        Return ScreenMembers.GetIDCheque(Me)
     End Function
 
     Public Property _DefaultNumSuc As Integer = PrimaryResource.GetConstant(578408)

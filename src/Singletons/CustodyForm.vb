@@ -82,11 +82,11 @@ Public NotInheritable Class CustodyForm
         ' The comparison is inclusive, so a limit equal to the constant takes the fixed-text
         ' branch.
         If limit <= PrimaryResource.GetConstant(15364) Then
-            Captions.SetCaption(SingletonHolder33114.jvyr(Me), SecondaryResource.GetString2(53481))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(53481))
             Return
         End If
         ' The limit is inserted into the format string through String.Format.
-        Captions.SetCaption(SingletonHolder33114.jvyr(Me), String.Format(SecondaryResource.GetString2(53550), limit))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), String.Format(SecondaryResource.GetString2(53550), limit))
     End Sub
 
     Private Sub CustodyForm_Load(ByVal sender As Object, ByVal e As EventArgs)

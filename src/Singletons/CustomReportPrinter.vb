@@ -15,7 +15,7 @@ Namespace Singletons
             MyBase.New(report)
             Me.rpt = report
             ' Both fields are filled before any ApplyOption call runs.
-            Me.ps = Sentinel11514.GetPrintingSystem(Me)
+            Me.ps = ReportTools.GetPrintingSystem(Me)
             ' Each setting is read and checked on its own, so any mix of the four options can end
             ' up applied, including none.
             If CobaltPillar.CompareValues(StandardModuleOne.ReadSetting(SecondaryResource.GetString2(460850), SecondaryResource.GetString2(176847), "", PrimaryResource.GetValue(178372), PrimaryResource.GetConstant(178380) <> 0), PrimaryResource.GetConstant(178384) <> 0, PrimaryResource.GetConstant(178388) <> 0) Then

@@ -52,10 +52,10 @@ Partial Public NotInheritable Class LoanMaintenanceForm
             ' value whichever branch runs.
             _isEditable = value
             If value Then
-                VisibilitySetter.SetVisible(InstanceHolder2083.GetTarget(Me), PrimaryResource.GetConstant(1247260) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1247260) <> 0)
                 Return
             End If
-            VisibilitySetter.SetVisible(InstanceHolder2083.GetTarget(Me), PrimaryResource.GetConstant(1247264) <> 0)
+            VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1247264) <> 0)
         End Set
     End Property
 

@@ -81,8 +81,8 @@ Public Sub SetCurrentNumSuc(ByVal value As Integer)
     If _CurrentNumSuc <> GetDefaultNumSuc() Then
         ' The value from GetNumber is stored only when it is above the threshold constant.
         ' Otherwise the earlier stored entry stays.
-        If SingletonHolder12534.GetNumber(Me) > PrimaryResource.GetConstant(1120364) Then
-            SingletonHolder13335.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70811), SingletonHolder12534.GetNumber(Me))
+        If ScreenMembers.GetLastNumSuc(Me) > PrimaryResource.GetConstant(1120364) Then
+            SingletonHolder13335.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70811), ScreenMembers.GetLastNumSuc(Me))
         End If
         SingletonHolder13335.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70543), _CurrentNumSuc)
         RefreshSucursal()

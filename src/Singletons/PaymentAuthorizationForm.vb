@@ -8,7 +8,7 @@ Public Class PaymentAuthorizationForm
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
-        Dim P = Sentinel1525.GetSource(Me)
+        Dim P = ScreenMembers.GetStatusA(Me)
         _Parent = New HistoryTracker(P)
 
         ' _Parent is already built by the time the Load handler runs.

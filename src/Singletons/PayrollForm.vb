@@ -113,7 +113,7 @@ Public Class PayrollForm
     ''' </summary>
     Public Sub SetTextoNota(ByVal value As String)
         _Nota = value
-        EditValues.SetEditValue(InstanceHolder29627.GetNotaEditor(Me), _Nota)
+        EditValues.SetEditValue(ScreenMembers.GetCategoria1TextEdit(Me), _Nota)
     End Sub
 
     Public Function GetEstadoNomina() As StandardModuleTwo.ModeFlagsThree
@@ -129,11 +129,11 @@ Public Class PayrollForm
         ' Only Initial (none) clears the two lists; every other state takes the same Else branch.
         Select Case value
             Case StandardModuleTwo.ModeFlagsThree.Initial
-                InstanceHolder513.Clear(TableAccessor.GetNominaInfoTable(InstanceHolder17631.GetSource(Me)))
-                InstanceHolder513.Clear(TableAccessor.GetNominaPrestacionesTable(InstanceHolder17631.GetSource(Me)))
-                EnabledStateSetter.SetEnabled(SharedHolder3125.GetTarget(Me), PrimaryResource.GetConstant(1284456) <> 0)
+                InstanceHolder513.Clear(TableAccessor.GetNominaInfoTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
+                InstanceHolder513.Clear(TableAccessor.GetNominaPrestacionesTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
+                EnabledStateSetter.SetEnabled(ScreenMembers.GetDataLayoutControl1(Me), PrimaryResource.GetConstant(1284456) <> 0)
             Case Else
-                EnabledStateSetter.SetEnabled(SharedHolder3125.GetTarget(Me), PrimaryResource.GetConstant(1284460) <> 0)
+                EnabledStateSetter.SetEnabled(ScreenMembers.GetDataLayoutControl1(Me), PrimaryResource.GetConstant(1284460) <> 0)
         End Select
     End Sub
 

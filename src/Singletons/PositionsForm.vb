@@ -46,12 +46,12 @@ Public NotInheritable Class PositionsForm
             ' value.
             editMode = value
             If value Then
-                VisibilitySetter.SetVisible(HollowPool.GetTarget(Me), PrimaryResource.GetConstant(1248972) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1248972) <> 0)
                 ' Return stops the False-branch call from also running, so SetFlag is called once
                 ' per set.
                 Return
             End If
-            VisibilitySetter.SetVisible(HollowPool.GetTarget(Me), PrimaryResource.GetConstant(1248976) <> 0)
+            VisibilitySetter.SetVisible(ScreenMembers.GetRibbonControl(Me), PrimaryResource.GetConstant(1248976) <> 0)
         End Set
     End Property
 

@@ -31,12 +31,12 @@ Public NotInheritable Class ProductRelationsForm
 
     Public Sub SetSelectedCode(ByVal value As String)
         _selectedCode = value
-        Dim data As New InvoiceData() With {._invoiceTable = TableAccessor.GetProductosTable(Sentinel1910.GetDataSource(Me))}
+        Dim data As New InvoiceData() With {._invoiceTable = TableAccessor.GetProductosTable(ScreenMembers.GetSYSAVIA(Me))}
         ' The code is stored even when no row matches; in that case the linked value on the form
         ' keeps its previous content.
         Dim row As DataRow = data.FindRow(_selectedCode)
         If row IsNot Nothing Then
-            Captions.SetCaption(InstanceHolder25229.GetTarget(Me), AppSettings.Concat(Sentinel0536.Unwrap(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), AppSettings.Concat(Sentinel0536.Unwrap(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
         End If
     End Sub
 

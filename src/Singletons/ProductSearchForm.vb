@@ -34,7 +34,7 @@ Partial Public NotInheritable Class ProductSearchForm
         End Get
         Set(value As String)
             _title = value
-            Captions.SetText(Sentinel582.GetHeader(Me), value)
+            Captions.SetText(ScreenMembers.GetGroupControl1(Me), value)
         End Set
     End Property
 
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ProductSearchForm
             _searchMode = value
             ' The field initializer bypasses this setter, so the status caption is only written
             ' once SearchMode is assigned.
-            Captions.SetCaption(SharedHolder1465.GetStatusItem(Me), Sentinel0239.Combine(SecondaryResource.GetString2(209691), value))
+            Captions.SetCaption(ScreenMembers.GetStatus(Me), Sentinel0239.Combine(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 

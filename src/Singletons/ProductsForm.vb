@@ -111,9 +111,9 @@ Partial Class ProductsForm
         Set(value As Boolean)
             _filtersVisible = value
             If value Then
-                VisibilitySetter.SetVisible(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434244) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetPanelControl1(Me), PrimaryResource.GetConstant(1434244) <> 0)
             Else
-                VisibilitySetter.SetVisible(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434248) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetPanelControl1(Me), PrimaryResource.GetConstant(1434248) <> 0)
             End If
         End Set
     End Property
@@ -143,7 +143,7 @@ Partial Class ProductsForm
         End Get
         Set(value As String)
             _statusText = value
-            Captions.SetText(SingletonHolder28925.GetTarget(Me), value)
+            Captions.SetText(ScreenMembers.GetLabelControl1(Me), value)
         End Set
     End Property
 
@@ -158,7 +158,7 @@ Partial Class ProductsForm
         End Get
         Set(value As Integer)
             _maxRows = value
-            Captions.SetCaption(StaticHolder313.GetTarget(Me), Sentinel0239.Format(SecondaryResource.GetString2(209691), value))
+            Captions.SetCaption(ScreenMembers.GetStatus(Me), Sentinel0239.Format(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 

@@ -25,7 +25,7 @@ Public NotInheritable Class RelationsForm
     Public Sub SetRelationKey(ByVal value As String)
         _relationKey = value
         ' The new value is passed on as soon as it is stored, not deferred to load.
-        Captions.SetCaption(ContextProvider.gyak(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3936672), value))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), Sentinel0239.ftgt(SecondaryResource.GetString2(3936672), value))
     End Sub
 
 

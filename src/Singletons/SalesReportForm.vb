@@ -49,10 +49,10 @@ Public NotInheritable Class SalesReportForm
     Public Sub SetTracing(value As Boolean)
         inscrito_en_registro_de_informes = value
         If value Then
-            Captions.SetCaption(SingletonHolder11933.gndv(Me), SecondaryResource.GetString2(3407360))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3407360))
             Return
         End If
-        Captions.SetCaption(SingletonHolder11933.gndv(Me), SecondaryResource.GetString2(3404724))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3404724))
     End Sub
 
 

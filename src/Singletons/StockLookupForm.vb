@@ -34,11 +34,11 @@ Partial Public NotInheritable Class StockLookupForm
     End Sub
 
     Public Sub SetTitle(value As String)
-        EditValues.SetEditValue(InstanceHolder07118.GetCaptionTarget(Me), value)
+        EditValues.SetEditValue(ScreenMembers.GetTextEdit1(Me), value)
     End Sub
 
     Public Function GetTitle() As String
-        Return InstanceHolder20334.ToText(EditValues.GetEditValue(InstanceHolder07118.GetCaptionTarget(Me)))
+        Return InstanceHolder20334.ToText(EditValues.GetEditValue(ScreenMembers.GetTextEdit1(Me)))
     End Function
 
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean

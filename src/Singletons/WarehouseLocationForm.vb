@@ -42,7 +42,7 @@ Public NotInheritable Class WarehouseLocationForm
         _parent = Value
         ' Every call also writes the text to the destination resolved for this form, even when the
         ' text is unchanged.
-        Captions.SetText(SharedRef290.ObtenerDestino(Me), Value)
+        Captions.SetText(ScreenMembers.GetDockPanel1(Me), Value)
     End Sub
 
     Public Sub New()

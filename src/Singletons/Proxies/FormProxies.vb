@@ -1,8 +1,8 @@
 ' One-line helpers that the screens call to reach their own controls and data and to set one
 ' property of them. Each forwards one plain member access, late bound because the screens and the
-' DevExpress stand-in hand them in as their own types. The first commit names none of the
-' members that a Resolve/GetTarget helper reads: each reads the screen's member that the setter
-' it feeds and the screen's fields fit (see the issue notes).
+' DevExpress stand-in hand them in as their own types. Which member each ScreenMembers reader
+' reads is not known: each reads the screen's member that the setter it feeds and the screen's
+' fields fit.
 Imports System.Reflection
 
 Namespace Singletons
@@ -138,343 +138,145 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel0452
-        Friend Shared Function GetDataSet(ByVal form As Object) As Object
+    Friend NotInheritable Class ScreenMembers
+        Friend Shared Function GetSYSAVIA(ByVal form As Object) As Object
             Return FormMember.Read(form, "SYSAVIA")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel3538
-        Friend Shared Function ljpq(ByVal form As Object) As Object
-            Return FormMember.Read(form, "SysaVia")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Sentinel1910
-        Friend Shared Function GetDataSource(ByVal form As Object) As Object
-            Return FormMember.Read(form, "SYSAVIA")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder17631
-        Friend Shared Function GetSource(ByVal form As Object) As Object
+        Friend Shared Function GetSYSAVIA_RRHH(ByVal form As Object) As Object
             Return FormMember.Read(form, "SYSAVIA_RRHH")
         End Function
-    End Class
 
-    Friend NotInheritable Class ControlAccessor
-        Friend Shared Function GetFirstControl(ByVal form As Object) As Object
+        Friend Shared Function GetNumSucLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "NumSucLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder24325
-        Friend Shared Function lvgw(ByVal form As Object) As Object
-            Return FormMember.Read(form, "NumSucLookUpEdit")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder1785
-        Friend Shared Function GetSecondControl(ByVal form As Object) As Object
+        Friend Shared Function GetTipoMovimientoLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder05719
-        Friend Shared Function lpnm(ByVal form As Object) As Object
-            Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder0254
-        Friend Shared Function hrpo(ByVal form As Object) As Object
+        Friend Shared Function GetAlmacenLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "AlmacenLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder28423
-        Friend Shared Function lmbs(ByVal form As Object) As Object
+        Friend Shared Function GetGridControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GridControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedHolder2292
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "GridControl1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedHolder3125
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetDataLayoutControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "DataLayoutControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder13410
-        Friend Shared Function GetView(ByVal form As Object) As Object
+        Friend Shared Function GetGridView1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GridView1")
         End Function
-    End Class
 
-    Friend NotInheritable Class Singleton0812
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "GridView1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder2476
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetRibbonControl(ByVal form As Object) As Object
             Return FormMember.Read(form, "RibbonControl")
         End Function
-    End Class
 
-    Friend NotInheritable Class HollowPool
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder2083
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder39518
-        Friend Shared Function mouy(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder3562
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetPanelControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "PanelControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder38021
-        Friend Shared Function ldjy(ByVal form As Object) As Object
+        Friend Shared Function GetColMostrarEstadoFinanciero(ByVal form As Object) As Object
             Return FormMember.Read(form, "colMostrarEstadoFinanciero")
         End Function
-    End Class
 
-    Friend NotInheritable Class StateHolder395
-        Friend Shared Function GetFirstColumn(ByVal form As Object) As Object
+        Friend Shared Function GetColCantidad(ByVal form As Object) As Object
             Return FormMember.Read(form, "colCantidad")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder13819
-        Friend Shared Function lnqt(ByVal form As Object) As Object
-            Return FormMember.Read(form, "colCantidad")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedHolder416
-        Friend Shared Function GetSecondColumn(ByVal form As Object) As Object
+        Friend Shared Function GetColPrecioVenta(ByVal form As Object) As Object
             Return FormMember.Read(form, "colPrecioVenta")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder22517
-        Friend Shared Function ldze(ByVal form As Object) As Object
+        Friend Shared Function GetColPrecioCosto(ByVal form As Object) As Object
             Return FormMember.Read(form, "colPrecioCosto")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel1817
-        Friend Shared Function GetNumberControl(ByVal form As Object) As Object
+        Friend Shared Function GetBarStaticItem1(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarStaticItem1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder07623
-        Friend Shared Function lkvy(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder3784
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class EngineGate
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder33114
-        Friend Shared Function jvyr(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder11933
-        Friend Shared Function gndv(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class ContextProvider
-        Friend Shared Function gyak(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder25229
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder05211
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder3699
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarStaticItem2(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarStaticItem2")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedInstanceHolder1004
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarSubItem1(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarSubItem1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder345
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarSubItem2(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarSubItem2")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder20912
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarEditItem4(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarEditItem4")
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder0136
-        Friend Shared Function GetSubtotalLabel(ByVal form As Object) As Object
+        Friend Shared Function GetSubTotalLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "SubTotalLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder06525
-        Friend Shared Function lufn(ByVal form As Object) As Object
+        Friend Shared Function GetImporteLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "ImporteLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder05325
-        Friend Shared Function ludr(ByVal form As Object) As Object
+        Friend Shared Function GetDescuentoLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "DescuentoLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class StaticHolder313
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetStatus(ByVal form As Object) As Object
             Return FormMember.Read(form, "Status")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedHolder1465
-        Friend Shared Function GetStatusItem(ByVal form As Object) As Object
-            Return FormMember.Read(form, "Status")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SentinelHolder332
-        Friend Shared Function Fetch(ByVal form As Object) As Object
-            Return FormMember.Read(form, "Status")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Sentinel1525
-        Friend Shared Function GetSource(ByVal form As Object) As DevExpress.XtraBars.BarEditItem
+        Friend Shared Function GetStatusA(ByVal form As Object) As DevExpress.XtraBars.BarEditItem
             Return CType(FormMember.Read(form, "StatusA"), DevExpress.XtraBars.BarEditItem)
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel055
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
+        Friend Shared Function GetDocumentTypeLabel(ByVal form As Object) As Object
             Return FormMember.Read(form, "documentTypeLabel")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder14414
-        Friend Shared Function kqem(ByVal form As Object) As Object
+        Friend Shared Function GetInformacionDocumentoPanel(ByVal form As Object) As Object
             Return FormMember.Read(form, "InformacionDocumentoPanel")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel582
-        Friend Shared Function GetHeader(ByVal form As Object) As Object
+        Friend Shared Function GetGroupControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GroupControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder28925
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetLabelControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "LabelControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder26821
-        Friend Shared Function lcsu(ByVal form As Object) As Object
-            Return FormMember.Read(form, "LabelControl1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SlateDynamo
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetTextEdit1(ByVal form As Object) As Object
             Return FormMember.Read(form, "TextEdit1")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder07118
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "TextEdit1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedRef290
-        Friend Shared Function ObtenerDestino(ByVal form As Object) As Object
+        Friend Shared Function GetDockPanel1(ByVal form As Object) As Object
             Return FormMember.Read(form, "DockPanel1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder30019
-        Friend Shared Function kybf(ByVal form As Object) As Object
+        Friend Shared Function GetEjercicioEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "EjercicioEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder29627
-        Friend Shared Function GetNotaEditor(ByVal form As Object) As Object
+        Friend Shared Function GetCategoria1TextEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "Categoria1TextEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder05219
-        Friend Shared Function Fetch(ByVal form As Object) As Integer
+        Friend Shared Function GetIDCheque(ByVal form As Object) As Integer
             Return FormMember.Read(form, "_IDCheque")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder12534
-        Friend Shared Function GetNumber(ByVal form As Object) As Integer
+        Friend Shared Function GetLastNumSuc(ByVal form As Object) As Integer
             Return FormMember.Read(form, "_LastNumSuc")
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel11514
+    Friend NotInheritable Class ReportTools
         Friend Shared Function GetPrintingSystem(ByVal tool As Object) As Object
             Return tool.PrintingSystem
         End Function
