@@ -8,7 +8,7 @@ Public Class CashCutForm
     Dim _Localizer As Localizer
 
     Public Sub New()
-        SingletonHolder34331.ApplyText(Me, PrimaryResource.GetConstant(1091852))
+        ScreenSettings.SetIDCorte(Me, PrimaryResource.GetConstant(1091852))
         InitializeComponent()
         ' Handlers are attached only after InitializeComponent, because the bar items and views
         ' are Nothing until then and AddHandler on them would throw.

@@ -23,9 +23,9 @@ Partial Class CatalogMaintenanceForm
         TotalAmount = PrimaryResource.GetDecimalConstant(1835256)
         _extraText = ""
         LineCount = PrimaryResource.GetConstant(1835264)
-        Sentinel32614.ApplyValue(Me, PrimaryResource.GetConstant(1835268))
-        InstanceHolder27824.ApplyTable(Me, New System.Collections.Hashtable())
-        SharedHolder0572.ApplyOption(Me, PrimaryResource.GetConstant(1835272))
+        ScreenSettings.SetOnLoadFuncion(Me, PrimaryResource.GetConstant(1835268))
+        ScreenSettings.SetCamposValidarDocumentos(Me, New System.Collections.Hashtable())
+        ScreenSettings.SetTipoMovimientoNuevo(Me, PrimaryResource.GetConstant(1835272))
         _lookupTable = New System.Collections.Hashtable()
         InitializeComponent()
     End Sub

@@ -20,12 +20,12 @@ Public NotInheritable Class ChequeForm
     Sub New()
         ' These calls and the FormContext below run before InitializeComponent, so no designer
         ' control exists yet when they receive Me.
-        Sentinel2685.Apply(Me, "")
-        SentinelAA.Apply(Me, "")
+        ScreenSettings.SetNumSuc(Me, "")
+        ScreenSettings.SetRFCProveedor(Me, "")
         FormTagSetter.Apply(Me, "")
-        InstanceHolder682.Apply(Me, PrimaryResource.GetValue(1477008))
-        Holder3605.Apply(Me, "")
-        SingletonHolder2114.Apply(Me, SingletonHolder06230.CachedRow)
+        ScreenSettings.SetImporteTotal(Me, PrimaryResource.GetValue(1477008))
+        ScreenSettings.SetConcepto(Me, "")
+        ScreenSettings.SetDrCliente(Me, SingletonHolder06230.CachedRow)
         printProcedure = New FormContext(Me)
 
         ' Llamada necesaria para el diseñador.

@@ -34,10 +34,10 @@ Partial Public NotInheritable Class SyncManager
         SetupHelper.Apply(SecondaryResource.GetString2(385647))
     End Sub
     Public Sub New()
-        Sentinel199.Apply(Me, PrimaryResource.GetConstant(156812) <> 0)
+        ScreenSettings.SetIsActivo(Me, PrimaryResource.GetConstant(156812) <> 0)
         ' CType does not validate enum values, so an integer other than 1 or 99 yields an unnamed
         ' SyncModel.
-        Holder1377.Apply(Me, CType(PrimaryResource.GetConstant(156816), SyncModel))
+        ScreenSettings.SetModelo(Me, CType(PrimaryResource.GetConstant(156816), SyncModel))
         ValueHelper.Apply(Me, PrimaryResource.GetConstant(156820))
         FlagHelper.Apply(Me, PrimaryResource.GetConstant(156824) <> 0)
         Initialize()

@@ -3,7 +3,7 @@ Partial Public NotInheritable Class EventManagementForm
 
     Public Sub New()
         ' Runs before InitializeComponent, so no designer controls exist yet.
-        Sentinel1274.Apply(Me, PrimaryResource.GetConstant(236940))
+        ScreenSettings.SetIDEvento(Me, PrimaryResource.GetConstant(236940))
         InitializeComponent()
     End Sub
 

@@ -13,19 +13,19 @@ Namespace Singletons
         ''' must allow either one to be unset.
         ''' </summary>
         Public Sub New(ByVal e As DevExpress.XtraBars.BarEditItem)
-            SelfHolder252.Initialize(Me, "")
+            ScreenSettings.SetLogHistorial(Me, "")
             ' Starts empty so GetText returns an empty string, not Nothing, before any text is
             ' set.
             Me.textValue = ""
-            SingletonHolder29919.Assign(Me, PrimaryResource.GetConstant(314784))
+            ScreenSettings.SetMaxLength(Me, PrimaryResource.GetConstant(314784))
             Me.editItem = e
             AddHandler Me.editItem.ItemClick, AddressOf Me.Item_ItemClick
         End Sub
 
         Public Sub New(ByVal e As DevExpress.XtraBars.BarStaticItem)
-            SelfHolder252.Initialize(Me, "")
+            ScreenSettings.SetLogHistorial(Me, "")
             Me.textValue = ""
-            SingletonHolder29919.Assign(Me, PrimaryResource.GetConstant(314788))
+            ScreenSettings.SetMaxLength(Me, PrimaryResource.GetConstant(314788))
             Me.staticItem = e
             AddHandler Me.staticItem.ItemClick, AddressOf Me.Item_ItemClick
         End Sub

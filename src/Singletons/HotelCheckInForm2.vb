@@ -31,7 +31,7 @@ Public Class HotelCheckInForm2
     Public Sub New()
         ' Runs before InitializeComponent, so every designer field is still Nothing when this is
         ' called.
-        SelfInstanceHolder406.Configure(Me, SecondaryResource.GetString2(2945336))
+        ScreenSettings.SetIDProducto_IMP_Hospedaje(Me, SecondaryResource.GetString2(2945336))
         InitializeComponent()
 
         ' Handlers are attached here instead of with Handles clauses, so each fires once per

@@ -7,8 +7,8 @@ Namespace Singletons
         Public Property NombreTabla As String
         Public Property LayoutName As String
         Public Sub New()
-            Holder32110.Assign(Me, SecondaryResource.GetString2(463115))
-            OnyxVessel2.Assign(Me, SecondaryResource.GetString2(463115))
+            ScreenSettings.SetNombreTabla(Me, SecondaryResource.GetString2(463115))
+            ScreenSettings.SetLayoutName(Me, SecondaryResource.GetString2(463115))
             _TotalRegistros = New System.Data.DataSet
             ' Runs after both Assign calls. The table is created under one name and then looked up
             ' by that name for each column, so PropertyAccessor.GetValue must return the same

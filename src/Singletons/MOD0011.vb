@@ -82,9 +82,9 @@ Public Sub SetCurrentNumSuc(ByVal value As Integer)
         ' The value from GetNumber is stored only when it is above the threshold constant.
         ' Otherwise the earlier stored entry stays.
         If ScreenMembers.GetLastNumSuc(Me) > PrimaryResource.GetConstant(1120364) Then
-            SingletonHolder13335.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70811), ScreenMembers.GetLastNumSuc(Me))
+            ScreenSettings.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70811), ScreenMembers.GetLastNumSuc(Me))
         End If
-        SingletonHolder13335.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70543), _CurrentNumSuc)
+        ScreenSettings.SetEntry(GetSettingsStore(), SecondaryResource.GetString2(70543), _CurrentNumSuc)
         RefreshSucursal()
         Dim historial As HistoryTracker = _Historial
         Dim text As String = Localizer.Translate(SecondaryResource.GetString2(2852600), SecondaryResource.GetString2(2852621))

@@ -6,7 +6,7 @@ Public NotInheritable Class ProductRelationsForm
     Public Sub New()
         ' Runs before InitializeComponent, so the designer controls do not exist yet at this
         ' point.
-        InstanceHolder10434.Apply(Me, PrimaryResource.GetConstant(250364))
+        ScreenSettings.SetIDCliente(Me, PrimaryResource.GetConstant(250364))
         InitializeComponent()
         ' Handlers are attached after InitializeComponent because the bar items and GridView1 are
         ' created there; attaching earlier would fail on Nothing.

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class PurchaseInvoiceForm
     ''' </summary>
     Public Sub New()
         Me.Text = ""
-        SingletonHolder10637.Apply(Me, PrimaryResource.GetConstant(106920))
+        ScreenSettings.SetTipoMovimiento(Me, PrimaryResource.GetConstant(106920))
         InitializeComponent()
         ' This must come after InitializeComponent, because the WithEvents fields stay Nothing
         ' until it creates the controls, and AddHandler on them would throw. Each handler is added

@@ -9,7 +9,7 @@ Public NotInheritable Class StampedPayrollForm
     Private isLayoutMenu As Boolean
 
     Public Sub New()
-        SingletonHolder30732.ApplyFormSetting(Me, PrimaryResource.GetConstant(1288352))
+        ScreenSettings.SetIDNomina(Me, PrimaryResource.GetConstant(1288352))
         isLayoutMenu = PrimaryResource.GetConstant(1288356) <> 0
 
         InitializeComponent()

@@ -295,33 +295,89 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SingletonHolder10637
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+    Friend NotInheritable Class ScreenSettings
+        Friend Shared Sub SetTipoMovimiento(ByVal form As Object, ByVal value As Integer)
             form.TipoMovimiento = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel1274
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDEvento(ByVal form As Object, ByVal value As Integer)
             form.IDEvento = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder30732
-        Friend Shared Sub ApplyFormSetting(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDNomina(ByVal form As Object, ByVal value As Integer)
             form.IDNomina = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder34331
-        Friend Shared Sub ApplyText(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDCorte(ByVal form As Object, ByVal value As Integer)
             form.IDCorte = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder10434
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDCliente(ByVal form As Object, ByVal value As Integer)
             form.IDCliente = value
+        End Sub
+
+        Friend Shared Sub SetIDProducto_IMP_Hospedaje(ByVal form As Object, ByVal value As String)
+            form.IDProducto_IMP_Hospedaje = value
+        End Sub
+
+        Friend Shared Sub SetNumSuc(ByVal form As Object, ByVal value As String)
+            form._NumSuc = value
+        End Sub
+
+        Friend Shared Sub SetRFCProveedor(ByVal form As Object, ByVal value As String)
+            form._RFCProveedor = value
+        End Sub
+
+        Friend Shared Sub SetImporteTotal(ByVal form As Object, ByVal value As Object)
+            form._ImporteTotal = value
+        End Sub
+
+        Friend Shared Sub SetConcepto(ByVal form As Object, ByVal value As String)
+            form._Concepto = value
+        End Sub
+
+        Friend Shared Sub SetDrCliente(ByVal form As Object, ByVal value As DataRow)
+            form.drCliente = value
+        End Sub
+
+        Friend Shared Sub SetIsActivo(ByVal target As Object, ByVal value As Boolean)
+            target.IsActivo = value
+        End Sub
+
+        Friend Shared Sub SetModelo(ByVal target As Object, ByVal value As Object)
+            target.Modelo = value
+        End Sub
+
+        Friend Shared Sub SetLogHistorial(ByVal tracker As Object, ByVal value As String)
+            tracker.LogHistorial = value
+        End Sub
+
+        Friend Shared Sub SetMaxLength(ByVal tracker As Object, ByVal value As Integer)
+            tracker.MaxLength = value
+        End Sub
+
+        Friend Shared Sub SetNombreTabla(ByVal layout As Object, ByVal value As String)
+            layout.NombreTabla = value
+        End Sub
+
+        Friend Shared Sub SetLayoutName(ByVal layout As Object, ByVal value As String)
+            layout.LayoutName = value
+        End Sub
+
+        Friend Shared Sub SetEntry(ByVal store As Object, ByVal key As String, ByVal value As Object)
+            store(key) = value
+        End Sub
+
+        Friend Shared Sub SetOnLoadFuncion(ByVal form As Object, ByVal value As Integer)
+            form._OnLoadFuncion = value
+        End Sub
+
+        Friend Shared Sub SetCamposValidarDocumentos(ByVal form As Object, ByVal value As Hashtable)
+            form.CamposValidarDocumentos = value
+        End Sub
+
+        Friend Shared Sub SetTipoMovimientoNuevo(ByVal form As Object, ByVal value As Integer)
+            form.TipoMovimientoNuevo = value
         End Sub
     End Class
 
@@ -343,57 +399,9 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SelfInstanceHolder406
-        Friend Shared Sub Configure(ByVal form As Object, ByVal value As String)
-            form.IDProducto_IMP_Hospedaje = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel2685
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._NumSuc = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SentinelAA
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._RFCProveedor = value
-        End Sub
-    End Class
-
     Friend NotInheritable Class FormTagSetter
         Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
             form._ProveedorName = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder682
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Object)
-            form._ImporteTotal = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder3605
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._Concepto = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder2114
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As DataRow)
-            form.drCliente = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel199
-        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Boolean)
-            target.IsActivo = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder1377
-        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Object)
-            target.Modelo = value
         End Sub
     End Class
 
@@ -406,54 +414,6 @@ Namespace Singletons
     Friend NotInheritable Class FlagHelper
         Friend Shared Sub Apply(ByVal target As Object, ByVal value As Boolean)
             target.BorrarLogsDispositivo = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SelfHolder252
-        Friend Shared Sub Initialize(ByVal tracker As Object, ByVal value As String)
-            tracker.LogHistorial = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder29919
-        Friend Shared Sub Assign(ByVal tracker As Object, ByVal value As Integer)
-            tracker.MaxLength = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder32110
-        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
-            layout.NombreTabla = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class OnyxVessel2
-        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
-            layout.LayoutName = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder13335
-        Friend Shared Sub SetEntry(ByVal store As Object, ByVal key As String, ByVal value As Object)
-            store(key) = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel32614
-        Friend Shared Sub ApplyValue(ByVal form As Object, ByVal value As Integer)
-            form._OnLoadFuncion = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder27824
-        Friend Shared Sub ApplyTable(ByVal form As Object, ByVal value As Hashtable)
-            form.CamposValidarDocumentos = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedHolder0572
-        Friend Shared Sub ApplyOption(ByVal form As Object, ByVal value As Integer)
-            form.TipoMovimientoNuevo = value
         End Sub
     End Class
 
