@@ -116,9 +116,9 @@ Partial Public NotInheritable Class AdministrationForm2
 
         ' Load and the ready handler fire only after the constructor returns, so they see both the
         ' loaded and the simplified state.
-        Marker262.AttachHandler(Me, New EventHandler(AddressOf AdministrationForm2_Load))
+        FormEvents.AttachLoad(Me, New EventHandler(AddressOf AdministrationForm2_Load))
         AddHandler Me.FormClosing, AddressOf AdministrationForm2_FormClosing
-        InstanceHolder31819.Attach(Me, New EventHandler(AddressOf AdministrationForm2_FormReady))
+        FormEvents.AttachShown(Me, New EventHandler(AddressOf AdministrationForm2_FormReady))
 
         AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
         AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
@@ -132,19 +132,19 @@ Partial Public NotInheritable Class AdministrationForm2
         AddHandler BarButtonItem11.ItemClick, AddressOf BarButtonItem11_ItemClick
         AddHandler BarButtonItem12.ItemClick, AddressOf BarButtonItem12_ItemClick
         AddHandler BarButtonItem13.ItemClick, AddressOf BarButtonItem13_ItemClick
-        SharedInstanceHolder3163.Attach(BarEditItem4, New EventHandler(AddressOf BarEditItem4_Changed))
-        SingletonHolder04424.Attach(BarEditItem4, New DevExpress.XtraBars.ItemClickEventHandler(AddressOf BarEditItem4_ItemAction))
+        FormEvents.AttachEditValueChanged(BarEditItem4, New EventHandler(AddressOf BarEditItem4_Changed))
+        FormEvents.AttachItemDoubleClick(BarEditItem4, New DevExpress.XtraBars.ItemClickEventHandler(AddressOf BarEditItem4_ItemAction))
         AddHandler BarEditItem4.ItemClick, AddressOf BarEditItem4_ItemClick
         AddHandler BarButtonItem14.ItemClick, AddressOf BarButtonItem14_ItemClick
-        InstanceHolder38621.Attach(GridView1, New EventHandler(AddressOf GridView1_Changed))
+        FormEvents.AttachColumnFilterChanged(GridView1, New EventHandler(AddressOf GridView1_Changed))
         AddHandler GridView1.FocusedColumnChanged, AddressOf GridView1_FocusedColumnChanged
-        SingletonHolder2009.AttachGridViewHandler(GridView1, New EventHandler(AddressOf GridView1_Updated))
+        FormEvents.AttachDataSourceChanged(GridView1, New EventHandler(AddressOf GridView1_Updated))
         AddHandler BarButtonItem15.ItemClick, AddressOf BarButtonItem15_ItemClick
         AddHandler BarButtonItem16.ItemClick, AddressOf BarButtonItem16_ItemClick
         AddHandler BarButtonItem18.ItemClick, AddressOf BarButtonItem18_ItemClick
         AddHandler BarButtonItem19.ItemClick, AddressOf BarButtonItem19_ItemClick
         AddHandler BarButtonItem21.ItemClick, AddressOf BarButtonItem21_ItemClick
-        SharedInstanceHolder3952.Attach(RibbonControl1, New EventHandler(AddressOf RibbonControl1_Changed))
+        FormEvents.AttachSelectedPageChanged(RibbonControl1, New EventHandler(AddressOf RibbonControl1_Changed))
         AddHandler BarButtonItem23.ItemClick, AddressOf BarButtonItem23_ItemClick
         AddHandler BarButtonItem24.ItemClick, AddressOf BarButtonItem24_ItemClick
         AddHandler BarButtonItem25.ItemClick, AddressOf BarButtonItem25_ItemClick
@@ -156,14 +156,14 @@ Partial Public NotInheritable Class AdministrationForm2
         AddHandler BarButtonItem30.ItemClick, AddressOf BarButtonItem30_ItemClick
         AddHandler BarButtonItem31.ItemClick, AddressOf BarButtonItem31_ItemClick
         AddHandler BarButtonItem32.ItemClick, AddressOf BarButtonItem32_ItemClick
-        Sentinel37310.Attach(RepositoryItemButtonEdit1, New DevExpress.XtraEditors.Controls.ButtonPressedEventHandler(AddressOf RepositoryItemButtonEdit1_ButtonPressed))
+        FormEvents.AttachButtonPressed(RepositoryItemButtonEdit1, New DevExpress.XtraEditors.Controls.ButtonPressedEventHandler(AddressOf RepositoryItemButtonEdit1_ButtonPressed))
         AddHandler BarButtonItem34.ItemClick, AddressOf BarButtonItem34_ItemClick
         AddHandler BarButtonItem35.ItemClick, AddressOf BarButtonItem35_ItemClick
         AddHandler BarButtonItem36.ItemClick, AddressOf BarButtonItem36_ItemClick
         AddHandler BarButtonItem37.ItemClick, AddressOf BarButtonItem37_ItemClick
         AddHandler BarButtonItem38.ItemClick, AddressOf BarButtonItem38_ItemClick
         AddHandler BarButtonItem39.ItemClick, AddressOf BarButtonItem39_ItemClick
-        SingletonHolder10423.Attach(RepositorySeleccionado, New EventHandler(AddressOf RepositorySeleccionado_Changed))
+        FormEvents.AttachEditValueChanged(RepositorySeleccionado, New EventHandler(AddressOf RepositorySeleccionado_Changed))
         AddHandler SelectAllBtn.ItemClick, AddressOf SelectAllBtn_ItemClick
         AddHandler BarButtonItem40.ItemClick, AddressOf BarButtonItem40_ItemClick
         AddHandler BarButtonItem41.ItemClick, AddressOf BarButtonItem41_ItemClick

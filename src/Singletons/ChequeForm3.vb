@@ -24,12 +24,12 @@ Partial Public Class ChequeForm3
 
     Public Sub New()
         InitializeComponent()
-        Marker262.AttachHandler(Me, New EventHandler(AddressOf OnFormEvent1))
-        Sentinel323.AttachFormHandler(Me, New EventHandler(AddressOf OnFormEvent2))
+        FormEvents.AttachLoad(Me, New EventHandler(AddressOf OnFormEvent1))
+        FormEvents.AttachShown(Me, New EventHandler(AddressOf OnFormEvent2))
         AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
-        Holder2846.AttachBindingSourceHandler(CHEQUESBindingSource, New EventHandler(AddressOf CHEQUESBindingSource_Changed))
-        Sentinel2345.AttachDateEditHandler(FechaDateEdit, New EventHandler(AddressOf FechaDateEdit_Changed))
-        SingletonHolder31219.AttachLookUpEditHandler(TipoMovimientoLookUpEdit, New EventHandler(AddressOf TipoMovimientoLookUpEdit_Changed))
+        FormEvents.AttachCurrentChanged(CHEQUESBindingSource, New EventHandler(AddressOf CHEQUESBindingSource_Changed))
+        FormEvents.AttachEditValueChanged(FechaDateEdit, New EventHandler(AddressOf FechaDateEdit_Changed))
+        FormEvents.AttachEditValueChanged(TipoMovimientoLookUpEdit, New EventHandler(AddressOf TipoMovimientoLookUpEdit_Changed))
         AddHandler CargaAsync.DoWork, AddressOf CargaAsync_DoWork
         AddHandler CargaAsync.ProgressChanged, AddressOf CargaAsync_ProgressChanged
         AddHandler CargaAsync.RunWorkerCompleted, AddressOf CargaAsync_RunWorkerCompleted

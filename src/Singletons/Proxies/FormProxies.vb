@@ -418,80 +418,41 @@ Namespace Singletons
     End Class
 
     ' --- event hook-ups -----------------------------------------------------------------------------
-    Friend NotInheritable Class Marker262
-        Friend Shared Sub AttachHandler(ByVal form As Form, ByVal handler As EventHandler)
+
+    Friend NotInheritable Class FormEvents
+        Friend Shared Sub AttachLoad(ByVal form As Form, ByVal handler As EventHandler)
             AddHandler form.Load, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder31819
-        Friend Shared Sub Attach(ByVal form As Form, ByVal handler As EventHandler)
+        Friend Shared Sub AttachShown(ByVal form As Form, ByVal handler As EventHandler)
             AddHandler form.Shown, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel323
-        Friend Shared Sub AttachFormHandler(ByVal form As Form, ByVal handler As EventHandler)
-            AddHandler form.Shown, handler
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder2846
-        Friend Shared Sub AttachBindingSourceHandler(ByVal source As BindingSource, ByVal handler As EventHandler)
+        Friend Shared Sub AttachCurrentChanged(ByVal source As BindingSource, ByVal handler As EventHandler)
             AddHandler source.CurrentChanged, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel2345
-        Friend Shared Sub AttachDateEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachEditValueChanged(ByVal editor As Object, ByVal handler As [Delegate])
             editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder31219
-        Friend Shared Sub AttachLookUpEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
-            editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedInstanceHolder3163
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
-            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder10423
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
-            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder04424
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachItemDoubleClick(ByVal item As Object, ByVal handler As [Delegate])
             item.GetType().GetEvent("ItemDoubleClick").AddEventHandler(item, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder38621
-        Friend Shared Sub Attach(ByVal view As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachColumnFilterChanged(ByVal view As Object, ByVal handler As [Delegate])
             view.GetType().GetEvent("ColumnFilterChanged").AddEventHandler(view, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder2009
-        Friend Shared Sub AttachGridViewHandler(ByVal view As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachDataSourceChanged(ByVal view As Object, ByVal handler As [Delegate])
             view.GetType().GetEvent("DataSourceChanged").AddEventHandler(view, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SharedInstanceHolder3952
-        Friend Shared Sub Attach(ByVal ribbon As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachSelectedPageChanged(ByVal ribbon As Object, ByVal handler As [Delegate])
             ribbon.GetType().GetEvent("SelectedPageChanged").AddEventHandler(ribbon, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel37310
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachButtonPressed(ByVal item As Object, ByVal handler As [Delegate])
             item.GetType().GetEvent("ButtonPressed").AddEventHandler(item, handler)
         End Sub
     End Class
