@@ -62,7 +62,7 @@ Public NotInheritable Partial Class AccountingReport
         End If
         ' Sits outside the check so it runs on both the Dispose and finalizer paths, and receives
         ' the disposing flag unchanged.
-        SingletonHolder39332.ReleaseReport(Me, disposing)
+        BaseMethodCaller.ReleaseReport(Me, disposing)
     End Sub
 
 

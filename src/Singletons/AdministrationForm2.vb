@@ -36,7 +36,7 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Property _Msg As String = SecondaryResource.GetString2(3078430)
     Public Property Reloader As ReportOptions
     Private _history As HistoryTracker
-    Public Property QueryArg As String() = SingletonHolder22030.KeyNames
+    Public Property QueryArg As String() = QueryKeys.KeyNames
     Public Property QueryID As Integer = PrimaryResource.GetConstant(1357808)
     Public Property SubQueryParams As String = ""
     Private _extraText As String = ""
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class AdministrationForm2
             ' Help opens only while the bars are visible, so in a form built with hidden bars the
             ' key does nothing extra.
             If GetBarsVisible() Then
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
             End If
         End If
         Return MyBase.ProcessDialogKey(keyData)

@@ -164,11 +164,11 @@ Partial Public NotInheritable Class ApprovalRibbonForm
             ' Select Case compares the whole key value, so the help key pressed with a modifier
             ' does not match here.
             Case CType(PrimaryResource.GetConstant(1445556), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' There is no early return, so the help key also passes on to normal routing after help
         ' opens.
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Public Event MovementChanged As AuditInfo

@@ -86,7 +86,7 @@ Partial Public NotInheritable Class AuctionEditorForm
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F1
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The key still goes to the base class after help opens, so default dialog-key handling
         ' keeps working.

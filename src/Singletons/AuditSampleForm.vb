@@ -19,7 +19,7 @@ Public NotInheritable Class AuditSampleForm
     ''' <summary>
     ''' Read once at construction; later changes to CachedRow are not seen.
     ''' </summary>
-    Friend _currentRow As DataRow = SingletonHolder06230.CachedRow
+    Friend _currentRow As DataRow = SharedRow.CachedRow
 
     Private Sub Reporte_DocumentosMarcados_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 

@@ -65,7 +65,7 @@ Public NotInheritable Class AuditoriaForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F1
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' F1 still goes on to the base handling and is not marked as handled here.
         Return MyBase.ProcessDialogKey(keyData)

@@ -32,7 +32,7 @@ Public NotInheritable Class AuditoriaIncidenciasForm
     ''' These initializers run once per form instance, before InitializeComponent, so each form
     ''' keeps the values read at construction.
     ''' </summary>
-    Public Property drDocumentoSelected As DataRow = SingletonHolder06230.CachedRow
+    Public Property drDocumentoSelected As DataRow = SharedRow.CachedRow
     Public Property AuditarSobreDisponible As Integer = PrimaryResource.GetConstant(26320)
     ''' <summary>
     ''' Any nonzero constant turns this on; only zero turns it off.

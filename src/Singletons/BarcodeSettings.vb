@@ -20,10 +20,10 @@ Namespace Singletons
         End Property
 
         ''' <summary>
-        ''' The default is taken from SingletonHolder06230.CachedRow when the instance is built.
+        ''' The default is taken from SharedRow.CachedRow when the instance is built.
         ''' Assign drProducto to work with a different product.
         ''' </summary>
-        Private _drProducto As DataRow = SingletonHolder06230.CachedRow
+        Private _drProducto As DataRow = SharedRow.CachedRow
         Public Property drProducto As DataRow
             Get
                 Return _drProducto

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class CameraCaptureForm
     ''' The cast does not check the value against the defined DashStyle members.
     ''' </summary>
     Public BorderDashStyle As DashStyle = CType(PrimaryResource.GetConstant(1154280), DashStyle)
-    Public BorderColor As Color = SingletonHolder14435.GetColor()
+    Public BorderColor As Color = ColorDefaults.GetColor()
 
     Dim clickInicio As Point
 

@@ -50,7 +50,7 @@ Public Class CashCutForm
         Select Case keyData
             ' keyData carries modifier flags, so this matches only the exact key combination.
             Case PrimaryResource.GetConstant(1091328)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The base result is returned even after opening help, so the key is not consumed and
         ' normal dialog-key handling still runs.

@@ -161,9 +161,9 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         Select Case keyData
             Case PrimaryResource.GetConstant(1827384)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     ''' <summary>

@@ -88,7 +88,7 @@ Public NotInheritable Class CheckInChargesForm
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         Select Case (keyData)
             ' Opens help, then still falls through to the base handling below.
-            Case CType(PrimaryResource.GetConstant(889808), Keys) : SingletonHolder0087.OpenHelp(Me)
+            Case CType(PrimaryResource.GetConstant(889808), Keys) : ScreenHelp.OpenHelp(Me)
         End Select
         Return MyBase.ProcessDialogKey(keyData)
     End Function

@@ -25,7 +25,7 @@ Public NotInheritable Class ChequeForm
         FormTagSetter.Apply(Me, "")
         ScreenSettings.SetImporteTotal(Me, PrimaryResource.GetValue(1477008))
         ScreenSettings.SetConcepto(Me, "")
-        ScreenSettings.SetDrCliente(Me, SingletonHolder06230.CachedRow)
+        ScreenSettings.SetDrCliente(Me, SharedRow.CachedRow)
         printProcedure = New FormContext(Me)
 
         ' Llamada necesaria para el diseñador.
@@ -139,7 +139,7 @@ Public NotInheritable Class ChequeForm
         ' modifier combination.
         Select Case CInt(keyData)
 
-            Case PrimaryResource.GetConstant(1476412) : SingletonHolder0087.OpenHelp(Me)
+            Case PrimaryResource.GetConstant(1476412) : ScreenHelp.OpenHelp(Me)
 
 
         End Select

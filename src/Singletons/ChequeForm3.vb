@@ -62,9 +62,9 @@ Partial Public Class ChequeForm3
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If CInt(keyData) = PrimaryResource.GetConstant(1816460) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

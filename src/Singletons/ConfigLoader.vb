@@ -19,10 +19,10 @@ Partial Public Class ConfigLoader
             ' DateDiff by day compares calendar dates, so a backup written at 23:59 yesterday
             ' already counts as one day old.
             If DateDiff(DateInterval.Day, LastDate.LastWriteTime, Today) > 0 Then
-                Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), ZephyrVault.ProgressIndicator)
+                Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), SharedProgress.ProgressIndicator)
             End If
         Else
-            Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), ZephyrVault.ProgressIndicator)
+            Dim Mensaje As String = SendNotification(Application.StartupPath & "\IMG\EmailConfiguration.png", "ERROR DE CONFIGURACION", Application.StartupPath, GetComputerName(), GetUserName(), SharedProgress.ProgressIndicator)
         End If
         ' The backup is created only after the check, so a missing backup is reported before it is
         ' replaced.

@@ -20,7 +20,7 @@ Partial Public Class QueryRunner
         ''' request is created.
         ''' </summary>
         Public Property Tipo As Integer = PrimaryResource.GetConstant(1945592)
-        Friend _values As String() = SingletonHolder22030.KeyNames
+        Friend _values As String() = QueryKeys.KeyNames
         Public Property Q As ElraDor.IxvibexComprasQueries.IxvibexQueryInfo = New ElraDor.IxvibexComprasQueries.IxvibexQueryInfo()
 #End Region
 

@@ -29,8 +29,8 @@ Partial Public NotInheritable Class SyncManager
     ''' below are shared by every instance.
     ''' </summary>
     Shared Sub New()
-        Holder1298.Apply(Sentinel0239.Join(Marker386.Combine(InstanceHolder21634.GetValue(), SecondaryResource.GetString2(385497)), AppConfig.GetDatabaseName()))
-        Singleton2203.Apply(Sentinel0239.Join(Marker386.Combine(InstanceHolder21634.GetValue(), SecondaryResource.GetString2(385558)), AppConfig.GetDatabaseName()))
+        SyncManagerSetup.SetStorePath(Sentinel0239.Join(Marker386.Combine(InstanceHolder21634.GetValue(), SecondaryResource.GetString2(385497)), AppConfig.GetDatabaseName()))
+        SyncManagerSetup.SetStorePathSincronizado(Sentinel0239.Join(Marker386.Combine(InstanceHolder21634.GetValue(), SecondaryResource.GetString2(385558)), AppConfig.GetDatabaseName()))
         SetupHelper.Apply(SecondaryResource.GetString2(385647))
     End Sub
     Public Sub New()

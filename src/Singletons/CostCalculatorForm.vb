@@ -40,9 +40,9 @@ Public NotInheritable Class CostCalculatorForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F1
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 End Class
 End Namespace

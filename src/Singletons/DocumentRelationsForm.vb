@@ -73,7 +73,7 @@ Public Class DocumentRelationsForm
         ' The help key is not swallowed. The base class still handles it and supplies the return
         ' value.
         If keyData = CType(PrimaryResource.GetConstant(1469832), Keys) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function

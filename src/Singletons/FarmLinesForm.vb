@@ -26,7 +26,7 @@ Public Class FarmLinesForm
             ' keyData includes modifier flags, so only that exact key and modifier combination
             ' matches.
             Case CType(PrimaryResource.GetConstant(658352), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The key still goes to the base after help opens, so it is never consumed here.
         Return MyBase.ProcessDialogKey(keyData)

@@ -14,7 +14,7 @@ Public NotInheritable Class MinimumStockForm
 
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         If CInt(keyData) = PrimaryResource.GetConstant(245644) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         ' The help key is not consumed; base dialog-key handling still runs for every key.
         Return MyBase.ProcessDialogKey(keyData)

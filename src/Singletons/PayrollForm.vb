@@ -143,7 +143,7 @@ Public Class PayrollForm
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If CInt(keyData) = PrimaryResource.GetConstant(1284492) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function

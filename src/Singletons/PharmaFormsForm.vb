@@ -57,7 +57,7 @@ Public Class PharmaFormsForm
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
         Dim pressedKey As Keys = keyData
         If CInt(pressedKey) = PrimaryResource.GetConstant(650216) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         ' The base call still runs after help opens, so the key keeps its normal dialog handling.
         Return MyBase.ProcessDialogKey(keyData)

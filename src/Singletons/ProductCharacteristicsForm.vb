@@ -21,7 +21,7 @@ Public NotInheritable Class ProductCharacteristicsForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(77844), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' Base handling still runs after help opens, so the key keeps its default dialog
         ' behaviour.

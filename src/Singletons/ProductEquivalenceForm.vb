@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ProductEquivalenceForm
 
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(81164), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The help key still reaches the base handler after OpenHelp returns.
         Return MyBase.ProcessDialogKey(keyData)

@@ -46,7 +46,7 @@ Public NotInheritable Class ProductRelationsForm
         ' Modifier keys are part of keyData, so only the exact combination matches. The base call
         ' still runs afterwards.
         If CInt(keyData) = PrimaryResource.GetConstant(249620) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function

@@ -22,9 +22,9 @@ Partial Public NotInheritable Class ProductSearchForm
 
     ''' <summary>
     ''' The calling screen reads this back after the dialog; it starts as
-    ''' SingletonHolder06230.CachedRow, not a row chosen here.
+    ''' SharedRow.CachedRow, not a row chosen here.
     ''' </summary>
-    Public Property drSelected As DataRow = SingletonHolder06230.CachedRow
+    Public Property drSelected As DataRow = SharedRow.CachedRow
     Public Property LayoutName As String = SecondaryResource.GetString2(210171)
 
     Private _title As String = ""
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class ProductSearchForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(78948), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' Runs even after the help key opens help, so that key is never reported as handled here.
         Return MyBase.ProcessDialogKey(keyData)

@@ -186,10 +186,10 @@ Partial Class ProductsForm
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(1434296), Keys)
                 If FiltersVisible Then
-                    SingletonHolder0087.OpenHelp(Me)
+                    ScreenHelp.OpenHelp(Me)
                 End If
         End Select
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Public Property Localizer As FormLocalizer

@@ -221,7 +221,7 @@ Friend NotInheritable Class PromotionProcessor
 
         ' This replaces the value set at the start of the constructor, so it is the one callers
         ' see. The same resource string is passed as the second argument.
-        Me.DefaultMensajeSinPromo = InstanceHolder15525.GetInstance().GetValue("", SecondaryResource.GetString2(405706))
+        Me.DefaultMensajeSinPromo = UserRegistry.GetCurrentUser().GetValue("", SecondaryResource.GetString2(405706))
     End Sub
 
 End Class

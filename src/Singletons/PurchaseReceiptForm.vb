@@ -27,7 +27,7 @@ Public NotInheritable Class PurchaseReceiptForm
     ''' the other flags below.
     ''' </summary>
     Public Property ValidaProductoAlEscanearServidor As Boolean = PrimaryResource.GetConstant(113460) <> 0
-    Public Property drProducto As DataRow = SingletonHolder06230.CachedRow
+    Public Property drProducto As DataRow = SharedRow.CachedRow
 
     Dim Historial As HistoryTracker
 

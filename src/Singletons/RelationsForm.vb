@@ -33,7 +33,7 @@ Public NotInheritable Class RelationsForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
             Case PrimaryResource.GetConstant(1640988)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The base call still runs after help opens, so the key also gets the default dialog
         ' handling.

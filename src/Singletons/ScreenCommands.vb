@@ -37,7 +37,7 @@ End Module
 ''' </summary>
 Friend NotInheritable Class HotKeysEngine
     Friend Shared Sub Help(ByVal Forma As Form)
-        SingletonHolder0087.OpenHelp(Forma)
+        ScreenHelp.OpenHelp(Forma)
     End Sub
 End Class
 

@@ -17,7 +17,7 @@ Public NotInheritable Class ShipmentGuideForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(799624), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The base call still runs after opening help, so the key keeps its default handling.
         Return MyBase.ProcessDialogKey(keyData)

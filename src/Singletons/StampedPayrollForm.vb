@@ -34,7 +34,7 @@ Public NotInheritable Class StampedPayrollForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
             Case PrimaryResource.GetConstant(1287788)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' Help does not consume the key: it still falls through to the base handling, so the
         ' dialog's default key behaviour keeps working.

@@ -46,7 +46,7 @@ Partial Public NotInheritable Class StockLookupForm
             ' After help opens, the key still reaches the base class, so its default handling runs
             ' too.
             Case CType(PrimaryResource.GetConstant(292624), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         Return MyBase.ProcessDialogKey(keyData)
     End Function

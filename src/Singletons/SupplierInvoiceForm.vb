@@ -69,7 +69,7 @@ Public NotInheritable Class SupplierInvoiceForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.F1
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' F1 opens help, and the key still reaches the base handler.
         Return MyBase.ProcessDialogKey(keyData)

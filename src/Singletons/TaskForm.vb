@@ -23,7 +23,7 @@ Partial Public NotInheritable Class TaskForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         ' Opening help does not consume the key; it still reaches the base handler below.
         If CInt(keyData) = PrimaryResource.GetConstant(624576) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function

@@ -5,8 +5,8 @@ Imports System.Reflection
 Imports System.Reflection.Emit
 
 Namespace Singletons
-    Friend NotInheritable Class InstanceHolder15525
-        Friend Shared Function GetInstance() As Microsoft.Win32.RegistryKey
+    Friend NotInheritable Class UserRegistry
+        Friend Shared Function GetCurrentUser() As Microsoft.Win32.RegistryKey
             Return Microsoft.Win32.Registry.CurrentUser
         End Function
     End Class
@@ -17,19 +17,15 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder15337
+    Friend NotInheritable Class BaseMethodCaller
         Friend Shared Function RouteKey(ByVal form As Form, ByVal keyData As Keys) As Boolean
             Return CBool(BaseMethodCaller.Invoke(form, "ProcessDialogKey", GetType(Keys), keyData))
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder39332
         Friend Shared Sub ReleaseReport(ByVal report As Object, ByVal disposing As Boolean)
             BaseMethodCaller.Invoke(report, "Dispose", GetType(Boolean), disposing)
         End Sub
-    End Class
 
-    Friend NotInheritable Class BaseMethodCaller
         ''' <summary>
         ''' RouteKey and ReleaseReport stand for the caller's MyBase call, which is protected: the
         ''' base class's method is called here without virtual dispatch, so the caller's own
@@ -48,7 +44,7 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder0087
+    Friend NotInheritable Class ScreenHelp
         ''' <summary>
         ''' The first commit does not show what opening help does; nothing is done here.
         ''' </summary>

@@ -269,20 +269,20 @@ Namespace Singletons
         End Property
     End Class
 
-    Friend NotInheritable Class SingletonHolder14435
+    Friend NotInheritable Class ColorDefaults
         Friend Shared Function GetColor() As Color
             Return Color.Empty
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder22030
+    Friend NotInheritable Class QueryKeys
         ''' <summary>
         ''' One value for the whole process, Nothing until something assigns it.
         ''' </summary>
         Friend Shared KeyNames As String()
     End Class
 
-    Friend NotInheritable Class SingletonHolder06230
+    Friend NotInheritable Class SharedRow
         ''' <summary>
         ''' One row for the whole process, Nothing until something assigns it.
         ''' </summary>
@@ -303,7 +303,7 @@ Namespace Singletons
         Friend Shared FormGuidKey As String
     End Class
 
-    Friend NotInheritable Class ZephyrVault
+    Friend NotInheritable Class SharedProgress
         ''' <summary>
         ''' One value for the whole process, Nothing until something assigns it.
         ''' </summary>
