@@ -15,7 +15,7 @@ Namespace Singletons
         ''' <summary>
         ''' This is evaluated during module initialization, before the body of Sub New runs.
         ''' </summary>
-        Friend Property DSGeneral As MbDataSet = SingletonHolder22612.jlgf()
+        Friend Property DSGeneral As MbDataSet = MbDataSetFactory.Create()
 
 #Region "Persistent Data"
         ' Si se crean mas solo se agrega un new a persistent data
@@ -118,7 +118,7 @@ Namespace Singletons
         ''' </summary>
         Public Sub ApplyServerName(ByVal value As String)
             serverName = value
-            Dim rows As DataRow() = InstanceHolder04024.gbid(SingletonHolder15412.jkuf(Holder0148.gltp(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
+            Dim rows As DataRow() = InstanceHolder04024.gbid(SingletonHolder15412.jkuf(Holder0148.gltp(MbDataSetFactory.GetGeneral()), SecondaryResource.GetString2(2854603)), Sentinel0239.ftgt(SecondaryResource.GetString2(3937144), GetServerName()))
 
             ' No matching row means the server is unknown; the exception message carries the name.
             If RowCounter.Count(rows) = 0 Then
@@ -192,17 +192,15 @@ End Namespace
 
 ' One-line helpers of AppConfig: each forwards one plain operation.
 Namespace Singletons
-    Friend NotInheritable Class SingletonHolder22612
-        Friend Shared Function jlgf() As ElraDor.MbDataSet
+    Friend NotInheritable Class MbDataSetFactory
+        Friend Shared Function Create() As ElraDor.MbDataSet
             Return New ElraDor.MbDataSet
         End Function
-    End Class
 
-    Partial Friend NotInheritable Class SingletonHolder00234
         ''' <summary>
         ''' The general data that AppConfig holds, whose servers ApplyServerName looks up.
         ''' </summary>
-        Friend Shared Function gtrs() As ElraDor.MbDataSet
+        Friend Shared Function GetGeneral() As ElraDor.MbDataSet
             Return AppConfig.DSGeneral
         End Function
     End Class

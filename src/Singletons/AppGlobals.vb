@@ -210,61 +210,49 @@ Public Module AppGlobals
         ' If any step here throws, the module's type initialization fails and every later access
         ' to any AppGlobals member raises TypeInitializationException, so the steps after the
         ' failing one never run.
-        SingletonHolder17915.jvfg(InstanceHolder21634.gpsp())
+        AppGlobalsSetup.SetDirectorioTrabajo(InstanceHolder21634.gpsp())
         ' ErrorLogger is assigned directly, so it is never Nothing once any member of this module
         ' has been reached.
         ErrorLogger = New FormAlerter()
-        Holder0896.mwml(New CurrencyInfo())
+        AppGlobalsSetup.SetMultiMonedaInfo(New CurrencyInfo())
         AppVersion = AppSettings.GetVersion()
-        bfvs.jwtd(New FileDownloader())
-        Holder074.kgfj(SingletonHolder18837.hcxd())
-        GarnetTundraHolder.jsll(New WorkerPool())
-        SingletonHolder21514.jvfy(SecondaryResource.GetString2(1811))
-        bghp.jxre(New Localizer())
+        AppGlobalsSetup.SetDownloaderManager(New FileDownloader())
+        AppGlobalsSetup.SetHoraServidor(SingletonHolder18837.hcxd())
+        AppGlobalsSetup.SetOffLineDS(New WorkerPool())
+        AppGlobalsSetup.SetIdiomaGeneral(SecondaryResource.GetString2(1811))
+        AppGlobalsSetup.SetLocalizerGlobal(New Localizer())
     End Sub
 End Module
 End Namespace
 
-' One-line helpers of AppGlobals' start: each sets the AppGlobals member of its value's type.
+' One-line setters of AppGlobals' start: each sets the AppGlobals member of its value's type.
 Namespace Singletons
-    Friend NotInheritable Class SingletonHolder17915
-        Friend Shared Sub jvfg(ByVal value As String)
+    Friend NotInheritable Class AppGlobalsSetup
+        Friend Shared Sub SetDirectorioTrabajo(ByVal value As String)
             AppGlobals._DirectorioTrabajo = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Holder0896
-        Friend Shared Sub mwml(ByVal value As CurrencyInfo)
+        Friend Shared Sub SetMultiMonedaInfo(ByVal value As CurrencyInfo)
             AppGlobals.MultiMonedaInfo = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class bfvs
-        Friend Shared Sub jwtd(ByVal value As FileDownloader)
+        Friend Shared Sub SetDownloaderManager(ByVal value As FileDownloader)
             AppGlobals.DownloaderManager = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Holder074
-        Friend Shared Sub kgfj(ByVal value As Date)
+        Friend Shared Sub SetHoraServidor(ByVal value As Date)
             AppGlobals.HoraServidor = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class GarnetTundraHolder
-        Friend Shared Sub jsll(ByVal value As WorkerPool)
+        Friend Shared Sub SetOffLineDS(ByVal value As WorkerPool)
             AppGlobals.OffLineDS = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder21514
-        Friend Shared Sub jvfy(ByVal value As String)
+        Friend Shared Sub SetIdiomaGeneral(ByVal value As String)
             AppGlobals.IdiomaGeneral = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class bghp
-        Friend Shared Sub jxre(ByVal value As Localizer)
+        Friend Shared Sub SetLocalizerGlobal(ByVal value As Localizer)
             AppGlobals.LocalizerGlobal = value
         End Sub
     End Class

@@ -14,7 +14,7 @@ Public NotInheritable Class ClientSession
             Me.Table = table
         End If
         If Me.Table Is Nothing Then
-            Me.Table = TableAccessor.GetClientesTable(SingletonHolder00234.GetInstance())
+            Me.Table = TableAccessor.GetClientesTable(MbDataSetFactory.Create())
         End If
     End Sub
 
@@ -92,14 +92,5 @@ Public NotInheritable Class TableHolder2
         _table = table
     End Sub
 
-End Class
-
-Friend NotInheritable Class SingletonHolder00234
-    ''' <summary>
-    ''' A new program DataSet, whose Clientes table a ClientSession takes.
-    ''' </summary>
-    Friend Shared Function GetInstance() As ElraDor.MbDataSet
-        Return New ElraDor.MbDataSet
-    End Function
 End Class
 End Namespace
