@@ -1,6 +1,6 @@
 Namespace Singletons
 ' The types of AppGlobals' shared windows and services that no file of the program holds. The
-' program only keeps references to them (AppGlobals, InstanceHolder3235, ShipmentGuideForm) and
+' program only keeps references to them (AppGlobals, WaitDialogHolder, ShipmentGuideForm) and
 ' calls none of their members, so they have none.
 
 Public Class MainRibbonForm4

@@ -1,8 +1,8 @@
 Namespace Singletons
-    Friend NotInheritable Class InstanceHolder3235
+    Friend NotInheritable Class WaitDialogHolder
         ''' <summary>
         ''' One reference shared app-wide; it is Nothing until something assigns it.
         ''' </summary>
-        Friend Shared Instance323 As WaitDialog
+        Friend Shared Instance As WaitDialog
     End Class
 End Namespace

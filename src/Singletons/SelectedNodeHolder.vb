@@ -1,5 +1,5 @@
 Namespace Singletons
-Friend NotInheritable Class StateHolder112
+Friend NotInheritable Class SelectedNodeHolder
     ''' <summary>
     ''' One value for the whole application; Nothing until a node is assigned.
     ''' </summary>

@@ -1,9 +1,9 @@
 Imports DevExpress.XtraGrid.Views.Layout
 Namespace Singletons
-Friend NotInheritable Class SharedHolder2413
+Friend NotInheritable Class CurrentCardHolder
     ''' <summary>
     ''' Nothing until a card is stored, so readers must check first.
     ''' </summary>
-    Friend Shared CurrentCard241 As LayoutViewCard
+    Friend Shared CurrentCard As LayoutViewCard
 End Class
 End Namespace
