@@ -1,7 +1,7 @@
 Namespace Singletons
 ''' <summary>
-''' The POS screen of open accounts that PosMainForm keeps in POS_Cuentas. The first commit shows
-''' no member of it; PosMainForm only creates it.
+''' The POS screen of open accounts that PosMainForm keeps in POS_Cuentas. Its members are not
+''' known; PosMainForm only creates it.
 ''' </summary>
 Public NotInheritable Class AccountsView
     Inherits DevExpress.XtraEditors.XtraForm

@@ -86,7 +86,7 @@ Module FormHelpers
     End Sub
 
     ''' <summary>
-    ''' The first commit does not show what F4 does on a product form.
+    ''' What F4 does on a product form is not known.
     ''' </summary>
     Public Sub KeyF4(ByVal Forma As Form)
     End Sub

@@ -27,8 +27,8 @@ Module HrHelpers
     End Function
 
     ''' <summary>
-    ''' The branch the program runs at, as "number-name" (BranchInfo reads it); no file of the
-    ''' first commit sets it, so it starts empty.
+    ''' The branch the program runs at, as "number-name" (BranchInfo reads it); no code sets it,
+    ''' so it starts empty.
     ''' </summary>
     Public NotInheritable Class Sistema
         Public Shared Property Suc As String = ""

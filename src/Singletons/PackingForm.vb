@@ -33,7 +33,7 @@ Public NotInheritable Class PackingForm
     Private AUTODetalle_Requisicion As String
 
     ''' <summary>
-    ''' The first commit does not show what the edit mode change does.
+    ''' What the edit mode change does is not known.
     ''' </summary>
     Private Sub MDIChangeUltraEdit(ByVal Modo As Integer)
     End Sub

@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ProductEquivalenceForm
     End Function
 
     ''' <summary>
-    ''' The first commit does not show which customer data the screen reads.
+    ''' Which customer data the screen reads is not known.
     ''' </summary>
     Private Sub CargarCliente()
     End Sub

@@ -99,7 +99,7 @@ Public NotInheritable Class SalaryMinimumForm
     End Sub
 
     ''' <summary>
-    ''' Asignacion Master DB: the first commit does not show what it assigns.
+    ''' Asignacion Master DB: what it assigns is not known.
     ''' </summary>
     Private Sub opcion()
     End Sub

@@ -13,13 +13,13 @@ Module ScreenCommands
     End Sub
 
     ''' <summary>
-    ''' The first commit does not show what F4 does on a check-in.
+    ''' What F4 does on a check-in is not known.
     ''' </summary>
     Public Sub TodoF4(ByVal Forma As Form)
     End Sub
 
     ''' <summary>
-    ''' The first commit does not show what the calendar set-up of a screen does.
+    ''' What the calendar set-up of a screen does is not known.
     ''' </summary>
     Public Sub CalendarioForm(ByVal Forma As Form)
     End Sub

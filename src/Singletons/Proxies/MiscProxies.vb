@@ -1,6 +1,6 @@
 ' One-line helpers whose callers leave the operation open, and the ones that forward to the
-' framework outside the screens. Where the first commit does not show the operation, the member
-' does nothing and says so.
+' framework outside the screens. Where the operation is not known, the member does nothing and
+' says so.
 Imports System.Reflection
 Imports System.Reflection.Emit
 
@@ -46,7 +46,7 @@ Namespace Singletons
 
     Friend NotInheritable Class ScreenHelp
         ''' <summary>
-        ''' The first commit does not show what opening help does; nothing is done here.
+        ''' What opening help does is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub OpenHelp(ByVal form As Form)
         End Sub
@@ -54,7 +54,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder31533
         ''' <summary>
-        ''' The first commit does not show what this does with the text; nothing is done here.
+        ''' What this does with the text is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub Apply(ByVal value As String)
         End Sub
@@ -62,7 +62,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder13417
         ''' <summary>
-        ''' The first commit does not show what this does with the text; nothing is done here.
+        ''' What this does with the text is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub Apply(ByVal value As String)
         End Sub
@@ -70,8 +70,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder18122
         ''' <summary>
-        ''' The first commit does not show which value fills this place of the address; it is
-        ''' empty.
+        ''' Which value fills this place of the address is not known; it is empty.
         ''' </summary>
         Friend Shared Function lgjv() As String
             Return String.Empty
