@@ -510,7 +510,7 @@ Partial Friend NotInheritable Class MbDataSet
             Dim keyColumns As Global.System.Data.DataColumn() = ColumnArrayFactory.CreateColumnArray(PrimaryResource.GetConstant(1886352))
             keyColumns(PrimaryResource.GetConstant(1886356)) = Me.columnIDProducto
             TableSetup.AddConstraint(constraints, TableSetup.CreateUniqueConstraint(constraintName, keyColumns, PrimaryResource.GetConstant(1886360) <> 0))
-            ColumnReadOnlySetter.SetReadOnly(Me.columnIDProducto, PrimaryResource.GetConstant(1886364) <> 0)
+            ColumnReadOnlySetter.SetAllowDBNull(Me.columnIDProducto, PrimaryResource.GetConstant(1886364) <> 0)
             ColumnSetup.SetUnique(Me.columnIDProducto, PrimaryResource.GetConstant(1886368) <> 0)
             ColumnSetup.SetMaxLength(Me.columnIDProducto, PrimaryResource.GetConstant(1886372))
             ColumnSetup.SetMaxLength(Me.columnNombreProducto, PrimaryResource.GetConstant(1886376))
@@ -557,7 +557,7 @@ Partial Friend NotInheritable Class MbDataSet
             ColumnSetup.SetAutoIncrement(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886552) <> 0)
             ColumnSetup.SetAutoIncrementSeed(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886556))
             ColumnSetup.SetAutoIncrementStep(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886560))
-            ColumnReadOnlySetter.SetReadOnly(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886564) <> 0)
+            ColumnReadOnlySetter.SetAllowDBNull(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886564) <> 0)
             ColumnSetup.SetReadOnly(Me.columnCodigoBarraAuto2, PrimaryResource.GetConstant(1886568) <> 0)
             ColumnSetup.SetMaxLength(Me.columnEstadoProducto, PrimaryResource.GetConstant(1886572))
             ColumnSetup.SetMaxLength(Me.columnMonedaBase, PrimaryResource.GetConstant(1886576))

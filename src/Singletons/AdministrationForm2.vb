@@ -36,7 +36,7 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Property _Msg As String = SecondaryResource.GetString2(3078430)
     Public Property Reloader As ReportOptions
     Private _history As HistoryTracker
-    Public Property QueryArg As String() = SingletonHolder22030.KeyNames
+    Public Property QueryArg As String() = QueryKeys.KeyNames
     Public Property QueryID As Integer = PrimaryResource.GetConstant(1357808)
     Public Property SubQueryParams As String = ""
     Private _extraText As String = ""
@@ -116,9 +116,9 @@ Partial Public NotInheritable Class AdministrationForm2
 
         ' Load and the ready handler fire only after the constructor returns, so they see both the
         ' loaded and the simplified state.
-        Marker262.AttachHandler(Me, New EventHandler(AddressOf AdministrationForm2_Load))
+        FormEvents.AttachLoad(Me, New EventHandler(AddressOf AdministrationForm2_Load))
         AddHandler Me.FormClosing, AddressOf AdministrationForm2_FormClosing
-        InstanceHolder31819.Attach(Me, New EventHandler(AddressOf AdministrationForm2_FormReady))
+        FormEvents.AttachShown(Me, New EventHandler(AddressOf AdministrationForm2_FormReady))
 
         AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
         AddHandler BarButtonItem3.ItemClick, AddressOf BarButtonItem3_ItemClick
@@ -132,19 +132,19 @@ Partial Public NotInheritable Class AdministrationForm2
         AddHandler BarButtonItem11.ItemClick, AddressOf BarButtonItem11_ItemClick
         AddHandler BarButtonItem12.ItemClick, AddressOf BarButtonItem12_ItemClick
         AddHandler BarButtonItem13.ItemClick, AddressOf BarButtonItem13_ItemClick
-        SharedInstanceHolder3163.Attach(BarEditItem4, New EventHandler(AddressOf BarEditItem4_Changed))
-        SingletonHolder04424.Attach(BarEditItem4, New DevExpress.XtraBars.ItemClickEventHandler(AddressOf BarEditItem4_ItemAction))
+        FormEvents.AttachEditValueChanged(BarEditItem4, New EventHandler(AddressOf BarEditItem4_Changed))
+        FormEvents.AttachItemDoubleClick(BarEditItem4, New DevExpress.XtraBars.ItemClickEventHandler(AddressOf BarEditItem4_ItemAction))
         AddHandler BarEditItem4.ItemClick, AddressOf BarEditItem4_ItemClick
         AddHandler BarButtonItem14.ItemClick, AddressOf BarButtonItem14_ItemClick
-        InstanceHolder38621.Attach(GridView1, New EventHandler(AddressOf GridView1_Changed))
+        FormEvents.AttachColumnFilterChanged(GridView1, New EventHandler(AddressOf GridView1_Changed))
         AddHandler GridView1.FocusedColumnChanged, AddressOf GridView1_FocusedColumnChanged
-        SingletonHolder2009.AttachGridViewHandler(GridView1, New EventHandler(AddressOf GridView1_Updated))
+        FormEvents.AttachDataSourceChanged(GridView1, New EventHandler(AddressOf GridView1_Updated))
         AddHandler BarButtonItem15.ItemClick, AddressOf BarButtonItem15_ItemClick
         AddHandler BarButtonItem16.ItemClick, AddressOf BarButtonItem16_ItemClick
         AddHandler BarButtonItem18.ItemClick, AddressOf BarButtonItem18_ItemClick
         AddHandler BarButtonItem19.ItemClick, AddressOf BarButtonItem19_ItemClick
         AddHandler BarButtonItem21.ItemClick, AddressOf BarButtonItem21_ItemClick
-        SharedInstanceHolder3952.Attach(RibbonControl1, New EventHandler(AddressOf RibbonControl1_Changed))
+        FormEvents.AttachSelectedPageChanged(RibbonControl1, New EventHandler(AddressOf RibbonControl1_Changed))
         AddHandler BarButtonItem23.ItemClick, AddressOf BarButtonItem23_ItemClick
         AddHandler BarButtonItem24.ItemClick, AddressOf BarButtonItem24_ItemClick
         AddHandler BarButtonItem25.ItemClick, AddressOf BarButtonItem25_ItemClick
@@ -156,14 +156,14 @@ Partial Public NotInheritable Class AdministrationForm2
         AddHandler BarButtonItem30.ItemClick, AddressOf BarButtonItem30_ItemClick
         AddHandler BarButtonItem31.ItemClick, AddressOf BarButtonItem31_ItemClick
         AddHandler BarButtonItem32.ItemClick, AddressOf BarButtonItem32_ItemClick
-        Sentinel37310.Attach(RepositoryItemButtonEdit1, New DevExpress.XtraEditors.Controls.ButtonPressedEventHandler(AddressOf RepositoryItemButtonEdit1_ButtonPressed))
+        FormEvents.AttachButtonPressed(RepositoryItemButtonEdit1, New DevExpress.XtraEditors.Controls.ButtonPressedEventHandler(AddressOf RepositoryItemButtonEdit1_ButtonPressed))
         AddHandler BarButtonItem34.ItemClick, AddressOf BarButtonItem34_ItemClick
         AddHandler BarButtonItem35.ItemClick, AddressOf BarButtonItem35_ItemClick
         AddHandler BarButtonItem36.ItemClick, AddressOf BarButtonItem36_ItemClick
         AddHandler BarButtonItem37.ItemClick, AddressOf BarButtonItem37_ItemClick
         AddHandler BarButtonItem38.ItemClick, AddressOf BarButtonItem38_ItemClick
         AddHandler BarButtonItem39.ItemClick, AddressOf BarButtonItem39_ItemClick
-        SingletonHolder10423.Attach(RepositorySeleccionado, New EventHandler(AddressOf RepositorySeleccionado_Changed))
+        FormEvents.AttachEditValueChanged(RepositorySeleccionado, New EventHandler(AddressOf RepositorySeleccionado_Changed))
         AddHandler SelectAllBtn.ItemClick, AddressOf SelectAllBtn_ItemClick
         AddHandler BarButtonItem40.ItemClick, AddressOf BarButtonItem40_ItemClick
         AddHandler BarButtonItem41.ItemClick, AddressOf BarButtonItem41_ItemClick
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class AdministrationForm2
     ''' </summary>
     Public Function GetOptionValue() As Double
         Dim options As New ReportOptions
-        Return options.ToNumber(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Return options.ToNumber(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
     End Function
 
     Public Sub SetFallbackText(ByVal value As String)
@@ -213,7 +213,7 @@ Partial Public NotInheritable Class AdministrationForm2
 
     Public Function GetDisplayText() As String
         Dim options As New ReportOptions
-        Dim caption As String = options.ToText(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Dim caption As String = options.ToText(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
         ' The fallback text is used only when the parsed caption is empty. IIf evaluates both
         ' arguments and returns Object, so CStr converts the result back to String.
         Return CStr(IIf(caption = "", _fallbackText, caption))
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class AdministrationForm2
 
     Public Function GetOptionText() As String
         Dim options As New ReportOptions
-        Return options.ToCaption(options.Parse(InstanceHolder20912.Resolve(Me)))
+        Return options.ToCaption(options.Parse(ScreenMembers.GetBarEditItem4(Me)))
     End Function
 
     Public Function GetAccessMode() As AccessMode
@@ -235,9 +235,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetAccessMode(ByVal value As AccessMode)
         _accessMode = value
         If value = PrimaryResource.GetConstant(1356432) Then
-            InstanceHolder39920.Apply(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3407360))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3407360))
         Else
-            InstanceHolder39920.Apply(SingletonHolder05211.Resolve(Me), SecondaryResource.GetString2(3404724))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), SecondaryResource.GetString2(3404724))
         End If
     End Sub
 
@@ -252,9 +252,9 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetViewState(ByVal value As ViewState)
         _viewState = value
         If value = ViewState.Default Then
-            InstanceHolder39920.Apply(Holder3699.Resolve(Me), SecondaryResource.GetString2(3418544))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem2(Me), SecondaryResource.GetString2(3418544))
         Else
-            InstanceHolder39920.Apply(Holder3699.Resolve(Me), SecondaryResource.GetString2(3411939))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem2(Me), SecondaryResource.GetString2(3411939))
         End If
     End Sub
 
@@ -269,11 +269,11 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetBarsVisible(ByVal value As Boolean)
         _barsVisible = value
         If _barsVisible Then
-            SingletonHolder0918.Apply(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
-            SingletonHolder0918.Apply(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem1(Me), CType(PrimaryResource.GetConstant(1356436), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem2(Me), CType(PrimaryResource.GetConstant(1356440), DevExpress.XtraBars.BarItemVisibility))
         Else
-            SingletonHolder0918.Apply(SharedInstanceHolder1004.Resolve(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
-            SingletonHolder0918.Apply(SingletonHolder345.Resolve(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem1(Me), CType(PrimaryResource.GetConstant(1356444), DevExpress.XtraBars.BarItemVisibility))
+            VisibilitySetter.SetVisibility(ScreenMembers.GetBarSubItem2(Me), CType(PrimaryResource.GetConstant(1356448), DevExpress.XtraBars.BarItemVisibility))
         End If
     End Sub
 
@@ -288,13 +288,13 @@ Partial Public NotInheritable Class AdministrationForm2
     Public Sub SetNewRowVisible(ByVal value As Boolean)
         _newRowVisible = value
         If _newRowVisible Then
-            Sentinel3423.Apply(Sentinel2448.Resolve(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356452) <> 0)
-            GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356456) <> 0)
-            Holder3603.Apply(Holder2952.Resolve(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1356452) <> 0)
+            GridFlagSetter.Apply(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1356456) <> 0)
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(ScreenMembers.GetGridView1(Me)), CType(PrimaryResource.GetConstant(1356460), NewItemRowPosition))
         Else
-            Sentinel3423.Apply(Sentinel2448.Resolve(Singleton0812.Resolve(Me)), PrimaryResource.GetConstant(1356464) <> 0)
-            GridFlagSetter.Apply(SharedHolder2292.Resolve(Me), PrimaryResource.GetConstant(1356468) <> 0)
-            Holder3603.Apply(Holder2952.Resolve(Singleton0812.Resolve(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
+            GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1356464) <> 0)
+            GridFlagSetter.Apply(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1356468) <> 0)
+            GridOptions.SetNewItemRowPosition(GridOptions.GetOptionsView(ScreenMembers.GetGridView1(Me)), CType(PrimaryResource.GetConstant(1356472), NewItemRowPosition))
         End If
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class AdministrationForm2
             ' Help opens only while the bars are visible, so in a form built with hidden bars the
             ' key does nothing extra.
             If GetBarsVisible() Then
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
             End If
         End If
         Return MyBase.ProcessDialogKey(keyData)

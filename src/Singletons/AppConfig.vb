@@ -15,7 +15,7 @@ Namespace Singletons
         ''' <summary>
         ''' This is evaluated during module initialization, before the body of Sub New runs.
         ''' </summary>
-        Friend Property DSGeneral As MbDataSet = SingletonHolder22612.jlgf()
+        Friend Property DSGeneral As MbDataSet = MbDataSetFactory.Create()
 
 #Region "Persistent Data"
         ' Si se crean mas solo se agrega un new a persistent data
@@ -118,29 +118,29 @@ Namespace Singletons
         ''' </summary>
         Public Sub ApplyServerName(ByVal value As String)
             serverName = value
-            Dim rows As DataRow() = TableSetup.SelectRows(TableSetup.GetTable(TableSetup.GetTables(SingletonHolder00234.gtrs()), SecondaryResource.GetString2(2854603)), TextJoin.Concat(SecondaryResource.GetString2(3937144), GetServerName()))
+            Dim rows As DataRow() = TableSetup.SelectRows(TableSetup.GetTable(TableSetup.GetTables(MbDataSetFactory.GetGeneral()), SecondaryResource.GetString2(2854603)), TextJoin.Concat(SecondaryResource.GetString2(3937144), GetServerName()))
 
             ' No matching row means the server is unknown; the exception message carries the name.
-            If RowCounter.luwg(rows) = 0 Then
+            If RowCounter.Count(rows) = 0 Then
                 Throw ExceptionFactory.CreateException(TextJoin.Concat(SecondaryResource.GetString2(3937179), GetServerName()))
             End If
 
             ' User name and database are set before the connection string is rebuilt from the same
             ' rows.
-            SetUserName(AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
-            SetDatabaseName(AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
+            SetUserName(AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641196)), SecondaryResource.GetString2(3303027))), ""))
+            SetDatabaseName(AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641200)), SecondaryResource.GetString2(70791))), ""))
 
             Dim format As String = SecondaryResource.GetString2(3937272)
             ' The size must cover the seven positions filled below and every placeholder in the
             ' format.
-            Dim args As Object() = ArrayFactory.gdcv(PrimaryResource.GetConstant(1641204))
-            args(PrimaryResource.GetConstant(1641208)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
-            args(PrimaryResource.GetConstant(1641216)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
-            args(PrimaryResource.GetConstant(1641224)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
-            args(PrimaryResource.GetConstant(1641232)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
-            args(PrimaryResource.GetConstant(1641240)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
-            args(PrimaryResource.GetConstant(1641248)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
-            args(PrimaryResource.GetConstant(1641256)) = AppSettings.eeoo(BoxedValue.GetObjectValue(RowFieldReader.iadl(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
+            Dim args As Object() = ArrayFactory.Create(PrimaryResource.GetConstant(1641204))
+            args(PrimaryResource.GetConstant(1641208)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641212)), SecondaryResource.GetString2(213956))), "")
+            args(PrimaryResource.GetConstant(1641216)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641220)), SecondaryResource.GetString2(213058))), "")
+            args(PrimaryResource.GetConstant(1641224)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641228)), SecondaryResource.GetString2(213112))), "")
+            args(PrimaryResource.GetConstant(1641232)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641236)), SecondaryResource.GetString2(213338))), "")
+            args(PrimaryResource.GetConstant(1641240)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641244)), SecondaryResource.GetString2(1128735))), "")
+            args(PrimaryResource.GetConstant(1641248)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641252)), SecondaryResource.GetString2(213735))), "")
+            args(PrimaryResource.GetConstant(1641256)) = AppSettings.IfNull(BoxedValue.GetObjectValue(RowFieldReader.Read(rows(PrimaryResource.GetConstant(1641260)), SecondaryResource.GetString2(8821))), "")
             SetConnectionString(TextFormat.Format(format, args))
         End Sub
 
@@ -192,17 +192,15 @@ End Namespace
 
 ' One-line helpers of AppConfig: each forwards one plain operation.
 Namespace Singletons
-    Friend NotInheritable Class SingletonHolder22612
-        Friend Shared Function jlgf() As ElraDor.MbDataSet
+    Friend NotInheritable Class MbDataSetFactory
+        Friend Shared Function Create() As ElraDor.MbDataSet
             Return New ElraDor.MbDataSet
         End Function
-    End Class
 
-    Partial Friend NotInheritable Class SingletonHolder00234
         ''' <summary>
         ''' The general data that AppConfig holds, whose servers ApplyServerName looks up.
         ''' </summary>
-        Friend Shared Function gtrs() As ElraDor.MbDataSet
+        Friend Shared Function GetGeneral() As ElraDor.MbDataSet
             Return AppConfig.DSGeneral
         End Function
     End Class

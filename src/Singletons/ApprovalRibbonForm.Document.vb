@@ -17,9 +17,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As String)
             _documentNumber = value
-            SingletonHolder3216.iohf(SingletonHolder07623.lkvy(Me), TextJoin.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), TextJoin.Concat(SecondaryResource.GetString2(3613710), _documentNumber))
             If value <> "" Then
-                SingletonHolder32031.fslz(InstanceHolder14414.kqem(Me), TextJoin.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
+                Captions.SetText(ScreenMembers.GetInformacionDocumentoPanel(Me), TextJoin.Concat(SecondaryResource.GetString2(2865802), _documentNumber))
             End If
         End Set
     End Property
@@ -36,23 +36,23 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                 Case 0
                     ' These two calls run only for value zero, before the enabled states are set.
                     ' The other branch has no matching calls.
-                    InstanceHolder513.mgnq(hyn.gakq(Sentinel3538.ljpq(Me)))
-                    InstanceHolder513.mgnq(IrisRouter.mdbv(Sentinel3538.ljpq(Me)))
-                    EnabledStateSetter.jclg(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445020) <> 0)
-                    EnabledStateSetter.jclg(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445024) <> 0)
-                    EnabledStateSetter.jclg(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445028) <> 0)
-                    InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445032) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445036) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445040) <> 0)
+                    InstanceHolder513.mgnq(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    InstanceHolder513.mgnq(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1445020) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1445024) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetAlmacenLookUpEdit(Me), PrimaryResource.GetConstant(1445028) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1445032) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1445036) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445040) <> 0)
                 Case Else
-                    EnabledStateSetter.jclg(SingletonHolder24325.lvgw(Me), PrimaryResource.GetConstant(1445044) <> 0)
-                    EnabledStateSetter.jclg(InstanceHolder05719.lpnm(Me), PrimaryResource.GetConstant(1445048) <> 0)
-                    EnabledStateSetter.jclg(SingletonHolder0254.hrpo(Me), PrimaryResource.GetConstant(1445052) <> 0)
-                    InstanceHolder14321.lqaq(SingletonHolder28423.lmbs(Me), PrimaryResource.GetConstant(1445056) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder13819.lnqt(Me)), PrimaryResource.GetConstant(1445060) <> 0)
-                    SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445064) <> 0)
-                    If AppSettings.eeoo(StandardModuleOne.eepf(PrimaryResource.GetConstant(1445068), NumberText.FromInteger(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
-                        SingletonHolder38036.hecw(Sentinel0202.iemh(InstanceHolder22517.ldze(Me)), PrimaryResource.GetConstant(1445084) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1445044) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1445048) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetAlmacenLookUpEdit(Me), PrimaryResource.GetConstant(1445052) <> 0)
+                    EnabledStateSetter.SetEnabled(ScreenMembers.GetGridControl1(Me), PrimaryResource.GetConstant(1445056) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColCantidad(Me)), PrimaryResource.GetConstant(1445060) <> 0)
+                    GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445064) <> 0)
+                    If AppSettings.IfNull(StandardModuleOne.ReadSetting(PrimaryResource.GetConstant(1445068), NumberText.FromInteger(PrimaryResource.GetConstant(1445072)), SecondaryResource.GetString2(62590), PrimaryResource.GetConstant(1445076) <> 0), "") <> "" Then
+                        GridOptions.SetAllowEdit(GridOptions.GetOptionsColumn(ScreenMembers.GetColPrecioCosto(Me)), PrimaryResource.GetConstant(1445084) <> 0)
                     End If
             End Select
         End Set
@@ -64,9 +64,9 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _subtotalAmount = value
-            ' The field is stored before eifk runs, so eifk sees the new amount. Unlike Price and
-            ' Discount, Total updates no label here.
-            eifk()
+            ' The field is stored before RecalculateTotals runs, so RecalculateTotals sees the new
+            ' amount. Unlike Price and Discount, Total updates no label here.
+            RecalculateTotals()
         End Set
     End Property
 
@@ -76,10 +76,10 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _price = value
-            ' The label is written before eifk, so the label already shows the new price when eifk
-            ' runs.
-            SingletonHolder3216.iohf(SingletonHolder06525.lufn(Me), TextJoin.Concat(SecondaryResource.GetString2(3613769), _price))
-            eifk()
+            ' The label is written before RecalculateTotals, so the label already shows the new price
+            ' when RecalculateTotals runs.
+            Captions.SetCaption(ScreenMembers.GetImporteLbl(Me), TextJoin.Concat(SecondaryResource.GetString2(3613769), _price))
+            RecalculateTotals()
         End Set
     End Property
 
@@ -89,8 +89,8 @@ Partial Public NotInheritable Class ApprovalRibbonForm
         End Get
         Set(value As Double)
             _discount = value
-            SingletonHolder3216.iohf(SingletonHolder05325.ludr(Me), TextJoin.Concat(SecondaryResource.GetString2(3613822), _discount))
-            eifk()
+            Captions.SetCaption(ScreenMembers.GetDescuentoLbl(Me), TextJoin.Concat(SecondaryResource.GetString2(3613822), _discount))
+            RecalculateTotals()
         End Set
     End Property
 
@@ -164,11 +164,11 @@ Partial Public NotInheritable Class ApprovalRibbonForm
             ' Select Case compares the whole key value, so the help key pressed with a modifier
             ' does not match here.
             Case CType(PrimaryResource.GetConstant(1445556), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' There is no early return, so the help key also passes on to normal routing after help
         ' opens.
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Public Event MovementChanged As AuditInfo
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class ApprovalRibbonForm
     ''' </summary>
     Public Delegate Sub AuditInfo(HasChanges As Boolean, TipoMovimiento As Integer)
 
-    Private Sub eifk()
+    Private Sub RecalculateTotals()
     End Sub
 
 End Class

@@ -20,12 +20,12 @@ Public NotInheritable Class ChequeForm
     Sub New()
         ' These calls and the FormContext below run before InitializeComponent, so no designer
         ' control exists yet when they receive Me.
-        Sentinel2685.Apply(Me, "")
-        SentinelAA.Apply(Me, "")
+        ScreenSettings.SetNumSuc(Me, "")
+        ScreenSettings.SetRFCProveedor(Me, "")
         FormTagSetter.Apply(Me, "")
-        InstanceHolder682.Apply(Me, PrimaryResource.GetValue(1477008))
-        Holder3605.Apply(Me, "")
-        SingletonHolder2114.Apply(Me, SingletonHolder06230.CachedRow)
+        ScreenSettings.SetImporteTotal(Me, PrimaryResource.GetValue(1477008))
+        ScreenSettings.SetConcepto(Me, "")
+        ScreenSettings.SetDrCliente(Me, SharedRow.CachedRow)
         printProcedure = New FormContext(Me)
 
         ' Llamada necesaria para el diseñador.
@@ -65,7 +65,7 @@ Public NotInheritable Class ChequeForm
 
     Public Sub SetDocumentKey(value As String)
         documentKey = value
-        SingletonHolder3216.Apply(Holder3784.GetTarget(Me), TextJoin.Concat(SecondaryResource.GetString2(3655199), documentKey))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), TextJoin.Concat(SecondaryResource.GetString2(3655199), documentKey))
     End Sub
 
     Public Property _NumSuc As String
@@ -139,7 +139,7 @@ Public NotInheritable Class ChequeForm
         ' modifier combination.
         Select Case CInt(keyData)
 
-            Case PrimaryResource.GetConstant(1476412) : SingletonHolder0087.OpenHelp(Me)
+            Case PrimaryResource.GetConstant(1476412) : ScreenHelp.OpenHelp(Me)
 
 
         End Select

@@ -24,12 +24,12 @@ Partial Public Class ChequeForm3
 
     Public Sub New()
         InitializeComponent()
-        Marker262.AttachHandler(Me, New EventHandler(AddressOf OnFormEvent1))
-        Sentinel323.AttachFormHandler(Me, New EventHandler(AddressOf OnFormEvent2))
+        FormEvents.AttachLoad(Me, New EventHandler(AddressOf OnFormEvent1))
+        FormEvents.AttachShown(Me, New EventHandler(AddressOf OnFormEvent2))
         AddHandler BarButtonItem1.ItemClick, AddressOf BarButtonItem1_ItemClick
-        Holder2846.AttachBindingSourceHandler(CHEQUESBindingSource, New EventHandler(AddressOf CHEQUESBindingSource_Changed))
-        Sentinel2345.AttachDateEditHandler(FechaDateEdit, New EventHandler(AddressOf FechaDateEdit_Changed))
-        SingletonHolder31219.AttachLookUpEditHandler(TipoMovimientoLookUpEdit, New EventHandler(AddressOf TipoMovimientoLookUpEdit_Changed))
+        FormEvents.AttachCurrentChanged(CHEQUESBindingSource, New EventHandler(AddressOf CHEQUESBindingSource_Changed))
+        FormEvents.AttachEditValueChanged(FechaDateEdit, New EventHandler(AddressOf FechaDateEdit_Changed))
+        FormEvents.AttachEditValueChanged(TipoMovimientoLookUpEdit, New EventHandler(AddressOf TipoMovimientoLookUpEdit_Changed))
         AddHandler CargaAsync.DoWork, AddressOf CargaAsync_DoWork
         AddHandler CargaAsync.ProgressChanged, AddressOf CargaAsync_ProgressChanged
         AddHandler CargaAsync.RunWorkerCompleted, AddressOf CargaAsync_RunWorkerCompleted
@@ -53,7 +53,7 @@ Partial Public Class ChequeForm3
     ''' </summary>
     Public Sub SetReference(ByVal value As String)
         _reference = value
-        SingletonHolder3216.SetCaption(EngineGate.GetCaptionTarget(Me), TextJoin.Concat(SecondaryResource.GetString2(3655199), _reference))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), TextJoin.Concat(SecondaryResource.GetString2(3655199), _reference))
     End Sub
 
     ''' <summary>
@@ -62,9 +62,9 @@ Partial Public Class ChequeForm3
     ''' </summary>
     Protected Overrides Function ProcessDialogKey(ByVal keyData As Keys) As Boolean
         If CInt(keyData) = PrimaryResource.GetConstant(1816460) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Private Sub BarButtonItem1_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

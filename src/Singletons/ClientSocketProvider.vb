@@ -6,15 +6,15 @@ Public NotInheritable Class ClientSession
     Public Table As DataTable
 
     ''' <summary>
-    ''' A passed table is kept as that same object; otherwise one is loaded via OnyxParser. The
-    ''' caller's variable is never reassigned despite ByRef.
+    ''' A passed table is kept as that same object; otherwise one is loaded via
+    ''' TableAccessor.GetClientesTable. The caller's variable is never reassigned despite ByRef.
     ''' </summary>
     Public Sub New(Optional ByRef table As DataTable = Nothing)
         If table IsNot Nothing Then
             Me.Table = table
         End If
         If Me.Table Is Nothing Then
-            Me.Table = OnyxParser.GetTable(SingletonHolder00234.GetInstance())
+            Me.Table = TableAccessor.GetClientesTable(MbDataSetFactory.Create())
         End If
     End Sub
 
@@ -72,7 +72,7 @@ Friend NotInheritable Class DeviceInitializer
 
     Public Sub New()
         ' _logger already exists here because field initializers run before the constructor body.
-        SharedInstanceHolder0093.SetEnabled(_logger, PrimaryResource.GetConstant(177680) <> 0)
+        LoggerOptions.SetLogOnlyIfAdmin(_logger, PrimaryResource.GetConstant(177680) <> 0)
     End Sub
 
 End Class
@@ -92,14 +92,5 @@ Public NotInheritable Class TableHolder2
         _table = table
     End Sub
 
-End Class
-
-Friend NotInheritable Class SingletonHolder00234
-    ''' <summary>
-    ''' A new program DataSet, whose Clientes table a ClientSession takes.
-    ''' </summary>
-    Friend Shared Function GetInstance() As ElraDor.MbDataSet
-        Return New ElraDor.MbDataSet
-    End Function
 End Class
 End Namespace

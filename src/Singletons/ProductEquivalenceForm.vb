@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ProductEquivalenceForm
 
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(81164), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The help key still reaches the base handler after OpenHelp returns.
         Return MyBase.ProcessDialogKey(keyData)
@@ -65,7 +65,7 @@ Partial Public NotInheritable Class ProductEquivalenceForm
     End Function
 
     ''' <summary>
-    ''' The first commit does not show which customer data the screen reads.
+    ''' Which customer data the screen reads is not known.
     ''' </summary>
     Private Sub CargarCliente()
     End Sub

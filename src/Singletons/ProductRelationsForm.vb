@@ -6,7 +6,7 @@ Public NotInheritable Class ProductRelationsForm
     Public Sub New()
         ' Runs before InitializeComponent, so the designer controls do not exist yet at this
         ' point.
-        InstanceHolder10434.Apply(Me, PrimaryResource.GetConstant(250364))
+        ScreenSettings.SetIDCliente(Me, PrimaryResource.GetConstant(250364))
         InitializeComponent()
         ' Handlers are attached after InitializeComponent because the bar items and GridView1 are
         ' created there; attaching earlier would fail on Nothing.
@@ -31,12 +31,12 @@ Public NotInheritable Class ProductRelationsForm
 
     Public Sub SetSelectedCode(ByVal value As String)
         _selectedCode = value
-        Dim data As New InvoiceData() With {._invoiceTable = Holder2497.GetTable(Sentinel1910.GetDataSource(Me))}
+        Dim data As New InvoiceData() With {._invoiceTable = TableAccessor.GetProductosTable(ScreenMembers.GetSYSAVIA(Me))}
         ' The code is stored even when no row matches; in that case the linked value on the form
         ' keeps its previous content.
         Dim row As DataRow = data.FindRow(_selectedCode)
         If row IsNot Nothing Then
-            SingletonHolder3216.SetValue(InstanceHolder25229.GetTarget(Me), AppSettings.Concat(BoxedValue.GetObjectValue(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
+            Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), AppSettings.Concat(BoxedValue.GetObjectValue(RowFieldReader.Read(row, SecondaryResource.GetString2(48847))), ""))
         End If
     End Sub
 
@@ -46,7 +46,7 @@ Public NotInheritable Class ProductRelationsForm
         ' Modifier keys are part of keyData, so only the exact combination matches. The base call
         ' still runs afterwards.
         If CInt(keyData) = PrimaryResource.GetConstant(249620) Then
-            SingletonHolder0087.OpenHelp(Me)
+            ScreenHelp.OpenHelp(Me)
         End If
         Return MyBase.ProcessDialogKey(keyData)
     End Function

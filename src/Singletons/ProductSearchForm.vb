@@ -22,9 +22,9 @@ Partial Public NotInheritable Class ProductSearchForm
 
     ''' <summary>
     ''' The calling screen reads this back after the dialog; it starts as
-    ''' SingletonHolder06230.CachedRow, not a row chosen here.
+    ''' SharedRow.CachedRow, not a row chosen here.
     ''' </summary>
-    Public Property drSelected As DataRow = SingletonHolder06230.CachedRow
+    Public Property drSelected As DataRow = SharedRow.CachedRow
     Public Property LayoutName As String = SecondaryResource.GetString2(210171)
 
     Private _title As String = ""
@@ -34,7 +34,7 @@ Partial Public NotInheritable Class ProductSearchForm
         End Get
         Set(value As String)
             _title = value
-            SingletonHolder32031.SetText(Sentinel582.GetHeader(Me), value)
+            Captions.SetText(ScreenMembers.GetGroupControl1(Me), value)
         End Set
     End Property
 
@@ -48,7 +48,7 @@ Partial Public NotInheritable Class ProductSearchForm
         End Get
         Set(value As String)
             _subtitle = value
-            SingletonHolder32427.SetCaption(Me, value)
+            Captions.SetText(Me, value)
         End Set
     End Property
 
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class ProductSearchForm
             _searchMode = value
             ' The field initializer bypasses this setter, so the status caption is only written
             ' once SearchMode is assigned.
-            SingletonHolder3216.SetItemCaption(SharedHolder1465.GetStatusItem(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
+            Captions.SetCaption(ScreenMembers.GetStatus(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class ProductSearchForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(78948), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' Runs even after the help key opens help, so that key is never reported as handled here.
         Return MyBase.ProcessDialogKey(keyData)

@@ -111,9 +111,9 @@ Partial Class ProductsForm
         Set(value As Boolean)
             _filtersVisible = value
             If value Then
-                ValueHolder266.SetValue(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434244) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetPanelControl1(Me), PrimaryResource.GetConstant(1434244) <> 0)
             Else
-                ValueHolder266.SetValue(InstanceHolder3562.GetTarget(Me), PrimaryResource.GetConstant(1434248) <> 0)
+                VisibilitySetter.SetVisible(ScreenMembers.GetPanelControl1(Me), PrimaryResource.GetConstant(1434248) <> 0)
             End If
         End Set
     End Property
@@ -129,7 +129,7 @@ Partial Class ProductsForm
         End Get
         Set(value As String)
             _caption = value
-            SingletonHolder32427.SetText(Me, value)
+            Captions.SetText(Me, value)
         End Set
     End Property
 
@@ -143,7 +143,7 @@ Partial Class ProductsForm
         End Get
         Set(value As String)
             _statusText = value
-            SingletonHolder32031.SetCaption(SingletonHolder28925.GetTarget(Me), value)
+            Captions.SetText(ScreenMembers.GetLabelControl1(Me), value)
         End Set
     End Property
 
@@ -158,7 +158,7 @@ Partial Class ProductsForm
         End Get
         Set(value As Integer)
             _maxRows = value
-            SingletonHolder3216.SetCaption(StaticHolder313.GetTarget(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
+            Captions.SetCaption(ScreenMembers.GetStatus(Me), TextJoin.Concat(SecondaryResource.GetString2(209691), value))
         End Set
     End Property
 
@@ -186,10 +186,10 @@ Partial Class ProductsForm
         Select Case keyData
             Case CType(PrimaryResource.GetConstant(1434296), Keys)
                 If FiltersVisible Then
-                    SingletonHolder0087.OpenHelp(Me)
+                    ScreenHelp.OpenHelp(Me)
                 End If
         End Select
-        Return SingletonHolder15337.RouteKey(Me, keyData)
+        Return BaseMethodCaller.RouteKey(Me, keyData)
     End Function
 
     Public Property Localizer As FormLocalizer

@@ -25,7 +25,7 @@ Public NotInheritable Class RelationsForm
     Public Sub SetRelationKey(ByVal value As String)
         _relationKey = value
         ' The new value is passed on as soon as it is stored, not deferred to load.
-        SingletonHolder3216.iohf(ContextProvider.gyak(Me), TextJoin.Concat(SecondaryResource.GetString2(3936672), value))
+        Captions.SetCaption(ScreenMembers.GetBarStaticItem1(Me), TextJoin.Concat(SecondaryResource.GetString2(3936672), value))
     End Sub
 
 
@@ -33,7 +33,7 @@ Public NotInheritable Class RelationsForm
     Protected Overrides Function ProcessDialogKey(ByVal keyData As System.Windows.Forms.Keys) As Boolean
         Select Case keyData
             Case PrimaryResource.GetConstant(1640988)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         ' The base call still runs after help opens, so the key also gets the default dialog
         ' handling.

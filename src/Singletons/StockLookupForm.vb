@@ -34,11 +34,11 @@ Partial Public NotInheritable Class StockLookupForm
     End Sub
 
     Public Sub SetTitle(value As String)
-        InstanceHolder20829.SetCaption(InstanceHolder07118.GetCaptionTarget(Me), value)
+        EditValues.SetEditValue(ScreenMembers.GetTextEdit1(Me), value)
     End Sub
 
     Public Function GetTitle() As String
-        Return InstanceHolder20334.ToText(Marker334.GetCaption(InstanceHolder07118.GetCaptionTarget(Me)))
+        Return InstanceHolder20334.ToText(EditValues.GetEditValue(ScreenMembers.GetTextEdit1(Me)))
     End Function
 
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class StockLookupForm
             ' After help opens, the key still reaches the base class, so its default handling runs
             ' too.
             Case CType(PrimaryResource.GetConstant(292624), Keys)
-                SingletonHolder0087.OpenHelp(Me)
+                ScreenHelp.OpenHelp(Me)
         End Select
         Return MyBase.ProcessDialogKey(keyData)
     End Function

@@ -1,92 +1,28 @@
 ' One-line helpers that the screens call to reach their own controls and data and to set one
 ' property of them. Each forwards one plain member access, late bound because the screens and the
-' DevExpress stand-in hand them in as their own types. The first commit names none of the
-' members that a Resolve/GetTarget helper reads: each reads the screen's member that the setter
-' it feeds and the screen's fields fit (see the issue notes).
+' DevExpress stand-in hand them in as their own types. Which member each ScreenMembers reader
+' reads is not known: each reads the screen's member that the setter it feeds and the screen's
+' fields fit.
 Imports System.Reflection
 
 Namespace Singletons
     ' --- setters on a control, an item or an options object -------------------------------------
-    Friend NotInheritable Class SingletonHolder3216
-        Friend Shared Sub iohf(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub Assign(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
+    Friend NotInheritable Class Captions
         Friend Shared Sub SetCaption(ByVal item As Object, ByVal value As String)
             item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetItemCaption(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetText(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder39920
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As String)
-            item.Caption = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder32031
-        Friend Shared Sub fslz(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
-
-        Friend Shared Sub SetCaption(ByVal control As Object, ByVal value As String)
-            control.Text = value
         End Sub
 
         Friend Shared Sub SetText(ByVal control As Object, ByVal value As String)
             control.Text = value
         End Sub
-
-        Friend Shared Sub Assign(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
-
-        Friend Shared Sub AsignarValor(ByVal control As Object, ByVal value As String)
-            control.Text = value
-        End Sub
     End Class
 
-    Friend NotInheritable Class SingletonHolder32427
-        Friend Shared Sub SetText(ByVal form As Control, ByVal value As String)
-            form.Text = value
-        End Sub
-
-        Friend Shared Sub SetCaption(ByVal form As Control, ByVal value As String)
-            form.Text = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder20829
-        Friend Shared Sub SetCaption(ByVal editor As Object, ByVal value As Object)
-            editor.EditValue = value
-        End Sub
-
+    Friend NotInheritable Class EditValues
         Friend Shared Sub SetEditValue(ByVal editor As Object, ByVal value As Object)
             editor.EditValue = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Marker334
-        Friend Shared Function GetCaption(ByVal editor As Object) As Object
+        Friend Shared Function GetEditValue(ByVal editor As Object) As Object
             Return editor.EditValue
         End Function
     End Class
@@ -97,24 +33,8 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder05812
-        Friend Shared Sub jkel(ByVal item As Object, ByVal value As Object)
-            item.EditValue = value
-        End Sub
-    End Class
-
     Friend NotInheritable Class EnabledStateSetter
         Friend Shared Sub SetEnabled(ByVal control As Object, ByVal value As Boolean)
-            control.Enabled = value
-        End Sub
-
-        Friend Shared Sub jclg(ByVal control As Object, ByVal value As Boolean)
-            control.Enabled = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder14321
-        Friend Shared Sub lqaq(ByVal control As Object, ByVal value As Boolean)
             control.Enabled = value
         End Sub
     End Class
@@ -125,93 +45,45 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SharedInstanceHolder0093
-        Friend Shared Sub SetEnabled(ByVal logger As Object, ByVal value As Boolean)
+    Friend NotInheritable Class LoggerOptions
+        Friend Shared Sub SetLogOnlyIfAdmin(ByVal logger As Object, ByVal value As Boolean)
             logger.LogOnlyIFAdmin = value
         End Sub
     End Class
 
-    Friend NotInheritable Class ValueHolder266
-        Friend Shared Sub Assign(ByVal target As Object, ByVal value As Boolean)
+    Friend NotInheritable Class VisibilitySetter
+        Friend Shared Sub SetVisible(ByVal target As Object, ByVal value As Boolean)
             target.Visible = value
         End Sub
 
-        Friend Shared Sub SetFlag(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub SetValue(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub SolicitarAcceso(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
-        End Sub
-
-        Friend Shared Sub jgir(ByVal target As Object, ByVal value As Boolean)
-            target.Visible = value
+        Friend Shared Sub SetVisibility(ByVal item As Object, ByVal value As Object)
+            item.Visibility = value
         End Sub
     End Class
 
-    Friend NotInheritable Class Holder2737
-        Friend Shared Function GetOptions(ByVal view As Object) As Object
+    Friend NotInheritable Class GridOptions
+        Friend Shared Function GetOptionsBehavior(ByVal view As Object) As Object
             Return view.OptionsBehavior
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel2448
-        Friend Shared Function Resolve(ByVal view As Object) As Object
-            Return view.OptionsBehavior
-        End Function
-    End Class
-
-    Friend NotInheritable Class SaddleVault
-        Friend Shared Sub SetState(ByVal options As Object, ByVal value As Boolean)
+        Friend Shared Sub SetEditable(ByVal options As Object, ByVal value As Boolean)
             options.Editable = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel3423
-        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Boolean)
-            options.Editable = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder2952
-        Friend Shared Function Resolve(ByVal view As Object) As Object
+        Friend Shared Function GetOptionsView(ByVal view As Object) As Object
             Return view.OptionsView
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder3603
-        Friend Shared Sub Apply(ByVal options As Object, ByVal value As Object)
+        Friend Shared Sub SetNewItemRowPosition(ByVal options As Object, ByVal value As Object)
             options.NewItemRowPosition = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel0202
-        Friend Shared Function GetColumnOptions(ByVal column As Object) As Object
+        Friend Shared Function GetOptionsColumn(ByVal column As Object) As Object
             Return column.OptionsColumn
         End Function
 
-        Friend Shared Function iemh(ByVal column As Object) As Object
-            Return column.OptionsColumn
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder38036
-        Friend Shared Sub SetFlag(ByVal options As Object, ByVal value As Boolean)
+        Friend Shared Sub SetAllowEdit(ByVal options As Object, ByVal value As Boolean)
             options.AllowEdit = value
-        End Sub
-
-        Friend Shared Sub hecw(ByVal options As Object, ByVal value As Boolean)
-            options.AllowEdit = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder0918
-        Friend Shared Sub Apply(ByVal item As Object, ByVal value As Object)
-            item.Visibility = value
         End Sub
     End Class
 
@@ -230,44 +102,24 @@ Namespace Singletons
         Friend Shared Function GetDocumentsTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Documentos
         End Function
-    End Class
 
-    Friend NotInheritable Class hyn
-        Friend Shared Function gakq(ByVal dataSet As Object) As DataTable
-            Return dataSet.Documentos
-        End Function
-    End Class
-
-    Friend NotInheritable Class IrisRouter
         Friend Shared Function GetDetailsTable(ByVal dataSet As Object) As DataTable
             Return dataSet.DetalleCompras
         End Function
 
-        Friend Shared Function mdbv(ByVal dataSet As Object) As DataTable
-            Return dataSet.DetalleCompras
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder10638
-        Friend Shared Function GetFirst(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetNominaInfoTable(ByVal dataSet As Object) As DataTable
             Return dataSet.RRHH_NominaInfo
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder03421
-        Friend Shared Function GetSecond(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetNominaPrestacionesTable(ByVal dataSet As Object) As DataTable
             Return dataSet.RRHH_NominaPrestaciones
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder2497
-        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetProductosTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Productos
         End Function
-    End Class
 
-    Friend NotInheritable Class OnyxParser
-        Friend Shared Function GetTable(ByVal dataSet As Object) As DataTable
+        Friend Shared Function GetClientesTable(ByVal dataSet As Object) As DataTable
             Return dataSet.Clientes
         End Function
     End Class
@@ -286,343 +138,145 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel0452
-        Friend Shared Function GetDataSet(ByVal form As Object) As Object
+    Friend NotInheritable Class ScreenMembers
+        Friend Shared Function GetSYSAVIA(ByVal form As Object) As Object
             Return FormMember.Read(form, "SYSAVIA")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel3538
-        Friend Shared Function ljpq(ByVal form As Object) As Object
-            Return FormMember.Read(form, "SysaVia")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Sentinel1910
-        Friend Shared Function GetDataSource(ByVal form As Object) As Object
-            Return FormMember.Read(form, "SYSAVIA")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder17631
-        Friend Shared Function GetSource(ByVal form As Object) As Object
+        Friend Shared Function GetSYSAVIA_RRHH(ByVal form As Object) As Object
             Return FormMember.Read(form, "SYSAVIA_RRHH")
         End Function
-    End Class
 
-    Friend NotInheritable Class ControlAccessor
-        Friend Shared Function GetFirstControl(ByVal form As Object) As Object
+        Friend Shared Function GetNumSucLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "NumSucLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder24325
-        Friend Shared Function lvgw(ByVal form As Object) As Object
-            Return FormMember.Read(form, "NumSucLookUpEdit")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder1785
-        Friend Shared Function GetSecondControl(ByVal form As Object) As Object
+        Friend Shared Function GetTipoMovimientoLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder05719
-        Friend Shared Function lpnm(ByVal form As Object) As Object
-            Return FormMember.Read(form, "TipoMovimientoLookUpEdit")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder0254
-        Friend Shared Function hrpo(ByVal form As Object) As Object
+        Friend Shared Function GetAlmacenLookUpEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "AlmacenLookUpEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder28423
-        Friend Shared Function lmbs(ByVal form As Object) As Object
+        Friend Shared Function GetGridControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GridControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedHolder2292
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "GridControl1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedHolder3125
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetDataLayoutControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "DataLayoutControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder13410
-        Friend Shared Function GetView(ByVal form As Object) As Object
+        Friend Shared Function GetGridView1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GridView1")
         End Function
-    End Class
 
-    Friend NotInheritable Class Singleton0812
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "GridView1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder2476
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetRibbonControl(ByVal form As Object) As Object
             Return FormMember.Read(form, "RibbonControl")
         End Function
-    End Class
 
-    Friend NotInheritable Class HollowPool
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder2083
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder39518
-        Friend Shared Function mouy(ByVal form As Object) As Object
-            Return FormMember.Read(form, "RibbonControl")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder3562
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetPanelControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "PanelControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder38021
-        Friend Shared Function ldjy(ByVal form As Object) As Object
+        Friend Shared Function GetColMostrarEstadoFinanciero(ByVal form As Object) As Object
             Return FormMember.Read(form, "colMostrarEstadoFinanciero")
         End Function
-    End Class
 
-    Friend NotInheritable Class StateHolder395
-        Friend Shared Function GetFirstColumn(ByVal form As Object) As Object
+        Friend Shared Function GetColCantidad(ByVal form As Object) As Object
             Return FormMember.Read(form, "colCantidad")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder13819
-        Friend Shared Function lnqt(ByVal form As Object) As Object
-            Return FormMember.Read(form, "colCantidad")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedHolder416
-        Friend Shared Function GetSecondColumn(ByVal form As Object) As Object
+        Friend Shared Function GetColPrecioVenta(ByVal form As Object) As Object
             Return FormMember.Read(form, "colPrecioVenta")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder22517
-        Friend Shared Function ldze(ByVal form As Object) As Object
+        Friend Shared Function GetColPrecioCosto(ByVal form As Object) As Object
             Return FormMember.Read(form, "colPrecioCosto")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel1817
-        Friend Shared Function GetNumberControl(ByVal form As Object) As Object
+        Friend Shared Function GetBarStaticItem1(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarStaticItem1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder07623
-        Friend Shared Function lkvy(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder3784
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class EngineGate
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder33114
-        Friend Shared Function jvyr(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder11933
-        Friend Shared Function gndv(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class ContextProvider
-        Friend Shared Function gyak(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class InstanceHolder25229
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SingletonHolder05211
-        Friend Shared Function Resolve(ByVal form As Object) As Object
-            Return FormMember.Read(form, "BarStaticItem1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Holder3699
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarStaticItem2(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarStaticItem2")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedInstanceHolder1004
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarSubItem1(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarSubItem1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder345
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarSubItem2(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarSubItem2")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder20912
-        Friend Shared Function Resolve(ByVal form As Object) As Object
+        Friend Shared Function GetBarEditItem4(ByVal form As Object) As Object
             Return FormMember.Read(form, "BarEditItem4")
         End Function
-    End Class
 
-    Friend NotInheritable Class Holder0136
-        Friend Shared Function GetSubtotalLabel(ByVal form As Object) As Object
+        Friend Shared Function GetSubTotalLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "SubTotalLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder06525
-        Friend Shared Function lufn(ByVal form As Object) As Object
+        Friend Shared Function GetImporteLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "ImporteLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder05325
-        Friend Shared Function ludr(ByVal form As Object) As Object
+        Friend Shared Function GetDescuentoLbl(ByVal form As Object) As Object
             Return FormMember.Read(form, "DescuentoLbl")
         End Function
-    End Class
 
-    Friend NotInheritable Class StaticHolder313
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetStatus(ByVal form As Object) As Object
             Return FormMember.Read(form, "Status")
         End Function
-    End Class
 
-    Friend NotInheritable Class SharedHolder1465
-        Friend Shared Function GetStatusItem(ByVal form As Object) As Object
-            Return FormMember.Read(form, "Status")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SentinelHolder332
-        Friend Shared Function Fetch(ByVal form As Object) As Object
-            Return FormMember.Read(form, "Status")
-        End Function
-    End Class
-
-    Friend NotInheritable Class Sentinel1525
-        Friend Shared Function GetSource(ByVal form As Object) As DevExpress.XtraBars.BarEditItem
+        Friend Shared Function GetStatusA(ByVal form As Object) As DevExpress.XtraBars.BarEditItem
             Return CType(FormMember.Read(form, "StatusA"), DevExpress.XtraBars.BarEditItem)
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel055
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
+        Friend Shared Function GetDocumentTypeLabel(ByVal form As Object) As Object
             Return FormMember.Read(form, "documentTypeLabel")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder14414
-        Friend Shared Function kqem(ByVal form As Object) As Object
+        Friend Shared Function GetInformacionDocumentoPanel(ByVal form As Object) As Object
             Return FormMember.Read(form, "InformacionDocumentoPanel")
         End Function
-    End Class
 
-    Friend NotInheritable Class Sentinel582
-        Friend Shared Function GetHeader(ByVal form As Object) As Object
+        Friend Shared Function GetGroupControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "GroupControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder28925
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetLabelControl1(ByVal form As Object) As Object
             Return FormMember.Read(form, "LabelControl1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder26821
-        Friend Shared Function lcsu(ByVal form As Object) As Object
-            Return FormMember.Read(form, "LabelControl1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SlateDynamo
-        Friend Shared Function GetTarget(ByVal form As Object) As Object
+        Friend Shared Function GetTextEdit1(ByVal form As Object) As Object
             Return FormMember.Read(form, "TextEdit1")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder07118
-        Friend Shared Function GetCaptionTarget(ByVal form As Object) As Object
-            Return FormMember.Read(form, "TextEdit1")
-        End Function
-    End Class
-
-    Friend NotInheritable Class SharedRef290
-        Friend Shared Function ObtenerDestino(ByVal form As Object) As Object
+        Friend Shared Function GetDockPanel1(ByVal form As Object) As Object
             Return FormMember.Read(form, "DockPanel1")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder30019
-        Friend Shared Function kybf(ByVal form As Object) As Object
+        Friend Shared Function GetEjercicioEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "EjercicioEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class InstanceHolder29627
-        Friend Shared Function GetNotaEditor(ByVal form As Object) As Object
+        Friend Shared Function GetCategoria1TextEdit(ByVal form As Object) As Object
             Return FormMember.Read(form, "Categoria1TextEdit")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder05219
-        Friend Shared Function Fetch(ByVal form As Object) As Integer
+        Friend Shared Function GetIDCheque(ByVal form As Object) As Integer
             Return FormMember.Read(form, "_IDCheque")
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder12534
-        Friend Shared Function GetNumber(ByVal form As Object) As Integer
+        Friend Shared Function GetLastNumSuc(ByVal form As Object) As Integer
             Return FormMember.Read(form, "_LastNumSuc")
         End Function
     End Class
 
-    Friend NotInheritable Class Sentinel11514
+    Friend NotInheritable Class ReportTools
         Friend Shared Function GetPrintingSystem(ByVal tool As Object) As Object
             Return tool.PrintingSystem
         End Function
@@ -641,33 +295,89 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SingletonHolder10637
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+    Friend NotInheritable Class ScreenSettings
+        Friend Shared Sub SetTipoMovimiento(ByVal form As Object, ByVal value As Integer)
             form.TipoMovimiento = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel1274
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDEvento(ByVal form As Object, ByVal value As Integer)
             form.IDEvento = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder30732
-        Friend Shared Sub ApplyFormSetting(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDNomina(ByVal form As Object, ByVal value As Integer)
             form.IDNomina = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder34331
-        Friend Shared Sub ApplyText(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDCorte(ByVal form As Object, ByVal value As Integer)
             form.IDCorte = value
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder10434
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Integer)
+        Friend Shared Sub SetIDCliente(ByVal form As Object, ByVal value As Integer)
             form.IDCliente = value
+        End Sub
+
+        Friend Shared Sub SetIDProducto_IMP_Hospedaje(ByVal form As Object, ByVal value As String)
+            form.IDProducto_IMP_Hospedaje = value
+        End Sub
+
+        Friend Shared Sub SetNumSuc(ByVal form As Object, ByVal value As String)
+            form._NumSuc = value
+        End Sub
+
+        Friend Shared Sub SetRFCProveedor(ByVal form As Object, ByVal value As String)
+            form._RFCProveedor = value
+        End Sub
+
+        Friend Shared Sub SetImporteTotal(ByVal form As Object, ByVal value As Object)
+            form._ImporteTotal = value
+        End Sub
+
+        Friend Shared Sub SetConcepto(ByVal form As Object, ByVal value As String)
+            form._Concepto = value
+        End Sub
+
+        Friend Shared Sub SetDrCliente(ByVal form As Object, ByVal value As DataRow)
+            form.drCliente = value
+        End Sub
+
+        Friend Shared Sub SetIsActivo(ByVal target As Object, ByVal value As Boolean)
+            target.IsActivo = value
+        End Sub
+
+        Friend Shared Sub SetModelo(ByVal target As Object, ByVal value As Object)
+            target.Modelo = value
+        End Sub
+
+        Friend Shared Sub SetLogHistorial(ByVal tracker As Object, ByVal value As String)
+            tracker.LogHistorial = value
+        End Sub
+
+        Friend Shared Sub SetMaxLength(ByVal tracker As Object, ByVal value As Integer)
+            tracker.MaxLength = value
+        End Sub
+
+        Friend Shared Sub SetNombreTabla(ByVal layout As Object, ByVal value As String)
+            layout.NombreTabla = value
+        End Sub
+
+        Friend Shared Sub SetLayoutName(ByVal layout As Object, ByVal value As String)
+            layout.LayoutName = value
+        End Sub
+
+        Friend Shared Sub SetEntry(ByVal store As Object, ByVal key As String, ByVal value As Object)
+            store(key) = value
+        End Sub
+
+        Friend Shared Sub SetOnLoadFuncion(ByVal form As Object, ByVal value As Integer)
+            form._OnLoadFuncion = value
+        End Sub
+
+        Friend Shared Sub SetCamposValidarDocumentos(ByVal form As Object, ByVal value As Hashtable)
+            form.CamposValidarDocumentos = value
+        End Sub
+
+        Friend Shared Sub SetTipoMovimientoNuevo(ByVal form As Object, ByVal value As Integer)
+            form.TipoMovimientoNuevo = value
         End Sub
     End Class
 
@@ -689,57 +399,9 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SelfInstanceHolder406
-        Friend Shared Sub Configure(ByVal form As Object, ByVal value As String)
-            form.IDProducto_IMP_Hospedaje = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel2685
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._NumSuc = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SentinelAA
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._RFCProveedor = value
-        End Sub
-    End Class
-
     Friend NotInheritable Class FormTagSetter
         Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
             form._ProveedorName = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder682
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As Object)
-            form._ImporteTotal = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder3605
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As String)
-            form._Concepto = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder2114
-        Friend Shared Sub Apply(ByVal form As Object, ByVal value As DataRow)
-            form.drCliente = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel199
-        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Boolean)
-            target.IsActivo = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder1377
-        Friend Shared Sub Apply(ByVal target As Object, ByVal value As Object)
-            target.Modelo = value
         End Sub
     End Class
 
@@ -755,135 +417,42 @@ Namespace Singletons
         End Sub
     End Class
 
-    Friend NotInheritable Class SelfHolder252
-        Friend Shared Sub Initialize(ByVal tracker As Object, ByVal value As String)
-            tracker.LogHistorial = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder29919
-        Friend Shared Sub Assign(ByVal tracker As Object, ByVal value As Integer)
-            tracker.MaxLength = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder32110
-        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
-            layout.NombreTabla = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class OnyxVessel2
-        Friend Shared Sub Assign(ByVal layout As Object, ByVal value As String)
-            layout.LayoutName = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder13335
-        Friend Shared Sub SetEntry(ByVal store As Object, ByVal key As String, ByVal value As Object)
-            store(key) = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Sentinel32614
-        Friend Shared Sub ApplyValue(ByVal form As Object, ByVal value As Integer)
-            form._OnLoadFuncion = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder27824
-        Friend Shared Sub ApplyTable(ByVal form As Object, ByVal value As Hashtable)
-            form.CamposValidarDocumentos = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedHolder0572
-        Friend Shared Sub ApplyOption(ByVal form As Object, ByVal value As Integer)
-            form.TipoMovimientoNuevo = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class ValueHolder371
-        Friend Shared Sub Apply(ByVal form As Control, ByVal value As String)
-            form.Text = value
-        End Sub
-    End Class
-
     ' --- event hook-ups -----------------------------------------------------------------------------
-    Friend NotInheritable Class Marker262
-        Friend Shared Sub AttachHandler(ByVal form As Form, ByVal handler As EventHandler)
+
+    Friend NotInheritable Class FormEvents
+        Friend Shared Sub AttachLoad(ByVal form As Form, ByVal handler As EventHandler)
             AddHandler form.Load, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder31819
-        Friend Shared Sub Attach(ByVal form As Form, ByVal handler As EventHandler)
+        Friend Shared Sub AttachShown(ByVal form As Form, ByVal handler As EventHandler)
             AddHandler form.Shown, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel323
-        Friend Shared Sub AttachFormHandler(ByVal form As Form, ByVal handler As EventHandler)
-            AddHandler form.Shown, handler
-        End Sub
-    End Class
-
-    Friend NotInheritable Class Holder2846
-        Friend Shared Sub AttachBindingSourceHandler(ByVal source As BindingSource, ByVal handler As EventHandler)
+        Friend Shared Sub AttachCurrentChanged(ByVal source As BindingSource, ByVal handler As EventHandler)
             AddHandler source.CurrentChanged, handler
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel2345
-        Friend Shared Sub AttachDateEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachEditValueChanged(ByVal editor As Object, ByVal handler As [Delegate])
             editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder31219
-        Friend Shared Sub AttachLookUpEditHandler(ByVal editor As Object, ByVal handler As [Delegate])
-            editor.GetType().GetEvent("EditValueChanged").AddEventHandler(editor, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SharedInstanceHolder3163
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
-            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder10423
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
-            item.GetType().GetEvent("EditValueChanged").AddEventHandler(item, handler)
-        End Sub
-    End Class
-
-    Friend NotInheritable Class SingletonHolder04424
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachItemDoubleClick(ByVal item As Object, ByVal handler As [Delegate])
             item.GetType().GetEvent("ItemDoubleClick").AddEventHandler(item, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class InstanceHolder38621
-        Friend Shared Sub Attach(ByVal view As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachColumnFilterChanged(ByVal view As Object, ByVal handler As [Delegate])
             view.GetType().GetEvent("ColumnFilterChanged").AddEventHandler(view, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SingletonHolder2009
-        Friend Shared Sub AttachGridViewHandler(ByVal view As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachDataSourceChanged(ByVal view As Object, ByVal handler As [Delegate])
             view.GetType().GetEvent("DataSourceChanged").AddEventHandler(view, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class SharedInstanceHolder3952
-        Friend Shared Sub Attach(ByVal ribbon As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachSelectedPageChanged(ByVal ribbon As Object, ByVal handler As [Delegate])
             ribbon.GetType().GetEvent("SelectedPageChanged").AddEventHandler(ribbon, handler)
         End Sub
-    End Class
 
-    Friend NotInheritable Class Sentinel37310
-        Friend Shared Sub Attach(ByVal item As Object, ByVal handler As [Delegate])
+        Friend Shared Sub AttachButtonPressed(ByVal item As Object, ByVal handler As [Delegate])
             item.GetType().GetEvent("ButtonPressed").AddEventHandler(item, handler)
         End Sub
     End Class

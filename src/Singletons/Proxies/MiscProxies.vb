@@ -1,12 +1,12 @@
 ' One-line helpers whose callers leave the operation open, and the ones that forward to the
-' framework outside the screens. Where the first commit does not show the operation, the member
-' does nothing and says so.
+' framework outside the screens. Where the operation is not known, the member does nothing and
+' says so.
 Imports System.Reflection
 Imports System.Reflection.Emit
 
 Namespace Singletons
-    Friend NotInheritable Class InstanceHolder15525
-        Friend Shared Function GetInstance() As Microsoft.Win32.RegistryKey
+    Friend NotInheritable Class UserRegistry
+        Friend Shared Function GetCurrentUser() As Microsoft.Win32.RegistryKey
             Return Microsoft.Win32.Registry.CurrentUser
         End Function
     End Class
@@ -17,19 +17,15 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder15337
+    Friend NotInheritable Class BaseMethodCaller
         Friend Shared Function RouteKey(ByVal form As Form, ByVal keyData As Keys) As Boolean
             Return CBool(BaseMethodCaller.Invoke(form, "ProcessDialogKey", GetType(Keys), keyData))
         End Function
-    End Class
 
-    Friend NotInheritable Class SingletonHolder39332
         Friend Shared Sub ReleaseReport(ByVal report As Object, ByVal disposing As Boolean)
             BaseMethodCaller.Invoke(report, "Dispose", GetType(Boolean), disposing)
         End Sub
-    End Class
 
-    Friend NotInheritable Class BaseMethodCaller
         ''' <summary>
         ''' RouteKey and ReleaseReport stand for the caller's MyBase call, which is protected: the
         ''' base class's method is called here without virtual dispatch, so the caller's own
@@ -48,9 +44,9 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class SingletonHolder0087
+    Friend NotInheritable Class ScreenHelp
         ''' <summary>
-        ''' The first commit does not show what opening help does; nothing is done here.
+        ''' What opening help does is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub OpenHelp(ByVal form As Form)
         End Sub
@@ -58,7 +54,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder31533
         ''' <summary>
-        ''' The first commit does not show what this does with the text; nothing is done here.
+        ''' What this does with the text is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub Apply(ByVal value As String)
         End Sub
@@ -66,7 +62,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder13417
         ''' <summary>
-        ''' The first commit does not show what this does with the text; nothing is done here.
+        ''' What this does with the text is not known; nothing is done here.
         ''' </summary>
         Friend Shared Sub Apply(ByVal value As String)
         End Sub
@@ -74,8 +70,7 @@ Namespace Singletons
 
     Friend NotInheritable Class SingletonHolder18122
         ''' <summary>
-        ''' The first commit does not show which value fills this place of the address; it is
-        ''' empty.
+        ''' Which value fills this place of the address is not known; it is empty.
         ''' </summary>
         Friend Shared Function lgjv() As String
             Return String.Empty
