@@ -23,7 +23,7 @@ Public NotInheritable Class AdministrationForm
 
             ' The title is built once at construction, and it includes the version read at that
             ' moment.
-            myTitle = "DESK ERP - Administración Versión " & InstanceHolder21634.Given_Me_Version
+            myTitle = "DESK ERP - Administración Versión " & ApplicationInfo.Given_Me_Version
 
             ' Handlers are attached here with AddHandler, not with Handles clauses. A new ribbon
             ' button does nothing until a line is added to this list. This must stay after

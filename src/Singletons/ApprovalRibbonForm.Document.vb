@@ -36,8 +36,8 @@ Partial Public NotInheritable Class ApprovalRibbonForm
                 Case 0
                     ' These two calls run only for value zero, before the enabled states are set.
                     ' The other branch has no matching calls.
-                    InstanceHolder513.mgnq(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
-                    InstanceHolder513.mgnq(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    TableSetup.Clear(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    TableSetup.Clear(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
                     EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1445020) <> 0)
                     EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1445024) <> 0)
                     EnabledStateSetter.SetEnabled(ScreenMembers.GetAlmacenLookUpEdit(Me), PrimaryResource.GetConstant(1445028) <> 0)

@@ -102,8 +102,8 @@ Partial Public NotInheritable Class CatalogMaintenanceForm
                 Case StandardModuleTwo.ModeFlagsThree.Initial
                     ' A new document empties both the documents and details tables of the form's
                     ' data set, discarding any rows still held there.
-                    InstanceHolder513.Clear(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
-                    InstanceHolder513.Clear(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    TableSetup.Clear(TableAccessor.GetDocumentsTable(ScreenMembers.GetSYSAVIA(Me)))
+                    TableSetup.Clear(TableAccessor.GetDetailsTable(ScreenMembers.GetSYSAVIA(Me)))
                     EnabledStateSetter.SetEnabled(ScreenMembers.GetNumSucLookUpEdit(Me), PrimaryResource.GetConstant(1827296) <> 0)
                     EnabledStateSetter.SetEnabled(ScreenMembers.GetTipoMovimientoLookUpEdit(Me), PrimaryResource.GetConstant(1827300) <> 0)
                     GridOptions.SetEditable(GridOptions.GetOptionsBehavior(ScreenMembers.GetGridView1(Me)), PrimaryResource.GetConstant(1827304) <> 0)

@@ -5,7 +5,7 @@ Namespace Singletons
 Public NotInheritable Class ChequeReconciliationForm
     Public Sub New()
         ' Set once per instance, before any designer controls exist.
-        cTitulo = TextJoin.Concat(SecondaryResource.GetString2(1523158), InstanceHolder21634.GetApplicationVersion())
+        cTitulo = TextJoin.Concat(SecondaryResource.GetString2(1523158), ApplicationInfo.GetApplicationVersion())
         'Llamada necesaria para el diseñador.
         InitializeComponent()
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().

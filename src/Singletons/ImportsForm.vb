@@ -18,7 +18,7 @@ Partial Public NotInheritable Class ImportsForm
     Sub New()
 
         ' The window title is the resource text followed by the shared title suffix.
-        Text = SecondaryResource.GetString2(1507612) & InstanceHolder21634.GetTitleSuffix()
+        Text = SecondaryResource.GetString2(1507612) & ApplicationInfo.GetTitleSuffix()
 
         Name = ""
 

@@ -129,8 +129,8 @@ Public Class PayrollForm
         ' Only Initial (none) clears the two lists; every other state takes the same Else branch.
         Select Case value
             Case StandardModuleTwo.ModeFlagsThree.Initial
-                InstanceHolder513.Clear(TableAccessor.GetNominaInfoTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
-                InstanceHolder513.Clear(TableAccessor.GetNominaPrestacionesTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
+                TableSetup.Clear(TableAccessor.GetNominaInfoTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
+                TableSetup.Clear(TableAccessor.GetNominaPrestacionesTable(ScreenMembers.GetSYSAVIA_RRHH(Me)))
                 EnabledStateSetter.SetEnabled(ScreenMembers.GetDataLayoutControl1(Me), PrimaryResource.GetConstant(1284456) <> 0)
             Case Else
                 EnabledStateSetter.SetEnabled(ScreenMembers.GetDataLayoutControl1(Me), PrimaryResource.GetConstant(1284460) <> 0)

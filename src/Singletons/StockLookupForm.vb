@@ -38,7 +38,7 @@ Partial Public NotInheritable Class StockLookupForm
     End Sub
 
     Public Function GetTitle() As String
-        Return InstanceHolder20334.ToText(EditValues.GetEditValue(ScreenMembers.GetTextEdit1(Me)))
+        Return TextEdits.ToText(EditValues.GetEditValue(ScreenMembers.GetTextEdit1(Me)))
     End Function
 
     Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean

@@ -96,6 +96,10 @@ Namespace Singletons
     End Class
 
     Friend NotInheritable Class TableSetup
+        Friend Shared Sub Clear(ByVal table As DataTable)
+            table.Clear()
+        End Sub
+
         Friend Shared Function GetConstraints(ByVal table As DataTable) As ConstraintCollection
             Return table.Constraints
         End Function

@@ -27,12 +27,6 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class InstanceHolder20334
-        Friend Shared Function ToText(ByVal value As Object) As String
-            Return CStr(value)
-        End Function
-    End Class
-
     Friend NotInheritable Class EnabledStateSetter
         Friend Shared Sub SetEnabled(ByVal control As Object, ByVal value As Boolean)
             control.Enabled = value
@@ -84,16 +78,6 @@ Namespace Singletons
 
         Friend Shared Sub SetAllowEdit(ByVal options As Object, ByVal value As Boolean)
             options.AllowEdit = value
-        End Sub
-    End Class
-
-    Friend NotInheritable Class InstanceHolder513
-        Friend Shared Sub Clear(ByVal table As DataTable)
-            table.Clear()
-        End Sub
-
-        Friend Shared Sub mgnq(ByVal table As DataTable)
-            table.Clear()
         End Sub
     End Class
 

@@ -33,6 +33,10 @@ Namespace Singletons
         Friend Shared Function EndsWith(ByVal text As String, ByVal value As String) As Boolean
             Return text.EndsWith(value)
         End Function
+
+        Friend Shared Function ToText(ByVal value As Object) As String
+            Return CStr(value)
+        End Function
     End Class
 
     Friend NotInheritable Class TextComparison
@@ -133,7 +137,7 @@ Namespace Singletons
         End Function
     End Class
 
-    Friend NotInheritable Class InstanceHolder21634
+    Friend NotInheritable Class ApplicationInfo
         Friend Shared Function GetTitleSuffix() As String
             Return Application.StartupPath
         End Function
