@@ -200,7 +200,7 @@ Partial Public Class Reportes
         Me.tableProductos_Clientes_Precios = CType(MyBase.Tables(SecondaryResource.GetString2(594272)), Productos_Clientes_PreciosDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableProductos_Clientes_Precios) Is Nothing)) Then
-            Me.tableProductos_Clientes_Precios.InitClass()
+            Me.tableProductos_Clientes_Precios.InitVars()
         End If
         Me.tableTiposCambios = CType(MyBase.Tables(SecondaryResource.GetString2(2359706)), TiposCambiosDataTable)
         If ((initTable = True)  _
@@ -215,7 +215,7 @@ Partial Public Class Reportes
         Me.tableComisiones = CType(MyBase.Tables(SecondaryResource.GetString2(720673)), ComisionesDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableComisiones) Is Nothing)) Then
-            Me.tableComisiones.InitClass()
+            Me.tableComisiones.InitVars()
         End If
         Me.tableComisiones_Detalle = CType(MyBase.Tables(SecondaryResource.GetString2(721107)), Comisiones_DetalleDataTable)
         If ((initTable = True)  _

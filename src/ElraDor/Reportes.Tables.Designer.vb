@@ -213,7 +213,7 @@ Partial Public Class Reportes
             MyBase.New
             Me.TableName = "Comisiones"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class Reportes
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ComisionesDataTable = CType(MyBase.Clone,ComisionesDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
 
@@ -279,12 +279,12 @@ Partial Public Class Reportes
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -2030,7 +2030,7 @@ Partial Public Class Reportes
             MyBase.New
             Me.TableName = "Productos_Clientes_Precios"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -2084,7 +2084,7 @@ Partial Public Class Reportes
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Productos_Clientes_PreciosDataTable = CType(MyBase.Clone,Productos_Clientes_PreciosDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
 
@@ -2096,12 +2096,12 @@ Partial Public Class Reportes
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
