@@ -393,7 +393,7 @@ Partial Public Class DSFarm
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ClientesDataTable = CType(MyBase.Clone,ClientesDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
         
@@ -405,7 +405,7 @@ Partial Public Class DSFarm
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             Me.columnIDCliente = MyBase.Columns("IDCliente")
             Me.columnNombreCliente = MyBase.Columns("NombreCliente")
             Me.columnCalle = MyBase.Columns("Calle")

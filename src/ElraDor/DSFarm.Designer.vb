@@ -249,7 +249,7 @@ Partial Public Class DSFarm
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitializeColumns()
+        Friend Sub InitVars()
             Me.columnIDProducto = MyBase.Columns("IDProducto")
             Me.columnNombreProducto = MyBase.Columns("NombreProducto")
             Me.columnPresentacion = MyBase.Columns("Presentacion")

@@ -107,7 +107,7 @@ Partial Public Class DSFarm
         Me.tableClientes = CType(MyBase.Tables("Clientes"),ClientesDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableClientes) Is Nothing)) Then
-            Me.tableClientes.InitClass()
+            Me.tableClientes.InitVars()
         End If
         Me.tableFARM_FormasFarmaceuticas = CType(MyBase.Tables("FARM_FormasFarmaceuticas"),FARM_FormasFarmaceuticasDataTable)
         If ((initTable = True)  _
@@ -132,7 +132,7 @@ Partial Public Class DSFarm
         Me.tableProductos = CType(MyBase.Tables("Productos"),ProductosDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableProductos) Is Nothing)) Then
-            Me.tableProductos.InitializeColumns()
+            Me.tableProductos.InitVars()
         End If
     End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class DSFarm
             MyBase.New
             Me.TableName = "Clientes"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -634,7 +634,7 @@ Partial Public Class DSFarm
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
             Me.columnIDCliente = New Global.System.Data.DataColumn("IDCliente", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDCliente)
             Me.columnNombreCliente = New Global.System.Data.DataColumn("NombreCliente", GetType(Global.System.String), Nothing, Global.System.Data.MappingType.Element)
@@ -2066,7 +2066,7 @@ Partial Public Class DSFarm
             MyBase.New
             Me.TableName = "Productos"
             Me.BeginInit
-            Me.InitializeColumns2
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -2822,7 +2822,7 @@ Partial Public Class DSFarm
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ProductosDataTable = CType(MyBase.Clone,ProductosDataTable)
-            cln.InitializeColumns
+            cln.InitVars
             Return cln
         End Function
 
