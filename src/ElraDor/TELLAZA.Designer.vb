@@ -140,7 +140,7 @@ Partial Friend NotInheritable Class TELLAZA
         Me.tableRelaciones = CType(MyBase.Tables("Relaciones"),RelacionesDataTable)
         If (initTable = true) Then
             If (Not (Me.tableRelaciones) Is Nothing) Then
-                Me.tableRelaciones.InitClass
+                Me.tableRelaciones.InitVars
             End If
         End If
         Me.tableProveedores = CType(MyBase.Tables("Proveedores"),ProveedoresDataTable)
@@ -152,7 +152,7 @@ Partial Friend NotInheritable Class TELLAZA
         Me.tableCUENTAS2 = CType(MyBase.Tables("CUENTAS2"),CUENTAS2DataTable)
         If (initTable = true) Then
             If (Not (Me.tableCUENTAS2) Is Nothing) Then
-                Me.tableCUENTAS2.InitColumns
+                Me.tableCUENTAS2.InitVars
             End If
         End If
         Me.tableInfoAdicional_Cheques = CType(MyBase.Tables("InfoAdicional_Cheques"),InfoAdicional_ChequesDataTable)
@@ -164,7 +164,7 @@ Partial Friend NotInheritable Class TELLAZA
         Me.tableCamposPersonalizados = CType(MyBase.Tables("CamposPersonalizados"),CamposPersonalizadosDataTable)
         If (initTable = true) Then
             If (Not (Me.tableCamposPersonalizados) Is Nothing) Then
-                Me.tableCamposPersonalizados.InitColumns
+                Me.tableCamposPersonalizados.InitVars
             End If
         End If
         Me.tableCatalogos1 = CType(MyBase.Tables("Catalogos1"),Catalogos1DataTable)
@@ -218,7 +218,7 @@ Partial Friend NotInheritable Class TELLAZA
         Me.tableDepositosRelacionados = CType(MyBase.Tables("DepositosRelacionados"),DepositosRelacionadosDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDepositosRelacionados) Is Nothing) Then
-                Me.tableDepositosRelacionados.InitClass
+                Me.tableDepositosRelacionados.InitVars
             End If
         End If
         Me.tableCHEQUES_Retiros_Recolecciones = CType(MyBase.Tables("CHEQUES_Retiros_Recolecciones"),CHEQUES_Retiros_RecoleccionesDataTable)

@@ -1321,7 +1321,7 @@ Partial Friend Class TELLAZA
             MyBase.New
             Me.TableName = "CUENTAS2"
             Me.BeginInit
-            Me.InitColumns2
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -1331,7 +1331,7 @@ Partial Friend Class TELLAZA
             MyBase.New
             Me.TableName = "CUENTAS2"
             Me.BeginInit
-            Me.InitColumns2
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -1611,7 +1611,7 @@ Partial Friend Class TELLAZA
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CUENTAS2DataTable = CType(MyBase.Clone,CUENTAS2DataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
 
@@ -1701,7 +1701,7 @@ Partial Friend Class TELLAZA
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CamposPersonalizadosDataTable = CType(MyBase.Clone,CamposPersonalizadosDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
 
@@ -1713,7 +1713,7 @@ Partial Friend Class TELLAZA
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnClaveDeBusqueda = MyBase.Columns("ClaveDeBusqueda")
         End Sub
 
@@ -2590,7 +2590,7 @@ Partial Friend Class TELLAZA
             MyBase.New
             Me.TableName = "DepositosRelacionados"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -2644,7 +2644,7 @@ Partial Friend Class TELLAZA
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DepositosRelacionadosDataTable = CType(MyBase.Clone,DepositosRelacionadosDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
 
@@ -2656,12 +2656,12 @@ Partial Friend Class TELLAZA
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -3097,7 +3097,7 @@ Partial Friend Class TELLAZA
             MyBase.New
             Me.TableName = "Relaciones"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -3199,7 +3199,7 @@ Partial Friend Class TELLAZA
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RelacionesDataTable = CType(MyBase.Clone,RelacionesDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
 
@@ -3211,7 +3211,7 @@ Partial Friend Class TELLAZA
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             Me.columnTotal = MyBase.Columns("Total")
             Me.columnidproveedor = MyBase.Columns("idproveedor")
             Me.columncargoprov = MyBase.Columns("cargoprov")
@@ -3222,7 +3222,7 @@ Partial Friend Class TELLAZA
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
             Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Global.System.Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal)
             Me.columnidproveedor = New Global.System.Data.DataColumn("idproveedor", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)

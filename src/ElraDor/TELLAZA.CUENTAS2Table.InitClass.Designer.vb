@@ -10,7 +10,7 @@ Partial Friend NotInheritable Class TELLAZA
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns2()
+        Private Sub InitClass()
             Me.columnSubcuenta = New Global.System.Data.DataColumn("Subcuenta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSubcuenta)
             Me.columnEjer = New Global.System.Data.DataColumn("Ejer", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)

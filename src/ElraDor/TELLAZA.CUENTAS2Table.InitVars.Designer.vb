@@ -194,7 +194,7 @@ Partial Friend NotInheritable Class TELLAZA
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
 
             Me.columnSubcuenta = MyBase.Columns(Global.Singletons.SecondaryResource.GetString2(49224))
             Me.columnEjer = MyBase.Columns(Global.Singletons.SecondaryResource.GetString2(66384))
