@@ -245,7 +245,7 @@ Partial Friend NotInheritable Class SYSAVIA_Administracion
         Me.tablePORTAL_Menus = CType(Me.Tables(SecondaryResource.GetString2(3368555)),PORTAL_MenusDataTable)
         If ((initTable = true)  _
                     AndAlso (Not (Me.tablePORTAL_Menus) Is Nothing)) Then
-            Me.tablePORTAL_Menus.InitColumns
+            Me.tablePORTAL_Menus.InitVars
         End If
         Me.relationFK_USUARIOS_PERMISOS_USUARIOS = Me.Relations(SecondaryResource.GetString2(3423073))
         Me.relationFK_USUARIOS_FILTROS_USUARIOS = Me.Relations(SecondaryResource.GetString2(3423132))

@@ -343,7 +343,7 @@ Partial Friend Class SYSAVIA_Administracion
         Me.tablePORTAL_Menus = CType(MyBase.Tables("PORTAL_Menus"),PORTAL_MenusDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tablePORTAL_Menus) Is Nothing)) Then
-            Me.tablePORTAL_Menus.InitColumns()
+            Me.tablePORTAL_Menus.InitVars()
         End If
         Me.tableProveedores = CType(MyBase.Tables("Proveedores"),ProveedoresDataTable)
         If ((initTable = True)  _
@@ -1250,7 +1250,7 @@ Partial Friend Class SYSAVIA_Administracion
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As PORTAL_MenusDataTable = CType(MyBase.Clone,PORTAL_MenusDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
 
@@ -1262,7 +1262,7 @@ Partial Friend Class SYSAVIA_Administracion
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
