@@ -405,7 +405,7 @@ Partial Public Class EngineerDataSet
         Me.tableProductos_Caracteristicas = CType(MyBase.Tables(SecondaryResource.GetString2(205961)),Productos_CaracteristicasDataTable)
         If (initTable = true) Then
             If (Not (Me.tableProductos_Caracteristicas) Is Nothing) Then
-                Me.tableProductos_Caracteristicas.InitColumns
+                Me.tableProductos_Caracteristicas.InitVars
             End If
         End If
         Me.tableCortesCaja = CType(MyBase.Tables(SecondaryResource.GetString2(2359529)),CortesCajaDataTable)
@@ -564,7 +564,7 @@ Partial Public Class EngineerDataSet
             Return New Productos_CaracteristicasDataTable()
         End Function
         
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
         End Sub
     End Class
     
