@@ -240,7 +240,7 @@ Partial Public Class DS_HOTEL
         Me.tableHOT_CheckInInfoMovimientos = CType(MyBase.Tables("HOT_CheckInInfoMovimientos"),HOT_CheckInInfoMovimientosDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableHOT_CheckInInfoMovimientos) Is Nothing)) Then
-            Me.tableHOT_CheckInInfoMovimientos.InitClass()
+            Me.tableHOT_CheckInInfoMovimientos.InitVars()
         End If
         Me.tableRoomsCronograma = CType(MyBase.Tables("RoomsCronograma"),RoomsCronogramaDataTable)
         If ((initTable = True)  _
@@ -290,7 +290,7 @@ Partial Public Class DS_HOTEL
         Me.tableRelaciones = CType(MyBase.Tables("Relaciones"),RelacionesDataTable)
         If ((initTable = True)  _
                     AndAlso (Not (Me.tableRelaciones) Is Nothing)) Then
-            Me.tableRelaciones.InitClass()
+            Me.tableRelaciones.InitVars()
         End If
         Me.tableEstadoCuenta = CType(MyBase.Tables("EstadoCuenta"),EstadoCuentaDataTable)
         If ((initTable = True)  _

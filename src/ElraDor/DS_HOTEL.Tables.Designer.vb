@@ -2393,7 +2393,7 @@ Partial Public Class DS_HOTEL
             MyBase.New
             Me.TableName = "HOT_CheckInInfoMovimientos"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -2567,7 +2567,7 @@ Partial Public Class DS_HOTEL
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As HOT_CheckInInfoMovimientosDataTable = CType(MyBase.Clone,HOT_CheckInInfoMovimientosDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
 
@@ -2579,7 +2579,7 @@ Partial Public Class DS_HOTEL
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             Me.columnCIH_Secuencia = MyBase.Columns("CIH_Secuencia")
             Me.columnCIH_CodigoPaciente = MyBase.Columns("CIH_CodigoPaciente")
             Me.columnCIH_CodigoExpediente = MyBase.Columns("CIH_CodigoExpediente")
@@ -2599,7 +2599,7 @@ Partial Public Class DS_HOTEL
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
             Me.columnCIH_Secuencia = New Global.System.Data.DataColumn("CIH_Secuencia", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCIH_Secuencia)
             Me.columnCIH_CodigoPaciente = New Global.System.Data.DataColumn("CIH_CodigoPaciente", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
@@ -4637,7 +4637,7 @@ Partial Public Class DS_HOTEL
             MyBase.New
             Me.TableName = "Relaciones"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
 
@@ -5163,7 +5163,7 @@ Partial Public Class DS_HOTEL
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitColumns()
+        Private Sub InitClass()
             Me.columnIDCheque = New Global.System.Data.DataColumn("IDCheque", GetType(Global.System.Int32), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDCheque)
             Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)

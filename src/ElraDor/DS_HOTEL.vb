@@ -6,7 +6,7 @@ Partial Class DS_HOTEL
         Inherits Global.System.Data.TypedTableBase(Of RelacionesRow)
         
         ''' <summary>
-        ''' These fields stay Nothing until InitClass runs. Each Column property below returns its
+        ''' These fields stay Nothing until InitVars runs. Each Column property below returns its
         ''' field as it stands at that moment.
         ''' </summary>
         Private columnIDCheque As Global.System.Data.DataColumn
@@ -160,7 +160,7 @@ Partial Class DS_HOTEL
         Private columnHaber As Global.System.Data.DataColumn
         
         ''' <summary>
-        ''' Returns the bound column, or Nothing if InitClass has not run or found no column of this
+        ''' Returns the bound column, or Nothing if InitVars has not run or found no column of this
         ''' name.
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -424,7 +424,7 @@ Partial Class DS_HOTEL
             columnValuesArray(73) = Debe
             columnValuesArray(74) = Haber
             ' ItemArray writes by position, so each slot must match the table's column order, not
-            ' the names InitClass looks up. A Nothing slot leaves that column at the value NewRow
+            ' the names InitVars looks up. A Nothing slot leaves that column at the value NewRow
             ' gave it, which is how IDCheque in slot 0 keeps its default or generated value.
             rowRelacionesRow.ItemArray = columnValuesArray
             ' Adding runs the table's constraints. A key already in the table makes this throw,
@@ -452,9 +452,9 @@ Partial Class DS_HOTEL
             ' The base Clone copies the schema but no rows, and builds the new table through
             ' CreateInstance, which is why this CType holds.
             Dim cln As RelacionesDataTable = CType(MyBase.Clone,RelacionesDataTable)
-            ' The clone has its own DataColumn objects. Without InitClass its column fields stay
+            ' The clone has its own DataColumn objects. Without InitVars its column fields stay
             ' Nothing, and every Column property on it returns Nothing.
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
         
@@ -473,7 +473,7 @@ Partial Class DS_HOTEL
         ''' </summary>
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             ' Columns are found by name. A name missing from the schema gives Nothing for that
             ' field rather than an error, so a renamed column only shows up later as a Nothing
             ' reference.
