@@ -140,19 +140,19 @@ Partial Friend NotInheritable Class EmployeesDataSet
         Me.tableRRHH_EMPLEADOS = CType(MyBase.Tables("RRHH_EMPLEADOS"),RRHH_EMPLEADOSDataTable)
         If (upgrade = true) Then
             If (Not (Me.tableRRHH_EMPLEADOS) Is Nothing) Then
-                Me.tableRRHH_EMPLEADOS.InitColumns
+                Me.tableRRHH_EMPLEADOS.InitVars
             End If
         End If
         Me.tableRRHH_Prestamos = CType(MyBase.Tables("RRHH_Prestamos"),RRHH_PrestamosDataTable)
         If (upgrade = true) Then
             If (Not (Me.tableRRHH_Prestamos) Is Nothing) Then
-                Me.tableRRHH_Prestamos.InitColumns
+                Me.tableRRHH_Prestamos.InitVars
             End If
         End If
         Me.tableEmpleadosEnPlantilla = CType(MyBase.Tables("EmpleadosEnPlantilla"),EmpleadosEnPlantillaDataTable)
         If (upgrade = true) Then
             If (Not (Me.tableEmpleadosEnPlantilla) Is Nothing) Then
-                Me.tableEmpleadosEnPlantilla.InitColumns
+                Me.tableEmpleadosEnPlantilla.InitVars
             End If
         End If
         Me.tableRRHH_TablasImpuestos = CType(MyBase.Tables("RRHH_TablasImpuestos"),RRHH_TablasImpuestosDataTable)
@@ -4981,7 +4981,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
     
     Partial Public Class EmpleadosEnPlantillaDataTable
         
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnIDNomina = MyBase.Columns("IDNomina")
             Me.columnIDEmpleado = MyBase.Columns("IDEmpleado")
             Me.columnClasificacion1 = MyBase.Columns("Clasificacion1")
@@ -4993,7 +4993,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
             Me.columnIDJornada = MyBase.Columns("IDJornada")
         End Sub
         
-        Private Sub BuildColumns()
+        Private Sub InitClass()
             Me.columnIDNomina = New Global.System.Data.DataColumn("IDNomina", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDNomina)
             Me.columnIDEmpleado = New Global.System.Data.DataColumn("IDEmpleado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)

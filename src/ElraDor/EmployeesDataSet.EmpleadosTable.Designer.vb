@@ -285,7 +285,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As RRHH_EMPLEADOSDataTable = CType(MyBase.Clone,RRHH_EMPLEADOSDataTable)
-            cln.InitColumns
+            cln.InitVars
             Return cln
         End Function
         

@@ -64,7 +64,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnIDPrestamo = MyBase.Columns("IDPrestamo")
             Me.columnNumeroPrestamo = MyBase.Columns("NumeroPrestamo")
             Me.columnOtorgante = MyBase.Columns("Otorgante")
@@ -322,7 +322,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
             MyBase.New
             Me.TableName = "EmpleadosEnPlantilla"
             Me.BeginInit
-            Me.BuildColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -348,7 +348,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
             MyBase.New(info, context)
-            Me.InitColumns
+            Me.InitVars
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

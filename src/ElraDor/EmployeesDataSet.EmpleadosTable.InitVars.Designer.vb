@@ -10,7 +10,7 @@ Partial Friend NotInheritable Class EmployeesDataSet
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")> _
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnIDEmpleado = MyBase.Columns("IDEmpleado")
             Me.columnNumero = MyBase.Columns("Numero")
             Me.columnNombre = MyBase.Columns("Nombre")
