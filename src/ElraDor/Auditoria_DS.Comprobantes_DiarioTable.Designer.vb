@@ -216,7 +216,7 @@ Partial Public Class Auditoria_DS
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Comprobantes_DiarioDataTable = CType(MyBase.Clone,Comprobantes_DiarioDataTable)
-            cln.InitClass
+            cln.InitVars
             Return cln
         End Function
         
@@ -228,7 +228,7 @@ Partial Public Class Auditoria_DS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             Me.columnIDDiario = MyBase.Columns(Global.Singletons.SecondaryResource.GetString2(63897))
             Me.columnIDDocDetalle = MyBase.Columns(Global.Singletons.SecondaryResource.GetString2(68459))
             Me.columnIDDocumento = MyBase.Columns(Global.Singletons.SecondaryResource.GetString2(71343))

@@ -430,7 +430,7 @@ Partial Public Class Auditoria_DS
         Me.tableDetalleCuenta = CType(MyBase.Tables("DetalleCuenta"),DetalleCuentaDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDetalleCuenta) Is Nothing) Then
-                Me.tableDetalleCuenta.InitClass
+                Me.tableDetalleCuenta.InitVars
             End If
         End If
         Me.tableDetalleComprobantes = CType(MyBase.Tables("DetalleComprobantes"),DetalleComprobantesDataTable)
@@ -454,13 +454,13 @@ Partial Public Class Auditoria_DS
         Me.tableComprobantes_Diario = CType(MyBase.Tables("Comprobantes_Diario"),Comprobantes_DiarioDataTable)
         If (initTable = true) Then
             If (Not (Me.tableComprobantes_Diario) Is Nothing) Then
-                Me.tableComprobantes_Diario.InitClass
+                Me.tableComprobantes_Diario.InitVars
             End If
         End If
         Me.tableDocumentosDetalle = CType(MyBase.Tables("DocumentosDetalle"),DocumentosDetalleDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDocumentosDetalle) Is Nothing) Then
-                Me.tableDocumentosDetalle.InitColumns
+                Me.tableDocumentosDetalle.InitVars
             End If
         End If
         Me.relationFK_AUDITORIA_Roles_AUDITORIA_Proyectos = Me.Relations("FK_AUDITORIA_Roles_AUDITORIA_Proyectos")
@@ -514,7 +514,7 @@ Partial Public Class Auditoria_DS
             MyBase.New
             Me.TableName = "DetalleCuenta"
             Me.BeginInit
-            Me.InitializeColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -523,7 +523,7 @@ Partial Public Class Auditoria_DS
             Me.TableName = table.TableName
         End Sub
         
-        Friend Sub InitClass()
+        Friend Sub InitVars()
             Me.columnFechaRevisado = MyBase.Columns("FechaRevisado")
             Me.columnRevisadoPor = MyBase.Columns("RevisadoPor")
             Me.columnSupervisadoPor = MyBase.Columns("SupervisadoPor")
@@ -1507,7 +1507,7 @@ Partial Public Class Auditoria_DS
             MyBase.New
             Me.TableName = "Comprobantes_Diario"
             Me.BeginInit
-            Me.InitColumns
+            Me.InitClass
             Me.EndInit
         End Sub
         
@@ -1516,7 +1516,7 @@ Partial Public Class Auditoria_DS
             Me.TableName = table.TableName
         End Sub
         
-        Private Sub InitColumns()
+        Private Sub InitClass()
             Me.columnIDDiario = New Global.System.Data.DataColumn(Nothing, GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIDDiario)
             Me.columnIDDocDetalle = New Global.System.Data.DataColumn("IDDocDetalle", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
@@ -2763,7 +2763,7 @@ Partial Public Class Auditoria_DS
             Return New DocumentosDetalleDataTable()
         End Function
         
-        Friend Sub InitColumns()
+        Friend Sub InitVars()
             Me.columnNoCodPadre = MyBase.Columns("NoCodPadre")
             Me.columnCoDP = MyBase.Columns("CoDP")
             Me.columnCoPr = MyBase.Columns("CoPr")

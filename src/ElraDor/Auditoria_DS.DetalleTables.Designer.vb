@@ -82,7 +82,7 @@ Partial Public Class Auditoria_DS
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Private Sub InitializeColumns()
+        Private Sub InitClass()
             Me.columnFechaRevisado = New Global.System.Data.DataColumn("FechaRevisado", GetType(Global.System.DateTime), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFechaRevisado)
             Me.columnRevisadoPor = New Global.System.Data.DataColumn("RevisadoPor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
