@@ -38,16 +38,8 @@ Public Class EmployeeShiftForm
         ' answer.
         If _Result = vbYes Then
 
-            ' Removes the shift of every employee in the table, not only the rows shown, before
-            ' any insert runs.
-            cConexion.SentenciaSQL("DELETE FROM RRHHEmpleadosTurnos")
-
-            RRHHEmpleadosTurnosBindingSource.DataMember = ""
-            RRHHEmpleadosTurnosBindingSource.DataSource = Nothing
-
             ' Cell values come back as Object and convert implicitly. A DBNull cell makes the
-            ' conversion to Integer or Date throw, and the table stays as the DELETE above left
-            ' it.
+            ' conversion to Integer or Date throw before anything is deleted.
             Dim _IDTurno As Integer = Me.GridView1.GetFocusedRowCellValue("IDTurno")
 
             Dim _APartirDe As Date = Me.GridView1.GetFocusedRowCellValue("APartirDe")
@@ -100,6 +92,14 @@ Public Class EmployeeShiftForm
             Dim _DomingoEntrada2 As Date = Me.GridView1.GetFocusedRowCellValue("DomingoEntrada2")
             Dim _DomingoSalida2 As Date = Me.GridView1.GetFocusedRowCellValue("DomingoSalida2")
 
+            RRHHEmpleadosTurnosBindingSource.DataMember = ""
+            RRHHEmpleadosTurnosBindingSource.DataSource = Nothing
+
+            ' The DELETE and the INSERTs run in one transaction: if one fails, none is kept.
+            Using Transaccion As New Transactions.TransactionScope()
+            ' Removes the shift of every employee in the table, not only the rows shown, before
+            ' any insert runs.
+            cConexion.SentenciaSQL("DELETE FROM RRHHEmpleadosTurnos")
 
             ' One INSERT per row of the in-memory RRHHEmpleados table. With no rows loaded,
             ' RRHHEmpleadosTurnos stays empty after the DELETE.
@@ -125,6 +125,8 @@ Public Class EmployeeShiftForm
                   Format(_SabadoEntrada, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida, FormatoHoraBaseDatos) & "','" & Format(_SabadoEntrada1, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida1, FormatoHoraBaseDatos) & "','" & Format(_SabadoEntrada2, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida2, FormatoHoraBaseDatos) & "','" &
                   Format(_DomingoEntrada, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida, FormatoHoraBaseDatos) & "','" & Format(_DomingoEntrada1, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida1, FormatoHoraBaseDatos) & "','" & Format(_DomingoEntrada2, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida2, FormatoHoraBaseDatos) & "')")
             Next
+            Transaccion.Complete()
+            End Using
 
             Me.RRHHEmpleadosTurnosBindingSource.DataSource = SYSAVIA_RRHH
             Me.RRHHEmpleadosTurnosBindingSource.DataMember = "RRHHEmpleadosTurnos"
