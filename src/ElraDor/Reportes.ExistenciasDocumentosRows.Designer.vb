@@ -649,7 +649,7 @@ Partial Public Class Reportes
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Year() As Integer
+        Public Property Month() As Integer
             Get
                 Try 
                     Return CType(Me(Me.tableResumenGlobalVentas.MesNumericoColumn),Integer)
@@ -665,7 +665,7 @@ Partial Public Class Reportes
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Month() As Integer
+        Public Property Year() As Integer
             Get
                 Try 
                     Return CType(Me(Me.tableResumenGlobalVentas.AņoNumericoColumn),Integer)

@@ -160,7 +160,7 @@ Partial Friend NotInheritable Class SYSAVIA_CONTABILIDAD
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
-        Public Property Payee As String
+        Public Property AccountNumber As String
             Get
                 Try 
                     Return CType(Me(Me.tableCHEQUES.NO_CUENTAColumn),String)
@@ -205,7 +205,7 @@ Partial Friend NotInheritable Class SYSAVIA_CONTABILIDAD
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property AccountNumber As String
+        Public Property Payee As String
             Get
                 Try 
                     Return CType(Me(Me.tableCHEQUES.BeneficiarioColumn),String)

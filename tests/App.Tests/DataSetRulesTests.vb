@@ -32,6 +32,22 @@ Public Class DataSetRulesTests
     End Sub
 
     <Fact>
+    Public Sub SalesSummaryAndChequeRowsReadTheColumnsTheirPropertiesName()
+        Dim sales As New Reportes.ResumenGlobalVentasDataTable()
+        Dim summary = CType(sales.NewRow(), Reportes.ResumenGlobalVentasRow)
+        summary(sales.MesNumericoColumn) = 3
+        summary(sales.AņoNumericoColumn) = 2026
+        Assert.Equal(2026, summary.Year)
+        Assert.Equal(3, summary.Month)
+        Dim cheques As New SYSAVIA_CONTABILIDAD.CHEQUESDataTable()
+        Dim cheque = CType(cheques.NewRow(), SYSAVIA_CONTABILIDAD.ChequeRow)
+        cheque(cheques.BeneficiarioColumn) = "Ana Ruiz"
+        cheque(cheques.NO_CUENTAColumn) = "0123456789"
+        Assert.Equal("Ana Ruiz", cheque.Payee)
+        Assert.Equal("0123456789", cheque.AccountNumber)
+    End Sub
+
+    <Fact>
     Public Sub AdapterConnectionComesFromTheSettings()
         Dim adapter As New Singletons.WarehouseTableAdapter()
         Dim connection = CType(GetType(Singletons.WarehouseTableAdapter).GetProperty("Connection", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(adapter), SqlClient.SqlConnection)
