@@ -35,7 +35,6 @@ Public NotInheritable Class PromoGlobalesForm
         AddHandler CondicionTipoProdCategoria1ButtonEdit.ButtonClick, AddressOf ButtonEdit_ButtonClick
         AddHandler CondicionTipoProdCategoria2ButtonEdit.ButtonClick, AddressOf ButtonEdit_ButtonClick
         AddHandler ProductoDirecto_DescuentoButtonEdit.ButtonClick, AddressOf ButtonEdit_ButtonClick
-        AddHandler ProductoDirecto_DescuentoButtonEdit.ButtonClick, AddressOf ButtonEdit_ButtonClick
         AddHandler BarButtonItem6.ItemClick, AddressOf BarButtonItem6_ItemClick
     End Sub
 
