@@ -96,7 +96,7 @@ Public Class EmployeeShiftForm
             RRHHEmpleadosTurnosBindingSource.DataSource = Nothing
 
             ' The DELETE and the INSERTs run in one transaction: if one fails, none is kept.
-            Using Transaccion As New Transactions.TransactionScope()
+            Using _Transaccion As New Transactions.TransactionScope()
             ' Removes the shift of every employee in the table, not only the rows shown, before
             ' any insert runs.
             cConexion.SentenciaSQL("DELETE FROM RRHHEmpleadosTurnos")
@@ -125,7 +125,7 @@ Public Class EmployeeShiftForm
                   Format(_SabadoEntrada, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida, FormatoHoraBaseDatos) & "','" & Format(_SabadoEntrada1, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida1, FormatoHoraBaseDatos) & "','" & Format(_SabadoEntrada2, FormatoHoraBaseDatos) & "','" & Format(_SabadoSalida2, FormatoHoraBaseDatos) & "','" &
                   Format(_DomingoEntrada, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida, FormatoHoraBaseDatos) & "','" & Format(_DomingoEntrada1, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida1, FormatoHoraBaseDatos) & "','" & Format(_DomingoEntrada2, FormatoHoraBaseDatos) & "','" & Format(_DomingoSalida2, FormatoHoraBaseDatos) & "')")
             Next
-            Transaccion.Complete()
+            _Transaccion.Complete()
             End Using
 
             Me.RRHHEmpleadosTurnosBindingSource.DataSource = SYSAVIA_RRHH
